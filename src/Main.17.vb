@@ -1,0 +1,116 @@
+Partial Public Class Main
+    Inherits System.Windows.Forms.Form
+
+    Private Sub KeepNumericKeysFirst(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+        Dim cancelallownumber As Boolean = False
+        If e.KeyChar = "."c Then
+            e.KeyChar = e.KeyChar
+            cancelallownumber = True
+        End If
+        If e.KeyChar = Convert.ToChar(Keys.Back) Then
+            e.KeyChar = e.KeyChar
+            cancelallownumber = True
+        End If
+        If e.KeyChar = Convert.ToChar("-") And (InputBox12.Text.Contains("-") = False) Then
+            e.KeyChar = e.KeyChar
+            cancelallownumber = True
+        End If
+        If e.KeyChar = Convert.ToChar("-") Then
+            If e.KeyChar = Convert.ToChar("-") And (InputBox12.Text.Contains("-") = False) Then
+                e.KeyChar = e.KeyChar
+                cancelallownumber = True
+                Exit Sub
+            End If
+        End If
+        If Not IsNumeric(e.KeyChar) And cancelallownumber = False Then
+            e.KeyChar = Chr(0)
+        ElseIf e.KeyChar = Convert.ToChar("-") Then
+            e.KeyChar = Chr(0)
+        End If
+    End Sub
+
+    Private Sub KeepNumericKeysSecond(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+        Dim cancelallownumber As Boolean = False
+        If e.KeyChar = "."c Then
+            e.KeyChar = e.KeyChar
+            cancelallownumber = True
+        End If
+        If e.KeyChar = Convert.ToChar(Keys.Back) Then
+            e.KeyChar = e.KeyChar
+            cancelallownumber = True
+        End If
+        If e.KeyChar = Convert.ToChar("-") And (InputBox12.Text.Contains("-") = False) Then
+            e.KeyChar = e.KeyChar
+            cancelallownumber = True
+        End If
+        If e.KeyChar = Convert.ToChar("-") Then
+            If e.KeyChar = Convert.ToChar("-") And (InputBox12.Text.Contains("-") = False) Then
+                e.KeyChar = e.KeyChar
+                cancelallownumber = True
+                Exit Sub
+            End If
+        End If
+        If Not IsNumeric(e.KeyChar) And cancelallownumber = False Then
+            e.KeyChar = Chr(0)
+        ElseIf e.KeyChar = Convert.ToChar("-") Then
+            e.KeyChar = Chr(0)
+        End If
+    End Sub
+
+    Private Sub KeepNumericKeysThird(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+        Dim cancelallownumber As Boolean = False
+        If e.KeyChar = "."c Then
+            e.KeyChar = e.KeyChar
+            cancelallownumber = True
+        End If
+        If e.KeyChar = Convert.ToChar(Keys.Back) Then
+            e.KeyChar = e.KeyChar
+            cancelallownumber = True
+        End If
+        If e.KeyChar = Convert.ToChar("-") And (InputBox12.Text.Contains("-") = False) Then
+            e.KeyChar = e.KeyChar
+            cancelallownumber = True
+        End If
+        If e.KeyChar = Convert.ToChar("-") Then
+            If e.KeyChar = Convert.ToChar("-") And (InputBox12.Text.Contains("-") = False) Then
+                e.KeyChar = e.KeyChar
+                cancelallownumber = True
+                Exit Sub
+            End If
+        End If
+        If Not IsNumeric(e.KeyChar) And cancelallownumber = False Then
+            e.KeyChar = Chr(0)
+        ElseIf e.KeyChar = Convert.ToChar("-") Then
+            e.KeyChar = Chr(0)
+        End If
+    End Sub
+
+    Private Sub KeepNumericKeysFourth(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+        Dim cancelallownumber As Boolean = False
+        If e.KeyChar = "."c Then
+            e.KeyChar = e.KeyChar
+            cancelallownumber = True
+        End If
+        If e.KeyChar = Convert.ToChar(Keys.Back) Then
+            e.KeyChar = e.KeyChar
+            cancelallownumber = True
+        End If
+        If e.KeyChar = Convert.ToChar("-") And (InputBox12.Text.Contains("-") = False) Then
+            e.KeyChar = e.KeyChar
+            cancelallownumber = True
+        End If
+        If e.KeyChar = Convert.ToChar("-") Then
+            If e.KeyChar = Convert.ToChar("-") And (InputBox12.Text.Contains("-") = False) Then
+                e.KeyChar = e.KeyChar
+                cancelallownumber = True
+                Exit Sub
+            End If
+        End If
+        If Not IsNumeric(e.KeyChar) And cancelallownumber = False Then
+            e.KeyChar = Chr(0)
+        ElseIf e.KeyChar = Convert.ToChar("-") Then
+            e.KeyChar = Chr(0)
+        End If
+
+    End Sub
+End Class

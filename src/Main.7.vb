@@ -1,0 +1,760 @@
+Imports System.Xml
+
+Partial Public Class Main
+    Inherits Form
+
+    ''' <summary>
+    ''' Writes the first group of controls as attributes of one element nested inside a root
+    ''' element. Each attribute key must stay paired with the same control as in
+    ''' ImportPrimarySettings, or a saved file will load values into the wrong fields.
+    ''' </summary>
+    Private Sub ExportPrimarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+        Dim SFD As New SaveFileDialog()
+        SFD.Title = StringTable.ag(1772970530)
+        SFD.Filter = StringTable.ag(1772970594)
+        ' Restores the process's current directory after the dialog closes, so relative paths used
+        ' elsewhere still resolve from the same place.
+        SFD.RestoreDirectory = True
+
+        ' Cancelling the dialog changes nothing and shows no message.
+        If SFD.ShowDialog() = DialogResult.OK Then
+
+            Try
+
+                Dim writerSettings As New XmlWriterSettings()
+                writerSettings.Indent = True
+                ' Together with Indent, this puts each attribute on its own line instead of in one
+                ' long start tag.
+                writerSettings.NewLineOnAttributes = True
+
+                Using xmlWrite As XmlWriter = XmlWriter.Create(SFD.FileName, writerSettings)
+
+                    xmlWrite.WriteStartDocument()
+                    xmlWrite.WriteComment(StringTable.ag(1772970979))
+                    ' Root element. It is never closed explicitly; WriteEndDocument closes it.
+                    xmlWrite.WriteStartElement(StringTable.ag(1772970774))
+                    xmlWrite.WriteStartElement(StringTable.ag(1772970753))
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970866))
+                    ' Written as an integer. An empty selection is written as -1, and assigning -1
+                    ' back on import clears the selection.
+                    xmlWrite.WriteValue(GetComboBox01().SelectedIndex)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970851))
+                    ' The writer escapes the text, so markup characters in the field are saved as
+                    ' plain text and read back unchanged.
+                    xmlWrite.WriteValue(GetInputBox302().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970835))
+                    xmlWrite.WriteValue(GetComboBox02().SelectedIndex)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970824))
+                    xmlWrite.WriteValue(GetComboBox03().SelectedIndex)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973242))
+                    xmlWrite.WriteValue(GetInputBox312().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973210))
+                    xmlWrite.WriteValue(GetInputBox322().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973306))
+                    xmlWrite.WriteValue(GetInputBox332().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973274))
+                    xmlWrite.WriteValue(GetComboBox04().SelectedIndex)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973262))
+                    xmlWrite.WriteValue(GetInputBox352().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973114))
+                    xmlWrite.WriteValue(GetInputBox342().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973098))
+                    xmlWrite.WriteValue(GetComboBox06().SelectedIndex)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973061))
+                    xmlWrite.WriteValue(GetComboBox05().SelectedIndex)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973174))
+                    xmlWrite.WriteValue(GetInputBox372().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973156))
+                    xmlWrite.WriteValue(GetInputBox362().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973151))
+                    xmlWrite.WriteValue(GetInputBox392().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973493))
+                    xmlWrite.WriteValue(GetInputBox382().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973486))
+                    xmlWrite.WriteValue(GetInputBox402().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973440))
+                    xmlWrite.WriteValue(InputBox17().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    ' Closes only the inner settings element.
+                    xmlWrite.WriteEndElement()
+
+                    ' Closes every element still open, here the root, and ends the document.
+                    xmlWrite.WriteEndDocument()
+                    ' Pushes buffered output to the file before the message box appears. The
+                    ' writer is closed only when the Using block ends, after the box is dismissed.
+                    xmlWrite.Flush()
+
+
+                    MsgBox(StringTable.ag(1772973566), MsgBoxStyle.Information, Me.Text)
+
+                End Using
+
+            Catch excpt As Exception
+                MsgBox(excpt.ToString)
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Loads a file written by ExportPrimarySettings back into the same controls. Attributes are
+    ''' applied one at a time. If one fails, the controls set before it keep their new values, and
+    ''' SaveSettings and ShowSettings are not called.
+    ''' </summary>
+    Private Sub ImportPrimarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+        Dim OFD As New OpenFileDialog()
+        OFD.Title = StringTable.ag(1772973528)
+        OFD.Filter = StringTable.ag(1772973341)
+        OFD.RestoreDirectory = True
+
+        If OFD.ShowDialog = DialogResult.OK Then
+            Try
+
+                Dim xmlDoc As New XmlDocument
+                Dim settingsNode As XmlNode
+                Dim attrib, attrib1, attrib2, attrib3, attrib4, attrib5, attrib6, attrib7, attrib8, attrib9, attrib10, attrib11, attrib12, attrib13, attrib14, attrib15, attrib16, attrib17 As XmlAttribute
+
+                ' With no resolver, the document does not fetch external DTDs or entities that the
+                ' file refers to.
+                xmlDoc.XmlResolver = Nothing
+                ' A malformed or unreadable file throws here, before any control changes.
+                xmlDoc.Load(OFD.FileName)
+                ' The path must select the element that the export writes attributes onto. If
+                ' nothing matches, settingsNode is Nothing, the first attribute access below
+                ' throws, and the Catch reports it.
+                settingsNode = xmlDoc.SelectSingleNode(StringTable.ag(1772973786))
+
+                ' Returns Nothing when the attribute is absent, so a missing key throws on the
+                ' next line instead of leaving the control unchanged.
+                attrib = settingsNode.Attributes(StringTable.ag(1772970866))
+                ' The attribute text is converted to Integer implicitly. "2" selects the third
+                ' item and "-1" clears the selection. Non-numeric or empty text throws
+                ' InvalidCastException, and an index past the last item throws
+                ' ArgumentOutOfRangeException.
+                GetComboBox01().SelectedIndex = attrib.InnerText
+                attrib1 = settingsNode.Attributes(StringTable.ag(1772970851))
+                ' Text fields take any string, including an empty one, so these assignments fail
+                ' only when the attribute is missing.
+                GetInputBox302().Text = attrib1.InnerText
+                attrib2 = settingsNode.Attributes(StringTable.ag(1772970835))
+                GetComboBox02().SelectedIndex = attrib2.InnerText
+                attrib3 = settingsNode.Attributes(StringTable.ag(1772970824))
+                GetComboBox03().SelectedIndex = attrib3.InnerText
+                attrib4 = settingsNode.Attributes(StringTable.ag(1772973242))
+                GetInputBox312().Text = attrib4.InnerText
+                attrib5 = settingsNode.Attributes(StringTable.ag(1772973210))
+                GetInputBox322().Text = attrib5.InnerText
+                attrib6 = settingsNode.Attributes(StringTable.ag(1772973306))
+                GetInputBox332().Text = attrib6.InnerText
+                attrib7 = settingsNode.Attributes(StringTable.ag(1772973274))
+                GetComboBox04().SelectedIndex = attrib7.InnerText
+                attrib8 = settingsNode.Attributes(StringTable.ag(1772973262))
+                GetInputBox352().Text = attrib8.InnerText
+                attrib9 = settingsNode.Attributes(StringTable.ag(1772973114))
+                GetInputBox342().Text = attrib9.InnerText
+                attrib10 = settingsNode.Attributes(StringTable.ag(1772973098))
+                GetComboBox06().SelectedIndex = attrib10.InnerText
+                attrib11 = settingsNode.Attributes(StringTable.ag(1772973061))
+                GetComboBox05().SelectedIndex = attrib11.InnerText
+                attrib12 = settingsNode.Attributes(StringTable.ag(1772973174))
+                GetInputBox372().Text = attrib12.InnerText
+                attrib13 = settingsNode.Attributes(StringTable.ag(1772973156))
+                GetInputBox362().Text = attrib13.InnerText
+                attrib14 = settingsNode.Attributes(StringTable.ag(1772973151))
+                GetInputBox392().Text = attrib14.InnerText
+                attrib15 = settingsNode.Attributes(StringTable.ag(1772973493))
+                GetInputBox382().Text = attrib15.InnerText
+                attrib16 = settingsNode.Attributes(StringTable.ag(1772973486))
+                GetInputBox402().Text = attrib16.InnerText
+                attrib17 = settingsNode.Attributes(StringTable.ag(1772973440))
+                InputBox17().Text = attrib17.InnerText
+
+                ' Reached only after all eighteen attributes were applied; any exception above
+                ' skips both calls.
+                SaveSettings()
+                ShowSettings()
+
+                MsgBox(StringTable.ag(1772973626), MsgBoxStyle.Information, Me.Text)
+
+            Catch excpt As Exception
+                ' Prefixes the exception text with a failure message. All four importers share the
+                ' same message key, while the exporters show the bare exception text.
+                MsgBox(StringTable.ag(1772973573) & excpt.ToString)
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same layout as the primary export, with the same comment, root and attribute keys. Only the
+    ''' inner element key and the controls differ. Each key must stay paired with the same control
+    ''' as in ImportSecondarySettings.
+    ''' </summary>
+    Private Sub ExportSecondarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+        Dim SFD As New SaveFileDialog()
+        SFD.Title = StringTable.ag(1772973578)
+        SFD.Filter = StringTable.ag(1772973642)
+        SFD.RestoreDirectory = True
+
+        If SFD.ShowDialog() = DialogResult.OK Then
+            Try
+
+                Dim writerSettings As New XmlWriterSettings()
+                writerSettings.Indent = True
+                writerSettings.NewLineOnAttributes = True
+
+                Using xmlWrite As XmlWriter = XmlWriter.Create(SFD.FileName, writerSettings)
+
+                    xmlWrite.WriteStartDocument()
+                    xmlWrite.WriteComment(StringTable.ag(1772970979))
+                    xmlWrite.WriteStartElement(StringTable.ag(1772970774))
+                    ' This inner element key is the only name in the written file that differs
+                    ' from a primary-settings file.
+                    xmlWrite.WriteStartElement(StringTable.ag(1772974027))
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970866))
+                    ' An empty selection is written as -1, as in the primary group.
+                    xmlWrite.WriteValue(GetComboBox10().SelectedIndex)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970851))
+                    xmlWrite.WriteValue(InputBox03().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970835))
+                    xmlWrite.WriteValue(ComboBox02().SelectedIndex)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970824))
+                    xmlWrite.WriteValue(ComboBox01().SelectedIndex)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973242))
+                    xmlWrite.WriteValue(InputBox022().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973210))
+                    xmlWrite.WriteValue(GetInputBox49().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973306))
+                    xmlWrite.WriteValue(GetInputBox48().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973274))
+                    xmlWrite.WriteValue(GetComboBox09().SelectedIndex)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973262))
+                    xmlWrite.WriteValue(GetInputBox47().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973114))
+                    xmlWrite.WriteValue(GetInputBox46().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973098))
+                    xmlWrite.WriteValue(GetComboBox08().SelectedIndex)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973061))
+                    xmlWrite.WriteValue(GetComboBox07().SelectedIndex)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973174))
+                    xmlWrite.WriteValue(GetInputBox45().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973156))
+                    xmlWrite.WriteValue(GetInputBox442().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973151))
+                    xmlWrite.WriteValue(GetInputBox432().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973493))
+                    xmlWrite.WriteValue(GetInputBox422().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973486))
+                    xmlWrite.WriteValue(GetInputBox412().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973440))
+                    xmlWrite.WriteValue(InputBox16().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteEndElement()
+
+                    xmlWrite.WriteEndDocument()
+                    xmlWrite.Flush()
+
+
+                    MsgBox(StringTable.ag(1772973566), MsgBoxStyle.Information, Me.Text)
+
+                End Using
+
+            Catch excpt As Exception
+                MsgBox(excpt.ToString)
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Mirror of ExportSecondarySettings, with the same rules as ImportPrimarySettings. Values are
+    ''' applied one at a time with no rollback, and list indexes come from implicit
+    ''' string-to-integer conversion.
+    ''' </summary>
+    Private Sub ImportSecondarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+        Dim OFD As New OpenFileDialog()
+        OFD.Title = StringTable.ag(1772973860)
+        OFD.Filter = StringTable.ag(1772973945)
+        OFD.RestoreDirectory = True
+
+        If OFD.ShowDialog = DialogResult.OK Then
+            Try
+
+                Dim xmlDoc As New XmlDocument
+                Dim settingsNode As XmlNode
+                Dim attrib, attrib1, attrib2, attrib3, attrib4, attrib5, attrib6, attrib7, attrib8, attrib9, attrib10, attrib11, attrib12, attrib13, attrib14, attrib15, attrib16, attrib17 As XmlAttribute
+
+                ' No resolver, so external DTDs and entities named in the file are not fetched.
+                xmlDoc.XmlResolver = Nothing
+                xmlDoc.Load(OFD.FileName)
+                ' Must select the element written by ExportSecondarySettings. A miss leaves
+                ' settingsNode as Nothing and the next line throws.
+                settingsNode = xmlDoc.SelectSingleNode(StringTable.ag(1772972070))
+
+                attrib = settingsNode.Attributes(StringTable.ag(1772970866))
+                ' Same conversion as the primary import: digits select an item, "-1" clears it,
+                ' anything else throws.
+                GetComboBox10().SelectedIndex = attrib.InnerText
+                attrib1 = settingsNode.Attributes(StringTable.ag(1772970851))
+                InputBox03().Text = attrib1.InnerText
+                attrib2 = settingsNode.Attributes(StringTable.ag(1772970835))
+                ComboBox02().SelectedIndex = attrib2.InnerText
+                attrib3 = settingsNode.Attributes(StringTable.ag(1772970824))
+                ComboBox01().SelectedIndex = attrib3.InnerText
+                attrib4 = settingsNode.Attributes(StringTable.ag(1772973242))
+                InputBox022().Text = attrib4.InnerText
+                attrib5 = settingsNode.Attributes(StringTable.ag(1772973210))
+                GetInputBox49().Text = attrib5.InnerText
+                attrib6 = settingsNode.Attributes(StringTable.ag(1772973306))
+                GetInputBox48().Text = attrib6.InnerText
+                attrib7 = settingsNode.Attributes(StringTable.ag(1772973274))
+                GetComboBox09().SelectedIndex = attrib7.InnerText
+                attrib8 = settingsNode.Attributes(StringTable.ag(1772973262))
+                GetInputBox47().Text = attrib8.InnerText
+                attrib9 = settingsNode.Attributes(StringTable.ag(1772973114))
+                GetInputBox46().Text = attrib9.InnerText
+                attrib10 = settingsNode.Attributes(StringTable.ag(1772973098))
+                GetComboBox08().SelectedIndex = attrib10.InnerText
+                attrib11 = settingsNode.Attributes(StringTable.ag(1772973061))
+                GetComboBox07().SelectedIndex = attrib11.InnerText
+                attrib12 = settingsNode.Attributes(StringTable.ag(1772973174))
+                GetInputBox45().Text = attrib12.InnerText
+                attrib13 = settingsNode.Attributes(StringTable.ag(1772973156))
+                GetInputBox442().Text = attrib13.InnerText
+                attrib14 = settingsNode.Attributes(StringTable.ag(1772973151))
+                GetInputBox432().Text = attrib14.InnerText
+                attrib15 = settingsNode.Attributes(StringTable.ag(1772973493))
+                GetInputBox422().Text = attrib15.InnerText
+                attrib16 = settingsNode.Attributes(StringTable.ag(1772973486))
+                GetInputBox412().Text = attrib16.InnerText
+                attrib17 = settingsNode.Attributes(StringTable.ag(1772973440))
+                InputBox16().Text = attrib17.InnerText
+
+                ' Reached only after all eighteen attributes were applied.
+                SaveOptions()
+                ShowOptions()
+
+                MsgBox(StringTable.ag(1772973626), MsgBoxStyle.Information, Me.Text)
+
+            Catch excpt As Exception
+                MsgBox(StringTable.ag(1772973573) & excpt.ToString)
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same layout and attribute keys as the first two groups, with its own inner element key and
+    ''' controls. Each key must stay paired with the same control as in ImportTertiarySettings.
+    ''' </summary>
+    Private Sub ExportTertiarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+        Dim SFD As New SaveFileDialog()
+        SFD.Title = StringTable.ag(1772972038)
+        SFD.Filter = StringTable.ag(1772972102)
+        SFD.RestoreDirectory = True
+
+        If SFD.ShowDialog() = DialogResult.OK Then
+
+            Try
+
+                Dim writerSettings As New XmlWriterSettings()
+                writerSettings.Indent = True
+                writerSettings.NewLineOnAttributes = True
+
+                Using xmlWrite As XmlWriter = XmlWriter.Create(SFD.FileName, writerSettings)
+
+                    xmlWrite.WriteStartDocument()
+                    xmlWrite.WriteComment(StringTable.ag(1772970979))
+                    xmlWrite.WriteStartElement(StringTable.ag(1772970774))
+                    ' This inner element key is the only name in the written file that differs
+                    ' from the first two groups.
+                    xmlWrite.WriteStartElement(StringTable.ag(1772972487))
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970866))
+                    xmlWrite.WriteValue(ComboBox09().SelectedIndex)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970851))
+                    xmlWrite.WriteValue(InputBox14().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970835))
+                    xmlWrite.WriteValue(ComboBox08().SelectedIndex)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970824))
+                    xmlWrite.WriteValue(ComboBox07().SelectedIndex)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973242))
+                    xmlWrite.WriteValue(InputBox13().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973210))
+                    xmlWrite.WriteValue(InputBox12().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973306))
+                    xmlWrite.WriteValue(InputBox11().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973274))
+                    xmlWrite.WriteValue(ComboBox06().SelectedIndex)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973262))
+                    xmlWrite.WriteValue(InputBox10().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973114))
+                    xmlWrite.WriteValue(InputBox09().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973098))
+                    xmlWrite.WriteValue(GetComboBox11().SelectedIndex)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973061))
+                    xmlWrite.WriteValue(ComboBox04().SelectedIndex)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973174))
+                    xmlWrite.WriteValue(InputBox08().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973156))
+                    xmlWrite.WriteValue(InputBox07().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973151))
+                    xmlWrite.WriteValue(InputBox06().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973493))
+                    xmlWrite.WriteValue(InputBox05().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973486))
+                    xmlWrite.WriteValue(InputBox04().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973440))
+                    xmlWrite.WriteValue(InputBox15().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteEndElement()
+
+                    xmlWrite.WriteEndDocument()
+                    xmlWrite.Flush()
+
+
+                    MsgBox(StringTable.ag(1772973566), MsgBoxStyle.Information, Me.Text)
+
+                End Using
+
+            Catch excpt As Exception
+                MsgBox(excpt.ToString)
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Mirror of ExportTertiarySettings. A failure partway leaves earlier controls changed and
+    ''' skips SaveSettings2 and ShowLayout.
+    ''' </summary>
+    Private Sub ImportTertiarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+        Dim OFD As New OpenFileDialog()
+        OFD.Title = StringTable.ag(1772972336)
+        OFD.Filter = StringTable.ag(1772972405)
+        OFD.RestoreDirectory = True
+
+        If OFD.ShowDialog = DialogResult.OK Then
+            Try
+
+                Dim xmlDoc As New XmlDocument
+                Dim settingsNode As XmlNode
+                Dim attrib, attrib1, attrib2, attrib3, attrib4, attrib5, attrib6, attrib7, attrib8, attrib9, attrib10, attrib11, attrib12, attrib13, attrib14, attrib15, attrib16, attrib17 As XmlAttribute
+
+                ' No resolver, so external DTDs and entities named in the file are not fetched.
+                xmlDoc.XmlResolver = Nothing
+                xmlDoc.Load(OFD.FileName)
+                ' Must select the element written by ExportTertiarySettings. A miss leaves
+                ' settingsNode as Nothing and the next line throws.
+                settingsNode = xmlDoc.SelectSingleNode(StringTable.ag(1772972594))
+
+                attrib = settingsNode.Attributes(StringTable.ag(1772970866))
+                ' Implicit string-to-integer conversion. Non-numeric text or an index past the
+                ' last item throws, and "-1" clears the selection.
+                ComboBox09().SelectedIndex = attrib.InnerText
+                attrib1 = settingsNode.Attributes(StringTable.ag(1772970851))
+                InputBox14().Text = attrib1.InnerText
+                attrib2 = settingsNode.Attributes(StringTable.ag(1772970835))
+                ComboBox08().SelectedIndex = attrib2.InnerText
+                attrib3 = settingsNode.Attributes(StringTable.ag(1772970824))
+                ComboBox07().SelectedIndex = attrib3.InnerText
+                attrib4 = settingsNode.Attributes(StringTable.ag(1772973242))
+                InputBox13().Text = attrib4.InnerText
+                attrib5 = settingsNode.Attributes(StringTable.ag(1772973210))
+                InputBox12().Text = attrib5.InnerText
+                attrib6 = settingsNode.Attributes(StringTable.ag(1772973306))
+                InputBox11().Text = attrib6.InnerText
+                attrib7 = settingsNode.Attributes(StringTable.ag(1772973274))
+                ComboBox06().SelectedIndex = attrib7.InnerText
+                attrib8 = settingsNode.Attributes(StringTable.ag(1772973262))
+                InputBox10().Text = attrib8.InnerText
+                attrib9 = settingsNode.Attributes(StringTable.ag(1772973114))
+                InputBox09().Text = attrib9.InnerText
+                attrib10 = settingsNode.Attributes(StringTable.ag(1772973098))
+                GetComboBox11().SelectedIndex = attrib10.InnerText
+                attrib11 = settingsNode.Attributes(StringTable.ag(1772973061))
+                ComboBox04().SelectedIndex = attrib11.InnerText
+                attrib12 = settingsNode.Attributes(StringTable.ag(1772973174))
+                InputBox08().Text = attrib12.InnerText
+                attrib13 = settingsNode.Attributes(StringTable.ag(1772973156))
+                InputBox07().Text = attrib13.InnerText
+                attrib14 = settingsNode.Attributes(StringTable.ag(1772973151))
+                InputBox06().Text = attrib14.InnerText
+                attrib15 = settingsNode.Attributes(StringTable.ag(1772973493))
+                InputBox05().Text = attrib15.InnerText
+                attrib16 = settingsNode.Attributes(StringTable.ag(1772973486))
+                InputBox04().Text = attrib16.InnerText
+                attrib17 = settingsNode.Attributes(StringTable.ag(1772973440))
+                InputBox15().Text = attrib17.InnerText
+
+                ' Reached only after all eighteen attributes were applied.
+                SaveSettings2()
+                ShowLayout()
+
+                MsgBox(StringTable.ag(1772973626), MsgBoxStyle.Information, Me.Text)
+
+            Catch excpt As Exception
+                MsgBox(StringTable.ag(1772973573) & excpt.ToString)
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The fourth group holds only text fields, twelve attributes in all, and uses its own comment
+    ''' and root keys. Its attribute keys mostly differ from the other groups. Each must stay paired
+    ''' with the same control as in ImportQuaternarySettings.
+    ''' </summary>
+    Private Sub ExportQuaternarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+        Dim SFD As New SaveFileDialog()
+        SFD.Title = StringTable.ag(1772972562)
+        SFD.Filter = StringTable.ag(1772972632)
+        SFD.RestoreDirectory = True
+
+        If SFD.ShowDialog() = DialogResult.OK Then
+
+            Try
+
+                Dim writerSettings As New XmlWriterSettings()
+                writerSettings.Indent = True
+                writerSettings.NewLineOnAttributes = True
+
+                Using xmlWrite As XmlWriter = XmlWriter.Create(SFD.FileName, writerSettings)
+
+                    xmlWrite.WriteStartDocument()
+                    xmlWrite.WriteComment(StringTable.ag(1772973003))
+                    xmlWrite.WriteStartElement(StringTable.ag(1772972927))
+                    ' This inner element name uses the same key that the other groups use for
+                    ' their first attribute.
+                    xmlWrite.WriteStartElement(StringTable.ag(1772970866))
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772972887))
+                    xmlWrite.WriteValue(GetInputBox12().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772972867))
+                    xmlWrite.WriteValue(GetInputBox11().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772975295))
+                    xmlWrite.WriteValue(GetInputBox10().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772975248))
+                    xmlWrite.WriteValue(GetInputBox09().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772975349))
+                    xmlWrite.WriteValue(GetInputBox08().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772975329))
+                    xmlWrite.WriteValue(GetInputBox07().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772975314))
+                    xmlWrite.WriteValue(GetInputBox06().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772975298))
+                    xmlWrite.WriteValue(GetInputBox05().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772975154))
+                    xmlWrite.WriteValue(GetInputBox04().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772975143))
+                    xmlWrite.WriteValue(GetInputBox03().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    ' This attribute key is also used by the other three groups.
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973098))
+                    xmlWrite.WriteValue(GetInputBox02().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteStartAttribute(StringTable.ag(1772975146))
+                    xmlWrite.WriteValue(GetInputBox01().Text)
+                    xmlWrite.WriteEndAttribute()
+
+                    xmlWrite.WriteEndElement()
+
+                    xmlWrite.WriteEndDocument()
+                    xmlWrite.Flush()
+
+
+                    MsgBox(StringTable.ag(1772973566), MsgBoxStyle.Information, Me.Text)
+
+                End Using
+
+            Catch excpt As Exception
+                MsgBox(excpt.ToString)
+            End Try
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Mirror of ExportQuaternarySettings. Every value is assigned as text, so no index conversion
+    ''' can fail. Failures come only from loading, a missing node or a missing attribute. Fields set
+    ''' before the failure keep their new values.
+    ''' </summary>
+    Private Sub ImportQuaternarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+        Dim OFD As New OpenFileDialog()
+        OFD.Title = StringTable.ag(1772975108)
+        OFD.Filter = StringTable.ag(1772975175)
+        OFD.RestoreDirectory = True
+
+        If OFD.ShowDialog = DialogResult.OK Then
+            Try
+
+                Dim xmlDoc As New XmlDocument
+                Dim settingsNode As XmlNode
+                Dim attrib, attrib1, attrib2, attrib3, attrib4, attrib5, attrib6, attrib7, attrib8, attrib9, attrib10, attrib11 As XmlAttribute
+
+                ' No resolver, so external DTDs and entities named in the file are not fetched.
+                xmlDoc.XmlResolver = Nothing
+                xmlDoc.Load(OFD.FileName)
+                ' Must select the element written by ExportQuaternarySettings. A miss leaves
+                ' settingsNode as Nothing and the next line throws.
+                settingsNode = xmlDoc.SelectSingleNode(StringTable.ag(1772975462))
+
+                attrib = settingsNode.Attributes(StringTable.ag(1772972887))
+                GetInputBox12().Text = attrib.InnerText
+                attrib1 = settingsNode.Attributes(StringTable.ag(1772972867))
+                GetInputBox11().Text = attrib1.InnerText
+                attrib2 = settingsNode.Attributes(StringTable.ag(1772975295))
+                GetInputBox10().Text = attrib2.InnerText
+                attrib3 = settingsNode.Attributes(StringTable.ag(1772975248))
+                GetInputBox09().Text = attrib3.InnerText
+                attrib4 = settingsNode.Attributes(StringTable.ag(1772975349))
+                GetInputBox08().Text = attrib4.InnerText
+                attrib5 = settingsNode.Attributes(StringTable.ag(1772975329))
+                GetInputBox07().Text = attrib5.InnerText
+                attrib6 = settingsNode.Attributes(StringTable.ag(1772975314))
+                GetInputBox06().Text = attrib6.InnerText
+                attrib7 = settingsNode.Attributes(StringTable.ag(1772975298))
+                GetInputBox05().Text = attrib7.InnerText
+                attrib8 = settingsNode.Attributes(StringTable.ag(1772975154))
+                GetInputBox04().Text = attrib8.InnerText
+                attrib9 = settingsNode.Attributes(StringTable.ag(1772975143))
+                GetInputBox03().Text = attrib9.InnerText
+                attrib10 = settingsNode.Attributes(StringTable.ag(1772973098))
+                GetInputBox02().Text = attrib10.InnerText
+                attrib11 = settingsNode.Attributes(StringTable.ag(1772975146))
+                GetInputBox01().Text = attrib11.InnerText
+
+                ' Reached only after all twelve fields were filled.
+                SaveFirstGroup()
+                ShowFirstGroup()
+
+                MsgBox(StringTable.ag(1772973626), MsgBoxStyle.Information, Me.Text)
+
+            Catch excpt As Exception
+                MsgBox(StringTable.ag(1772973573) & excpt.ToString)
+            End Try
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,758 @@
+Imports System.Xml
+
+Partial Public Class Main
+    Inherits System.Windows.Forms.Form
+
+#Region ".xmlImpExp copy cfg rnk"
+
+    ''' <summary>
+    ''' Writes one XML file holding a declaration, a comment and a str12_extt element. Inside is one
+    ''' str13_Comput element whose twelve attributes carry this group's box texts. Each attribute
+    ''' name must stay paired with the same box as in ImportGroupOneXml, or a round trip puts values
+    ''' in the wrong boxes. For example, GetInputBox24 is written under str63 and read back from
+    ''' str63.
+    ''' </summary>
+    Private Sub ExportGroupOneXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim saveFileDialog1 As New SaveFileDialog()
+
+        saveFileDialog1.Title = My.Resources.str3000_btnExp
+        ' Each group has its own filter resource: str51, str53, str55, str57 and str59 for saving,
+        ' and str52, str54, str56, str58 and str60_open_filer for opening. str60_open_filer is a
+        ' different resource from str60, which is an attribute name.
+        saveFileDialog1.Filter = My.Resources.str51_save_filer
+
+        ' RestoreDirectory puts the process's current directory back after the dialog closes, so
+        ' browsing here does not change how relative paths resolve elsewhere.
+        saveFileDialog1.RestoreDirectory = True
+
+        If saveFileDialog1.ShowDialog() = DialogResult.OK Then
+            Try
+                Dim settings As New XmlWriterSettings()
+                settings.Indent = True
+                ' NewLineOnAttributes puts each attribute on its own line. It only takes effect
+                ' because Indent is True.
+                settings.NewLineOnAttributes = True
+
+                Using writer As XmlWriter = XmlWriter.Create(saveFileDialog1.FileName, settings)
+                    ' This writes the XML declaration; with these settings the file is encoded as
+                    ' UTF-8.
+                    writer.WriteStartDocument()
+                    writer.WriteComment(My.Resources.str11_xml_comment)
+                    writer.WriteStartElement(My.Resources.str12_extt)
+                    writer.WriteStartElement(My.Resources.str13_Comput)
+                    writer.WriteStartAttribute(My.Resources.str14_avail)
+                    ' WriteValue escapes the text for use in an attribute. An empty box gives an
+                    ' empty attribute, which import reads back as an empty string.
+                    writer.WriteValue(GetInputBox292().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str16_time)
+                    writer.WriteValue(GetInputBox282().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str60)
+                    writer.WriteValue(GetInputBox272().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str61)
+                    writer.WriteValue(GetInputBox262().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str62)
+                    writer.WriteValue(GetInputBox252().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str63)
+                    writer.WriteValue(GetInputBox24().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str64)
+                    writer.WriteValue(GetInputBox232().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str65)
+                    writer.WriteValue(GetInputBox222().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str66)
+                    writer.WriteValue(GetInputBox212().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str67)
+                    writer.WriteValue(GetInputBox202().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str68)
+                    writer.WriteValue(GetInputBox192().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str69)
+                    writer.WriteValue(GetInputBox182().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteEndElement()
+                    ' WriteEndDocument closes every element still open, so the outer str12_extt
+                    ' element is closed here even though only one WriteEndElement was called.
+                    writer.WriteEndDocument()
+                    ' Flush puts the document into the file before the message box below. That
+                    ' message runs inside the Using block, so the file stays open until the user
+                    ' dismisses it.
+                    writer.Flush()
+
+                    MsgBox(My.Resources.str3003_exp, MsgBoxStyle.Information, Me.Text)
+                End Using
+
+            Catch ex As Exception
+                MsgBox(ex.ToString())
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Loads a file written by ExportGroupOneXml into the same twelve boxes, then saves and
+    ''' redisplays the group. A file that is not well-formed, lacks the element or lacks any
+    ''' attribute ends in the Catch below.
+    ''' </summary>
+    Private Sub ImportGroupOneXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim openFileDialog1 As New OpenFileDialog()
+        openFileDialog1.Title = My.Resources.str3001_btnImp
+        openFileDialog1.Filter = My.Resources.str52_open_filer
+        openFileDialog1.RestoreDirectory = True
+
+        ' Cancelling the dialog leaves every box and the saved group unchanged.
+        If openFileDialog1.ShowDialog() = DialogResult.OK Then
+            Try
+                ' Load throws for a file that is not well-formed XML, before any box is changed.
+                Dim doc As New XmlDocument()
+                ' With no resolver, Load does not fetch external DTDs or entities that the chosen
+                ' file refers to. Only the file itself is read.
+                doc.XmlResolver = Nothing
+                doc.Load(openFileDialog1.FileName)
+
+                ' str49_extts is evaluated as an XPath expression. It must select the element the
+                ' export methods put their attributes on, the str13_Comput element inside
+                ' str12_extt. If it selects nothing, node is Nothing and the next line throws,
+                ' which the Catch below reports.
+                Dim node As XmlNode = doc.SelectSingleNode(My.Resources.str49_extts)
+                Dim xmlAttributeCollection As XmlAttributeCollection = node.Attributes
+
+                ' ItemOf returns Nothing when the file lacks that attribute, and reading InnerText
+                ' then throws. Boxes filled before the missing attribute keep their new text,
+                ' later boxes keep their old text, and the save below does not run.
+                Dim cbAV2Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str14_avail)
+                GetInputBox292().Text = cbAV2Att.InnerText
+
+                Dim cbTimeOuts2Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str16_time)
+                GetInputBox282().Text = cbTimeOuts2Att.InnerText
+
+                Dim cbRR11Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str60)
+                GetInputBox272().Text = cbRR11Att.InnerText
+                Dim cbRR12Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str61)
+                GetInputBox262().Text = cbRR12Att.InnerText
+
+                Dim cbRR13Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str62)
+                GetInputBox252().Text = cbRR13Att.InnerText
+
+                Dim cbRR14Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str63)
+                GetInputBox24().Text = cbRR14Att.InnerText
+
+                Dim cbRR15Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str64)
+                GetInputBox232().Text = cbRR15Att.InnerText
+
+                Dim cbRR16Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str65)
+                GetInputBox222().Text = cbRR16Att.InnerText
+
+                Dim cbRR17Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str66)
+                GetInputBox212().Text = cbRR17Att.InnerText
+
+                Dim cbRR18Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str67)
+                GetInputBox202().Text = cbRR18Att.InnerText
+
+                Dim cbRR19Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str68)
+                GetInputBox192().Text = cbRR19Att.InnerText
+
+                Dim cbSound2Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str69)
+                GetInputBox182().Text = cbSound2Att.InnerText
+
+                ' This is reached only when all twelve attributes were found and assigned. This
+                ' handler feeds SaveSecondGroup and ShowSecondGroup, and each later import handler
+                ' likewise calls the Save/Show pair named one step past its own group.
+                Call SaveSecondGroup()
+                Call ShowSecondGroup()
+
+                MsgBox(My.Resources.str3002_imp, MsgBoxStyle.Information, Me.Text)
+            Catch ex As Exception
+                ' Unlike the export handlers, which show the bare exception text, this message
+                ' puts str3003_imp_epp in front of it.
+                MsgBox(My.Resources.str3003_imp_epp + ex.ToString())
+            End Try
+        End If
+    End Sub
+
+#End Region
+#Region ".xmlImpExp copy cfg rnk"
+
+    ''' <summary>
+    ''' Same layout as ExportGroupOneXml, using this group's boxes in the same attribute order. Any
+    ''' change here must be mirrored in ImportGroupTwoXml.
+    ''' </summary>
+    Private Sub ExportGroupTwoXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim saveFileDialog1 As New SaveFileDialog()
+
+        saveFileDialog1.Title = My.Resources.str3000_btnExp
+        saveFileDialog1.Filter = My.Resources.str53_save_filer
+
+        saveFileDialog1.RestoreDirectory = True
+
+        If saveFileDialog1.ShowDialog() = DialogResult.OK Then
+            Try
+                Dim settings As New XmlWriterSettings()
+                settings.Indent = True
+                settings.NewLineOnAttributes = True
+
+                Using writer As XmlWriter = XmlWriter.Create(saveFileDialog1.FileName, settings)
+                    writer.WriteStartDocument()
+                    writer.WriteComment(My.Resources.str11_xml_comment)
+                    writer.WriteStartElement(My.Resources.str12_extt)
+                    writer.WriteStartElement(My.Resources.str13_Comput)
+                    writer.WriteStartAttribute(My.Resources.str14_avail)
+                    writer.WriteValue(GetInputBox172().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str16_time)
+                    writer.WriteValue(GetInputBox16().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str60)
+                    writer.WriteValue(GetInputBox15().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str61)
+                    writer.WriteValue(GetInputBox142().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str62)
+                    writer.WriteValue(GetInputBox13().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str63)
+                    writer.WriteValue(GetInputBox122().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str64)
+                    writer.WriteValue(GetInputBox112().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str65)
+                    writer.WriteValue(GetInputBox102().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str66)
+                    writer.WriteValue(GetInputBox092().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str67)
+                    writer.WriteValue(GetInputBox082().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str68)
+                    writer.WriteValue(GetInputBox072().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str69)
+                    writer.WriteValue(GetInputBox062().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteEndElement()
+                    writer.WriteEndDocument()
+                    writer.Flush()
+
+                    MsgBox(My.Resources.str3003_exp, MsgBoxStyle.Information, Me.Text)
+                End Using
+
+            Catch ex As Exception
+                MsgBox(ex.ToString())
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same steps and failure behaviour as ImportGroupOneXml. It reads into the boxes that
+    ''' ExportGroupTwoXml writes, then calls SaveThirdGroup and ShowThirdGroup.
+    ''' </summary>
+    Private Sub ImportGroupTwoXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim openFileDialog1 As New OpenFileDialog()
+        openFileDialog1.Title = My.Resources.str3001_btnImp
+        openFileDialog1.Filter = My.Resources.str54_open_filer
+        openFileDialog1.RestoreDirectory = True
+
+        If openFileDialog1.ShowDialog() = DialogResult.OK Then
+            Try
+                Dim doc As New XmlDocument()
+                doc.XmlResolver = Nothing
+                doc.Load(openFileDialog1.FileName)
+
+                Dim node As XmlNode = doc.SelectSingleNode(My.Resources.str49_extts)
+                Dim xmlAttributeCollection As XmlAttributeCollection = node.Attributes
+
+                Dim cbAV3Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str14_avail)
+                GetInputBox172().Text = cbAV3Att.InnerText
+
+                Dim cbTimeOuts3Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str16_time)
+                GetInputBox16().Text = cbTimeOuts3Att.InnerText
+
+                Dim cbRR21Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str60)
+                GetInputBox15().Text = cbRR21Att.InnerText
+                Dim cbRR22Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str61)
+                GetInputBox142().Text = cbRR22Att.InnerText
+
+                Dim cbRR23Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str62)
+                GetInputBox13().Text = cbRR23Att.InnerText
+
+                Dim cbRR24Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str63)
+                GetInputBox122().Text = cbRR24Att.InnerText
+
+                Dim cbRR25Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str64)
+                GetInputBox112().Text = cbRR25Att.InnerText
+
+                Dim cbRR26Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str65)
+                GetInputBox102().Text = cbRR26Att.InnerText
+
+                Dim cbRR27Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str66)
+                GetInputBox092().Text = cbRR27Att.InnerText
+
+                Dim cbRR28Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str67)
+                GetInputBox082().Text = cbRR28Att.InnerText
+
+                Dim cbRR29Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str68)
+                GetInputBox072().Text = cbRR29Att.InnerText
+
+                Dim cbSound3Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str69)
+                GetInputBox062().Text = cbSound3Att.InnerText
+
+                Call SaveThirdGroup()
+                Call ShowThirdGroup()
+
+                MsgBox(My.Resources.str3002_imp, MsgBoxStyle.Information, Me.Text)
+            Catch ex As Exception
+                MsgBox(My.Resources.str3003_imp_epp + ex.ToString())
+            End Try
+        End If
+    End Sub
+
+#End Region
+#Region ".xmlImpExp copy cfg rnk"
+
+    ''' <summary>
+    ''' Same layout as ExportGroupOneXml. The box for each attribute must match ImportGroupThreeXml,
+    ''' for example GetInputBox44 under str62.
+    ''' </summary>
+    Private Sub ExportGroupThreeXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim saveFileDialog1 As New SaveFileDialog()
+
+        saveFileDialog1.Title = My.Resources.str3000_btnExp
+        saveFileDialog1.Filter = My.Resources.str55_save_filer
+
+        saveFileDialog1.RestoreDirectory = True
+
+        If saveFileDialog1.ShowDialog() = DialogResult.OK Then
+            Try
+                Dim settings As New XmlWriterSettings()
+                settings.Indent = True
+                settings.NewLineOnAttributes = True
+
+                Using writer As XmlWriter = XmlWriter.Create(saveFileDialog1.FileName, settings)
+                    writer.WriteStartDocument()
+                    writer.WriteComment(My.Resources.str11_xml_comment)
+                    writer.WriteStartElement(My.Resources.str12_extt)
+                    writer.WriteStartElement(My.Resources.str13_Comput)
+                    writer.WriteStartAttribute(My.Resources.str14_avail)
+                    writer.WriteValue(GetInputBox052().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str16_time)
+                    writer.WriteValue(GetInputBox042().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str60)
+                    writer.WriteValue(GetInputBox032().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str61)
+                    writer.WriteValue(GetInputBox022().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str62)
+                    writer.WriteValue(GetInputBox44().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str63)
+                    writer.WriteValue(GetInputBox43().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str64)
+                    writer.WriteValue(GetInputBox42().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str65)
+                    writer.WriteValue(GetInputBox41().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str66)
+                    writer.WriteValue(GetInputBox40().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str67)
+                    writer.WriteValue(GetInputBox39().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str68)
+                    writer.WriteValue(GetInputBox38().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str69)
+                    writer.WriteValue(GetInputBox37().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteEndElement()
+                    writer.WriteEndDocument()
+                    writer.Flush()
+
+                    MsgBox(My.Resources.str3003_exp, MsgBoxStyle.Information, Me.Text)
+                End Using
+
+            Catch ex As Exception
+                MsgBox(ex.ToString())
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as ImportGroupOneXml, reading into the boxes ExportGroupThreeXml writes, then
+    ''' calling SaveFourthGroup and ShowFourthGroup.
+    ''' </summary>
+    Private Sub ImportGroupThreeXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim openFileDialog1 As New OpenFileDialog()
+        openFileDialog1.Title = My.Resources.str3001_btnImp
+        openFileDialog1.Filter = My.Resources.str56_open_filer
+        openFileDialog1.RestoreDirectory = True
+
+        If openFileDialog1.ShowDialog() = DialogResult.OK Then
+            Try
+                Dim doc As New XmlDocument()
+                doc.XmlResolver = Nothing
+                doc.Load(openFileDialog1.FileName)
+
+                Dim node As XmlNode = doc.SelectSingleNode(My.Resources.str49_extts)
+                Dim xmlAttributeCollection As XmlAttributeCollection = node.Attributes
+
+                Dim cbAV4Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str14_avail)
+                GetInputBox052().Text = cbAV4Att.InnerText
+
+                Dim cbTimeOuts4Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str16_time)
+                GetInputBox042().Text = cbTimeOuts4Att.InnerText
+
+                Dim cbRR31Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str60)
+                GetInputBox032().Text = cbRR31Att.InnerText
+                Dim cbRR32Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str61)
+                GetInputBox022().Text = cbRR32Att.InnerText
+
+                Dim cbRR33Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str62)
+                GetInputBox44().Text = cbRR33Att.InnerText
+
+                Dim cbRR34Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str63)
+                GetInputBox43().Text = cbRR34Att.InnerText
+
+                Dim cbRR35Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str64)
+                GetInputBox42().Text = cbRR35Att.InnerText
+
+                Dim cbRR36Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str65)
+                GetInputBox41().Text = cbRR36Att.InnerText
+
+                Dim cbRR37Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str66)
+                GetInputBox40().Text = cbRR37Att.InnerText
+
+                Dim cbRR38Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str67)
+                GetInputBox39().Text = cbRR38Att.InnerText
+
+                Dim cbRR39Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str68)
+                GetInputBox38().Text = cbRR39Att.InnerText
+
+                Dim cbSound4Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str69)
+                GetInputBox37().Text = cbSound4Att.InnerText
+
+                Call SaveFourthGroup()
+                Call ShowFourthGroup()
+
+                MsgBox(My.Resources.str3002_imp, MsgBoxStyle.Information, Me.Text)
+            Catch ex As Exception
+                MsgBox(My.Resources.str3003_imp_epp + ex.ToString())
+            End Try
+        End If
+    End Sub
+
+#End Region
+#Region ".xmlImpExp copy cfg rnk"
+
+    ''' <summary>
+    ''' This group mixes GetAvailBox5, GetPresetBox5_7, GetPresetBox5_8 and GetSoundBox5 with
+    ''' InputBox getters. The pairing of each with its attribute must still match
+    ''' ImportGroupFourXml.
+    ''' </summary>
+    Private Sub ExportGroupFourXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim saveFileDialog1 As New SaveFileDialog()
+
+        saveFileDialog1.Title = My.Resources.str3000_btnExp
+        saveFileDialog1.Filter = My.Resources.str57_save_filer
+
+        saveFileDialog1.RestoreDirectory = True
+
+        If saveFileDialog1.ShowDialog() = DialogResult.OK Then
+            Try
+                Dim settings As New XmlWriterSettings()
+                settings.Indent = True
+                settings.NewLineOnAttributes = True
+
+                Using writer As XmlWriter = XmlWriter.Create(saveFileDialog1.FileName, settings)
+                    writer.WriteStartDocument()
+                    writer.WriteComment(My.Resources.str11_xml_comment)
+                    writer.WriteStartElement(My.Resources.str12_extt)
+                    writer.WriteStartElement(My.Resources.str13_Comput)
+                    writer.WriteStartAttribute(My.Resources.str14_avail)
+                    writer.WriteValue(GetAvailBox5().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str16_time)
+                    writer.WriteValue(GetInputBox23().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str60)
+                    writer.WriteValue(GetInputBox22().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str61)
+                    writer.WriteValue(GetInputBox21().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str62)
+                    writer.WriteValue(GetInputBox20().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str63)
+                    writer.WriteValue(GetInputBox19().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str64)
+                    writer.WriteValue(GetInputBox18().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str65)
+                    writer.WriteValue(GetInputBox17().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str66)
+                    writer.WriteValue(GetPresetBox5_7().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str67)
+                    writer.WriteValue(GetPresetBox5_8().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str68)
+                    writer.WriteValue(GetInputBox14().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str69)
+                    writer.WriteValue(GetSoundBox5().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteEndElement()
+                    writer.WriteEndDocument()
+                    writer.Flush()
+
+                    MsgBox(My.Resources.str3003_exp, MsgBoxStyle.Information, Me.Text)
+                End Using
+
+            Catch ex As Exception
+                MsgBox(ex.ToString())
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as ImportGroupOneXml, reading into the boxes ExportGroupFourXml writes, then
+    ''' calling SaveFifthGroup and ShowFifthGroup.
+    ''' </summary>
+    Private Sub ImportGroupFourXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim openFileDialog1 As New OpenFileDialog()
+        openFileDialog1.Title = My.Resources.str3001_btnImp
+        openFileDialog1.Filter = My.Resources.str58_open_filer
+        openFileDialog1.RestoreDirectory = True
+
+        If openFileDialog1.ShowDialog() = DialogResult.OK Then
+            Try
+                Dim doc As New XmlDocument()
+                doc.XmlResolver = Nothing
+                doc.Load(openFileDialog1.FileName)
+
+                Dim node As XmlNode = doc.SelectSingleNode(My.Resources.str49_extts)
+                Dim xmlAttributeCollection As XmlAttributeCollection = node.Attributes
+
+                Dim cbAV4Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str14_avail)
+                GetAvailBox5().Text = cbAV4Att.InnerText
+
+                Dim cbTimeOuts4Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str16_time)
+                GetInputBox23().Text = cbTimeOuts4Att.InnerText
+
+                Dim cbRR41Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str60)
+                GetInputBox22().Text = cbRR41Att.InnerText
+                Dim cbRR42Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str61)
+                GetInputBox21().Text = cbRR42Att.InnerText
+
+                Dim cbRR43Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str62)
+                GetInputBox20().Text = cbRR43Att.InnerText
+
+                Dim cbRR44Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str63)
+                GetInputBox19().Text = cbRR44Att.InnerText
+
+                Dim cbRR45Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str64)
+                GetInputBox18().Text = cbRR45Att.InnerText
+
+                Dim cbRR46Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str65)
+                GetInputBox17().Text = cbRR46Att.InnerText
+
+                Dim cbRR47Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str66)
+                GetPresetBox5_7().Text = cbRR47Att.InnerText
+
+                Dim cbRR48Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str67)
+                GetPresetBox5_8().Text = cbRR48Att.InnerText
+
+                Dim cbRR49Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str68)
+                GetInputBox14().Text = cbRR49Att.InnerText
+
+                Dim cbSound4Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str69)
+                GetSoundBox5().Text = cbSound4Att.InnerText
+
+                Call SaveFifthGroup()
+                Call ShowFifthGroup()
+
+                MsgBox(My.Resources.str3002_imp, MsgBoxStyle.Information, Me.Text)
+            Catch ex As Exception
+                MsgBox(My.Resources.str3003_imp_epp + ex.ToString())
+            End Try
+        End If
+    End Sub
+
+#End Region
+#Region ".xmlImpExp copy cfg rnk"
+
+    ''' <summary>
+    ''' Same layout as ExportGroupOneXml. GetInputBox36 down to GetInputBox25 go to str14_avail
+    ''' through str69 in that order, and ImportGroupFiveXml must read them back in the same order.
+    ''' </summary>
+    Private Sub ExportGroupFiveXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim saveFileDialog1 As New SaveFileDialog()
+
+        saveFileDialog1.Title = My.Resources.str3000_btnExp
+        saveFileDialog1.Filter = My.Resources.str59_save_filer
+
+        saveFileDialog1.RestoreDirectory = True
+
+        If saveFileDialog1.ShowDialog() = DialogResult.OK Then
+            Try
+                Dim settings As New XmlWriterSettings()
+                settings.Indent = True
+                settings.NewLineOnAttributes = True
+
+                Using writer As XmlWriter = XmlWriter.Create(saveFileDialog1.FileName, settings)
+                    writer.WriteStartDocument()
+                    writer.WriteComment(My.Resources.str11_xml_comment)
+                    writer.WriteStartElement(My.Resources.str12_extt)
+                    writer.WriteStartElement(My.Resources.str13_Comput)
+                    writer.WriteStartAttribute(My.Resources.str14_avail)
+                    writer.WriteValue(GetInputBox36().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str16_time)
+                    writer.WriteValue(GetInputBox35().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str60)
+                    writer.WriteValue(GetInputBox34().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str61)
+                    writer.WriteValue(GetInputBox33().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str62)
+                    writer.WriteValue(GetInputBox32().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str63)
+                    writer.WriteValue(GetInputBox31().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str64)
+                    writer.WriteValue(GetInputBox30().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str65)
+                    writer.WriteValue(GetInputBox29().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str66)
+                    writer.WriteValue(GetInputBox28().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str67)
+                    writer.WriteValue(GetInputBox27().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str68)
+                    writer.WriteValue(GetInputBox26().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteStartAttribute(My.Resources.str69)
+                    writer.WriteValue(GetInputBox25().Text)
+                    writer.WriteEndAttribute()
+                    writer.WriteEndElement()
+                    writer.WriteEndDocument()
+                    writer.Flush()
+
+                    MsgBox(My.Resources.str3003_exp, MsgBoxStyle.Information, Me.Text)
+                End Using
+
+            Catch ex As Exception
+                MsgBox(ex.ToString())
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as ImportGroupOneXml, reading into the boxes ExportGroupFiveXml writes, then
+    ''' calling SaveSixthGroup and ShowSixthGroup.
+    ''' </summary>
+    Private Sub ImportGroupFiveXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim openFileDialog1 As New OpenFileDialog()
+        openFileDialog1.Title = My.Resources.str3001_btnImp
+        openFileDialog1.Filter = My.Resources.str60_open_filer
+        openFileDialog1.RestoreDirectory = True
+
+        If openFileDialog1.ShowDialog() = DialogResult.OK Then
+            Try
+                Dim doc As New XmlDocument()
+                doc.XmlResolver = Nothing
+                doc.Load(openFileDialog1.FileName)
+
+                Dim node As XmlNode = doc.SelectSingleNode(My.Resources.str49_extts)
+                Dim xmlAttributeCollection As XmlAttributeCollection = node.Attributes
+
+                Dim cbAV5Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str14_avail)
+                GetInputBox36().Text = cbAV5Att.InnerText
+
+                Dim cbTimeOuts5Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str16_time)
+                GetInputBox35().Text = cbTimeOuts5Att.InnerText
+
+                Dim cbRR51Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str60)
+                GetInputBox34().Text = cbRR51Att.InnerText
+                Dim cbRR52Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str61)
+                GetInputBox33().Text = cbRR52Att.InnerText
+
+                Dim cbRR53Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str62)
+                GetInputBox32().Text = cbRR53Att.InnerText
+
+                Dim cbRR54Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str63)
+                GetInputBox31().Text = cbRR54Att.InnerText
+
+                Dim cbRR55Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str64)
+                GetInputBox30().Text = cbRR55Att.InnerText
+
+                Dim cbRR56Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str65)
+                GetInputBox29().Text = cbRR56Att.InnerText
+
+                Dim cbRR57Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str66)
+                GetInputBox28().Text = cbRR57Att.InnerText
+
+                Dim cbRR58Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str67)
+                GetInputBox27().Text = cbRR58Att.InnerText
+
+                Dim cbRR59Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str68)
+                GetInputBox26().Text = cbRR59Att.InnerText
+
+                Dim cbSound5Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str69)
+                GetInputBox25().Text = cbSound5Att.InnerText
+
+                Call SaveSixthGroup()
+                Call ShowSixthGroup()
+
+                MsgBox(My.Resources.str3002_imp, MsgBoxStyle.Information, Me.Text)
+            Catch ex As Exception
+                MsgBox(My.Resources.str3003_imp_epp + ex.ToString())
+            End Try
+        End If
+    End Sub
+
+#End Region
+
+#Region "help"
+
+    ''' <summary>
+    ''' Centres the help form over this form. VB's / operator yields Doubles, and CInt rounds a half
+    ''' to the nearest even number. With this form at X=100 and 801 wide and the help form 300 wide,
+    ''' 100 + (400.5 - 150) gives 350.5, which becomes 350. A help form wider than this form lands
+    ''' left of its edge: a 600-wide help form over a 400-wide form gets X = Location.X - 100.
+    ''' </summary>
+    Private Sub CenterChildForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        FormLocator.Forms().LoadHelpAtStartup().Close()
+        ' The position is set after Close and before Show, so the help form appears at the new
+        ' place. Each reference calls FormLocator.Forms().LoadHelpAtStartup() again, so the width
+        ' and height used are those of the form that call returns.
+        FormLocator.Forms().LoadHelpAtStartup().SetDesktopLocation(CInt(Location.X + ((Me.Width / 2) - (FormLocator.Forms().LoadHelpAtStartup().Width / 2))), CInt(Location.Y + ((Me.Height / 2) - (FormLocator.Forms().LoadHelpAtStartup().Height / 2))))
+        FormLocator.Forms().LoadHelpAtStartup().Show()
+    End Sub
+
+#End Region
+
+End Class
