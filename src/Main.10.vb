@@ -7,7 +7,7 @@ Partial Public Class Main
     ''' Reads a full set of values from a user-chosen XML file into the form's controls, then runs
     ''' the dependent save and show steps. Cancelling the dialog leaves everything unchanged.
     ''' </summary>
-    Private Sub LoadSettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadSettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button24.Click
         Dim OpenFileDialog1 As New OpenFileDialog
         OpenFileDialog1.Title = StringTable.ag(1772976664)
         OpenFileDialog1.Filter = StringTable.ag(1772976733)
@@ -462,7 +462,7 @@ Partial Public Class Main
     ''' are written as they stand, with no number or range check, so an empty box becomes an empty
     ''' attribute.
     ''' </summary>
-    Private Sub SaveFlatXmlClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveFlatXmlClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveXFGValuesToolStripMenuItem.Click
         Dim SaveFileDialog1 As New SaveFileDialog
         SaveFileDialog1.Title = StringTable.ag(1772947129)
         SaveFileDialog1.Filter = StringTable.ag(1772947174)
@@ -531,7 +531,7 @@ Partial Public Class Main
     ''' Writes three child elements under one root, one per node group, to a user-chosen file. The
     ''' first two elements carry the same attribute names and are told apart only by element name.
     ''' </summary>
-    Private Sub SaveNestedXmlClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveNestedXmlClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveXRGValuesToolStripMenuItem.Click
         Dim SaveFileDialog1 As New SaveFileDialog
         SaveFileDialog1.Title = StringTable.ag(1772947350)
         SaveFileDialog1.Filter = StringTable.ag(1772947423)

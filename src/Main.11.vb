@@ -8,7 +8,7 @@ Partial Public Class Main
     ''' attribute names, and the third carries eight others. LoadFullSettings reads these names back
     ''' into exactly these boxes, so adding or renaming a value means changing both methods.
     ''' </summary>
-    Private Sub SaveSettingsToXml(sender As Object, e As EventArgs)
+    Private Sub SaveSettingsToXml(sender As Object, e As EventArgs) Handles button9.Click
         Dim dialog As New SaveFileDialog()
         dialog.Title = StringTable.GetString(1772945553)
         ' Setting Filter throws ArgumentException unless the string is made of description|pattern
@@ -110,7 +110,7 @@ Partial Public Class Main
     ''' Copies nine attributes from a single selected element into the boxes, then runs the
     ''' table-one pair.
     ''' </summary>
-    Private Sub LoadBasicSettings(sender As Object, e As EventArgs)
+    Private Sub LoadBasicSettings(sender As Object, e As EventArgs) Handles button7.Click
         Dim dialog As New OpenFileDialog()
         dialog.Title = StringTable.GetString(1772945808)
         dialog.Filter = StringTable.GetString(1772945874)
@@ -163,7 +163,7 @@ Partial Public Class Main
     ''' Reads the same three element paths as LoadFullSettings, but into a different set of boxes.
     ''' It then runs SaveTableTwo followed by LoadTableTwo.
     ''' </summary>
-    Private Sub LoadExtendedSettings(sender As Object, e As EventArgs)
+    Private Sub LoadExtendedSettings(sender As Object, e As EventArgs) Handles button8.Click
         Dim dialog As New OpenFileDialog()
         dialog.Title = StringTable.GetString(1772946156)
         dialog.Filter = StringTable.GetString(1772945966)
@@ -203,7 +203,7 @@ Partial Public Class Main
                 KeyFilteredBox14.Text = attribute2.InnerText
                 attribute4 = node.Attributes(StringTable.GetString(1772976401))
                 KeyFilteredBox31.Text = attribute4.InnerText
-                attribute5 = node.Attributes(StringTable.GetString(1772976401))
+                attribute5 = node.Attributes(StringTable.GetString(1772976887))
                 KeyFilteredBox28.Text = attribute5.InnerText
                 attribute1 = node.Attributes(StringTable.GetString(1772976386))
                 KeyFilteredBox12.Text = attribute1.InnerText
@@ -227,7 +227,7 @@ Partial Public Class Main
     ''' names, so a saved file loads back into the boxes it came from. It then runs SaveTableThree
     ''' followed by LoadTableThree.
     ''' </summary>
-    Private Sub LoadFullSettings(sender As Object, e As EventArgs)
+    Private Sub LoadFullSettings(sender As Object, e As EventArgs) Handles button10.Click
         Dim dialog As New OpenFileDialog()
         dialog.Title = StringTable.GetString(1772946286)
         dialog.Filter = StringTable.GetString(1772948648)
@@ -290,7 +290,7 @@ Partial Public Class Main
     ''' 0.0127 is half of 0.0254 meters per inch, so an inch diameter comes out as a radius in
     ''' meters. For example, 18 gives 0.2286.
     ''' </summary>
-    Private Sub ConvertToRadius(sender As Object, e As EventArgs)
+    Private Sub ConvertToRadius(sender As Object, e As EventArgs) Handles ChangeWatchedBox2.TextChanged
         Try
             ' Visual Basic compares a string with Nothing as if Nothing were the empty string, so
             ' this branch runs for any non-empty text. Empty input clears the result instead of
@@ -313,7 +313,7 @@ Partial Public Class Main
     ''' <summary>
     ''' 0.0254 is the exact number of meters in an inch. For example, 10 gives 0.254.
     ''' </summary>
-    Private Sub ConvertInchesToMeters(sender As Object, e As EventArgs)
+    Private Sub ConvertInchesToMeters(sender As Object, e As EventArgs) Handles ChangeWatchedBox1.TextChanged
         Try
             If ChangeWatchedBox1.Text <> Nothing Then
                 ' The Single input keeps only about seven significant digits, and the product is a
@@ -343,7 +343,7 @@ Partial Public Class Main
     ''' KeyPress filter for decimal entry. It keeps digits, periods, backspace and two single
     ''' characters from the string table, and discards every other key before it reaches the box.
     ''' </summary>
-    Private Sub FilterDecimalKeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub FilterDecimalKeyPress(sender As Object, e As KeyPressEventArgs) Handles GetInputBox01.KeyPress
         Dim handled As Boolean = False
         ' A period passes on every press. This check does not look at what is already typed.
         If e.KeyChar = "."c Then
@@ -386,7 +386,7 @@ Partial Public Class Main
     ''' Follows the same rules as FilterDecimalKeyPress, including the checks against
     ''' GetInputBox12's text. A change to one copy has to be made in every copy.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressTwo(sender As Object, e As KeyPressEventArgs)
+    Private Sub FilterDecimalKeyPressTwo(sender As Object, e As KeyPressEventArgs) Handles GetInputBox02.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c Then
             e.KeyChar = e.KeyChar
@@ -415,7 +415,7 @@ Partial Public Class Main
     ''' <summary>
     ''' A copy of FilterDecimalKeyPress, and it must be kept identical to it.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressThree(sender As Object, e As KeyPressEventArgs)
+    Private Sub FilterDecimalKeyPressThree(sender As Object, e As KeyPressEventArgs) Handles GetInputBox03.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c Then
             e.KeyChar = e.KeyChar
@@ -444,7 +444,7 @@ Partial Public Class Main
     ''' <summary>
     ''' Follows the same key rules as FilterDecimalKeyPress, so edit both together.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressFour(sender As Object, e As KeyPressEventArgs)
+    Private Sub FilterDecimalKeyPressFour(sender As Object, e As KeyPressEventArgs) Handles GetInputBox04.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c Then
             e.KeyChar = e.KeyChar
@@ -473,7 +473,7 @@ Partial Public Class Main
     ''' <summary>
     ''' A copy of FilterDecimalKeyPress. Its Exit Sub matters here for the same reason.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressFive(sender As Object, e As KeyPressEventArgs)
+    Private Sub FilterDecimalKeyPressFive(sender As Object, e As KeyPressEventArgs) Handles GetInputBox05.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c Then
             e.KeyChar = e.KeyChar
@@ -502,7 +502,7 @@ Partial Public Class Main
     ''' <summary>
     ''' Follows the same key rules as FilterDecimalKeyPress.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressSix(sender As Object, e As KeyPressEventArgs)
+    Private Sub FilterDecimalKeyPressSix(sender As Object, e As KeyPressEventArgs) Handles GetInputBox06.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c Then
             e.KeyChar = e.KeyChar
@@ -531,7 +531,7 @@ Partial Public Class Main
     ''' <summary>
     ''' A copy of FilterDecimalKeyPress, and it must be kept in step with it.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressSeven(sender As Object, e As KeyPressEventArgs)
+    Private Sub FilterDecimalKeyPressSeven(sender As Object, e As KeyPressEventArgs) Handles GetInputBox07.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c Then
             e.KeyChar = e.KeyChar
@@ -560,7 +560,7 @@ Partial Public Class Main
     ''' <summary>
     ''' Follows the same key rules as FilterDecimalKeyPress.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressEight(sender As Object, e As KeyPressEventArgs)
+    Private Sub FilterDecimalKeyPressEight(sender As Object, e As KeyPressEventArgs) Handles GetInputBox08.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c Then
             e.KeyChar = e.KeyChar
@@ -589,7 +589,7 @@ Partial Public Class Main
     ''' <summary>
     ''' A copy of FilterDecimalKeyPress, and it must be kept in step with it.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressNine(sender As Object, e As KeyPressEventArgs)
+    Private Sub FilterDecimalKeyPressNine(sender As Object, e As KeyPressEventArgs) Handles GetInputBox09.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c Then
             e.KeyChar = e.KeyChar
@@ -618,7 +618,7 @@ Partial Public Class Main
     ''' <summary>
     ''' Follows the same key rules as FilterDecimalKeyPress.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressTen(sender As Object, e As KeyPressEventArgs)
+    Private Sub FilterDecimalKeyPressTen(sender As Object, e As KeyPressEventArgs) Handles GetInputBox10.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c Then
             e.KeyChar = e.KeyChar
@@ -647,7 +647,7 @@ Partial Public Class Main
     ''' <summary>
     ''' A copy of FilterDecimalKeyPress, and it must be kept in step with it.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressEleven(sender As Object, e As KeyPressEventArgs)
+    Private Sub FilterDecimalKeyPressEleven(sender As Object, e As KeyPressEventArgs) Handles GetInputBox11.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c Then
             e.KeyChar = e.KeyChar
@@ -676,7 +676,7 @@ Partial Public Class Main
     ''' <summary>
     ''' Follows the same key rules as FilterDecimalKeyPress.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressTwelve(sender As Object, e As KeyPressEventArgs)
+    Private Sub FilterDecimalKeyPressTwelve(sender As Object, e As KeyPressEventArgs) Handles GetInputBox12.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c Then
             e.KeyChar = e.KeyChar
@@ -705,7 +705,7 @@ Partial Public Class Main
     ''' <summary>
     ''' A copy of FilterDecimalKeyPress, and it must be kept in step with it.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressThirteen(sender As Object, e As KeyPressEventArgs)
+    Private Sub FilterDecimalKeyPressThirteen(sender As Object, e As KeyPressEventArgs) Handles GetInputBox13.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c Then
             e.KeyChar = e.KeyChar
@@ -734,7 +734,7 @@ Partial Public Class Main
     ''' <summary>
     ''' Follows the same key rules as FilterDecimalKeyPress.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressFourteen(sender As Object, e As KeyPressEventArgs)
+    Private Sub FilterDecimalKeyPressFourteen(sender As Object, e As KeyPressEventArgs) Handles GetInputBox14.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c Then
             e.KeyChar = e.KeyChar

@@ -6,7 +6,7 @@ Partial Public Class Main
 	''' and two special characters, and cancels any other key by setting KeyChar to ChrW(0), so the
 	''' TextBox inserts nothing.
 	''' </summary>
-	Private Sub FilterNumericKeyPress01(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress01(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox15.KeyPress
 		' Each non-digit case below that accepts the key sets this, so the last check can tell
 		' accepted keys apart from rejected ones.
 		Dim isAllowed As Boolean = False
@@ -55,7 +55,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01, with the same rules. The once-only checks
 	''' read GetInputBox12's text.
 	''' </summary>
-	Private Sub FilterNumericKeyPress02(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress02(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox16.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -87,7 +87,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. Digits, decimal point, backspace and the
 	''' two once-only characters pass, and anything else is cancelled.
 	''' </summary>
-	Private Sub FilterNumericKeyPress03(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress03(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox17.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -119,7 +119,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. A change to the accepted characters must
 	''' be repeated in every copy to keep them alike.
 	''' </summary>
-	Private Sub FilterNumericKeyPress04(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress04(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox18.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -151,7 +151,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01, including the early exit that keeps an
 	''' accepted second special character from being cancelled.
 	''' </summary>
-	Private Sub FilterNumericKeyPress05(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress05(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox19.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -183,7 +183,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. The once-only checks read GetInputBox12's
 	''' text.
 	''' </summary>
-	Private Sub FilterNumericKeyPress06(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress06(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox20.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -215,7 +215,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. Rejected keys become ChrW(0), so the
 	''' TextBox inserts nothing for them.
 	''' </summary>
-	Private Sub FilterNumericKeyPress07(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress07(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox21.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -247,7 +247,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. Both StringTable entries must stay single
 	''' characters, or Convert.ToChar throws on every keystroke.
 	''' </summary>
-	Private Sub FilterNumericKeyPress08(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress08(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox22.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -279,7 +279,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01, with the same order of checks and the same
 	''' once-only rule.
 	''' </summary>
-	Private Sub FilterNumericKeyPress09(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress09(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox23.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -311,7 +311,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. The once-only checks read GetInputBox12's
 	''' text.
 	''' </summary>
-	Private Sub FilterNumericKeyPress10(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress10(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox24.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -343,7 +343,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. Backspace is accepted explicitly, because
 	''' IsNumeric alone would cancel it.
 	''' </summary>
-	Private Sub FilterNumericKeyPress11(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress11(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox25.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -375,7 +375,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. The once-only checks read GetInputBox12's
 	''' text.
 	''' </summary>
-	Private Sub FilterNumericKeyPress12(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress12(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox26.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -407,7 +407,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01, including the early exit after the second
 	''' special character is accepted.
 	''' </summary>
-	Private Sub FilterNumericKeyPress13(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress13(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox27.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -439,7 +439,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. Digits, decimal point, backspace and the
 	''' two once-only characters pass.
 	''' </summary>
-	Private Sub FilterNumericKeyPress14(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress14(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox28.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -471,7 +471,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. Rejected keys become ChrW(0), so the
 	''' TextBox inserts nothing for them.
 	''' </summary>
-	Private Sub FilterNumericKeyPress15(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress15(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox29.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -503,7 +503,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. The once-only checks read GetInputBox12's
 	''' text.
 	''' </summary>
-	Private Sub FilterNumericKeyPress16(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress16(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox30.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -535,7 +535,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. Both StringTable entries must stay single
 	''' characters for Convert.ToChar.
 	''' </summary>
-	Private Sub FilterNumericKeyPress17(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress17(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox31.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -567,7 +567,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01, with the same order of checks and the same
 	''' once-only rule.
 	''' </summary>
-	Private Sub FilterNumericKeyPress18(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress18(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox32.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -599,7 +599,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. The once-only checks read GetInputBox12's
 	''' text.
 	''' </summary>
-	Private Sub FilterNumericKeyPress19(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress19(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox33.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -631,7 +631,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. A repeat of the second special character
 	''' is cancelled at the end.
 	''' </summary>
-	Private Sub FilterNumericKeyPress20(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress20(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox34.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -663,7 +663,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01, including the early exit after the second
 	''' special character is accepted.
 	''' </summary>
-	Private Sub FilterNumericKeyPress21(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress21(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox35.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -695,7 +695,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. The once-only checks read GetInputBox12's
 	''' text.
 	''' </summary>
-	Private Sub FilterNumericKeyPress22(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress22(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox36.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -727,7 +727,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. Backspace is accepted explicitly, because
 	''' IsNumeric alone would cancel it.
 	''' </summary>
-	Private Sub FilterNumericKeyPress23(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress23(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox37.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -759,7 +759,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. Rejected keys become ChrW(0), so the
 	''' TextBox inserts nothing for them.
 	''' </summary>
-	Private Sub FilterNumericKeyPress24(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress24(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox38.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -791,7 +791,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. The once-only checks read GetInputBox12's
 	''' text.
 	''' </summary>
-	Private Sub FilterNumericKeyPress25(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress25(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox39.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -823,7 +823,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01. Both StringTable entries must stay single
 	''' characters for Convert.ToChar.
 	''' </summary>
-	Private Sub FilterNumericKeyPress26(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress26(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox40.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar
@@ -855,7 +855,7 @@ Partial Public Class Main
 	''' Same keystroke filter as FilterNumericKeyPress01, with the same order of checks and the same
 	''' once-only rule.
 	''' </summary>
-	Private Sub FilterNumericKeyPress27(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FilterNumericKeyPress27(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox41.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c Then
 			e.KeyChar = e.KeyChar

@@ -4,7 +4,7 @@ Partial Public Class Main
 #Region " Numeric Check "
     ' Decimal On
     Private Sub NAB1_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox01.KeyPress
         ' Key filter for a numeric field. Digits, the dot and backspace always pass, while a minus
         ' or a plus passes only while inputBox12 holds none. IsDotAllowed marks a key as already
         ' accepted, so the IsNumeric test at the end leaves it alone. The minus and plus checks
@@ -41,7 +41,7 @@ Partial Public Class Main
     ''' inputBox12.Text, not from this box.
     ''' </summary>
     Private Sub NAB2_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox02.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -58,7 +58,7 @@ Partial Public Class Main
     ''' rule change has to be copied into each one.
     ''' </summary>
     Private Sub NAB3_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox03.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -74,7 +74,7 @@ Partial Public Class Main
     ''' Same filter as NAB1_TextBox_KeyPress, including the Exit Sub that keeps an accepted plus.
     ''' </summary>
     Private Sub NAB4_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox04.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -91,7 +91,7 @@ Partial Public Class Main
     ''' even while this box is empty.
     ''' </summary>
     Private Sub NABLAT1_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox05.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -108,7 +108,7 @@ Partial Public Class Main
     ''' digits pass through IsNumeric.
     ''' </summary>
     Private Sub NABLAT2_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox06.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -124,7 +124,7 @@ Partial Public Class Main
     ''' Same filter as NAB1_TextBox_KeyPress. Dots are let through without counting earlier ones.
     ''' </summary>
     Private Sub NABLAT3_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox07.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -141,7 +141,7 @@ Partial Public Class Main
     ''' marked through e.Handled.
     ''' </summary>
     Private Sub NABLAT4_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox08.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -158,7 +158,7 @@ Partial Public Class Main
     ''' event plays no part in the checks.
     ''' </summary>
     Private Sub NABLAT5_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox09.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -175,7 +175,7 @@ Partial Public Class Main
     ''' judges it.
     ''' </summary>
     Private Sub NABLAT6_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox10.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -192,7 +192,7 @@ Partial Public Class Main
     ''' inputBox12.Text.
     ''' </summary>
     Private Sub NABLWAY1_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox11.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -208,7 +208,7 @@ Partial Public Class Main
     ''' Same key rules as NAB1_TextBox_KeyPress. Any edit to those rules belongs in every copy.
     ''' </summary>
     Private Sub NABLWAY2_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox12.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -225,7 +225,7 @@ Partial Public Class Main
     ''' what spares the key from the IsNumeric test.
     ''' </summary>
     Private Sub NABLWAY3_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox13.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -242,7 +242,7 @@ Partial Public Class Main
     ''' final test.
     ''' </summary>
     Private Sub NABLWAY4_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox14.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -259,7 +259,7 @@ Partial Public Class Main
     ''' its position is not checked.
     ''' </summary>
     Private Sub NABLWAY5_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox15.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -276,7 +276,7 @@ Partial Public Class Main
     ''' and are replaced.
     ''' </summary>
     Private Sub NABLWAY6_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox16.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -293,7 +293,7 @@ Partial Public Class Main
     ''' holds.
     ''' </summary>
     Private Sub NABLWAY7_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox17.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -309,7 +309,7 @@ Partial Public Class Main
     ''' Same key rules as NAB1_TextBox_KeyPress. Keep this copy in step with the others.
     ''' </summary>
     Private Sub NABLWAY8_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox022.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -325,7 +325,7 @@ Partial Public Class Main
     ''' Same filter as NAB1_TextBox_KeyPress. Backspace is matched as Chr(8) through Keys.Back.
     ''' </summary>
     Private Sub NABLWAY9_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox032.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -342,7 +342,7 @@ Partial Public Class Main
     ''' for one.
     ''' </summary>
     Private Sub NABLWAY10_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox042.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -359,7 +359,7 @@ Partial Public Class Main
     ''' this box.
     ''' </summary>
     Private Sub NABLWAY11_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox052.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -375,7 +375,7 @@ Partial Public Class Main
     ''' Same filter as NAB1_TextBox_KeyPress, with a blocked key replaced by Chr(0).
     ''' </summary>
     Private Sub NABLWAY12_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox062.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -391,7 +391,7 @@ Partial Public Class Main
     ''' Same filter as NAB1_TextBox_KeyPress. A minus is refused once inputBox12 contains one.
     ''' </summary>
     Private Sub NABLWAY13_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox072.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -409,7 +409,7 @@ Partial Public Class Main
     ''' rest.
     ''' </summary>
     Private Sub NABLWAY14_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox082.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -426,7 +426,7 @@ Partial Public Class Main
     ''' blanked by the ElseIf.
     ''' </summary>
     Private Sub NABLWAY15_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox092.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -443,7 +443,7 @@ Partial Public Class Main
     ''' inputBox12.
     ''' </summary>
     Private Sub NABLWAY16_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox102.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
@@ -460,7 +460,7 @@ Partial Public Class Main
     ''' flagged or numeric becomes Chr(0).
     ''' </summary>
     Private Sub NABLWAY17_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox112.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True

@@ -10,7 +10,7 @@ Partial Public Class Main
     ''' single digit is rejected at the end. With GetInputBox12() holding "-1.5", typing "7" passes,
     ''' while "-" and "a" are both rejected.
     ''' </summary>
-    Private Sub NumericKeyPressFilter01(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter01(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox42.KeyPress
         ' Tr starts False, so a key passes only if a rule below sets it or IsNumeric accepts the
         ' character.
         Dim Tr As Boolean = False
@@ -46,7 +46,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the box that raised the event.
     ''' </summary>
-    Private Sub NumericKeyPressFilter022(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter022(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox43.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -65,7 +65,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter032(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter032(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox44.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -84,7 +84,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter042(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter042(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox45.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -103,7 +103,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter052(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter052(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox46.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -122,7 +122,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter062(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter062(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox47.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -141,7 +141,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter072(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter072(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox48.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -160,7 +160,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter082(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter082(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox49.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -179,7 +179,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter092(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter092(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox50.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -198,7 +198,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter102(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter102(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox51.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -217,7 +217,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter112(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter112(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox52.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -236,7 +236,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter122(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter122(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox53.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -255,7 +255,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter132(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter132(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox022.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -274,7 +274,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter142(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter142(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox032.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -293,7 +293,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter152(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter152(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox042.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -312,7 +312,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter162(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter162(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox052.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -331,7 +331,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter172(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter172(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox062.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -350,7 +350,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter182(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter182(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox072.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -369,7 +369,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter192(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter192(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox082.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -388,7 +388,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter202(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter202(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox092.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -407,7 +407,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter212(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter212(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox102.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -426,7 +426,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter222(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter222(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox112.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -445,7 +445,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter232(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter232(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox122.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -464,7 +464,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter242(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter242(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox142.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -483,7 +483,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter252(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter252(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox172.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -502,7 +502,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter262(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter262(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox182.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -521,7 +521,7 @@ Partial Public Class Main
     ''' Same rules as NumericKeyPressFilter01. The minus and Enter checks read GetInputBox12(), not
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter272(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter272(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox192.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True

@@ -8,7 +8,7 @@ Partial Public Class Main
     ''' in the checks below is the content before this key. The symbol checks read GetInputBox12
     ''' whichever box raised the event, so every filter shares that one box's state.
     ''' </summary>
-    Private Sub NumericKeyFilter01(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter01(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox202.KeyPress
         ' Only the checks below set this. The final test uses it to spare keys that IsNumeric
         ' rejects.
         Dim allowed As Boolean = False
@@ -60,7 +60,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter02(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter02(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox212.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -92,7 +92,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter03(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter03(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox222.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -124,7 +124,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter04(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter04(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox232.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -156,7 +156,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter05(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter05(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox252.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -188,7 +188,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter06(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter06(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox262.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -220,7 +220,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter07(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter07(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox272.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -252,7 +252,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter08(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter08(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox282.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -284,7 +284,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter09(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter09(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox292.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -316,7 +316,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter10(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter10(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox302.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -348,7 +348,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter11(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter11(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox312.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -380,7 +380,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter12(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter12(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox322.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -412,7 +412,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter13(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter13(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox332.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -444,7 +444,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter14(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter14(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox342.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -476,7 +476,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter15(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter15(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox352.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -508,7 +508,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter16(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter16(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox362.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -540,7 +540,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter17(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter17(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox372.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -572,7 +572,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter18(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter18(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox382.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -604,7 +604,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter19(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter19(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox392.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -636,7 +636,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter20(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter20(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox402.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -668,7 +668,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter21(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter21(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox412.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -700,7 +700,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter22(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter22(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox422.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -732,7 +732,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter23(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter23(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox432.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -764,7 +764,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter24(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter24(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox442.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -796,7 +796,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter25(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter25(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox2.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -828,7 +828,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter26(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter26(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox3.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar
@@ -860,7 +860,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter27(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyFilter27(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox4.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." Then
             e.KeyChar = e.KeyChar

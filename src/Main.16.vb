@@ -7,7 +7,7 @@ Partial Public Class Main
     ''' how this filter rejects input, since e.Handled is never set. Text pasted into the box does
     ''' not raise KeyPress, so it never reaches this filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter012(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter012(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox5.KeyPress
         ' True once one of the tests below has accepted the key. The final If/ElseIf reads it to
         ' decide whether the key is replaced.
         Dim isAllowed As Boolean = False
@@ -52,7 +52,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter02(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter02(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox6.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -81,7 +81,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter03(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter03(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox7.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -110,7 +110,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter04(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter04(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox8.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -139,7 +139,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter05(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter05(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox9.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -168,7 +168,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter06(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter06(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox10.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -197,7 +197,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter07(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter07(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox11.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -226,7 +226,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter08(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter08(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox12.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -255,7 +255,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter09(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter09(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox13.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -284,7 +284,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter10(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter10(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox14.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -313,7 +313,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter11(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter11(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox15.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -342,7 +342,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter12(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter12(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox16.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -371,7 +371,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter13(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter13(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox17.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -400,7 +400,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter14(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter14(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox18.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -429,7 +429,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter15(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter15(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox19.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -458,7 +458,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter16(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter16(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox20.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -487,7 +487,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter17(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter17(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox21.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -516,7 +516,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter18(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter18(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox22.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -545,7 +545,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter19(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter19(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox23.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -574,7 +574,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter20(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter20(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox24.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -603,7 +603,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter21(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter21(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox25.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -632,7 +632,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter22(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter22(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox26.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -661,7 +661,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter23(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter23(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox27.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -690,7 +690,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter24(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter24(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox28.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -719,7 +719,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter25(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter25(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox29.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -748,7 +748,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter26(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter26(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox30.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -777,7 +777,7 @@ Partial Public Class Main
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
     ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter27(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NumericKeyPressFilter27(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox31.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar

@@ -9,63 +9,63 @@ Partial Public Class Main
     ''' Each field here is WithEvents, so reassigning it unhooks Handles-bound methods from the old
     ''' control and hooks them to the new one. Assigning Nothing silently drops those handlers.
     ''' </summary>
-    Friend WithEvents textBox44 As System.Windows.Forms.TextBox
+    Friend WithEvents PlainBox1 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox45 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox44 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox46 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox43 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox47 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox37 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox48 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox40 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox25 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox082 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox26 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox072 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox27 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox112 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox28 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox102 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox29 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox15 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox30 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox142 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox31 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox172 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox32 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox16 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox33 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox13 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox34 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox122 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox35 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox062 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox36 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox092 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox202 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox192 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox232 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox16 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox222 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox17 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox272 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox18 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox262 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox19 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox292 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox20 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox282 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox21 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox252 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox22 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox24 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox23 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox182 As System.Windows.Forms.TextBox
 
-    Friend WithEvents textBox24 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox212 As System.Windows.Forms.TextBox
 
     Friend WithEvents toolStrip1 As System.Windows.Forms.ToolStrip
 
@@ -82,34 +82,34 @@ Partial Public Class Main
     ''' reassignment rule applies. Because Main is partial, no other part of the class may declare a
     ''' field with one of these names. Renaming one breaks every Handles clause that names it.
     ''' </summary>
-    Friend WithEvents comboBox1 As System.Windows.Forms.ComboBox
-    Friend WithEvents textBox73 As System.Windows.Forms.TextBox
-    Friend WithEvents comboBox2 As System.Windows.Forms.ComboBox
-    Friend WithEvents comboBox3 As System.Windows.Forms.ComboBox
-    Friend WithEvents textBox74 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox75 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox76 As System.Windows.Forms.TextBox
-    Friend WithEvents comboBox4 As System.Windows.Forms.ComboBox
-    Friend WithEvents textBox77 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox78 As System.Windows.Forms.TextBox
-    Friend WithEvents comboBox5 As System.Windows.Forms.ComboBox
-    Friend WithEvents comboBox6 As System.Windows.Forms.ComboBox
-    Friend WithEvents textBox79 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox80 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox81 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox82 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox83 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox84 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox85 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox86 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox87 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox88 As System.Windows.Forms.TextBox
-    Friend WithEvents comboBox7 As System.Windows.Forms.ComboBox
-    Friend WithEvents comboBox8 As System.Windows.Forms.ComboBox
-    Friend WithEvents textBox89 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox90 As System.Windows.Forms.TextBox
-    Friend WithEvents comboBox9 As System.Windows.Forms.ComboBox
-    Friend WithEvents textBox91 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox92 As System.Windows.Forms.TextBox
+    Friend WithEvents GetComboBox01 As System.Windows.Forms.ComboBox
+    Friend WithEvents GetInputBox302 As System.Windows.Forms.TextBox
+    Friend WithEvents GetComboBox05 As System.Windows.Forms.ComboBox
+    Friend WithEvents GetComboBox06 As System.Windows.Forms.ComboBox
+    Friend WithEvents GetInputBox352 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox342 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox312 As System.Windows.Forms.TextBox
+    Friend WithEvents GetComboBox04 As System.Windows.Forms.ComboBox
+    Friend WithEvents GetInputBox332 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox372 As System.Windows.Forms.TextBox
+    Friend WithEvents GetComboBox02 As System.Windows.Forms.ComboBox
+    Friend WithEvents GetComboBox03 As System.Windows.Forms.ComboBox
+    Friend WithEvents GetInputBox322 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox402 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox392 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox382 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox362 As System.Windows.Forms.TextBox
+    Friend WithEvents InputBox17 As System.Windows.Forms.TextBox
+    Friend WithEvents InputBox03 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox47 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox46 As System.Windows.Forms.TextBox
+    Friend WithEvents InputBox022 As System.Windows.Forms.TextBox
+    Friend WithEvents GetComboBox10 As System.Windows.Forms.ComboBox
+    Friend WithEvents GetComboBox07 As System.Windows.Forms.ComboBox
+    Friend WithEvents GetInputBox48 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox45 As System.Windows.Forms.TextBox
+    Friend WithEvents GetComboBox08 As System.Windows.Forms.ComboBox
+    Friend WithEvents GetInputBox49 As System.Windows.Forms.TextBox
+    Friend WithEvents GetInputBox412 As System.Windows.Forms.TextBox
 
 End Class

@@ -1,28 +1,28 @@
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents textBox93 As System.Windows.Forms.TextBox
-    Friend WithEvents comboBox10 As System.Windows.Forms.ComboBox
-    Friend WithEvents comboBox11 As System.Windows.Forms.ComboBox
-    Friend WithEvents textBox94 As System.Windows.Forms.TextBox
-    Friend WithEvents comboBox12 As System.Windows.Forms.ComboBox
-    Friend WithEvents textBox95 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox96 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox97 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox98 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox99 As System.Windows.Forms.TextBox
-    Friend WithEvents comboBox13 As System.Windows.Forms.ComboBox
-    Friend WithEvents comboBox14 As System.Windows.Forms.ComboBox
-    Friend WithEvents textBox100 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox101 As System.Windows.Forms.TextBox
-    Friend WithEvents comboBox15 As System.Windows.Forms.ComboBox
-    Friend WithEvents textBox102 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox103 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox104 As System.Windows.Forms.TextBox
-    Friend WithEvents comboBox16 As System.Windows.Forms.ComboBox
-    Friend WithEvents comboBox17 As System.Windows.Forms.ComboBox
-    Friend WithEvents textBox105 As System.Windows.Forms.TextBox
-    Friend WithEvents comboBox18 As System.Windows.Forms.ComboBox
+    Friend WithEvents GetInputBox432 As System.Windows.Forms.TextBox
+    Friend WithEvents GetComboBox09 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox02 As System.Windows.Forms.ComboBox
+    Friend WithEvents GetInputBox422 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox01 As System.Windows.Forms.ComboBox
+    Friend WithEvents GetInputBox442 As System.Windows.Forms.TextBox
+    Friend WithEvents InputBox16 As System.Windows.Forms.TextBox
+    Friend WithEvents InputBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents InputBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents InputBox09 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox09 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox04 As System.Windows.Forms.ComboBox
+    Friend WithEvents InputBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents InputBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents GetComboBox11 As System.Windows.Forms.ComboBox
+    Friend WithEvents InputBox08 As System.Windows.Forms.TextBox
+    Friend WithEvents InputBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents InputBox06 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox06 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox08 As System.Windows.Forms.ComboBox
+    Friend WithEvents InputBox05 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox07 As System.Windows.Forms.ComboBox
     Friend WithEvents label25 As System.Windows.Forms.Label
     Friend WithEvents label26 As System.Windows.Forms.Label
     Friend WithEvents label27 As System.Windows.Forms.Label
@@ -67,9 +67,9 @@ Partial Public Class Main
     Friend WithEvents label38 As System.Windows.Forms.Label
     Friend WithEvents label60 As System.Windows.Forms.Label
     Friend WithEvents label59 As System.Windows.Forms.Label
-    Friend WithEvents textBox108 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox107 As System.Windows.Forms.TextBox
-    Friend WithEvents textBox106 As System.Windows.Forms.TextBox
+    Friend WithEvents InputBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents InputBox07 As System.Windows.Forms.TextBox
+    Friend WithEvents InputBox04 As System.Windows.Forms.TextBox
     Friend WithEvents label63 As System.Windows.Forms.Label
     Friend WithEvents label62 As System.Windows.Forms.Label
     Friend WithEvents label61 As System.Windows.Forms.Label

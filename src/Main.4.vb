@@ -12,12 +12,24 @@ Partial Public Class Main
     ''' </summary>
     Public Sub writeInt8(ByVal offset As Integer, ByVal strInt8 As String)
         If strInt8.Length > 0 Then
-            ' GetBytes(Int16) returns two bytes in machine order, so the byte at offset+1 is
-            ' overwritten too. On x86 that is the high byte, 0 for values 0 to 255. When two calls
-            ' share a byte, the later call decides its final value.
-            _dataFile.WriteBytes(offset, System.BitConverter.GetBytes(Convert.ToInt16(strInt8)))
+            ' Only the low byte of the Int16 is written, so the byte at offset+1 keeps its value.
+            _dataFile.WriteBytes(offset, New Byte() {System.BitConverter.GetBytes(Convert.ToInt16(strInt8))(0)})
         End If
     End Sub
+
+    ''' <summary>
+    ''' Reads the byte at offset as a number from 0 to 255.
+    ''' </summary>
+    Public Function ReadByte(ByVal offset As Integer) As Integer
+        Return _dataFile.ReadBytes(offset, 1)(0)
+    End Function
+
+    ''' <summary>
+    ''' Reads four bytes (offset to offset+3) in machine order as a Single, as text.
+    ''' </summary>
+    Public Function ReadSingleText(ByVal offset As Integer) As String
+        Return System.BitConverter.ToSingle(_dataFile.ReadBytes(offset, 4), 0).ToString
+    End Function
 
     ''' <summary>
     ''' Writes four bytes (offset to offset+3) in machine order. Empty text writes nothing.
@@ -136,8 +148,6 @@ Partial Public Class Main
     Private Sub SaveFirstGroup()
         WriteSingle(6155776, CStr(CSng(GetInputBox12().Text)))
         WriteSingle(6155780, CStr(CSng(GetInputBox11().Text)))
-        ' This two-byte write also covers 6155775, so the next line must come after it for that
-        ' byte to hold box 09's value.
         writeInt8(6155774, CStr(CInt(GetInputBox10().Text)))
         writeInt8(6155775, CStr(CInt(GetInputBox09().Text)))
         WriteSingle(6155784, CStr(CSng(GetInputBox08().Text)))
@@ -280,7 +290,6 @@ Partial Public Class Main
 
         WriteSingle(6035056, CStr(CSng(GetInputBox302().Text)))
 
-        ' The two-byte write here also covers 6035061, so the next line must follow it.
         writeInt8(6035060, CStr(GetComboBox02().SelectedIndex + 1))
 
         writeInt8(6035061, CStr(GetComboBox03().SelectedIndex))
@@ -361,7 +370,6 @@ Partial Public Class Main
 
         writeInt8(6040820, CStr(ComboBox02().SelectedIndex + 1))
 
-        ' Runs after the write at 6040820, which also covers this byte.
         writeInt8(6040821, CStr(ComboBox01().SelectedIndex))
 
         If GetComboBox09().SelectedIndex = 0 Then

@@ -25,7 +25,7 @@ Partial Public Class Main
         ' being passed on as a string.
         WriteSingle(5925340, CStr(CSng(InputBox10.Text)))
         WriteSingle(5925344, CStr(CSng(InputBox09.Text)))
-        writeInt8(5925316, CStr(ComboBox05.SelectedIndex + 1))
+        writeInt8(5925316, CStr(GetComboBox11.SelectedIndex + 1))
         writeInt8(5925312, CStr(ComboBox04.SelectedIndex + 1))
         WriteSingle(5925360, CStr(CSng(InputBox08.Text)))
         WriteSingle(5925908, CStr(CSng(InputBox07.Text)))
@@ -198,7 +198,7 @@ Partial Public Class Main
     ''' Event handler that fills every section. The three tables are read last, after all the Show
     ''' routines have run.
     ''' </summary>
-    Private Sub LoadAll(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub LoadAll(ByVal sender As Object, ByVal e As EventArgs) Handles toolStripButton1.Click
         ShowSettings()
         ShowOptions()
         ShowLayout()

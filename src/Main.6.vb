@@ -8,7 +8,7 @@ Partial Public Class Main
     ''' raised it. Any value field added to the form needs its own check in this list, placed before
     ''' the saves, or an empty value in it will reach the save methods.
     ''' </summary>
-    Private Sub ValidateRequiredFields(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ValidateRequiredFields(ByVal sender As Object, ByVal e As EventArgs) Handles toolStripButton2.Click
         ' When one side is a String, comparing it to Nothing with the equals operator is true both
         ' for Nothing and for an empty string. This one test therefore catches a cleared box and a
         ' box that never got text. Text made only of spaces is not empty and passes. So does text
@@ -261,9 +261,7 @@ Partial Public Class Main
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        ' GetTextBox controls are mixed in with the GetInputBox ones. Only the Text property is
-        ' read, so every control in this list gets the same test whatever its type.
-        If GetTextBox13.Text = Nothing Then
+        If GetInputBox53.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
@@ -271,11 +269,11 @@ Partial Public Class Main
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetTextBox15.Text = Nothing Then
+        If GetInputBox52.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetTextBox16.Text = Nothing Then
+        If GetInputBox51.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
@@ -307,7 +305,7 @@ Partial Public Class Main
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetTextBox24.Text = Nothing Then
+        If GetInputBox50.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If

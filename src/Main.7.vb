@@ -8,7 +8,7 @@ Partial Public Class Main
     ''' element. Each attribute key must stay paired with the same control as in
     ''' ImportPrimarySettings, or a saved file will load values into the wrong fields.
     ''' </summary>
-    Private Sub ExportPrimarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub ExportPrimarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button1.Click
         Dim SFD As New SaveFileDialog()
         SFD.Title = StringTable.ag(1772970530)
         SFD.Filter = StringTable.ag(1772970594)
@@ -136,7 +136,7 @@ Partial Public Class Main
     ''' applied one at a time. If one fails, the controls set before it keep their new values, and
     ''' SaveSettings and ShowSettings are not called.
     ''' </summary>
-    Private Sub ImportPrimarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub ImportPrimarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button2.Click
         Dim OFD As New OpenFileDialog()
         OFD.Title = StringTable.ag(1772973528)
         OFD.Filter = StringTable.ag(1772973341)
@@ -224,7 +224,7 @@ Partial Public Class Main
     ''' inner element key and the controls differ. Each key must stay paired with the same control
     ''' as in ImportSecondarySettings.
     ''' </summary>
-    Private Sub ExportSecondarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub ExportSecondarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button3.Click
         Dim SFD As New SaveFileDialog()
         SFD.Title = StringTable.ag(1772973578)
         SFD.Filter = StringTable.ag(1772973642)
@@ -340,7 +340,7 @@ Partial Public Class Main
     ''' applied one at a time with no rollback, and list indexes come from implicit
     ''' string-to-integer conversion.
     ''' </summary>
-    Private Sub ImportSecondarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub ImportSecondarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button4.Click
         Dim OFD As New OpenFileDialog()
         OFD.Title = StringTable.ag(1772973860)
         OFD.Filter = StringTable.ag(1772973945)
@@ -415,7 +415,7 @@ Partial Public Class Main
     ''' Same layout and attribute keys as the first two groups, with its own inner element key and
     ''' controls. Each key must stay paired with the same control as in ImportTertiarySettings.
     ''' </summary>
-    Private Sub ExportTertiarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub ExportTertiarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button5.Click
         Dim SFD As New SaveFileDialog()
         SFD.Title = StringTable.ag(1772972038)
         SFD.Filter = StringTable.ag(1772972102)
@@ -530,7 +530,7 @@ Partial Public Class Main
     ''' Mirror of ExportTertiarySettings. A failure partway leaves earlier controls changed and
     ''' skips SaveSettings2 and ShowLayout.
     ''' </summary>
-    Private Sub ImportTertiarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub ImportTertiarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button6.Click
         Dim OFD As New OpenFileDialog()
         OFD.Title = StringTable.ag(1772972336)
         OFD.Filter = StringTable.ag(1772972405)
@@ -606,7 +606,7 @@ Partial Public Class Main
     ''' and root keys. Its attribute keys mostly differ from the other groups. Each must stay paired
     ''' with the same control as in ImportQuaternarySettings.
     ''' </summary>
-    Private Sub ExportQuaternarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub ExportQuaternarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button11.Click
         Dim SFD As New SaveFileDialog()
         SFD.Title = StringTable.ag(1772972562)
         SFD.Filter = StringTable.ag(1772972632)
@@ -700,7 +700,7 @@ Partial Public Class Main
     ''' can fail. Failures come only from loading, a missing node or a missing attribute. Fields set
     ''' before the failure keep their new values.
     ''' </summary>
-    Private Sub ImportQuaternarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub ImportQuaternarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button12.Click
         Dim OFD As New OpenFileDialog()
         OFD.Title = StringTable.ag(1772975108)
         OFD.Filter = StringTable.ag(1772975175)

@@ -12,7 +12,7 @@ Partial Public Class Main
     ''' in the wrong boxes. For example, GetInputBox24 is written under str63 and read back from
     ''' str63.
     ''' </summary>
-    Private Sub ExportGroupOneXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExportGroupOneXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button13.Click
         Dim saveFileDialog1 As New SaveFileDialog()
 
         saveFileDialog1.Title = My.Resources.str3000_btnExp
@@ -101,7 +101,7 @@ Partial Public Class Main
     ''' redisplays the group. A file that is not well-formed, lacks the element or lacks any
     ''' attribute ends in the Catch below.
     ''' </summary>
-    Private Sub ImportGroupOneXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ImportGroupOneXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button14.Click
         Dim openFileDialog1 As New OpenFileDialog()
         openFileDialog1.Title = My.Resources.str3001_btnImp
         openFileDialog1.Filter = My.Resources.str52_open_filer
@@ -184,7 +184,7 @@ Partial Public Class Main
     ''' Same layout as ExportGroupOneXml, using this group's boxes in the same attribute order. Any
     ''' change here must be mirrored in ImportGroupTwoXml.
     ''' </summary>
-    Private Sub ExportGroupTwoXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExportGroupTwoXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button15.Click
         Dim saveFileDialog1 As New SaveFileDialog()
 
         saveFileDialog1.Title = My.Resources.str3000_btnExp
@@ -256,7 +256,7 @@ Partial Public Class Main
     ''' Same steps and failure behaviour as ImportGroupOneXml. It reads into the boxes that
     ''' ExportGroupTwoXml writes, then calls SaveThirdGroup and ShowThirdGroup.
     ''' </summary>
-    Private Sub ImportGroupTwoXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ImportGroupTwoXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button16.Click
         Dim openFileDialog1 As New OpenFileDialog()
         openFileDialog1.Title = My.Resources.str3001_btnImp
         openFileDialog1.Filter = My.Resources.str54_open_filer
@@ -323,7 +323,7 @@ Partial Public Class Main
     ''' Same layout as ExportGroupOneXml. The box for each attribute must match ImportGroupThreeXml,
     ''' for example GetInputBox44 under str62.
     ''' </summary>
-    Private Sub ExportGroupThreeXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExportGroupThreeXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button17.Click
         Dim saveFileDialog1 As New SaveFileDialog()
 
         saveFileDialog1.Title = My.Resources.str3000_btnExp
@@ -395,7 +395,7 @@ Partial Public Class Main
     ''' Same steps as ImportGroupOneXml, reading into the boxes ExportGroupThreeXml writes, then
     ''' calling SaveFourthGroup and ShowFourthGroup.
     ''' </summary>
-    Private Sub ImportGroupThreeXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ImportGroupThreeXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button18.Click
         Dim openFileDialog1 As New OpenFileDialog()
         openFileDialog1.Title = My.Resources.str3001_btnImp
         openFileDialog1.Filter = My.Resources.str56_open_filer
@@ -459,11 +459,11 @@ Partial Public Class Main
 #Region ".xmlImpExp copy cfg rnk"
 
     ''' <summary>
-    ''' This group mixes GetAvailBox5, GetPresetBox5_7, GetPresetBox5_8 and GetSoundBox5 with
+    ''' This group mixes GetInputBox50 to GetInputBox53 with the other
     ''' InputBox getters. The pairing of each with its attribute must still match
     ''' ImportGroupFourXml.
     ''' </summary>
-    Private Sub ExportGroupFourXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExportGroupFourXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button19.Click
         Dim saveFileDialog1 As New SaveFileDialog()
 
         saveFileDialog1.Title = My.Resources.str3000_btnExp
@@ -483,7 +483,7 @@ Partial Public Class Main
                     writer.WriteStartElement(My.Resources.str12_extt)
                     writer.WriteStartElement(My.Resources.str13_Comput)
                     writer.WriteStartAttribute(My.Resources.str14_avail)
-                    writer.WriteValue(GetAvailBox5().Text)
+                    writer.WriteValue(GetInputBox50().Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str16_time)
                     writer.WriteValue(GetInputBox23().Text)
@@ -507,16 +507,16 @@ Partial Public Class Main
                     writer.WriteValue(GetInputBox17().Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str66)
-                    writer.WriteValue(GetPresetBox5_7().Text)
+                    writer.WriteValue(GetInputBox51().Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str67)
-                    writer.WriteValue(GetPresetBox5_8().Text)
+                    writer.WriteValue(GetInputBox52().Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str68)
                     writer.WriteValue(GetInputBox14().Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str69)
-                    writer.WriteValue(GetSoundBox5().Text)
+                    writer.WriteValue(GetInputBox53().Text)
                     writer.WriteEndAttribute()
                     writer.WriteEndElement()
                     writer.WriteEndDocument()
@@ -535,7 +535,7 @@ Partial Public Class Main
     ''' Same steps as ImportGroupOneXml, reading into the boxes ExportGroupFourXml writes, then
     ''' calling SaveFifthGroup and ShowFifthGroup.
     ''' </summary>
-    Private Sub ImportGroupFourXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ImportGroupFourXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button20.Click
         Dim openFileDialog1 As New OpenFileDialog()
         openFileDialog1.Title = My.Resources.str3001_btnImp
         openFileDialog1.Filter = My.Resources.str58_open_filer
@@ -551,7 +551,7 @@ Partial Public Class Main
                 Dim xmlAttributeCollection As XmlAttributeCollection = node.Attributes
 
                 Dim cbAV4Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str14_avail)
-                GetAvailBox5().Text = cbAV4Att.InnerText
+                GetInputBox50().Text = cbAV4Att.InnerText
 
                 Dim cbTimeOuts4Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str16_time)
                 GetInputBox23().Text = cbTimeOuts4Att.InnerText
@@ -574,16 +574,16 @@ Partial Public Class Main
                 GetInputBox17().Text = cbRR46Att.InnerText
 
                 Dim cbRR47Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str66)
-                GetPresetBox5_7().Text = cbRR47Att.InnerText
+                GetInputBox51().Text = cbRR47Att.InnerText
 
                 Dim cbRR48Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str67)
-                GetPresetBox5_8().Text = cbRR48Att.InnerText
+                GetInputBox52().Text = cbRR48Att.InnerText
 
                 Dim cbRR49Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str68)
                 GetInputBox14().Text = cbRR49Att.InnerText
 
                 Dim cbSound4Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str69)
-                GetSoundBox5().Text = cbSound4Att.InnerText
+                GetInputBox53().Text = cbSound4Att.InnerText
 
                 Call SaveFifthGroup()
                 Call ShowFifthGroup()
@@ -602,7 +602,7 @@ Partial Public Class Main
     ''' Same layout as ExportGroupOneXml. GetInputBox36 down to GetInputBox25 go to str14_avail
     ''' through str69 in that order, and ImportGroupFiveXml must read them back in the same order.
     ''' </summary>
-    Private Sub ExportGroupFiveXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExportGroupFiveXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button21.Click
         Dim saveFileDialog1 As New SaveFileDialog()
 
         saveFileDialog1.Title = My.Resources.str3000_btnExp
@@ -674,7 +674,7 @@ Partial Public Class Main
     ''' Same steps as ImportGroupOneXml, reading into the boxes ExportGroupFiveXml writes, then
     ''' calling SaveSixthGroup and ShowSixthGroup.
     ''' </summary>
-    Private Sub ImportGroupFiveXml(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ImportGroupFiveXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button22.Click
         Dim openFileDialog1 As New OpenFileDialog()
         openFileDialog1.Title = My.Resources.str3001_btnImp
         openFileDialog1.Filter = My.Resources.str60_open_filer
@@ -744,13 +744,13 @@ Partial Public Class Main
     ''' 100 + (400.5 - 150) gives 350.5, which becomes 350. A help form wider than this form lands
     ''' left of its edge: a 600-wide help form over a 400-wide form gets X = Location.X - 100.
     ''' </summary>
-    Private Sub CenterChildForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        FormLocator.Forms().LoadHelpAtStartup().Close()
+    Private Sub CenterChildForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles toolStripButton5.Click
+        My.Forms.LoadHelpAtStartup.Close()
         ' The position is set after Close and before Show, so the help form appears at the new
-        ' place. Each reference calls FormLocator.Forms().LoadHelpAtStartup() again, so the width
+        ' place. Each reference calls My.Forms.LoadHelpAtStartup again, so the width
         ' and height used are those of the form that call returns.
-        FormLocator.Forms().LoadHelpAtStartup().SetDesktopLocation(CInt(Location.X + ((Me.Width / 2) - (FormLocator.Forms().LoadHelpAtStartup().Width / 2))), CInt(Location.Y + ((Me.Height / 2) - (FormLocator.Forms().LoadHelpAtStartup().Height / 2))))
-        FormLocator.Forms().LoadHelpAtStartup().Show()
+        My.Forms.LoadHelpAtStartup.SetDesktopLocation(CInt(Location.X + ((Me.Width / 2) - (My.Forms.LoadHelpAtStartup.Width / 2))), CInt(Location.Y + ((Me.Height / 2) - (My.Forms.LoadHelpAtStartup.Height / 2))))
+        My.Forms.LoadHelpAtStartup.Show()
     End Sub
 
 #End Region

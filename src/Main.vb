@@ -33,4 +33,17 @@ Partial Public Class Main
 
 #End Region
 
+    Private Sub Main_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        ProgressDialog.Show()
+        CheckForUpdates()
+        ProgressDialog.Hide()
+        Dim openFileDialog1 As New OpenFileDialog()
+        If openFileDialog1.ShowDialog() <> DialogResult.OK Then
+            Close()
+            Exit Sub
+        End If
+        _dataFile = New TweakState(openFileDialog1.FileName)
+        LoadAll(sender, e)
+    End Sub
+
 End Class
