@@ -3,4 +3,10 @@
 ''' </summary>
 Public Class LoadHelpAtStartup
     Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        ' CenterChildForm sets the location before Show, which only a manual start position keeps.
+        StartPosition = System.Windows.Forms.FormStartPosition.Manual
+    End Sub
+
 End Class
