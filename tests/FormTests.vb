@@ -27,32 +27,20 @@ Public Class FormTests
             End Sub)
     End Sub
 
-    <Fact>
-    Public Sub InchesConvertToMetersAndRefuseText()
+    <Theory>
+    <InlineData("ChangeWatchedBox1", "PlainBox4", "10", "0.254")>
+    <InlineData("ChangeWatchedBox2", "PlainBox5", "18", "0.2286")>
+    Public Sub ConversionsShowTheirResultAndRefuseText(ByVal entry As String, ByVal result As String, ByVal typed As String, ByVal shown As String)
         Run(Sub()
                 Using window As New Main()
-                    window.ChangeWatchedBox1.Text = "10"
-                    Assert.Equal("0.254", window.PlainBox4.Text)
-                    window.ChangeWatchedBox1.Text = ""
-                    Assert.Equal("", window.PlainBox4.Text)
-                    Dim messages = Answering({}, Sub() window.ChangeWatchedBox1.Text = "x")
+                    Dim entryBox As TextBox = Find(Of TextBox)(window, entry)
+                    entryBox.Text = typed
+                    Assert.Equal(shown, Find(Of TextBox)(window, result).Text)
+                    entryBox.Text = ""
+                    Assert.Equal("", Find(Of TextBox)(window, result).Text)
+                    Dim messages = Answering({}, Sub() entryBox.Text = "x")
                     Assert.Equal({"s1772948546"}, messages)
-                    Assert.Equal("", window.ChangeWatchedBox1.Text)
-                End Using
-            End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub DiameterConvertsToRadiusAndRefusesText()
-        Run(Sub()
-                Using window As New Main()
-                    window.ChangeWatchedBox2.Text = "18"
-                    Assert.Equal("0.2286", window.PlainBox5.Text)
-                    window.ChangeWatchedBox2.Text = ""
-                    Assert.Equal("", window.PlainBox5.Text)
-                    Dim messages = Answering({}, Sub() window.ChangeWatchedBox2.Text = "x")
-                    Assert.Equal({"s1772948546"}, messages)
-                    Assert.Equal("", window.ChangeWatchedBox2.Text)
+                    Assert.Equal("", entryBox.Text)
                 End Using
             End Sub)
     End Sub
