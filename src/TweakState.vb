@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>
 ''' The file being tweaked. Reads and writes bytes at an offset; each write reaches the file at
 ''' once.
@@ -14,7 +12,7 @@ Public Class TweakState
 
     Public Function ReadBytes(ByVal offset As Integer, ByVal count As Integer) As Byte()
         Dim buffer(count - 1) As Byte
-        Using stream As New FileStream(_path, FileMode.Open, FileAccess.Read)
+        Using stream As New System.IO.FileStream(_path, System.IO.FileMode.Open, System.IO.FileAccess.Read)
             stream.Position = offset
             stream.Read(buffer, 0, count)
         End Using
@@ -22,7 +20,7 @@ Public Class TweakState
     End Function
 
     Public Sub WriteBytes(ByVal offset As Integer, ByVal bytes As Byte())
-        Using stream As New FileStream(_path, FileMode.Open, FileAccess.Write)
+        Using stream As New System.IO.FileStream(_path, System.IO.FileMode.Open, System.IO.FileAccess.Write)
             stream.Position = offset
             stream.Write(bytes, 0, bytes.Length)
         End Using

@@ -1,6 +1,3 @@
-Imports System.Drawing
-Imports System.Reflection
-
 ''' <summary>Key filters, unit conversions and the help window on Main.</summary>
 <Collection("Window")>
 Public Class FormTests

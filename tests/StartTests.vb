@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>The start the application framework runs: splash screen, then the main window.</summary>
 <Collection("Window")>
 Public Class StartTests

@@ -1,8 +1,3 @@
-Imports System.Collections.Concurrent
-Imports System.Reflection
-Imports System.Runtime.ExceptionServices
-Imports System.Threading
-
 ''' <summary>
 ''' Runs the tests' window work on one thread, starts Main on a file made for the test, and
 ''' answers the program's file dialogs and message boxes as a user would.

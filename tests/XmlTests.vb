@@ -1,5 +1,3 @@
-Imports System.Xml
-
 ''' <summary>
 ''' Export and import of groups of values as XML, each pair through its own button: the import
 ''' puts the exported values back, writes them into the file and shows them again.
