@@ -345,8 +345,8 @@ Partial Public Class Main
     ''' </summary>
     Private Sub FilterDecimalKeyPress(sender As Object, e As KeyPressEventArgs) Handles GetInputBox01.KeyPress
         Dim handled As Boolean = False
-        ' A period passes on every press. This check does not look at what is already typed.
-        If e.KeyChar = "."c Then
+        ' A period passes only while the box's text holds none.
+        If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -359,8 +359,8 @@ Partial Public Class Main
         ' Convert.ToChar(String) throws unless the string is exactly one character long. The table
         ' entries 1772948905 and 1772948888 must therefore stay single characters, or every
         ' keypress in these boxes raises an exception. The 1772948905 character is let through
-        ' only while GetInputBox12's text does not already contain it.
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948905)) Then
+        ' only at the start of this box's text and only while it does not already hold it.
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -383,12 +383,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Follows the same rules as FilterDecimalKeyPress, including the checks against
+    ''' Follows the same rules as FilterDecimalKeyPress, including the second character's check against
     ''' GetInputBox12's text. A change to one copy has to be made in every copy.
     ''' </summary>
     Private Sub FilterDecimalKeyPressTwo(sender As Object, e As KeyPressEventArgs) Handles GetInputBox02.KeyPress
         Dim handled As Boolean = False
-        If e.KeyChar = "."c Then
+        If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -396,7 +396,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -417,7 +417,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub FilterDecimalKeyPressThree(sender As Object, e As KeyPressEventArgs) Handles GetInputBox03.KeyPress
         Dim handled As Boolean = False
-        If e.KeyChar = "."c Then
+        If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -425,7 +425,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -446,7 +446,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub FilterDecimalKeyPressFour(sender As Object, e As KeyPressEventArgs) Handles GetInputBox04.KeyPress
         Dim handled As Boolean = False
-        If e.KeyChar = "."c Then
+        If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -454,7 +454,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -475,7 +475,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub FilterDecimalKeyPressFive(sender As Object, e As KeyPressEventArgs) Handles GetInputBox05.KeyPress
         Dim handled As Boolean = False
-        If e.KeyChar = "."c Then
+        If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -483,7 +483,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -504,7 +504,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub FilterDecimalKeyPressSix(sender As Object, e As KeyPressEventArgs) Handles GetInputBox06.KeyPress
         Dim handled As Boolean = False
-        If e.KeyChar = "."c Then
+        If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -512,7 +512,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -533,7 +533,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub FilterDecimalKeyPressSeven(sender As Object, e As KeyPressEventArgs) Handles GetInputBox07.KeyPress
         Dim handled As Boolean = False
-        If e.KeyChar = "."c Then
+        If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -541,7 +541,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -562,7 +562,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub FilterDecimalKeyPressEight(sender As Object, e As KeyPressEventArgs) Handles GetInputBox08.KeyPress
         Dim handled As Boolean = False
-        If e.KeyChar = "."c Then
+        If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -570,7 +570,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -591,7 +591,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub FilterDecimalKeyPressNine(sender As Object, e As KeyPressEventArgs) Handles GetInputBox09.KeyPress
         Dim handled As Boolean = False
-        If e.KeyChar = "."c Then
+        If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -599,7 +599,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -620,7 +620,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub FilterDecimalKeyPressTen(sender As Object, e As KeyPressEventArgs) Handles GetInputBox10.KeyPress
         Dim handled As Boolean = False
-        If e.KeyChar = "."c Then
+        If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -628,7 +628,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -649,7 +649,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub FilterDecimalKeyPressEleven(sender As Object, e As KeyPressEventArgs) Handles GetInputBox11.KeyPress
         Dim handled As Boolean = False
-        If e.KeyChar = "."c Then
+        If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -657,7 +657,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -678,7 +678,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub FilterDecimalKeyPressTwelve(sender As Object, e As KeyPressEventArgs) Handles GetInputBox12.KeyPress
         Dim handled As Boolean = False
-        If e.KeyChar = "."c Then
+        If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -686,7 +686,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -707,7 +707,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub FilterDecimalKeyPressThirteen(sender As Object, e As KeyPressEventArgs) Handles GetInputBox13.KeyPress
         Dim handled As Boolean = False
-        If e.KeyChar = "."c Then
+        If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -715,7 +715,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -736,7 +736,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub FilterDecimalKeyPressFourteen(sender As Object, e As KeyPressEventArgs) Handles GetInputBox14.KeyPress
         Dim handled As Boolean = False
-        If e.KeyChar = "."c Then
+        If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             handled = True
         End If
@@ -744,7 +744,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             handled = True
         End If

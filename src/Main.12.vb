@@ -10,7 +10,7 @@ Partial Public Class Main
 		' Each non-digit case below that accepts the key sets this, so the last check can tell
 		' accepted keys apart from rejected ones.
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -22,9 +22,9 @@ Partial Public Class Main
 		End If
 		' Convert.ToChar on a string throws unless the string holds exactly one character, so this
 		' StringTable entry must stay a single character. And does not short-circuit, so the
-		' Contains lookup on GetInputBox12 runs on every keystroke, not only when this key
+		' Contains and caret lookups on the sender run on every keystroke, not only when this key
 		' matches.
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -52,12 +52,12 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01, with the same rules. The once-only checks
+	''' Same keystroke filter as FilterNumericKeyPress01, with the same rules. The second character's checks
 	''' read GetInputBox12's text.
 	''' </summary>
 	Private Sub FilterNumericKeyPress02(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox16.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -65,7 +65,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -89,7 +89,7 @@ Partial Public Class Main
 	''' </summary>
 	Private Sub FilterNumericKeyPress03(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox17.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -97,7 +97,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -121,7 +121,7 @@ Partial Public Class Main
 	''' </summary>
 	Private Sub FilterNumericKeyPress04(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox18.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -129,7 +129,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -153,7 +153,7 @@ Partial Public Class Main
 	''' </summary>
 	Private Sub FilterNumericKeyPress05(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox19.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -161,7 +161,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -180,12 +180,12 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. The once-only checks read GetInputBox12's
+	''' Same keystroke filter as FilterNumericKeyPress01. The second character's checks read GetInputBox12's
 	''' text.
 	''' </summary>
 	Private Sub FilterNumericKeyPress06(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox20.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -193,7 +193,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -217,7 +217,7 @@ Partial Public Class Main
 	''' </summary>
 	Private Sub FilterNumericKeyPress07(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox21.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -225,7 +225,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -249,7 +249,7 @@ Partial Public Class Main
 	''' </summary>
 	Private Sub FilterNumericKeyPress08(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox22.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -257,7 +257,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -281,7 +281,7 @@ Partial Public Class Main
 	''' </summary>
 	Private Sub FilterNumericKeyPress09(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox23.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -289,7 +289,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -308,12 +308,12 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. The once-only checks read GetInputBox12's
+	''' Same keystroke filter as FilterNumericKeyPress01. The second character's checks read GetInputBox12's
 	''' text.
 	''' </summary>
 	Private Sub FilterNumericKeyPress10(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox24.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -321,7 +321,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -345,7 +345,7 @@ Partial Public Class Main
 	''' </summary>
 	Private Sub FilterNumericKeyPress11(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox25.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -353,7 +353,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -372,12 +372,12 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. The once-only checks read GetInputBox12's
+	''' Same keystroke filter as FilterNumericKeyPress01. The second character's checks read GetInputBox12's
 	''' text.
 	''' </summary>
 	Private Sub FilterNumericKeyPress12(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox26.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -385,7 +385,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -409,7 +409,7 @@ Partial Public Class Main
 	''' </summary>
 	Private Sub FilterNumericKeyPress13(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox27.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -417,7 +417,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -441,7 +441,7 @@ Partial Public Class Main
 	''' </summary>
 	Private Sub FilterNumericKeyPress14(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox28.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -449,7 +449,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -473,7 +473,7 @@ Partial Public Class Main
 	''' </summary>
 	Private Sub FilterNumericKeyPress15(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox29.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -481,7 +481,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -500,12 +500,12 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. The once-only checks read GetInputBox12's
+	''' Same keystroke filter as FilterNumericKeyPress01. The second character's checks read GetInputBox12's
 	''' text.
 	''' </summary>
 	Private Sub FilterNumericKeyPress16(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox30.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -513,7 +513,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -537,7 +537,7 @@ Partial Public Class Main
 	''' </summary>
 	Private Sub FilterNumericKeyPress17(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox31.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -545,7 +545,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -569,7 +569,7 @@ Partial Public Class Main
 	''' </summary>
 	Private Sub FilterNumericKeyPress18(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox32.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -577,7 +577,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -596,12 +596,12 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. The once-only checks read GetInputBox12's
+	''' Same keystroke filter as FilterNumericKeyPress01. The second character's checks read GetInputBox12's
 	''' text.
 	''' </summary>
 	Private Sub FilterNumericKeyPress19(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox33.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -609,7 +609,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -633,7 +633,7 @@ Partial Public Class Main
 	''' </summary>
 	Private Sub FilterNumericKeyPress20(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox34.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -641,7 +641,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -665,7 +665,7 @@ Partial Public Class Main
 	''' </summary>
 	Private Sub FilterNumericKeyPress21(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox35.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -673,7 +673,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -692,12 +692,12 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. The once-only checks read GetInputBox12's
+	''' Same keystroke filter as FilterNumericKeyPress01. The second character's checks read GetInputBox12's
 	''' text.
 	''' </summary>
 	Private Sub FilterNumericKeyPress22(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox36.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -705,7 +705,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -729,7 +729,7 @@ Partial Public Class Main
 	''' </summary>
 	Private Sub FilterNumericKeyPress23(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox37.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -737,7 +737,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -761,7 +761,7 @@ Partial Public Class Main
 	''' </summary>
 	Private Sub FilterNumericKeyPress24(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox38.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -769,7 +769,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -788,12 +788,12 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. The once-only checks read GetInputBox12's
+	''' Same keystroke filter as FilterNumericKeyPress01. The second character's checks read GetInputBox12's
 	''' text.
 	''' </summary>
 	Private Sub FilterNumericKeyPress25(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox39.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -801,7 +801,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -825,7 +825,7 @@ Partial Public Class Main
 	''' </summary>
 	Private Sub FilterNumericKeyPress26(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox40.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -833,7 +833,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -857,7 +857,7 @@ Partial Public Class Main
 	''' </summary>
 	Private Sub FilterNumericKeyPress27(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox41.KeyPress
 		Dim isAllowed As Boolean = False
-		If e.KeyChar = "."c Then
+		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
@@ -865,7 +865,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948905)) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If

@@ -5,22 +5,22 @@ Partial Public Class Main
     ' Decimal On
     Private Sub NAB1_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox01.KeyPress
-        ' Key filter for a numeric field. Digits, the dot and backspace always pass, while a minus
-        ' or a plus passes only while inputBox12 holds none. IsDotAllowed marks a key as already
+        ' Key filter for a numeric field. Digits and backspace always pass, a dot or a leading minus
+        ' once per box, and a plus only while inputBox12 holds none. IsDotAllowed marks a key as already
         ' accepted, so the IsNumeric test at the end leaves it alone. The minus and plus checks
-        ' read inputBox12.Text whichever box raised the event, and sender is not read.
+        ' read the sender's text and inputBox12.Text in turn.
         Dim IsDotAllowed As Boolean = False
         ' Assigning KeyChar to itself leaves the key unchanged, so the flag is what lets it
-        ' through. Every dot passes, because the text is not searched for an earlier one.
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        ' through. A dot passes only while the box's text holds none.
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         ' Keys.Back is 8, so this matches Chr(8), the character KeyPress delivers for backspace.
         ' Without this line IsNumeric would reject it and the field could not be erased from the
         ' keyboard.
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        ' And evaluates both sides, so inputBox12.Text is read on every key, not only on a minus.
-        ' When inputBox12 already has a minus, the flag stays False and the key falls to the
-        ' IsNumeric test. Where the minus lands in the text is not checked.
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        ' And evaluates both sides, so the box's text is read on every key, not only on a minus.
+        ' When the box already has a minus, the flag stays False and the key falls to the
+        ' IsNumeric test. A minus is taken only with the caret at the start of the text.
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         ' Exit Sub is what keeps an accepted plus. If the plus fell through, the ElseIf below
         ' would turn it into Chr(0).
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
@@ -37,15 +37,15 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. Its minus and plus limits also come from
+    ''' Same filter as NAB1_TextBox_KeyPress. Its plus limit also comes from
     ''' inputBox12.Text, not from this box.
     ''' </summary>
     Private Sub NAB2_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox02.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -60,9 +60,9 @@ Partial Public Class Main
     Private Sub NAB3_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox03.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -76,9 +76,9 @@ Partial Public Class Main
     Private Sub NAB4_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox04.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -87,15 +87,15 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. A minus is refused here once inputBox12 holds one,
+    ''' Same filter as NAB1_TextBox_KeyPress. A plus is refused here once inputBox12 holds one,
     ''' even while this box is empty.
     ''' </summary>
     Private Sub NABLAT1_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox05.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -110,9 +110,9 @@ Partial Public Class Main
     Private Sub NABLAT2_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox06.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -121,14 +121,14 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. Dots are let through without counting earlier ones.
+    ''' Same filter as NAB1_TextBox_KeyPress. A dot is let through only while the box holds none.
     ''' </summary>
     Private Sub NABLAT3_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox07.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -143,9 +143,9 @@ Partial Public Class Main
     Private Sub NABLAT4_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox08.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -154,15 +154,15 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. Because sender is not read, the box that raised the
-    ''' event plays no part in the checks.
+    ''' Same filter as NAB1_TextBox_KeyPress. The dot and minus checks read the box that raised the
+    ''' event, the plus check reads inputBox12.
     ''' </summary>
     Private Sub NABLAT5_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox09.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -177,9 +177,9 @@ Partial Public Class Main
     Private Sub NABLAT6_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox10.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -188,15 +188,15 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress, with the minus and plus limits taken from
+    ''' Same filter as NAB1_TextBox_KeyPress, with the plus limit taken from
     ''' inputBox12.Text.
     ''' </summary>
     Private Sub NABLWAY1_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox11.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -210,9 +210,9 @@ Partial Public Class Main
     Private Sub NABLWAY2_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox12.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -227,9 +227,9 @@ Partial Public Class Main
     Private Sub NABLWAY3_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox13.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -244,9 +244,9 @@ Partial Public Class Main
     Private Sub NABLWAY4_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox14.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -255,15 +255,15 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. A minus is allowed only while inputBox12 has none, and
+    ''' Same filter as NAB1_TextBox_KeyPress. A plus is allowed only while inputBox12 has none, and
     ''' its position is not checked.
     ''' </summary>
     Private Sub NABLWAY5_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox15.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -278,9 +278,9 @@ Partial Public Class Main
     Private Sub NABLWAY6_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox16.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -289,15 +289,15 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. Its checks read inputBox12.Text, whatever this box
+    ''' Same filter as NAB1_TextBox_KeyPress. Its plus check reads inputBox12.Text, whatever this box
     ''' holds.
     ''' </summary>
     Private Sub NABLWAY7_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox17.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -311,9 +311,9 @@ Partial Public Class Main
     Private Sub NABLWAY8_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox022.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -327,9 +327,9 @@ Partial Public Class Main
     Private Sub NABLWAY9_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox032.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -338,15 +338,15 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. Dots pass every time, since the text is not searched
-    ''' for one.
+    ''' Same filter as NAB1_TextBox_KeyPress. A second dot is refused, since the text is searched
+    ''' for one first.
     ''' </summary>
     Private Sub NABLWAY10_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox042.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -361,9 +361,9 @@ Partial Public Class Main
     Private Sub NABLWAY11_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox052.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -377,9 +377,9 @@ Partial Public Class Main
     Private Sub NABLWAY12_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox062.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -388,14 +388,14 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. A minus is refused once inputBox12 contains one.
+    ''' Same filter as NAB1_TextBox_KeyPress. A plus is refused once inputBox12 contains one.
     ''' </summary>
     Private Sub NABLWAY13_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox072.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -411,9 +411,9 @@ Partial Public Class Main
     Private Sub NABLWAY14_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox082.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -428,9 +428,9 @@ Partial Public Class Main
     Private Sub NABLWAY15_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox092.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -439,15 +439,15 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. Because sender is not read, every check looks at
+    ''' Same filter as NAB1_TextBox_KeyPress. The plus check alone looks at
     ''' inputBox12.
     ''' </summary>
     Private Sub NABLWAY16_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox102.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
@@ -462,9 +462,9 @@ Partial Public Class Main
     Private Sub NABLWAY17_TextBox_KeyPress(ByVal sender As System.Object, _
     ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox112.KeyPress
         Dim IsDotAllowed As Boolean = False
-        If e.KeyChar = "." Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("-") And inputBox12.Text.Contains("-") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)

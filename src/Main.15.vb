@@ -5,16 +5,16 @@ Partial Public Class Main
 
     ''' <summary>
     ''' Filters one keystroke for a numeric settings box before the character is inserted, so Text
-    ''' in the checks below is the content before this key. The symbol checks read GetInputBox12
+    ''' in the checks below is the content before this key. The second symbol's check reads GetInputBox12
     ''' whichever box raised the event, so every filter shares that one box's state.
     ''' </summary>
     Private Sub NumericKeyFilter01(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox202.KeyPress
         ' Only the checks below set this. The final test uses it to spare keys that IsNumeric
         ' rejects.
         Dim allowed As Boolean = False
-        ' A period is allowed every time, with no check against the text already there, so more
+        ' A period is allowed only while the text already there has none, so no more
         ' than one can be entered.
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -24,17 +24,17 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        ' This symbol is accepted only while GetInputBox12 does not yet contain it. Once it does,
+        ' This symbol is accepted only at the start of a box that does not yet contain it. Otherwise,
         ' the key gets no allowance and is kept only if IsNumeric accepts it. And does not
         ' short-circuit, so the box text is read on every keystroke. Convert.ToChar throws unless
         ' the looked-up string is exactly one character, so each StringTable entry used here must
         ' be a single character.
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            ' This applies the same shared-box rule as the symbol above, but decides on the spot.
+            ' This applies the shared-box rule (GetInputBox12) to the second symbol, and decides on the spot.
             ' An absent symbol is kept by the Exit Sub, and a present one falls through and is
             ' dropped. The outer test repeats the first half of this one, so only the Contains
             ' part decides. Contains is an ordinal, case-sensitive match.
@@ -57,12 +57,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter02(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox212.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -70,7 +70,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -89,12 +89,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter03(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox222.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -102,7 +102,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -121,12 +121,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter04(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox232.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -134,7 +134,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -153,12 +153,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter05(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox252.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -166,7 +166,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -185,12 +185,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter06(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox262.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -198,7 +198,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -217,12 +217,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter07(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox272.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -230,7 +230,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -249,12 +249,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter08(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox282.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -262,7 +262,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -281,12 +281,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter09(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox292.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -294,7 +294,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -313,12 +313,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter10(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox302.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -326,7 +326,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -345,12 +345,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter11(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox312.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -358,7 +358,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -377,12 +377,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter12(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox322.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -390,7 +390,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -409,12 +409,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter13(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox332.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -422,7 +422,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -441,12 +441,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter14(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox342.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -454,7 +454,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -473,12 +473,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter15(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox352.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -486,7 +486,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -505,12 +505,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter16(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox362.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -518,7 +518,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -537,12 +537,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter17(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox372.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -550,7 +550,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -569,12 +569,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter18(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox382.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -582,7 +582,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -601,12 +601,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter19(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox392.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -614,7 +614,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -633,12 +633,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter20(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox402.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -646,7 +646,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -665,12 +665,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter21(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox412.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -678,7 +678,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -697,12 +697,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter22(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox422.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -710,7 +710,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -729,12 +729,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter23(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox432.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -742,7 +742,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -761,12 +761,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter24(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox442.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -774,7 +774,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -793,12 +793,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter25(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox2.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -806,7 +806,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -825,12 +825,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter26(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox3.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -838,7 +838,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -857,12 +857,12 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; the symbol checks read GetInputBox12 whichever
+    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
     ''' box raised the event.
     ''' </summary>
     Private Sub NumericKeyFilter27(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox4.KeyPress
         Dim allowed As Boolean = False
-        If e.KeyChar = "." Then
+        If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
@@ -870,7 +870,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948905)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If

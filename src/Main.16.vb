@@ -24,16 +24,16 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        ' A minus is accepted only while GetInputBox12().Text holds none. The caret position is
-        ' not checked, so typing "5" and then "-" gives "5-". And evaluates both sides, so the
+        ' A minus is accepted only while the box's text holds none and the caret is at its start,
+        ' so typing "5" and then "-" is refused. And evaluates both sides, so the
         ' Text is read for every key, not only for a minus.
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
         ' The inner repeat of the period test adds nothing to the outer one. A period passes here
-        ' only while GetInputBox12().Text holds no period.
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        ' only while the box's text holds no period.
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             ' Leaving here keeps an accepted period away from the ElseIf below, which would blank
@@ -50,7 +50,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter02(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox6.KeyPress
         Dim isAllowed As Boolean = False
@@ -62,11 +62,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -79,7 +79,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter03(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox7.KeyPress
         Dim isAllowed As Boolean = False
@@ -91,11 +91,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -108,7 +108,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter04(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox8.KeyPress
         Dim isAllowed As Boolean = False
@@ -120,11 +120,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -137,7 +137,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter05(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox9.KeyPress
         Dim isAllowed As Boolean = False
@@ -149,11 +149,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -166,7 +166,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter06(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox10.KeyPress
         Dim isAllowed As Boolean = False
@@ -178,11 +178,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -195,7 +195,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter07(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox11.KeyPress
         Dim isAllowed As Boolean = False
@@ -207,11 +207,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -224,7 +224,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter08(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox12.KeyPress
         Dim isAllowed As Boolean = False
@@ -236,11 +236,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -253,7 +253,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter09(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox13.KeyPress
         Dim isAllowed As Boolean = False
@@ -265,11 +265,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -282,7 +282,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter10(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox14.KeyPress
         Dim isAllowed As Boolean = False
@@ -294,11 +294,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -311,7 +311,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter11(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox15.KeyPress
         Dim isAllowed As Boolean = False
@@ -323,11 +323,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -340,7 +340,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter12(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox16.KeyPress
         Dim isAllowed As Boolean = False
@@ -352,11 +352,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -369,7 +369,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter13(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox17.KeyPress
         Dim isAllowed As Boolean = False
@@ -381,11 +381,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -398,7 +398,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter14(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox18.KeyPress
         Dim isAllowed As Boolean = False
@@ -410,11 +410,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -427,7 +427,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter15(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox19.KeyPress
         Dim isAllowed As Boolean = False
@@ -439,11 +439,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -456,7 +456,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter16(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox20.KeyPress
         Dim isAllowed As Boolean = False
@@ -468,11 +468,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -485,7 +485,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter17(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox21.KeyPress
         Dim isAllowed As Boolean = False
@@ -497,11 +497,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -514,7 +514,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter18(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox22.KeyPress
         Dim isAllowed As Boolean = False
@@ -526,11 +526,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -543,7 +543,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter19(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox23.KeyPress
         Dim isAllowed As Boolean = False
@@ -555,11 +555,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -572,7 +572,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter20(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox24.KeyPress
         Dim isAllowed As Boolean = False
@@ -584,11 +584,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -601,7 +601,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter21(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox25.KeyPress
         Dim isAllowed As Boolean = False
@@ -613,11 +613,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -630,7 +630,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter22(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox26.KeyPress
         Dim isAllowed As Boolean = False
@@ -642,11 +642,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -659,7 +659,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter23(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox27.KeyPress
         Dim isAllowed As Boolean = False
@@ -671,11 +671,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -688,7 +688,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter24(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox28.KeyPress
         Dim isAllowed As Boolean = False
@@ -700,11 +700,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -717,7 +717,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter25(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox29.KeyPress
         Dim isAllowed As Boolean = False
@@ -729,11 +729,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -746,7 +746,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter26(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox30.KeyPress
         Dim isAllowed As Boolean = False
@@ -758,11 +758,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub
@@ -775,7 +775,7 @@ Partial Public Class Main
     End Sub
     ''' <summary>
     ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
-    ''' reading GetInputBox12().Text. Editing one filter changes only that filter.
+    ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
     Private Sub NumericKeyPressFilter27(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox31.KeyPress
         Dim isAllowed As Boolean = False
@@ -787,11 +787,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And GetInputBox12().Text.Contains("-") = False Then
+        If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             isAllowed = True
         End If
-        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And GetInputBox12().Text.Contains(".") = False) Then
+        If e.KeyChar = Convert.ToChar(".") AndAlso (e.KeyChar = Convert.ToChar(".") And CType(sender, TextBox).Text.Contains(".") = False) Then
             e.KeyChar = e.KeyChar
             isAllowed = True
             Exit Sub

@@ -3,7 +3,7 @@ Partial Public Class Main
 
     Private Sub KeepNumericKeysFirst(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles InputBox122.KeyPress
         Dim cancelallownumber As Boolean = False
-        If e.KeyChar = "."c Then
+        If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             cancelallownumber = True
         End If
@@ -11,12 +11,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             cancelallownumber = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And (InputBox12.Text.Contains("-") = False) Then
+        If e.KeyChar = Convert.ToChar("-") And (CType(sender, TextBox).Text.Contains("-") = False) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             cancelallownumber = True
         End If
         If e.KeyChar = Convert.ToChar("-") Then
-            If e.KeyChar = Convert.ToChar("-") And (InputBox12.Text.Contains("-") = False) Then
+            If e.KeyChar = Convert.ToChar("-") And (CType(sender, TextBox).Text.Contains("-") = False) And CType(sender, TextBox).SelectionStart = 0 Then
                 e.KeyChar = e.KeyChar
                 cancelallownumber = True
                 Exit Sub
@@ -31,7 +31,7 @@ Partial Public Class Main
 
     Private Sub KeepNumericKeysSecond(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles InputBox132.KeyPress
         Dim cancelallownumber As Boolean = False
-        If e.KeyChar = "."c Then
+        If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             cancelallownumber = True
         End If
@@ -39,12 +39,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             cancelallownumber = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And (InputBox12.Text.Contains("-") = False) Then
+        If e.KeyChar = Convert.ToChar("-") And (CType(sender, TextBox).Text.Contains("-") = False) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             cancelallownumber = True
         End If
         If e.KeyChar = Convert.ToChar("-") Then
-            If e.KeyChar = Convert.ToChar("-") And (InputBox12.Text.Contains("-") = False) Then
+            If e.KeyChar = Convert.ToChar("-") And (CType(sender, TextBox).Text.Contains("-") = False) And CType(sender, TextBox).SelectionStart = 0 Then
                 e.KeyChar = e.KeyChar
                 cancelallownumber = True
                 Exit Sub
@@ -59,7 +59,7 @@ Partial Public Class Main
 
     Private Sub KeepNumericKeysThird(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles InputBox142.KeyPress
         Dim cancelallownumber As Boolean = False
-        If e.KeyChar = "."c Then
+        If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             cancelallownumber = True
         End If
@@ -67,12 +67,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             cancelallownumber = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And (InputBox12.Text.Contains("-") = False) Then
+        If e.KeyChar = Convert.ToChar("-") And (CType(sender, TextBox).Text.Contains("-") = False) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             cancelallownumber = True
         End If
         If e.KeyChar = Convert.ToChar("-") Then
-            If e.KeyChar = Convert.ToChar("-") And (InputBox12.Text.Contains("-") = False) Then
+            If e.KeyChar = Convert.ToChar("-") And (CType(sender, TextBox).Text.Contains("-") = False) And CType(sender, TextBox).SelectionStart = 0 Then
                 e.KeyChar = e.KeyChar
                 cancelallownumber = True
                 Exit Sub
@@ -87,7 +87,7 @@ Partial Public Class Main
 
     Private Sub KeepNumericKeysFourth(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles InputBox152.KeyPress
         Dim cancelallownumber As Boolean = False
-        If e.KeyChar = "."c Then
+        If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
             cancelallownumber = True
         End If
@@ -95,12 +95,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             cancelallownumber = True
         End If
-        If e.KeyChar = Convert.ToChar("-") And (InputBox12.Text.Contains("-") = False) Then
+        If e.KeyChar = Convert.ToChar("-") And (CType(sender, TextBox).Text.Contains("-") = False) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             cancelallownumber = True
         End If
         If e.KeyChar = Convert.ToChar("-") Then
-            If e.KeyChar = Convert.ToChar("-") And (InputBox12.Text.Contains("-") = False) Then
+            If e.KeyChar = Convert.ToChar("-") And (CType(sender, TextBox).Text.Contains("-") = False) And CType(sender, TextBox).SelectionStart = 0 Then
                 e.KeyChar = e.KeyChar
                 cancelallownumber = True
                 Exit Sub

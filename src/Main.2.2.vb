@@ -37,7 +37,7 @@ Partial Public Class Main
             Else
                 MustDownload = True
             End If
-            If arr(1) = version Then
+            If arr(1) = version AndAlso arr(0) = versiona Then
                 MustDownload = False
             Else
                 MustDownload = True
@@ -62,6 +62,12 @@ Partial Public Class Main
 
                     End Try
                 End If
+            Else
+                Try
+                    FileIO.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & "\" & randomNumber.ToString & ".tmp")
+                Catch ex As Exception
+
+                End Try
             End If
 
 

@@ -9,16 +9,23 @@ Public Class FormTests
     End Function
 
     <Fact>
-    Public Sub ValueBoxesKeepDigitsAndOneMinusAndRefuseLetters()
+    Public Sub ValueBoxesKeepDigitsOneLeadingMinusAndOnePointAndRefuseLetters()
         Run(Sub()
                 Using window As New Main()
-                    For Each box As TextBox In {window.InputBox12, window.GetInputBox12}
+                    For Each box As TextBox In {window.GetInputBox01, window.GetInputBox15, window.InputBox01, window.GetInputBox42, window.GetInputBox202, window.KeyFilteredBox5, window.InputBox122, window.InputBox12, window.GetInputBox12}
+                        window.InputBox12.Text = "-1.5"
+                        window.GetInputBox12.Text = "-1.5"
+                        box.Text = ""
                         Assert.Equal("5"c, Typed(box, "5"c))
                         Assert.Equal(ChrW(0), Typed(box, "a"c))
-                        box.Text = "1"
                         Assert.Equal("-"c, Typed(box, "-"c))
-                        box.Text = "-1"
+                        Assert.Equal("."c, Typed(box, "."c))
+                        window.InputBox12.Text = ""
+                        window.GetInputBox12.Text = ""
+                        box.Text = "1.5"
+                        box.SelectionStart = 3
                         Assert.Equal(ChrW(0), Typed(box, "-"c))
+                        Assert.Equal(ChrW(0), Typed(box, "."c))
                     Next
                 End Using
             End Sub)
