@@ -38,385 +38,385 @@ Partial Public Class Main
                 ' is rounded half to even, so 2.5 becomes 2 and 3.5 becomes 4. The result must lie
                 ' between -1 and the combo box's last item index, or setting SelectedIndex throws;
                 ' -1 clears the selection.
-                GetComboBox01().SelectedIndex = CInt(attribute01.InnerText)
+                SettingsComboBox0.SelectedIndex = CInt(attribute01.InnerText)
                 attribute02 = node.Attributes(StringTable.ag(1772970851))
-                GetInputBox302().Text = attribute02.InnerText
+                SettingsTextBox24.Text = attribute02.InnerText
                 attribute03 = node.Attributes(StringTable.ag(1772970835))
-                GetComboBox02().SelectedIndex = CInt(attribute03.InnerText)
+                SettingsComboBox28.SelectedIndex = CInt(attribute03.InnerText)
                 attribute04 = node.Attributes(StringTable.ag(1772970824))
-                GetComboBox03().SelectedIndex = CInt(attribute04.InnerText)
+                SettingsComboBox29.SelectedIndex = CInt(attribute04.InnerText)
                 attribute05 = node.Attributes(StringTable.ag(1772973242))
-                GetInputBox312().Text = attribute05.InnerText
+                SettingsTextBox40.Text = attribute05.InnerText
                 attribute06 = node.Attributes(StringTable.ag(1772973210))
-                GetInputBox322().Text = attribute06.InnerText
+                SettingsTextBox56.Text = attribute06.InnerText
                 attribute07 = node.Attributes(StringTable.ag(1772973306))
-                GetInputBox332().Text = attribute07.InnerText
+                SettingsTextBox44.Text = attribute07.InnerText
                 attribute08 = node.Attributes(StringTable.ag(1772973274))
-                GetComboBox04().SelectedIndex = CInt(attribute08.InnerText)
+                SettingsComboBox16.SelectedIndex = CInt(attribute08.InnerText)
                 attribute09 = node.Attributes(StringTable.ag(1772973262))
-                GetInputBox352().Text = attribute09.InnerText
+                SettingsTextBox32.Text = attribute09.InnerText
                 attribute10 = node.Attributes(StringTable.ag(1772973114))
-                GetInputBox342().Text = attribute10.InnerText
+                SettingsTextBox36.Text = attribute10.InnerText
                 attribute11 = node.Attributes(StringTable.ag(1772973098))
-                GetComboBox06().SelectedIndex = CInt(attribute11.InnerText)
+                SettingsComboBox8.SelectedIndex = CInt(attribute11.InnerText)
                 attribute12 = node.Attributes(StringTable.ag(1772973061))
-                GetComboBox05().SelectedIndex = CInt(attribute12.InnerText)
+                SettingsComboBox4.SelectedIndex = CInt(attribute12.InnerText)
                 attribute13 = node.Attributes(StringTable.ag(1772973174))
-                GetInputBox372().Text = attribute13.InnerText
+                SettingsTextBox52.Text = attribute13.InnerText
                 attribute14 = node.Attributes(StringTable.ag(1772973156))
-                GetInputBox362().Text = attribute14.InnerText
+                SettingsTextBox752.Text = attribute14.InnerText
                 attribute15 = node.Attributes(StringTable.ag(1772973151))
-                GetInputBox392().Text = attribute15.InnerText
+                SettingsTextBox712.Text = attribute15.InnerText
                 attribute16 = node.Attributes(StringTable.ag(1772973493))
-                GetInputBox382().Text = attribute16.InnerText
+                SettingsTextBox716.Text = attribute16.InnerText
                 attribute17 = node.Attributes(StringTable.ag(1772973486))
-                GetInputBox402().Text = attribute17.InnerText
+                SettingsTextBox700.Text = attribute17.InnerText
                 attribute18 = node.Attributes(StringTable.ag(1772973440))
-                InputBox17().Text = attribute18.InnerText
+                SettingsTextBox3168.Text = attribute18.InnerText
 
                 ' Same eighteen attribute names as the first node, read in the same order. The
                 ' combo boxes sit at the same positions: first, third, fourth, eighth, eleventh
                 ' and twelfth. Only the target controls differ.
                 node = xnaxml.SelectSingleNode(StringTable.ag(1772977020))
                 attribute01 = node.Attributes(StringTable.ag(1772970866))
-                GetComboBox10().SelectedIndex = CInt(attribute01.InnerText)
+                OptionsComboBox0.SelectedIndex = CInt(attribute01.InnerText)
                 attribute02 = node.Attributes(StringTable.ag(1772970851))
-                InputBox03().Text = attribute02.InnerText
+                OptionsTextBox24.Text = attribute02.InnerText
                 attribute03 = node.Attributes(StringTable.ag(1772970835))
-                ComboBox02().SelectedIndex = CInt(attribute03.InnerText)
+                OptionsComboBox28.SelectedIndex = CInt(attribute03.InnerText)
                 attribute04 = node.Attributes(StringTable.ag(1772970824))
-                ComboBox01().SelectedIndex = CInt(attribute04.InnerText)
+                OptionsComboBox29.SelectedIndex = CInt(attribute04.InnerText)
                 attribute05 = node.Attributes(StringTable.ag(1772973242))
-                InputBox022().Text = attribute05.InnerText
+                OptionsTextBox40.Text = attribute05.InnerText
                 attribute06 = node.Attributes(StringTable.ag(1772973210))
-                GetInputBox49().Text = attribute06.InnerText
+                OptionsTextBox56.Text = attribute06.InnerText
                 attribute07 = node.Attributes(StringTable.ag(1772973306))
-                GetInputBox48().Text = attribute07.InnerText
+                OptionsTextBox44.Text = attribute07.InnerText
                 attribute08 = node.Attributes(StringTable.ag(1772973274))
-                GetComboBox09().SelectedIndex = CInt(attribute08.InnerText)
+                OptionsComboBox16.SelectedIndex = CInt(attribute08.InnerText)
                 attribute09 = node.Attributes(StringTable.ag(1772973262))
-                GetInputBox47().Text = attribute09.InnerText
+                OptionsTextBox32.Text = attribute09.InnerText
                 attribute10 = node.Attributes(StringTable.ag(1772973114))
-                GetInputBox46().Text = attribute10.InnerText
+                OptionsTextBox36.Text = attribute10.InnerText
                 attribute11 = node.Attributes(StringTable.ag(1772973098))
-                GetComboBox08().SelectedIndex = CInt(attribute11.InnerText)
+                OptionsComboBox8.SelectedIndex = CInt(attribute11.InnerText)
                 attribute12 = node.Attributes(StringTable.ag(1772973061))
-                GetComboBox07().SelectedIndex = CInt(attribute12.InnerText)
+                OptionsComboBox4.SelectedIndex = CInt(attribute12.InnerText)
                 attribute13 = node.Attributes(StringTable.ag(1772973174))
-                GetInputBox45().Text = attribute13.InnerText
+                OptionsTextBox52.Text = attribute13.InnerText
                 attribute14 = node.Attributes(StringTable.ag(1772973156))
-                GetInputBox442().Text = attribute14.InnerText
+                OptionsTextBox752.Text = attribute14.InnerText
                 attribute15 = node.Attributes(StringTable.ag(1772973151))
-                GetInputBox432().Text = attribute15.InnerText
+                OptionsTextBox712.Text = attribute15.InnerText
                 attribute16 = node.Attributes(StringTable.ag(1772973493))
-                GetInputBox422().Text = attribute16.InnerText
+                OptionsTextBox716.Text = attribute16.InnerText
                 attribute17 = node.Attributes(StringTable.ag(1772973486))
-                GetInputBox412().Text = attribute17.InnerText
+                OptionsTextBox700.Text = attribute17.InnerText
                 attribute18 = node.Attributes(StringTable.ag(1772973440))
-                InputBox16().Text = attribute18.InnerText
+                OptionsTextBox7696.Text = attribute18.InnerText
 
                 node = xnaxml.SelectSingleNode(StringTable.ag(1772976988))
                 attribute01 = node.Attributes(StringTable.ag(1772970866))
-                ComboBox09().SelectedIndex = CInt(attribute01.InnerText)
+                LayoutComboBox0.SelectedIndex = CInt(attribute01.InnerText)
                 attribute02 = node.Attributes(StringTable.ag(1772970851))
-                InputBox14().Text = attribute02.InnerText
+                LayoutTextBox24.Text = attribute02.InnerText
                 attribute03 = node.Attributes(StringTable.ag(1772970835))
-                ComboBox08().SelectedIndex = CInt(attribute03.InnerText)
+                LayoutComboBox28.SelectedIndex = CInt(attribute03.InnerText)
                 attribute04 = node.Attributes(StringTable.ag(1772970824))
-                ComboBox07().SelectedIndex = CInt(attribute04.InnerText)
+                LayoutComboBox29.SelectedIndex = CInt(attribute04.InnerText)
                 attribute05 = node.Attributes(StringTable.ag(1772973242))
-                InputBox13().Text = attribute05.InnerText
+                LayoutTextBox40.Text = attribute05.InnerText
                 attribute06 = node.Attributes(StringTable.ag(1772973210))
-                InputBox12().Text = attribute06.InnerText
+                LayoutTextBox56.Text = attribute06.InnerText
                 attribute07 = node.Attributes(StringTable.ag(1772973306))
-                InputBox11().Text = attribute07.InnerText
+                LayoutTextBox44.Text = attribute07.InnerText
                 attribute08 = node.Attributes(StringTable.ag(1772973274))
-                ComboBox06().SelectedIndex = CInt(attribute08.InnerText)
+                LayoutComboBox16.SelectedIndex = CInt(attribute08.InnerText)
                 attribute09 = node.Attributes(StringTable.ag(1772973262))
-                InputBox10().Text = attribute09.InnerText
+                LayoutTextBox32.Text = attribute09.InnerText
                 attribute10 = node.Attributes(StringTable.ag(1772973114))
-                InputBox09().Text = attribute10.InnerText
+                LayoutTextBox36.Text = attribute10.InnerText
                 attribute11 = node.Attributes(StringTable.ag(1772973098))
-                GetComboBox11().SelectedIndex = CInt(attribute11.InnerText)
+                LayoutComboBox8.SelectedIndex = CInt(attribute11.InnerText)
                 attribute12 = node.Attributes(StringTable.ag(1772973061))
-                ComboBox04().SelectedIndex = CInt(attribute12.InnerText)
+                LayoutComboBox4.SelectedIndex = CInt(attribute12.InnerText)
                 attribute13 = node.Attributes(StringTable.ag(1772973174))
-                InputBox08().Text = attribute13.InnerText
+                LayoutTextBox52.Text = attribute13.InnerText
                 attribute14 = node.Attributes(StringTable.ag(1772973156))
-                InputBox07().Text = attribute14.InnerText
+                LayoutTextBox600.Text = attribute14.InnerText
                 attribute15 = node.Attributes(StringTable.ag(1772973151))
-                InputBox06().Text = attribute15.InnerText
+                LayoutTextBox524.Text = attribute15.InnerText
                 attribute16 = node.Attributes(StringTable.ag(1772973493))
-                InputBox05().Text = attribute16.InnerText
+                LayoutTextBox528.Text = attribute16.InnerText
                 attribute17 = node.Attributes(StringTable.ag(1772973486))
-                InputBox04().Text = attribute17.InnerText
+                LayoutTextBox548.Text = attribute17.InnerText
                 attribute18 = node.Attributes(StringTable.ag(1772973440))
-                InputBox15().Text = attribute18.InnerText
+                LayoutTextBox4016.Text = attribute18.InnerText
 
                 ' This starts a run of six nodes that share one list of twelve attribute names.
                 ' These nodes fill text boxes only, so no numeric parsing happens for them. The
                 ' eleventh name is the same one used in the eighteen-name blocks.
                 node = xnaxml.SelectSingleNode(StringTable.ag(1772946620))
                 attribute01 = node.Attributes(StringTable.ag(1772972887))
-                GetInputBox12().Text = attribute01.InnerText
+                FirstGroupTextBox16.Text = attribute01.InnerText
                 attribute02 = node.Attributes(StringTable.ag(1772972867))
-                GetInputBox11().Text = attribute02.InnerText
+                FirstGroupTextBox20.Text = attribute02.InnerText
                 attribute03 = node.Attributes(StringTable.ag(1772975295))
-                GetInputBox10().Text = attribute03.InnerText
+                FirstGroupTextBox14.Text = attribute03.InnerText
                 attribute04 = node.Attributes(StringTable.ag(1772975248))
-                GetInputBox09().Text = attribute04.InnerText
+                FirstGroupTextBox15.Text = attribute04.InnerText
                 attribute05 = node.Attributes(StringTable.ag(1772975349))
-                GetInputBox08().Text = attribute05.InnerText
+                FirstGroupTextBox24.Text = attribute05.InnerText
                 attribute06 = node.Attributes(StringTable.ag(1772975329))
-                GetInputBox07().Text = attribute06.InnerText
+                FirstGroupTextBox36.Text = attribute06.InnerText
                 attribute07 = node.Attributes(StringTable.ag(1772975314))
-                GetInputBox06().Text = attribute07.InnerText
+                FirstGroupTextBox10.Text = attribute07.InnerText
                 attribute08 = node.Attributes(StringTable.ag(1772975298))
-                GetInputBox05().Text = attribute08.InnerText
+                FirstGroupTextBox11.Text = attribute08.InnerText
                 attribute09 = node.Attributes(StringTable.ag(1772975154))
-                GetInputBox04().Text = attribute09.InnerText
+                FirstGroupTextBox52.Text = attribute09.InnerText
                 attribute10 = node.Attributes(StringTable.ag(1772975143))
-                GetInputBox03().Text = attribute10.InnerText
+                FirstGroupTextBox0.Text = attribute10.InnerText
                 attribute11 = node.Attributes(StringTable.ag(1772973098))
-                GetInputBox02().Text = attribute11.InnerText
+                FirstGroupTextBox4.Text = attribute11.InnerText
                 attribute12 = node.Attributes(StringTable.ag(1772975146))
-                GetInputBox01().Text = attribute12.InnerText
+                FirstGroupTextBox40.Text = attribute12.InnerText
 
                 node = xnaxml.SelectSingleNode(StringTable.ag(1772946578))
                 attribute01 = node.Attributes(StringTable.ag(1772972887))
-                GetInputBox292().Text = attribute01.InnerText
+                SecondGroupTextBox16.Text = attribute01.InnerText
                 attribute02 = node.Attributes(StringTable.ag(1772972867))
-                GetInputBox282().Text = attribute02.InnerText
+                SecondGroupTextBox20.Text = attribute02.InnerText
                 attribute03 = node.Attributes(StringTable.ag(1772975295))
-                GetInputBox272().Text = attribute03.InnerText
+                SecondGroupTextBox14.Text = attribute03.InnerText
                 attribute04 = node.Attributes(StringTable.ag(1772975248))
-                GetInputBox262().Text = attribute04.InnerText
+                SecondGroupTextBox15.Text = attribute04.InnerText
                 attribute05 = node.Attributes(StringTable.ag(1772975349))
-                GetInputBox252().Text = attribute05.InnerText
+                SecondGroupTextBox24.Text = attribute05.InnerText
                 attribute06 = node.Attributes(StringTable.ag(1772975329))
-                GetInputBox24().Text = attribute06.InnerText
+                SecondGroupTextBox36.Text = attribute06.InnerText
                 attribute07 = node.Attributes(StringTable.ag(1772975314))
-                GetInputBox232().Text = attribute07.InnerText
+                SecondGroupTextBox10.Text = attribute07.InnerText
                 attribute08 = node.Attributes(StringTable.ag(1772975298))
-                GetInputBox222().Text = attribute08.InnerText
+                SecondGroupTextBox11.Text = attribute08.InnerText
                 attribute09 = node.Attributes(StringTable.ag(1772975154))
-                GetInputBox212().Text = attribute09.InnerText
+                SecondGroupTextBox52.Text = attribute09.InnerText
                 attribute10 = node.Attributes(StringTable.ag(1772975143))
-                GetInputBox202().Text = attribute10.InnerText
+                SecondGroupTextBox0.Text = attribute10.InnerText
                 attribute11 = node.Attributes(StringTable.ag(1772973098))
-                GetInputBox192().Text = attribute11.InnerText
+                SecondGroupTextBox4.Text = attribute11.InnerText
                 attribute12 = node.Attributes(StringTable.ag(1772975146))
-                GetInputBox182().Text = attribute12.InnerText
+                SecondGroupTextBox40.Text = attribute12.InnerText
 
                 node = xnaxml.SelectSingleNode(StringTable.ag(1772946672))
                 attribute01 = node.Attributes(StringTable.ag(1772972887))
-                GetInputBox172().Text = attribute01.InnerText
+                ThirdGroupTextBox16.Text = attribute01.InnerText
                 attribute02 = node.Attributes(StringTable.ag(1772972867))
-                GetInputBox16().Text = attribute02.InnerText
+                ThirdGroupTextBox20.Text = attribute02.InnerText
                 attribute03 = node.Attributes(StringTable.ag(1772975295))
-                GetInputBox15().Text = attribute03.InnerText
+                ThirdGroupTextBox14.Text = attribute03.InnerText
                 attribute04 = node.Attributes(StringTable.ag(1772975248))
-                GetInputBox142().Text = attribute04.InnerText
+                ThirdGroupTextBox15.Text = attribute04.InnerText
                 attribute05 = node.Attributes(StringTable.ag(1772975349))
-                GetInputBox13().Text = attribute05.InnerText
+                ThirdGroupTextBox24.Text = attribute05.InnerText
                 attribute06 = node.Attributes(StringTable.ag(1772975329))
-                GetInputBox122().Text = attribute06.InnerText
+                ThirdGroupTextBox36.Text = attribute06.InnerText
                 attribute07 = node.Attributes(StringTable.ag(1772975314))
-                GetInputBox112().Text = attribute07.InnerText
+                ThirdGroupTextBox10.Text = attribute07.InnerText
                 attribute08 = node.Attributes(StringTable.ag(1772975298))
-                GetInputBox102().Text = attribute08.InnerText
+                ThirdGroupTextBox11.Text = attribute08.InnerText
                 attribute09 = node.Attributes(StringTable.ag(1772975154))
-                GetInputBox092().Text = attribute09.InnerText
+                ThirdGroupTextBox52.Text = attribute09.InnerText
                 attribute10 = node.Attributes(StringTable.ag(1772975143))
-                GetInputBox082().Text = attribute10.InnerText
+                ThirdGroupTextBox0.Text = attribute10.InnerText
                 attribute11 = node.Attributes(StringTable.ag(1772973098))
-                GetInputBox072().Text = attribute11.InnerText
+                ThirdGroupTextBox4.Text = attribute11.InnerText
                 attribute12 = node.Attributes(StringTable.ag(1772975146))
-                GetInputBox062().Text = attribute12.InnerText
+                ThirdGroupTextBox40.Text = attribute12.InnerText
 
                 node = xnaxml.SelectSingleNode(StringTable.ag(1772946646))
                 attribute01 = node.Attributes(StringTable.ag(1772972887))
-                GetInputBox052().Text = attribute01.InnerText
+                FourthGroupTextBox16.Text = attribute01.InnerText
                 attribute02 = node.Attributes(StringTable.ag(1772972867))
-                GetInputBox042().Text = attribute02.InnerText
+                FourthGroupTextBox20.Text = attribute02.InnerText
                 attribute03 = node.Attributes(StringTable.ag(1772975295))
-                GetInputBox032().Text = attribute03.InnerText
+                FourthGroupTextBox14.Text = attribute03.InnerText
                 attribute04 = node.Attributes(StringTable.ag(1772975248))
-                GetInputBox022().Text = attribute04.InnerText
+                FourthGroupTextBox15.Text = attribute04.InnerText
                 attribute05 = node.Attributes(StringTable.ag(1772975349))
-                GetInputBox44().Text = attribute05.InnerText
+                FourthGroupTextBox24.Text = attribute05.InnerText
                 attribute06 = node.Attributes(StringTable.ag(1772975329))
-                GetInputBox43().Text = attribute06.InnerText
+                FourthGroupTextBox36.Text = attribute06.InnerText
                 attribute07 = node.Attributes(StringTable.ag(1772975314))
-                GetInputBox42().Text = attribute07.InnerText
+                FourthGroupTextBox10.Text = attribute07.InnerText
                 attribute08 = node.Attributes(StringTable.ag(1772975298))
-                GetInputBox41().Text = attribute08.InnerText
+                FourthGroupTextBox11.Text = attribute08.InnerText
                 attribute09 = node.Attributes(StringTable.ag(1772975154))
-                GetInputBox40().Text = attribute09.InnerText
+                FourthGroupTextBox52.Text = attribute09.InnerText
                 attribute10 = node.Attributes(StringTable.ag(1772975143))
-                GetInputBox39().Text = attribute10.InnerText
+                FourthGroupTextBox0.Text = attribute10.InnerText
                 attribute11 = node.Attributes(StringTable.ag(1772973098))
-                GetInputBox38().Text = attribute11.InnerText
+                FourthGroupTextBox4.Text = attribute11.InnerText
                 attribute12 = node.Attributes(StringTable.ag(1772975146))
-                GetInputBox37().Text = attribute12.InnerText
+                FourthGroupTextBox48.Text = attribute12.InnerText
 
                 node = xnaxml.SelectSingleNode(StringTable.ag(1772946484))
                 attribute01 = node.Attributes(StringTable.ag(1772972887))
-                GetInputBox50().Text = attribute01.InnerText
+                FifthGroupTextBox16.Text = attribute01.InnerText
                 attribute02 = node.Attributes(StringTable.ag(1772972867))
-                GetInputBox23().Text = attribute02.InnerText
+                FifthGroupTextBox20.Text = attribute02.InnerText
                 attribute03 = node.Attributes(StringTable.ag(1772975295))
-                GetInputBox22().Text = attribute03.InnerText
+                FifthGroupTextBox14.Text = attribute03.InnerText
                 attribute04 = node.Attributes(StringTable.ag(1772975248))
-                GetInputBox21().Text = attribute04.InnerText
+                FifthGroupTextBox15.Text = attribute04.InnerText
                 attribute05 = node.Attributes(StringTable.ag(1772975349))
-                GetInputBox20().Text = attribute05.InnerText
+                FifthGroupTextBox24.Text = attribute05.InnerText
                 attribute06 = node.Attributes(StringTable.ag(1772975329))
-                GetInputBox19().Text = attribute06.InnerText
+                FifthGroupTextBox36.Text = attribute06.InnerText
                 attribute07 = node.Attributes(StringTable.ag(1772975314))
-                GetInputBox18().Text = attribute07.InnerText
+                FifthGroupTextBox10.Text = attribute07.InnerText
                 attribute08 = node.Attributes(StringTable.ag(1772975298))
-                GetInputBox17().Text = attribute08.InnerText
+                FifthGroupTextBox11.Text = attribute08.InnerText
                 attribute09 = node.Attributes(StringTable.ag(1772975154))
-                GetInputBox51().Text = attribute09.InnerText
+                FifthGroupTextBox52.Text = attribute09.InnerText
                 attribute10 = node.Attributes(StringTable.ag(1772975143))
-                GetInputBox52().Text = attribute10.InnerText
+                FifthGroupTextBox0.Text = attribute10.InnerText
                 attribute11 = node.Attributes(StringTable.ag(1772973098))
-                GetInputBox14().Text = attribute11.InnerText
+                FifthGroupTextBox4.Text = attribute11.InnerText
                 attribute12 = node.Attributes(StringTable.ag(1772975146))
-                GetInputBox53().Text = attribute12.InnerText
+                FifthGroupTextBox40.Text = attribute12.InnerText
 
                 node = xnaxml.SelectSingleNode(StringTable.ag(1772946453))
                 attribute01 = node.Attributes(StringTable.ag(1772972887))
-                GetInputBox36().Text = attribute01.InnerText
+                SixthGroupTextBox16.Text = attribute01.InnerText
                 attribute02 = node.Attributes(StringTable.ag(1772972867))
-                GetInputBox35().Text = attribute02.InnerText
+                SixthGroupTextBox20.Text = attribute02.InnerText
                 attribute03 = node.Attributes(StringTable.ag(1772975295))
-                GetInputBox34().Text = attribute03.InnerText
+                SixthGroupTextBox14.Text = attribute03.InnerText
                 attribute04 = node.Attributes(StringTable.ag(1772975248))
-                GetInputBox33().Text = attribute04.InnerText
+                SixthGroupTextBox15.Text = attribute04.InnerText
                 attribute05 = node.Attributes(StringTable.ag(1772975349))
-                GetInputBox32().Text = attribute05.InnerText
+                SixthGroupTextBox24.Text = attribute05.InnerText
                 attribute06 = node.Attributes(StringTable.ag(1772975329))
-                GetInputBox31().Text = attribute06.InnerText
+                SixthGroupTextBox36.Text = attribute06.InnerText
                 attribute07 = node.Attributes(StringTable.ag(1772975314))
-                GetInputBox30().Text = attribute07.InnerText
+                SixthGroupTextBox10.Text = attribute07.InnerText
                 attribute08 = node.Attributes(StringTable.ag(1772975298))
-                GetInputBox29().Text = attribute08.InnerText
+                SixthGroupTextBox11.Text = attribute08.InnerText
                 attribute09 = node.Attributes(StringTable.ag(1772975154))
-                GetInputBox28().Text = attribute09.InnerText
+                SixthGroupTextBox52.Text = attribute09.InnerText
                 attribute10 = node.Attributes(StringTable.ag(1772975143))
-                GetInputBox27().Text = attribute10.InnerText
+                SixthGroupTextBox0.Text = attribute10.InnerText
                 attribute11 = node.Attributes(StringTable.ag(1772973098))
-                GetInputBox26().Text = attribute11.InnerText
+                SixthGroupTextBox4.Text = attribute11.InnerText
                 attribute12 = node.Attributes(StringTable.ag(1772975146))
-                GetInputBox25().Text = attribute12.InnerText
+                SixthGroupTextBox40.Text = attribute12.InnerText
 
                 ' These nine boxes and the attribute names read here are the same ones
                 ' SaveFlatXmlClick writes, in the same order.
                 node = xnaxml.SelectSingleNode(StringTable.ag(1772946442))
                 attribute19 = node.Attributes(StringTable.ag(1772976526))
-                KeyFilteredBox15().Text = attribute19.InnerText
+                TableOneTextBox84.Text = attribute19.InnerText
                 attribute20 = node.Attributes(StringTable.ag(1772976632))
-                InputBox01().Text = attribute20.InnerText
+                TableOneTextBox88.Text = attribute20.InnerText
                 attribute21 = node.Attributes(StringTable.ag(1772976597))
-                KeyFilteredBox22().Text = attribute21.InnerText
+                TableOneTextBox96.Text = attribute21.InnerText
                 attribute22 = node.Attributes(StringTable.ag(1772976581))
-                KeyFilteredBox19().Text = attribute22.InnerText
+                TableOneTextBox92.Text = attribute22.InnerText
                 attribute23 = node.Attributes(StringTable.ag(1772976436))
-                InputBox092().Text = attribute23.InnerText
+                TableOneTextBox124.Text = attribute23.InnerText
                 attribute24 = node.Attributes(StringTable.ag(1772976422))
-                InputBox102().Text = attribute24.InnerText
+                TableOneTextBox64.Text = attribute24.InnerText
                 attribute25 = node.Attributes(StringTable.ag(1772976401))
-                KeyFilteredBox30().Text = attribute25.InnerText
+                TableOneTextBox120.Text = attribute25.InnerText
                 attribute26 = node.Attributes(StringTable.ag(1772976386))
-                InputBox132().Text = attribute26.InnerText
+                TableOneTextBox0.Text = attribute26.InnerText
                 attribute27 = node.Attributes(StringTable.ag(1772976482))
-                InputBox142().Text = attribute27.InnerText
+                TableOneTextBox12.Text = attribute27.InnerText
 
                 ' The boxes read from this node and the next two are the ones SaveNestedXmlClick
                 ' writes into its three child elements. Each element uses the same attribute names
                 ' as the node read here.
                 node = xnaxml.SelectSingleNode(StringTable.ag(1772946515))
                 attribute28 = node.Attributes(StringTable.ag(1772976526))
-                KeyFilteredBox16().Text = attribute28.InnerText
+                TableTwoTextBox108.Text = attribute28.InnerText
                 attribute29 = node.Attributes(StringTable.ag(1772976632))
-                KeyFilteredBox4().Text = attribute29.InnerText
+                TableTwoTextBox112.Text = attribute29.InnerText
                 attribute30 = node.Attributes(StringTable.ag(1772976597))
-                KeyFilteredBox23().Text = attribute30.InnerText
+                TableTwoTextBox120.Text = attribute30.InnerText
                 attribute31 = node.Attributes(StringTable.ag(1772976581))
-                KeyFilteredBox20().Text = attribute31.InnerText
+                TableTwoTextBox116.Text = attribute31.InnerText
 
                 node = xnaxml.SelectSingleNode(StringTable.ag(1772946863))
                 attribute32 = node.Attributes(StringTable.ag(1772976526))
-                KeyFilteredBox6().Text = attribute32.InnerText
+                TableTwoTextBox44.Text = attribute32.InnerText
                 attribute33 = node.Attributes(StringTable.ag(1772976632))
-                KeyFilteredBox8().Text = attribute33.InnerText
+                TableTwoTextBox48.Text = attribute33.InnerText
                 attribute34 = node.Attributes(StringTable.ag(1772976597))
-                KeyFilteredBox10().Text = attribute34.InnerText
+                TableTwoTextBox56.Text = attribute34.InnerText
                 attribute35 = node.Attributes(StringTable.ag(1772976581))
-                KeyFilteredBox26().Text = attribute35.InnerText
+                TableTwoTextBox52.Text = attribute35.InnerText
 
                 node = xnaxml.SelectSingleNode(StringTable.ag(1772946936))
                 attribute36 = node.Attributes(StringTable.ag(1772976436))
-                KeyFilteredBox13().Text = attribute36.InnerText
+                TableTwoTextBox148.Text = attribute36.InnerText
                 attribute37 = node.Attributes(StringTable.ag(1772976422))
-                KeyFilteredBox14().Text = attribute37.InnerText
+                TableTwoTextBox84.Text = attribute37.InnerText
                 attribute38 = node.Attributes(StringTable.ag(1772976401))
-                KeyFilteredBox31().Text = attribute38.InnerText
+                TableTwoTextBox144.Text = attribute38.InnerText
                 attribute39 = node.Attributes(StringTable.ag(1772976887))
-                KeyFilteredBox28().Text = attribute39.InnerText
+                TableTwoTextBox80.Text = attribute39.InnerText
                 attribute40 = node.Attributes(StringTable.ag(1772976386))
-                KeyFilteredBox12().Text = attribute40.InnerText
+                TableTwoTextBox0.Text = attribute40.InnerText
                 attribute41 = node.Attributes(StringTable.ag(1772976482))
-                KeyFilteredBox11().Text = attribute41.InnerText
+                TableTwoTextBox12.Text = attribute41.InnerText
                 attribute42 = node.Attributes(StringTable.ag(1772976865))
-                KeyFilteredBox9().Text = attribute42.InnerText
+                TableTwoTextBox24.Text = attribute42.InnerText
                 attribute43 = node.Attributes(StringTable.ag(1772976838))
-                KeyFilteredBox7().Text = attribute43.InnerText
+                TableTwoTextBox36.Text = attribute43.InnerText
 
                 ' Neither save handler in this class writes the boxes filled from this node or the
                 ' two after it. This node reuses the four attribute names of the node at the start
                 ' of the nested group.
                 node = xnaxml.SelectSingleNode(StringTable.ag(1772946892))
                 attribute44 = node.Attributes(StringTable.ag(1772976526))
-                KeyFilteredBox17().Text = attribute44.InnerText
+                TableThreeTextBox108.Text = attribute44.InnerText
                 attribute45 = node.Attributes(StringTable.ag(1772976632))
-                KeyFilteredBox5().Text = attribute45.InnerText
+                TableThreeTextBox112.Text = attribute45.InnerText
                 attribute46 = node.Attributes(StringTable.ag(1772976597))
-                KeyFilteredBox21().Text = attribute46.InnerText
+                TableThreeTextBox120.Text = attribute46.InnerText
                 attribute47 = node.Attributes(StringTable.ag(1772976581))
-                KeyFilteredBox18().Text = attribute47.InnerText
+                TableThreeTextBox116.Text = attribute47.InnerText
 
                 node = xnaxml.SelectSingleNode(StringTable.ag(1772946712))
                 attribute48 = node.Attributes(StringTable.ag(1772976526))
-                KeyFilteredBox3().Text = attribute48.InnerText
+                TableThreeTextBox44.Text = attribute48.InnerText
                 attribute49 = node.Attributes(StringTable.ag(1772976632))
-                KeyFilteredBox2().Text = attribute49.InnerText
+                TableThreeTextBox48.Text = attribute49.InnerText
                 attribute50 = node.Attributes(StringTable.ag(1772976597))
-                InputBox152().Text = attribute50.InnerText
+                TableThreeTextBox56.Text = attribute50.InnerText
                 attribute51 = node.Attributes(StringTable.ag(1772976581))
-                KeyFilteredBox24().Text = attribute51.InnerText
+                TableThreeTextBox52.Text = attribute51.InnerText
 
                 ' Same eight attribute names as the third nested node, mapped to a different set
                 ' of boxes.
                 node = xnaxml.SelectSingleNode(StringTable.ag(1772946773))
                 attribute52 = node.Attributes(StringTable.ag(1772976436))
-                InputBox122().Text = attribute52.InnerText
+                TableThreeTextBox148.Text = attribute52.InnerText
                 attribute53 = node.Attributes(StringTable.ag(1772976422))
-                InputBox112().Text = attribute53.InnerText
+                TableThreeTextBox84.Text = attribute53.InnerText
                 attribute54 = node.Attributes(StringTable.ag(1772976401))
-                KeyFilteredBox29().Text = attribute54.InnerText
+                TableThreeTextBox144.Text = attribute54.InnerText
                 attribute55 = node.Attributes(StringTable.ag(1772976887))
-                KeyFilteredBox27().Text = attribute55.InnerText
+                TableThreeTextBox80.Text = attribute55.InnerText
                 attribute56 = node.Attributes(StringTable.ag(1772976386))
-                InputBox082().Text = attribute56.InnerText
+                TableThreeTextBox0.Text = attribute56.InnerText
                 attribute57 = node.Attributes(StringTable.ag(1772976482))
-                InputBox072().Text = attribute57.InnerText
+                TableThreeTextBox12.Text = attribute57.InnerText
                 attribute58 = node.Attributes(StringTable.ag(1772976865))
-                InputBox052().Text = attribute58.InnerText
+                TableThreeTextBox24.Text = attribute58.InnerText
                 attribute59 = node.Attributes(StringTable.ag(1772976838))
-                InputBox032().Text = attribute59.InnerText
+                TableThreeTextBox36.Text = attribute59.InnerText
 
                 ' These calls run only after every node above has been read without an exception,
                 ' so they see the complete set from the file. If one of them throws, the fields
@@ -486,31 +486,31 @@ Partial Public Class Main
                     xmlwr.WriteComment(StringTable.ag(1772947026))
                     xmlwr.WriteStartElement(StringTable.ag(1772947384))
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976526))
-                    xmlwr.WriteValue(KeyFilteredBox15().Text)
+                    xmlwr.WriteValue(TableOneTextBox84.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976632))
-                    xmlwr.WriteValue(InputBox01().Text)
+                    xmlwr.WriteValue(TableOneTextBox88.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976597))
-                    xmlwr.WriteValue(KeyFilteredBox22().Text)
+                    xmlwr.WriteValue(TableOneTextBox96.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976581))
-                    xmlwr.WriteValue(KeyFilteredBox19().Text)
+                    xmlwr.WriteValue(TableOneTextBox92.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976436))
-                    xmlwr.WriteValue(InputBox092().Text)
+                    xmlwr.WriteValue(TableOneTextBox124.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976422))
-                    xmlwr.WriteValue(InputBox102().Text)
+                    xmlwr.WriteValue(TableOneTextBox64.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976401))
-                    xmlwr.WriteValue(KeyFilteredBox30().Text)
+                    xmlwr.WriteValue(TableOneTextBox120.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976386))
-                    xmlwr.WriteValue(InputBox132().Text)
+                    xmlwr.WriteValue(TableOneTextBox0.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976482))
-                    xmlwr.WriteValue(InputBox142().Text)
+                    xmlwr.WriteValue(TableOneTextBox12.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteEndElement()
                     xmlwr.WriteEndDocument()
@@ -553,58 +553,58 @@ Partial Public Class Main
                     ' following attributes would land on the wrong element.
                     xmlwr.WriteStartElement(StringTable.ag(1772976807))
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976526))
-                    xmlwr.WriteValue(KeyFilteredBox16().Text)
+                    xmlwr.WriteValue(TableTwoTextBox108.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976632))
-                    xmlwr.WriteValue(KeyFilteredBox4().Text)
+                    xmlwr.WriteValue(TableTwoTextBox112.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976597))
-                    xmlwr.WriteValue(KeyFilteredBox23().Text)
+                    xmlwr.WriteValue(TableTwoTextBox120.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976581))
-                    xmlwr.WriteValue(KeyFilteredBox20().Text)
+                    xmlwr.WriteValue(TableTwoTextBox116.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteEndElement()
 
                     xmlwr.WriteStartElement(StringTable.ag(1772976784))
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976526))
-                    xmlwr.WriteValue(KeyFilteredBox6().Text)
+                    xmlwr.WriteValue(TableTwoTextBox44.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976632))
-                    xmlwr.WriteValue(KeyFilteredBox8().Text)
+                    xmlwr.WriteValue(TableTwoTextBox48.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976597))
-                    xmlwr.WriteValue(KeyFilteredBox10().Text)
+                    xmlwr.WriteValue(TableTwoTextBox56.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976581))
-                    xmlwr.WriteValue(KeyFilteredBox26().Text)
+                    xmlwr.WriteValue(TableTwoTextBox52.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteEndElement()
 
                     xmlwr.WriteStartElement(StringTable.ag(1772976770))
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976436))
-                    xmlwr.WriteValue(KeyFilteredBox13().Text)
+                    xmlwr.WriteValue(TableTwoTextBox148.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976422))
-                    xmlwr.WriteValue(KeyFilteredBox14().Text)
+                    xmlwr.WriteValue(TableTwoTextBox84.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976401))
-                    xmlwr.WriteValue(KeyFilteredBox31().Text)
+                    xmlwr.WriteValue(TableTwoTextBox144.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976887))
-                    xmlwr.WriteValue(KeyFilteredBox28().Text)
+                    xmlwr.WriteValue(TableTwoTextBox80.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976386))
-                    xmlwr.WriteValue(KeyFilteredBox12().Text)
+                    xmlwr.WriteValue(TableTwoTextBox0.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976482))
-                    xmlwr.WriteValue(KeyFilteredBox11().Text)
+                    xmlwr.WriteValue(TableTwoTextBox12.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976865))
-                    xmlwr.WriteValue(KeyFilteredBox9().Text)
+                    xmlwr.WriteValue(TableTwoTextBox24.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteStartAttribute(StringTable.ag(1772976838))
-                    xmlwr.WriteValue(KeyFilteredBox7().Text)
+                    xmlwr.WriteValue(TableTwoTextBox36.Text)
                     xmlwr.WriteEndAttribute()
                     xmlwr.WriteEndElement()
 

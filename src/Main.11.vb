@@ -36,16 +36,16 @@ Partial Public Class Main
                     writer.WriteStartAttribute(StringTable.GetString(1772976526))
                     ' The box text is written as typed, with no numeric check here. An empty box
                     ' becomes an empty attribute, which the loaders copy back as empty text.
-                    writer.WriteValue(KeyFilteredBox17.Text)
+                    writer.WriteValue(TableThreeTextBox108.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(StringTable.GetString(1772976632))
-                    writer.WriteValue(KeyFilteredBox5.Text)
+                    writer.WriteValue(TableThreeTextBox112.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(StringTable.GetString(1772976597))
-                    writer.WriteValue(KeyFilteredBox21.Text)
+                    writer.WriteValue(TableThreeTextBox120.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(StringTable.GetString(1772976581))
-                    writer.WriteValue(KeyFilteredBox18.Text)
+                    writer.WriteValue(TableThreeTextBox116.Text)
                     writer.WriteEndAttribute()
                     ' Each WriteStartElement needs exactly one matching WriteEndElement. A missing
                     ' one nests the next group inside this one, and an extra one makes the writer
@@ -53,42 +53,42 @@ Partial Public Class Main
                     writer.WriteEndElement()
                     writer.WriteStartElement(StringTable.GetString(1772976784))
                     writer.WriteStartAttribute(StringTable.GetString(1772976526))
-                    writer.WriteValue(KeyFilteredBox3.Text)
+                    writer.WriteValue(TableThreeTextBox44.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(StringTable.GetString(1772976632))
-                    writer.WriteValue(KeyFilteredBox2.Text)
+                    writer.WriteValue(TableThreeTextBox48.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(StringTable.GetString(1772976597))
-                    writer.WriteValue(InputBox152.Text)
+                    writer.WriteValue(TableThreeTextBox56.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(StringTable.GetString(1772976581))
-                    writer.WriteValue(KeyFilteredBox24.Text)
+                    writer.WriteValue(TableThreeTextBox52.Text)
                     writer.WriteEndAttribute()
                     writer.WriteEndElement()
                     writer.WriteStartElement(StringTable.GetString(1772976770))
                     writer.WriteStartAttribute(StringTable.GetString(1772976436))
-                    writer.WriteValue(InputBox122.Text)
+                    writer.WriteValue(TableThreeTextBox148.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(StringTable.GetString(1772976422))
-                    writer.WriteValue(InputBox112.Text)
+                    writer.WriteValue(TableThreeTextBox84.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(StringTable.GetString(1772976401))
-                    writer.WriteValue(KeyFilteredBox29.Text)
+                    writer.WriteValue(TableThreeTextBox144.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(StringTable.GetString(1772976887))
-                    writer.WriteValue(KeyFilteredBox27.Text)
+                    writer.WriteValue(TableThreeTextBox80.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(StringTable.GetString(1772976386))
-                    writer.WriteValue(InputBox082.Text)
+                    writer.WriteValue(TableThreeTextBox0.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(StringTable.GetString(1772976482))
-                    writer.WriteValue(InputBox072.Text)
+                    writer.WriteValue(TableThreeTextBox12.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(StringTable.GetString(1772976865))
-                    writer.WriteValue(InputBox052.Text)
+                    writer.WriteValue(TableThreeTextBox24.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(StringTable.GetString(1772976838))
-                    writer.WriteValue(InputBox032.Text)
+                    writer.WriteValue(TableThreeTextBox36.Text)
                     writer.WriteEndAttribute()
                     writer.WriteEndElement()
                     ' Closes the root element opened before the first group.
@@ -131,23 +131,23 @@ Partial Public Class Main
                 ' A missing attribute comes back as Nothing, and reading InnerText then throws.
                 ' Boxes filled before that point keep their new values, and the table calls and
                 ' success message are skipped.
-                KeyFilteredBox15.Text = attribute4.InnerText
+                TableOneTextBox84.Text = attribute4.InnerText
                 attribute3 = node.Attributes(StringTable.GetString(1772976632))
-                InputBox01.Text = attribute3.InnerText
+                TableOneTextBox88.Text = attribute3.InnerText
                 attribute2 = node.Attributes(StringTable.GetString(1772976597))
-                KeyFilteredBox22.Text = attribute2.InnerText
+                TableOneTextBox96.Text = attribute2.InnerText
                 attribute1 = node.Attributes(StringTable.GetString(1772976581))
-                KeyFilteredBox19.Text = attribute1.InnerText
+                TableOneTextBox92.Text = attribute1.InnerText
                 attribute4 = node.Attributes(StringTable.GetString(1772976436))
-                InputBox092.Text = attribute4.InnerText
+                TableOneTextBox124.Text = attribute4.InnerText
                 attribute2 = node.Attributes(StringTable.GetString(1772976422))
-                InputBox102.Text = attribute2.InnerText
+                TableOneTextBox64.Text = attribute2.InnerText
                 attribute3 = node.Attributes(StringTable.GetString(1772976401))
-                KeyFilteredBox30.Text = attribute3.InnerText
+                TableOneTextBox120.Text = attribute3.InnerText
                 attribute1 = node.Attributes(StringTable.GetString(1772976386))
-                InputBox132.Text = attribute1.InnerText
+                TableOneTextBox0.Text = attribute1.InnerText
                 attribute4 = node.Attributes(StringTable.GetString(1772976482))
-                InputBox142.Text = attribute4.InnerText
+                TableOneTextBox12.Text = attribute4.InnerText
                 ' This runs only after all nine values were copied, with SaveTableOne always
                 ' before LoadTableOne.
                 SaveTableOne()
@@ -180,39 +180,39 @@ Partial Public Class Main
                 ' already copied.
                 node = document.SelectSingleNode(StringTable.GetString(1772946368))
                 attribute11 = node.Attributes(StringTable.GetString(1772976526))
-                KeyFilteredBox16.Text = attribute11.InnerText
+                TableTwoTextBox108.Text = attribute11.InnerText
                 attribute10 = node.Attributes(StringTable.GetString(1772976632))
-                KeyFilteredBox4.Text = attribute10.InnerText
+                TableTwoTextBox112.Text = attribute10.InnerText
                 attribute8 = node.Attributes(StringTable.GetString(1772976597))
-                KeyFilteredBox23.Text = attribute8.InnerText
+                TableTwoTextBox120.Text = attribute8.InnerText
                 attribute9 = node.Attributes(StringTable.GetString(1772976581))
-                KeyFilteredBox20.Text = attribute9.InnerText
+                TableTwoTextBox116.Text = attribute9.InnerText
                 node = document.SelectSingleNode(StringTable.GetString(1772946223))
                 attribute12 = node.Attributes(StringTable.GetString(1772976526))
-                KeyFilteredBox6.Text = attribute12.InnerText
+                TableTwoTextBox44.Text = attribute12.InnerText
                 attribute7 = node.Attributes(StringTable.GetString(1772976632))
-                KeyFilteredBox8.Text = attribute7.InnerText
+                TableTwoTextBox48.Text = attribute7.InnerText
                 attribute6 = node.Attributes(StringTable.GetString(1772976597))
-                KeyFilteredBox10.Text = attribute6.InnerText
+                TableTwoTextBox56.Text = attribute6.InnerText
                 attribute5 = node.Attributes(StringTable.GetString(1772976581))
-                KeyFilteredBox26.Text = attribute5.InnerText
+                TableTwoTextBox52.Text = attribute5.InnerText
                 node = document.SelectSingleNode(StringTable.GetString(1772946187))
                 attribute3 = node.Attributes(StringTable.GetString(1772976436))
-                KeyFilteredBox13.Text = attribute3.InnerText
+                TableTwoTextBox148.Text = attribute3.InnerText
                 attribute2 = node.Attributes(StringTable.GetString(1772976422))
-                KeyFilteredBox14.Text = attribute2.InnerText
+                TableTwoTextBox84.Text = attribute2.InnerText
                 attribute4 = node.Attributes(StringTable.GetString(1772976401))
-                KeyFilteredBox31.Text = attribute4.InnerText
+                TableTwoTextBox144.Text = attribute4.InnerText
                 attribute5 = node.Attributes(StringTable.GetString(1772976887))
-                KeyFilteredBox28.Text = attribute5.InnerText
+                TableTwoTextBox80.Text = attribute5.InnerText
                 attribute1 = node.Attributes(StringTable.GetString(1772976386))
-                KeyFilteredBox12.Text = attribute1.InnerText
+                TableTwoTextBox0.Text = attribute1.InnerText
                 attribute6 = node.Attributes(StringTable.GetString(1772976482))
-                KeyFilteredBox11.Text = attribute6.InnerText
+                TableTwoTextBox12.Text = attribute6.InnerText
                 attribute7 = node.Attributes(StringTable.GetString(1772976865))
-                KeyFilteredBox9.Text = attribute7.InnerText
+                TableTwoTextBox24.Text = attribute7.InnerText
                 attribute8 = node.Attributes(StringTable.GetString(1772976838))
-                KeyFilteredBox7.Text = attribute8.InnerText
+                TableTwoTextBox36.Text = attribute8.InnerText
                 SaveTableTwo()
                 LoadTableTwo()
                 MsgBox(StringTable.GetString(1772973626), MsgBoxStyle.Information, Text)
@@ -243,39 +243,39 @@ Partial Public Class Main
                 ' way and leaves the earlier boxes filled.
                 node = document.SelectSingleNode(StringTable.GetString(1772946368))
                 attribute11 = node.Attributes(StringTable.GetString(1772976526))
-                KeyFilteredBox17.Text = attribute11.InnerText
+                TableThreeTextBox108.Text = attribute11.InnerText
                 attribute10 = node.Attributes(StringTable.GetString(1772976632))
-                KeyFilteredBox5.Text = attribute10.InnerText
+                TableThreeTextBox112.Text = attribute10.InnerText
                 attribute8 = node.Attributes(StringTable.GetString(1772976597))
-                KeyFilteredBox21.Text = attribute8.InnerText
+                TableThreeTextBox120.Text = attribute8.InnerText
                 attribute9 = node.Attributes(StringTable.GetString(1772976581))
-                KeyFilteredBox18.Text = attribute9.InnerText
+                TableThreeTextBox116.Text = attribute9.InnerText
                 node = document.SelectSingleNode(StringTable.GetString(1772946223))
                 attribute12 = node.Attributes(StringTable.GetString(1772976526))
-                KeyFilteredBox3.Text = attribute12.InnerText
+                TableThreeTextBox44.Text = attribute12.InnerText
                 attribute7 = node.Attributes(StringTable.GetString(1772976632))
-                KeyFilteredBox2.Text = attribute7.InnerText
+                TableThreeTextBox48.Text = attribute7.InnerText
                 attribute6 = node.Attributes(StringTable.GetString(1772976597))
-                InputBox152.Text = attribute6.InnerText
+                TableThreeTextBox56.Text = attribute6.InnerText
                 attribute5 = node.Attributes(StringTable.GetString(1772976581))
-                KeyFilteredBox24.Text = attribute5.InnerText
+                TableThreeTextBox52.Text = attribute5.InnerText
                 node = document.SelectSingleNode(StringTable.GetString(1772946187))
                 attribute3 = node.Attributes(StringTable.GetString(1772976436))
-                InputBox122.Text = attribute3.InnerText
+                TableThreeTextBox148.Text = attribute3.InnerText
                 attribute2 = node.Attributes(StringTable.GetString(1772976422))
-                InputBox112.Text = attribute2.InnerText
+                TableThreeTextBox84.Text = attribute2.InnerText
                 attribute4 = node.Attributes(StringTable.GetString(1772976401))
-                KeyFilteredBox29.Text = attribute4.InnerText
+                TableThreeTextBox144.Text = attribute4.InnerText
                 attribute5 = node.Attributes(StringTable.GetString(1772976887))
-                KeyFilteredBox27.Text = attribute5.InnerText
+                TableThreeTextBox80.Text = attribute5.InnerText
                 attribute1 = node.Attributes(StringTable.GetString(1772976386))
-                InputBox082.Text = attribute1.InnerText
+                TableThreeTextBox0.Text = attribute1.InnerText
                 attribute6 = node.Attributes(StringTable.GetString(1772976482))
-                InputBox072.Text = attribute6.InnerText
+                TableThreeTextBox12.Text = attribute6.InnerText
                 attribute7 = node.Attributes(StringTable.GetString(1772976865))
-                InputBox052.Text = attribute7.InnerText
+                TableThreeTextBox24.Text = attribute7.InnerText
                 attribute8 = node.Attributes(StringTable.GetString(1772976838))
-                InputBox032.Text = attribute8.InnerText
+                TableThreeTextBox36.Text = attribute8.InnerText
                 ' This is reached only when all sixteen values were copied.
                 SaveTableThree()
                 LoadTableThree()
@@ -290,43 +290,43 @@ Partial Public Class Main
     ''' 0.0127 is half of 0.0254 meters per inch, so an inch diameter comes out as a radius in
     ''' meters. For example, 18 gives 0.2286.
     ''' </summary>
-    Private Sub ConvertToRadius(sender As Object, e As EventArgs) Handles ChangeWatchedBox2.TextChanged
+    Private Sub ConvertToRadius(sender As Object, e As EventArgs) Handles DiameterTextBox.TextChanged
         Try
             ' Visual Basic compares a string with Nothing as if Nothing were the empty string, so
             ' this branch runs for any non-empty text. Empty input clears the result instead of
             ' raising an error.
-            If ChangeWatchedBox2.Text <> Nothing Then
+            If DiameterTextBox.Text <> Nothing Then
                 ' CSng parses with the current culture and throws InvalidCastException on text it
                 ' cannot read, which lands in the Catch below.
-                PlainBox5.Text = CStr(CSng(ChangeWatchedBox2.Text) * 0.0127)
+                RadiusTextBox.Text = CStr(CSng(DiameterTextBox.Text) * 0.0127)
             Else
-                PlainBox5.Text = String.Empty
+                RadiusTextBox.Text = String.Empty
             End If
         Catch ex As Exception
             ' The message is shown and the entry emptied so the unreadable text does not stay in
-            ' the box. PlainBox5 is left unchanged on this path.
+            ' the box. RadiusTextBox is left unchanged on this path.
             MsgBox(StringTable.GetString(1772948546), MsgBoxStyle.Critical, Text)
-            ChangeWatchedBox2.Text = String.Empty
+            DiameterTextBox.Text = String.Empty
         End Try
     End Sub
 
     ''' <summary>
     ''' 0.0254 is the exact number of meters in an inch. For example, 10 gives 0.254.
     ''' </summary>
-    Private Sub ConvertInchesToMeters(sender As Object, e As EventArgs) Handles ChangeWatchedBox1.TextChanged
+    Private Sub ConvertInchesToMeters(sender As Object, e As EventArgs) Handles InchesTextBox.TextChanged
         Try
-            If ChangeWatchedBox1.Text <> Nothing Then
+            If InchesTextBox.Text <> Nothing Then
                 ' The Single input keeps only about seven significant digits, and the product is a
                 ' Double, so CStr can show extra digits. For example, 1.1 gives about
                 ' 0.02794000061 rather than 0.02794.
-                PlainBox4.Text = CStr(CSng(ChangeWatchedBox1.Text) * 0.0254)
+                MetersTextBox.Text = CStr(CSng(InchesTextBox.Text) * 0.0254)
             Else
-                PlainBox4.Text = String.Empty
+                MetersTextBox.Text = String.Empty
             End If
         Catch ex As Exception
-            ' The unreadable entry is cleared here, and PlainBox4 keeps its previous value.
+            ' The unreadable entry is cleared here, and MetersTextBox keeps its previous value.
             MsgBox(StringTable.GetString(1772948546), MsgBoxStyle.Critical, Text)
-            ChangeWatchedBox1.Text = String.Empty
+            InchesTextBox.Text = String.Empty
         End Try
     End Sub
 
@@ -343,7 +343,7 @@ Partial Public Class Main
     ''' KeyPress filter for decimal entry. It keeps digits, periods, backspace and two single
     ''' characters from the string table, and discards every other key before it reaches the box.
     ''' </summary>
-    Private Sub FilterDecimalKeyPress(sender As Object, e As KeyPressEventArgs) Handles GetInputBox01.KeyPress
+    Private Sub FirstGroupTextBox40_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox40.KeyPress
         Dim handled As Boolean = False
         ' A period passes only while the box's text holds none.
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
@@ -364,11 +364,11 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948888))) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
             handled = True
             ' Exit Sub is what keeps this character. Without it, the ElseIf at the end would turn
-            ' it back into ChrW(0). The branch is taken only while GetInputBox12's text still
+            ' it back into ChrW(0). The branch is taken only while FirstGroupTextBox16's text still
             ' lacks the character.
             Exit Sub
         End If
@@ -383,10 +383,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Follows the same rules as FilterDecimalKeyPress, including the second character's check against
-    ''' GetInputBox12's text. A change to one copy has to be made in every copy.
+    ''' Follows the same rules as FirstGroupTextBox40_KeyPress, including the second character's check against
+    ''' FirstGroupTextBox16's text. A change to one copy has to be made in every copy.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressTwo(sender As Object, e As KeyPressEventArgs) Handles GetInputBox02.KeyPress
+    Private Sub FirstGroupTextBox4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox4.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -400,7 +400,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948888))) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
             handled = True
             Exit Sub
@@ -413,9 +413,9 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' A copy of FilterDecimalKeyPress, and it must be kept identical to it.
+    ''' A copy of FirstGroupTextBox40_KeyPress, and it must be kept identical to it.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressThree(sender As Object, e As KeyPressEventArgs) Handles GetInputBox03.KeyPress
+    Private Sub FirstGroupTextBox0_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox0.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -429,7 +429,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948888))) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
             handled = True
             Exit Sub
@@ -442,9 +442,9 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Follows the same key rules as FilterDecimalKeyPress, so edit both together.
+    ''' Follows the same key rules as FirstGroupTextBox40_KeyPress, so edit both together.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressFour(sender As Object, e As KeyPressEventArgs) Handles GetInputBox04.KeyPress
+    Private Sub FirstGroupTextBox52_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox52.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -458,7 +458,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948888))) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
             handled = True
             Exit Sub
@@ -471,9 +471,9 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' A copy of FilterDecimalKeyPress. Its Exit Sub matters here for the same reason.
+    ''' A copy of FirstGroupTextBox40_KeyPress. Its Exit Sub matters here for the same reason.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressFive(sender As Object, e As KeyPressEventArgs) Handles GetInputBox05.KeyPress
+    Private Sub FirstGroupTextBox11_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox11.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -487,7 +487,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948888))) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
             handled = True
             Exit Sub
@@ -500,9 +500,9 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Follows the same key rules as FilterDecimalKeyPress.
+    ''' Follows the same key rules as FirstGroupTextBox40_KeyPress.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressSix(sender As Object, e As KeyPressEventArgs) Handles GetInputBox06.KeyPress
+    Private Sub FirstGroupTextBox10_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox10.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -516,7 +516,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948888))) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
             handled = True
             Exit Sub
@@ -529,9 +529,9 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' A copy of FilterDecimalKeyPress, and it must be kept in step with it.
+    ''' A copy of FirstGroupTextBox40_KeyPress, and it must be kept in step with it.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressSeven(sender As Object, e As KeyPressEventArgs) Handles GetInputBox07.KeyPress
+    Private Sub FirstGroupTextBox36_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox36.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -545,7 +545,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948888))) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
             handled = True
             Exit Sub
@@ -558,9 +558,9 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Follows the same key rules as FilterDecimalKeyPress.
+    ''' Follows the same key rules as FirstGroupTextBox40_KeyPress.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressEight(sender As Object, e As KeyPressEventArgs) Handles GetInputBox08.KeyPress
+    Private Sub FirstGroupTextBox24_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox24.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -574,7 +574,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948888))) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
             handled = True
             Exit Sub
@@ -587,9 +587,9 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' A copy of FilterDecimalKeyPress, and it must be kept in step with it.
+    ''' A copy of FirstGroupTextBox40_KeyPress, and it must be kept in step with it.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressNine(sender As Object, e As KeyPressEventArgs) Handles GetInputBox09.KeyPress
+    Private Sub FirstGroupTextBox15_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox15.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -603,7 +603,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948888))) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
             handled = True
             Exit Sub
@@ -616,9 +616,9 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Follows the same key rules as FilterDecimalKeyPress.
+    ''' Follows the same key rules as FirstGroupTextBox40_KeyPress.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressTen(sender As Object, e As KeyPressEventArgs) Handles GetInputBox10.KeyPress
+    Private Sub FirstGroupTextBox14_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox14.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -632,7 +632,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948888))) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
             handled = True
             Exit Sub
@@ -645,9 +645,9 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' A copy of FilterDecimalKeyPress, and it must be kept in step with it.
+    ''' A copy of FirstGroupTextBox40_KeyPress, and it must be kept in step with it.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressEleven(sender As Object, e As KeyPressEventArgs) Handles GetInputBox11.KeyPress
+    Private Sub FirstGroupTextBox20_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox20.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -661,7 +661,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948888))) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
             handled = True
             Exit Sub
@@ -674,9 +674,9 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Follows the same key rules as FilterDecimalKeyPress.
+    ''' Follows the same key rules as FirstGroupTextBox40_KeyPress.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressTwelve(sender As Object, e As KeyPressEventArgs) Handles GetInputBox12.KeyPress
+    Private Sub FirstGroupTextBox16_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox16.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -690,7 +690,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948888))) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
             handled = True
             Exit Sub
@@ -703,9 +703,9 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' A copy of FilterDecimalKeyPress, and it must be kept in step with it.
+    ''' A copy of FirstGroupTextBox40_KeyPress, and it must be kept in step with it.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressThirteen(sender As Object, e As KeyPressEventArgs) Handles GetInputBox13.KeyPress
+    Private Sub ThirdGroupTextBox24_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ThirdGroupTextBox24.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -719,7 +719,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948888))) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
             handled = True
             Exit Sub
@@ -732,9 +732,9 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Follows the same key rules as FilterDecimalKeyPress.
+    ''' Follows the same key rules as FirstGroupTextBox40_KeyPress.
     ''' </summary>
-    Private Sub FilterDecimalKeyPressFourteen(sender As Object, e As KeyPressEventArgs) Handles GetInputBox14.KeyPress
+    Private Sub FifthGroupTextBox4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FifthGroupTextBox4.KeyPress
         Dim handled As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -748,7 +748,7 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             handled = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12.Text.Contains(StringTable.GetString(1772948888))) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
             handled = True
             Exit Sub

@@ -6,7 +6,7 @@ Partial Public Class Main
 	''' and two special characters, and cancels any other key by setting KeyChar to ChrW(0), so the
 	''' TextBox inserts nothing.
 	''' </summary>
-	Private Sub FilterNumericKeyPress01(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox15.KeyPress
+	Private Sub ThirdGroupTextBox14_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ThirdGroupTextBox14.KeyPress
 		' Each non-digit case below that accepts the key sets this, so the last check can tell
 		' accepted keys apart from rejected ones.
 		Dim isAllowed As Boolean = False
@@ -28,10 +28,10 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		' The second special character is accepted only while GetInputBox12's text does not yet
+		' The second special character is accepted only while FirstGroupTextBox16's text does not yet
 		' contain it. This StringTable entry must also be exactly one character for
 		' Convert.ToChar.
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			' Leaving here is required. Falling through would reach the Else branch below, which
@@ -52,10 +52,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01, with the same rules. The second character's checks
-	''' read GetInputBox12's text.
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress, with the same rules. The second character's checks
+	''' read FirstGroupTextBox16's text.
 	''' </summary>
-	Private Sub FilterNumericKeyPress02(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox16.KeyPress
+	Private Sub ThirdGroupTextBox20_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ThirdGroupTextBox20.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -69,7 +69,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -84,10 +84,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. Digits, decimal point, backspace and the
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. Digits, decimal point, backspace and the
 	''' two once-only characters pass, and anything else is cancelled.
 	''' </summary>
-	Private Sub FilterNumericKeyPress03(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox17.KeyPress
+	Private Sub FifthGroupTextBox11_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FifthGroupTextBox11.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -101,7 +101,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -116,10 +116,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. A change to the accepted characters must
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. A change to the accepted characters must
 	''' be repeated in every copy to keep them alike.
 	''' </summary>
-	Private Sub FilterNumericKeyPress04(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox18.KeyPress
+	Private Sub FifthGroupTextBox10_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FifthGroupTextBox10.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -133,7 +133,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -148,10 +148,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01, including the early exit that keeps an
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress, including the early exit that keeps an
 	''' accepted second special character from being cancelled.
 	''' </summary>
-	Private Sub FilterNumericKeyPress05(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox19.KeyPress
+	Private Sub FifthGroupTextBox36_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FifthGroupTextBox36.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -165,7 +165,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -180,10 +180,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. The second character's checks read GetInputBox12's
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. The second character's checks read FirstGroupTextBox16's
 	''' text.
 	''' </summary>
-	Private Sub FilterNumericKeyPress06(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox20.KeyPress
+	Private Sub FifthGroupTextBox24_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FifthGroupTextBox24.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -197,7 +197,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -212,10 +212,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. Rejected keys become ChrW(0), so the
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. Rejected keys become ChrW(0), so the
 	''' TextBox inserts nothing for them.
 	''' </summary>
-	Private Sub FilterNumericKeyPress07(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox21.KeyPress
+	Private Sub FifthGroupTextBox15_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FifthGroupTextBox15.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -229,7 +229,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -244,10 +244,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. Both StringTable entries must stay single
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. Both StringTable entries must stay single
 	''' characters, or Convert.ToChar throws on every keystroke.
 	''' </summary>
-	Private Sub FilterNumericKeyPress08(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox22.KeyPress
+	Private Sub FifthGroupTextBox14_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FifthGroupTextBox14.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -261,7 +261,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -276,10 +276,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01, with the same order of checks and the same
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress, with the same order of checks and the same
 	''' once-only rule.
 	''' </summary>
-	Private Sub FilterNumericKeyPress09(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox23.KeyPress
+	Private Sub FifthGroupTextBox20_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FifthGroupTextBox20.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -293,7 +293,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -308,10 +308,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. The second character's checks read GetInputBox12's
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. The second character's checks read FirstGroupTextBox16's
 	''' text.
 	''' </summary>
-	Private Sub FilterNumericKeyPress10(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox24.KeyPress
+	Private Sub SecondGroupTextBox36_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SecondGroupTextBox36.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -325,7 +325,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -340,10 +340,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. Backspace is accepted explicitly, because
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. Backspace is accepted explicitly, because
 	''' IsNumeric alone would cancel it.
 	''' </summary>
-	Private Sub FilterNumericKeyPress11(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox25.KeyPress
+	Private Sub SixthGroupTextBox40_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SixthGroupTextBox40.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -357,7 +357,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -372,10 +372,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. The second character's checks read GetInputBox12's
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. The second character's checks read FirstGroupTextBox16's
 	''' text.
 	''' </summary>
-	Private Sub FilterNumericKeyPress12(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox26.KeyPress
+	Private Sub SixthGroupTextBox4_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SixthGroupTextBox4.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -389,7 +389,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -404,10 +404,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01, including the early exit after the second
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress, including the early exit after the second
 	''' special character is accepted.
 	''' </summary>
-	Private Sub FilterNumericKeyPress13(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox27.KeyPress
+	Private Sub SixthGroupTextBox0_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SixthGroupTextBox0.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -421,7 +421,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -436,10 +436,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. Digits, decimal point, backspace and the
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. Digits, decimal point, backspace and the
 	''' two once-only characters pass.
 	''' </summary>
-	Private Sub FilterNumericKeyPress14(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox28.KeyPress
+	Private Sub SixthGroupTextBox52_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SixthGroupTextBox52.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -453,7 +453,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -468,10 +468,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. Rejected keys become ChrW(0), so the
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. Rejected keys become ChrW(0), so the
 	''' TextBox inserts nothing for them.
 	''' </summary>
-	Private Sub FilterNumericKeyPress15(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox29.KeyPress
+	Private Sub SixthGroupTextBox11_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SixthGroupTextBox11.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -485,7 +485,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -500,10 +500,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. The second character's checks read GetInputBox12's
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. The second character's checks read FirstGroupTextBox16's
 	''' text.
 	''' </summary>
-	Private Sub FilterNumericKeyPress16(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox30.KeyPress
+	Private Sub SixthGroupTextBox10_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SixthGroupTextBox10.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -517,7 +517,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -532,10 +532,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. Both StringTable entries must stay single
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. Both StringTable entries must stay single
 	''' characters for Convert.ToChar.
 	''' </summary>
-	Private Sub FilterNumericKeyPress17(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox31.KeyPress
+	Private Sub SixthGroupTextBox36_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SixthGroupTextBox36.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -549,7 +549,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -564,10 +564,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01, with the same order of checks and the same
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress, with the same order of checks and the same
 	''' once-only rule.
 	''' </summary>
-	Private Sub FilterNumericKeyPress18(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox32.KeyPress
+	Private Sub SixthGroupTextBox24_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SixthGroupTextBox24.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -581,7 +581,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -596,10 +596,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. The second character's checks read GetInputBox12's
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. The second character's checks read FirstGroupTextBox16's
 	''' text.
 	''' </summary>
-	Private Sub FilterNumericKeyPress19(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox33.KeyPress
+	Private Sub SixthGroupTextBox15_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SixthGroupTextBox15.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -613,7 +613,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -628,10 +628,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. A repeat of the second special character
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. A repeat of the second special character
 	''' is cancelled at the end.
 	''' </summary>
-	Private Sub FilterNumericKeyPress20(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox34.KeyPress
+	Private Sub SixthGroupTextBox14_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SixthGroupTextBox14.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -645,7 +645,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -660,10 +660,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01, including the early exit after the second
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress, including the early exit after the second
 	''' special character is accepted.
 	''' </summary>
-	Private Sub FilterNumericKeyPress21(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox35.KeyPress
+	Private Sub SixthGroupTextBox20_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SixthGroupTextBox20.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -677,7 +677,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -692,10 +692,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. The second character's checks read GetInputBox12's
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. The second character's checks read FirstGroupTextBox16's
 	''' text.
 	''' </summary>
-	Private Sub FilterNumericKeyPress22(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox36.KeyPress
+	Private Sub SixthGroupTextBox16_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SixthGroupTextBox16.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -709,7 +709,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -724,10 +724,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. Backspace is accepted explicitly, because
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. Backspace is accepted explicitly, because
 	''' IsNumeric alone would cancel it.
 	''' </summary>
-	Private Sub FilterNumericKeyPress23(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox37.KeyPress
+	Private Sub FourthGroupTextBox48_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FourthGroupTextBox48.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -741,7 +741,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -756,10 +756,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. Rejected keys become ChrW(0), so the
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. Rejected keys become ChrW(0), so the
 	''' TextBox inserts nothing for them.
 	''' </summary>
-	Private Sub FilterNumericKeyPress24(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox38.KeyPress
+	Private Sub FourthGroupTextBox4_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FourthGroupTextBox4.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -773,7 +773,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -788,10 +788,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. The second character's checks read GetInputBox12's
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. The second character's checks read FirstGroupTextBox16's
 	''' text.
 	''' </summary>
-	Private Sub FilterNumericKeyPress25(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox39.KeyPress
+	Private Sub FourthGroupTextBox0_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FourthGroupTextBox0.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -805,7 +805,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -820,10 +820,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01. Both StringTable entries must stay single
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress. Both StringTable entries must stay single
 	''' characters for Convert.ToChar.
 	''' </summary>
-	Private Sub FilterNumericKeyPress26(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox40.KeyPress
+	Private Sub FourthGroupTextBox52_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FourthGroupTextBox52.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -837,7 +837,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub
@@ -852,10 +852,10 @@ Partial Public Class Main
 	End Sub
 
 	''' <summary>
-	''' Same keystroke filter as FilterNumericKeyPress01, with the same order of checks and the same
+	''' Same keystroke filter as ThirdGroupTextBox14_KeyPress, with the same order of checks and the same
 	''' once-only rule.
 	''' </summary>
-	Private Sub FilterNumericKeyPress27(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox41.KeyPress
+	Private Sub FourthGroupTextBox11_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FourthGroupTextBox11.KeyPress
 		Dim isAllowed As Boolean = False
 		If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
 			e.KeyChar = e.KeyChar
@@ -869,7 +869,7 @@ Partial Public Class Main
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 		End If
-		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.GetString(1772948888))) Then
+		If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
 			e.KeyChar = e.KeyChar
 			isAllowed = True
 			Exit Sub

@@ -3,12 +3,12 @@ Partial Public Class Main
 
 #Region " Numeric Check "
     ' Decimal On
-    Private Sub NAB1_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox01.KeyPress
+    Private Sub TableOneTextBox88_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableOneTextBox88.KeyPress
         ' Key filter for a numeric field. Digits and backspace always pass, a dot or a leading minus
-        ' once per box, and a plus only while inputBox12 holds none. IsDotAllowed marks a key as already
+        ' once per box, and a plus only while LayoutTextBox56 holds none. IsDotAllowed marks a key as already
         ' accepted, so the IsNumeric test at the end leaves it alone. The minus and plus checks
-        ' read the sender's text and inputBox12.Text in turn.
+        ' read the sender's text and LayoutTextBox56.Text in turn.
         Dim IsDotAllowed As Boolean = False
         ' Assigning KeyChar to itself leaves the key unchanged, so the flag is what lets it
         ' through. A dot passes only while the box's text holds none.
@@ -23,30 +23,30 @@ Partial Public Class Main
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         ' Exit Sub is what keeps an accepted plus. If the plus fell through, the ElseIf below
         ' would turn it into Chr(0).
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         ' Any key not already flagged must pass IsNumeric. Letters, and control characters other
         ' than backspace, are replaced here.
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             ' Putting Chr(0) in place of the key keeps the TextBox from inserting it.
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
-            ' A plus gets here only when inputBox12 already has one and IsNumeric accepts it. If
+            ' A plus gets here only when LayoutTextBox56 already has one and IsNumeric accepts it. If
             ' IsNumeric rejects it, the branch above blanks it instead, so a second plus is
             ' blocked either way.
             e.KeyChar = Chr(0)
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. Its plus limit also comes from
-    ''' inputBox12.Text, not from this box.
+    ''' Same filter as TableOneTextBox88_KeyPress. Its plus limit also comes from
+    ''' LayoutTextBox56.Text, not from this box.
     ''' </summary>
-    Private Sub NAB2_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox02.KeyPress
+    Private Sub TableOneTextBox84Mirror_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableOneTextBox84Mirror.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -54,16 +54,16 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same key rules as NAB1_TextBox_KeyPress. None of these handlers calls a shared routine, so a
+    ''' Same key rules as TableOneTextBox88_KeyPress. None of these handlers calls a shared routine, so a
     ''' rule change has to be copied into each one.
     ''' </summary>
-    Private Sub NAB3_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox03.KeyPress
+    Private Sub OptionsTextBox24_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OptionsTextBox24.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -71,15 +71,15 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress, including the Exit Sub that keeps an accepted plus.
+    ''' Same filter as TableOneTextBox88_KeyPress, including the Exit Sub that keeps an accepted plus.
     ''' </summary>
-    Private Sub NAB4_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox04.KeyPress
+    Private Sub LayoutTextBox548_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LayoutTextBox548.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -87,16 +87,16 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. A plus is refused here once inputBox12 holds one,
+    ''' Same filter as TableOneTextBox88_KeyPress. A plus is refused here once LayoutTextBox56 holds one,
     ''' even while this box is empty.
     ''' </summary>
-    Private Sub NABLAT1_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox05.KeyPress
+    Private Sub LayoutTextBox528_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LayoutTextBox528.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -104,16 +104,16 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. Backspace passes through the Keys.Back match, and
+    ''' Same filter as TableOneTextBox88_KeyPress. Backspace passes through the Keys.Back match, and
     ''' digits pass through IsNumeric.
     ''' </summary>
-    Private Sub NABLAT2_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox06.KeyPress
+    Private Sub LayoutTextBox524_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LayoutTextBox524.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -121,15 +121,15 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. A dot is let through only while the box holds none.
+    ''' Same filter as TableOneTextBox88_KeyPress. A dot is let through only while the box holds none.
     ''' </summary>
-    Private Sub NABLAT3_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox07.KeyPress
+    Private Sub LayoutTextBox600_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LayoutTextBox600.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -137,16 +137,16 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. A blocked key is replaced by Chr(0) rather than being
+    ''' Same filter as TableOneTextBox88_KeyPress. A blocked key is replaced by Chr(0) rather than being
     ''' marked through e.Handled.
     ''' </summary>
-    Private Sub NABLAT4_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox08.KeyPress
+    Private Sub LayoutTextBox52_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LayoutTextBox52.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -154,16 +154,16 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. The dot and minus checks read the box that raised the
-    ''' event, the plus check reads inputBox12.
+    ''' Same filter as TableOneTextBox88_KeyPress. The dot and minus checks read the box that raised the
+    ''' event, the plus check reads LayoutTextBox56.
     ''' </summary>
-    Private Sub NABLAT5_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox09.KeyPress
+    Private Sub LayoutTextBox36_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LayoutTextBox36.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -171,16 +171,16 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. A second plus ends as Chr(0) whichever way IsNumeric
+    ''' Same filter as TableOneTextBox88_KeyPress. A second plus ends as Chr(0) whichever way IsNumeric
     ''' judges it.
     ''' </summary>
-    Private Sub NABLAT6_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox10.KeyPress
+    Private Sub LayoutTextBox32_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LayoutTextBox32.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -188,16 +188,16 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress, with the plus limit taken from
-    ''' inputBox12.Text.
+    ''' Same filter as TableOneTextBox88_KeyPress, with the plus limit taken from
+    ''' LayoutTextBox56.Text.
     ''' </summary>
-    Private Sub NABLWAY1_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox11.KeyPress
+    Private Sub LayoutTextBox44_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LayoutTextBox44.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -205,15 +205,15 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same key rules as NAB1_TextBox_KeyPress. Any edit to those rules belongs in every copy.
+    ''' Same key rules as TableOneTextBox88_KeyPress. Any edit to those rules belongs in every copy.
     ''' </summary>
-    Private Sub NABLWAY2_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox12.KeyPress
+    Private Sub LayoutTextBox56_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LayoutTextBox56.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -221,16 +221,16 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. The flag set for a dot, backspace, minus or plus is
+    ''' Same filter as TableOneTextBox88_KeyPress. The flag set for a dot, backspace, minus or plus is
     ''' what spares the key from the IsNumeric test.
     ''' </summary>
-    Private Sub NABLWAY3_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox13.KeyPress
+    Private Sub LayoutTextBox40_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LayoutTextBox40.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -238,16 +238,16 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. An accepted plus leaves through Exit Sub before the
+    ''' Same filter as TableOneTextBox88_KeyPress. An accepted plus leaves through Exit Sub before the
     ''' final test.
     ''' </summary>
-    Private Sub NABLWAY4_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox14.KeyPress
+    Private Sub LayoutTextBox24_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LayoutTextBox24.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -255,16 +255,16 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. A plus is allowed only while inputBox12 has none, and
+    ''' Same filter as TableOneTextBox88_KeyPress. A plus is allowed only while LayoutTextBox56 has none, and
     ''' its position is not checked.
     ''' </summary>
-    Private Sub NABLWAY5_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox15.KeyPress
+    Private Sub LayoutTextBox4016_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LayoutTextBox4016.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -272,16 +272,16 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. Control characters other than backspace fail IsNumeric
+    ''' Same filter as TableOneTextBox88_KeyPress. Control characters other than backspace fail IsNumeric
     ''' and are replaced.
     ''' </summary>
-    Private Sub NABLWAY6_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox16.KeyPress
+    Private Sub OptionsTextBox7696_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OptionsTextBox7696.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -289,16 +289,16 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. Its plus check reads inputBox12.Text, whatever this box
+    ''' Same filter as TableOneTextBox88_KeyPress. Its plus check reads LayoutTextBox56.Text, whatever this box
     ''' holds.
     ''' </summary>
-    Private Sub NABLWAY7_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox17.KeyPress
+    Private Sub SettingsTextBox3168_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SettingsTextBox3168.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -306,15 +306,15 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same key rules as NAB1_TextBox_KeyPress. Keep this copy in step with the others.
+    ''' Same key rules as TableOneTextBox88_KeyPress. Keep this copy in step with the others.
     ''' </summary>
-    Private Sub NABLWAY8_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox022.KeyPress
+    Private Sub OptionsTextBox40_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OptionsTextBox40.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -322,15 +322,15 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. Backspace is matched as Chr(8) through Keys.Back.
+    ''' Same filter as TableOneTextBox88_KeyPress. Backspace is matched as Chr(8) through Keys.Back.
     ''' </summary>
-    Private Sub NABLWAY9_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox032.KeyPress
+    Private Sub TableThreeTextBox36_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableThreeTextBox36.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -338,16 +338,16 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. A second dot is refused, since the text is searched
+    ''' Same filter as TableOneTextBox88_KeyPress. A second dot is refused, since the text is searched
     ''' for one first.
     ''' </summary>
-    Private Sub NABLWAY10_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox042.KeyPress
+    Private Sub TableOneTextBox88Mirror_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableOneTextBox88Mirror.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -355,16 +355,16 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. The plus limit comes from inputBox12.Text, not from
+    ''' Same filter as TableOneTextBox88_KeyPress. The plus limit comes from LayoutTextBox56.Text, not from
     ''' this box.
     ''' </summary>
-    Private Sub NABLWAY11_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox052.KeyPress
+    Private Sub TableThreeTextBox24_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableThreeTextBox24.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -372,15 +372,15 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress, with a blocked key replaced by Chr(0).
+    ''' Same filter as TableOneTextBox88_KeyPress, with a blocked key replaced by Chr(0).
     ''' </summary>
-    Private Sub NABLWAY12_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox062.KeyPress
+    Private Sub TableOneTextBox96Mirror_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableOneTextBox96Mirror.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -388,15 +388,15 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. A plus is refused once inputBox12 contains one.
+    ''' Same filter as TableOneTextBox88_KeyPress. A plus is refused once LayoutTextBox56 contains one.
     ''' </summary>
-    Private Sub NABLWAY13_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox072.KeyPress
+    Private Sub TableThreeTextBox12_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableThreeTextBox12.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -405,16 +405,16 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same key rules as NAB1_TextBox_KeyPress. A change made to one copy must be repeated in the
+    ''' Same key rules as TableOneTextBox88_KeyPress. A change made to one copy must be repeated in the
     ''' rest.
     ''' </summary>
-    Private Sub NABLWAY14_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox082.KeyPress
+    Private Sub TableThreeTextBox0_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableThreeTextBox0.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -422,16 +422,16 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. Without its Exit Sub, an accepted plus would be
+    ''' Same filter as TableOneTextBox88_KeyPress. Without its Exit Sub, an accepted plus would be
     ''' blanked by the ElseIf.
     ''' </summary>
-    Private Sub NABLWAY15_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox092.KeyPress
+    Private Sub TableOneTextBox124_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableOneTextBox124.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -439,16 +439,16 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. The plus check alone looks at
-    ''' inputBox12.
+    ''' Same filter as TableOneTextBox88_KeyPress. The plus check alone looks at
+    ''' LayoutTextBox56.
     ''' </summary>
-    Private Sub NABLWAY16_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox102.KeyPress
+    Private Sub TableOneTextBox64_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableOneTextBox64.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then
@@ -456,16 +456,16 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same filter as NAB1_TextBox_KeyPress. Digits pass through IsNumeric, and everything not
+    ''' Same filter as TableOneTextBox88_KeyPress. Digits pass through IsNumeric, and everything not
     ''' flagged or numeric becomes Chr(0).
     ''' </summary>
-    Private Sub NABLWAY17_TextBox_KeyPress(ByVal sender As System.Object, _
-    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputBox112.KeyPress
+    Private Sub TableThreeTextBox84_KeyPress(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableThreeTextBox84.KeyPress
         Dim IsDotAllowed As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : IsDotAllowed = True
         If e.KeyChar = Convert.ToChar("-") And CType(sender, TextBox).Text.Contains("-") = False And CType(sender, TextBox).SelectionStart = 0 Then e.KeyChar = e.KeyChar : IsDotAllowed = True
-        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And inputBox12.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
+        If e.KeyChar = Convert.ToChar("+") AndAlso (e.KeyChar = Convert.ToChar("+") And LayoutTextBox56.Text.Contains("+") = False) Then e.KeyChar = e.KeyChar : IsDotAllowed = True : Exit Sub
         If Not IsNumeric(e.KeyChar) And IsDotAllowed = False Then
             e.KeyChar = Chr(0)
         ElseIf e.KeyChar = Convert.ToChar("+") Then

@@ -10,7 +10,7 @@ Partial Public Class Main
     ''' single digit is rejected at the end. With the box holding "-1.5", typing "7" passes,
     ''' while "-" and "a" are both rejected.
     ''' </summary>
-    Private Sub NumericKeyPressFilter01(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox42.KeyPress
+    Private Sub FourthGroupTextBox10_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FourthGroupTextBox10.KeyPress
         ' Tr starts False, so a key passes only if a rule below sets it or IsNumeric accepts the
         ' character.
         Dim Tr As Boolean = False
@@ -43,10 +43,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the box that raised the event.
     ''' </summary>
-    Private Sub NumericKeyPressFilter022(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox43.KeyPress
+    Private Sub FourthGroupTextBox36_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FourthGroupTextBox36.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -62,10 +62,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter032(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox44.KeyPress
+    Private Sub FourthGroupTextBox24_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FourthGroupTextBox24.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -81,10 +81,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter042(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox45.KeyPress
+    Private Sub OptionsTextBox52_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OptionsTextBox52.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -100,10 +100,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter052(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox46.KeyPress
+    Private Sub OptionsTextBox36_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OptionsTextBox36.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -119,10 +119,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter062(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox47.KeyPress
+    Private Sub OptionsTextBox32_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OptionsTextBox32.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -138,10 +138,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter072(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox48.KeyPress
+    Private Sub OptionsTextBox44_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OptionsTextBox44.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -157,10 +157,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter082(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox49.KeyPress
+    Private Sub OptionsTextBox56_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OptionsTextBox56.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -176,10 +176,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter092(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox50.KeyPress
+    Private Sub FifthGroupTextBox16_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FifthGroupTextBox16.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -195,10 +195,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter102(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox51.KeyPress
+    Private Sub FifthGroupTextBox52_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FifthGroupTextBox52.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -214,10 +214,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter112(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox52.KeyPress
+    Private Sub FifthGroupTextBox0_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FifthGroupTextBox0.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -233,10 +233,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter122(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox53.KeyPress
+    Private Sub FifthGroupTextBox40_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FifthGroupTextBox40.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -252,10 +252,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter132(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox022.KeyPress
+    Private Sub FourthGroupTextBox15_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FourthGroupTextBox15.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -271,10 +271,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter142(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox032.KeyPress
+    Private Sub FourthGroupTextBox14_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FourthGroupTextBox14.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -290,10 +290,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter152(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox042.KeyPress
+    Private Sub FourthGroupTextBox20_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FourthGroupTextBox20.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -309,10 +309,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter162(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox052.KeyPress
+    Private Sub FourthGroupTextBox16_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FourthGroupTextBox16.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -328,10 +328,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter172(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox062.KeyPress
+    Private Sub ThirdGroupTextBox40_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ThirdGroupTextBox40.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -347,10 +347,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter182(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox072.KeyPress
+    Private Sub ThirdGroupTextBox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ThirdGroupTextBox4.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -366,10 +366,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter192(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox082.KeyPress
+    Private Sub ThirdGroupTextBox0_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ThirdGroupTextBox0.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -385,10 +385,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter202(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox092.KeyPress
+    Private Sub ThirdGroupTextBox52_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ThirdGroupTextBox52.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -404,10 +404,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter212(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox102.KeyPress
+    Private Sub ThirdGroupTextBox11_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ThirdGroupTextBox11.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -423,10 +423,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter222(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox112.KeyPress
+    Private Sub ThirdGroupTextBox10_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ThirdGroupTextBox10.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -442,10 +442,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter232(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox122.KeyPress
+    Private Sub ThirdGroupTextBox36_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ThirdGroupTextBox36.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -461,10 +461,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter242(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox142.KeyPress
+    Private Sub ThirdGroupTextBox15_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ThirdGroupTextBox15.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -480,10 +480,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter252(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox172.KeyPress
+    Private Sub ThirdGroupTextBox16_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ThirdGroupTextBox16.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -499,10 +499,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter262(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox182.KeyPress
+    Private Sub SecondGroupTextBox40_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SecondGroupTextBox40.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True
@@ -518,10 +518,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules as NumericKeyPressFilter01. The point, minus and Enter checks all read
+    ''' Same rules as FourthGroupTextBox10_KeyPress. The point, minus and Enter checks all read
     ''' the sender's box.
     ''' </summary>
-    Private Sub NumericKeyPressFilter272(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox192.KeyPress
+    Private Sub SecondGroupTextBox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SecondGroupTextBox4.KeyPress
         Dim Tr As Boolean = False
         If e.KeyChar = "." And CType(sender, TextBox).Text.Contains(".") = False Then e.KeyChar = e.KeyChar : Tr = True
         If e.KeyChar = Convert.ToChar(Keys.Back) Then e.KeyChar = e.KeyChar : Tr = True

@@ -5,10 +5,10 @@ Partial Public Class Main
 
     ''' <summary>
     ''' Filters one keystroke for a numeric settings box before the character is inserted, so Text
-    ''' in the checks below is the content before this key. The second symbol's check reads GetInputBox12
+    ''' in the checks below is the content before this key. The second symbol's check reads FirstGroupTextBox16
     ''' whichever box raised the event, so every filter shares that one box's state.
     ''' </summary>
-    Private Sub NumericKeyFilter01(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox202.KeyPress
+    Private Sub SecondGroupTextBox0_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SecondGroupTextBox0.KeyPress
         ' Only the checks below set this. The final test uses it to spare keys that IsNumeric
         ' rejects.
         Dim allowed As Boolean = False
@@ -34,11 +34,11 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            ' This applies the shared-box rule (GetInputBox12) to the second symbol, and decides on the spot.
+            ' This applies the shared-box rule (FirstGroupTextBox16) to the second symbol, and decides on the spot.
             ' An absent symbol is kept by the Exit Sub, and a present one falls through and is
             ' dropped. The outer test repeats the first half of this one, so only the Contains
             ' part decides. Contains is an ordinal, case-sensitive match.
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 ' Leaving here is what lets this symbol through. Falling to the final check would
@@ -57,10 +57,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter02(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox212.KeyPress
+    Private Sub SecondGroupTextBox52_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SecondGroupTextBox52.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -75,7 +75,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -89,10 +89,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter03(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox222.KeyPress
+    Private Sub SecondGroupTextBox11_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SecondGroupTextBox11.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -107,7 +107,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -121,10 +121,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter04(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox232.KeyPress
+    Private Sub SecondGroupTextBox10_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SecondGroupTextBox10.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -139,7 +139,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -153,10 +153,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter05(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox252.KeyPress
+    Private Sub SecondGroupTextBox24_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SecondGroupTextBox24.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -171,7 +171,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -185,10 +185,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter06(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox262.KeyPress
+    Private Sub SecondGroupTextBox15_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SecondGroupTextBox15.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -203,7 +203,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -217,10 +217,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter07(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox272.KeyPress
+    Private Sub SecondGroupTextBox14_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SecondGroupTextBox14.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -235,7 +235,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -249,10 +249,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter08(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox282.KeyPress
+    Private Sub SecondGroupTextBox20_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SecondGroupTextBox20.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -267,7 +267,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -281,10 +281,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter09(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox292.KeyPress
+    Private Sub SecondGroupTextBox16_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SecondGroupTextBox16.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -299,7 +299,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -313,10 +313,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter10(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox302.KeyPress
+    Private Sub SettingsTextBox24_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SettingsTextBox24.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -331,7 +331,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -345,10 +345,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter11(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox312.KeyPress
+    Private Sub SettingsTextBox40_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SettingsTextBox40.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -363,7 +363,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -377,10 +377,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter12(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox322.KeyPress
+    Private Sub SettingsTextBox56_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SettingsTextBox56.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -395,7 +395,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -409,10 +409,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter13(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox332.KeyPress
+    Private Sub SettingsTextBox44_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SettingsTextBox44.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -427,7 +427,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -441,10 +441,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter14(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox342.KeyPress
+    Private Sub SettingsTextBox36_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SettingsTextBox36.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -459,7 +459,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -473,10 +473,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter15(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox352.KeyPress
+    Private Sub SettingsTextBox32_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SettingsTextBox32.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -491,7 +491,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -505,10 +505,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter16(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox362.KeyPress
+    Private Sub SettingsTextBox752_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SettingsTextBox752.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -523,7 +523,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -537,10 +537,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter17(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox372.KeyPress
+    Private Sub SettingsTextBox52_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SettingsTextBox52.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -555,7 +555,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -569,10 +569,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter18(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox382.KeyPress
+    Private Sub SettingsTextBox716_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SettingsTextBox716.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -587,7 +587,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -601,10 +601,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter19(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox392.KeyPress
+    Private Sub SettingsTextBox712_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SettingsTextBox712.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -619,7 +619,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -633,10 +633,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter20(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox402.KeyPress
+    Private Sub SettingsTextBox700_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SettingsTextBox700.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -651,7 +651,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -665,10 +665,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter21(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox412.KeyPress
+    Private Sub OptionsTextBox700_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OptionsTextBox700.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -683,7 +683,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -697,10 +697,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter22(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox422.KeyPress
+    Private Sub OptionsTextBox716_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OptionsTextBox716.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -715,7 +715,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -729,10 +729,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter23(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox432.KeyPress
+    Private Sub OptionsTextBox712_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OptionsTextBox712.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -747,7 +747,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -761,10 +761,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter24(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GetInputBox442.KeyPress
+    Private Sub OptionsTextBox752_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OptionsTextBox752.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -779,7 +779,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -793,10 +793,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter25(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox2.KeyPress
+    Private Sub TableThreeTextBox48_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableThreeTextBox48.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -811,7 +811,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -825,10 +825,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter26(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox3.KeyPress
+    Private Sub TableThreeTextBox44_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableThreeTextBox44.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -843,7 +843,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -857,10 +857,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same rules and order as NumericKeyFilter01; only the second symbol reads GetInputBox12 whichever
+    ''' Same rules and order as SecondGroupTextBox0_KeyPress; only the second symbol reads FirstGroupTextBox16 whichever
     ''' box raised the event.
     ''' </summary>
-    Private Sub NumericKeyFilter27(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox4.KeyPress
+    Private Sub TableTwoTextBox112_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableTwoTextBox112.KeyPress
         Dim allowed As Boolean = False
         If e.KeyChar = "." And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -875,7 +875,7 @@ Partial Public Class Main
             allowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not GetInputBox12().Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub

@@ -7,7 +7,7 @@ Partial Public Class Main
     ''' how this filter rejects input, since e.Handled is never set. Text pasted into the box does
     ''' not raise KeyPress, so it never reaches this filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter012(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox5.KeyPress
+    Private Sub TableThreeTextBox112_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableThreeTextBox112.KeyPress
         ' True once one of the tests below has accepted the key. The final If/ElseIf reads it to
         ' decide whether the key is replaced.
         Dim isAllowed As Boolean = False
@@ -49,10 +49,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter02(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox6.KeyPress
+    Private Sub TableTwoTextBox44_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableTwoTextBox44.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -78,10 +78,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter03(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox7.KeyPress
+    Private Sub TableTwoTextBox36_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableTwoTextBox36.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -107,10 +107,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter04(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox8.KeyPress
+    Private Sub TableTwoTextBox48_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableTwoTextBox48.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -136,10 +136,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter05(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox9.KeyPress
+    Private Sub TableTwoTextBox24_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableTwoTextBox24.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -165,10 +165,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter06(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox10.KeyPress
+    Private Sub TableTwoTextBox56_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableTwoTextBox56.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -194,10 +194,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter07(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox11.KeyPress
+    Private Sub TableTwoTextBox12_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableTwoTextBox12.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -223,10 +223,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter08(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox12.KeyPress
+    Private Sub TableTwoTextBox0_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableTwoTextBox0.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -252,10 +252,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter09(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox13.KeyPress
+    Private Sub TableTwoTextBox148_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableTwoTextBox148.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -281,10 +281,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter10(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox14.KeyPress
+    Private Sub TableTwoTextBox84_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableTwoTextBox84.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -310,10 +310,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter11(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox15.KeyPress
+    Private Sub TableOneTextBox84_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableOneTextBox84.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -339,10 +339,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter12(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox16.KeyPress
+    Private Sub TableTwoTextBox108_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableTwoTextBox108.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -368,10 +368,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter13(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox17.KeyPress
+    Private Sub TableThreeTextBox108_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableThreeTextBox108.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -397,10 +397,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter14(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox18.KeyPress
+    Private Sub TableThreeTextBox116_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableThreeTextBox116.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -426,10 +426,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter15(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox19.KeyPress
+    Private Sub TableOneTextBox92_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableOneTextBox92.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -455,10 +455,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter16(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox20.KeyPress
+    Private Sub TableTwoTextBox116_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableTwoTextBox116.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -484,10 +484,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter17(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox21.KeyPress
+    Private Sub TableThreeTextBox120_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableThreeTextBox120.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -513,10 +513,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter18(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox22.KeyPress
+    Private Sub TableOneTextBox96_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableOneTextBox96.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -542,10 +542,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter19(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox23.KeyPress
+    Private Sub TableTwoTextBox120_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableTwoTextBox120.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -571,10 +571,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter20(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox24.KeyPress
+    Private Sub TableThreeTextBox52_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableThreeTextBox52.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -600,10 +600,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter21(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox25.KeyPress
+    Private Sub TableOneTextBox92Mirror_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableOneTextBox92Mirror.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -629,10 +629,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter22(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox26.KeyPress
+    Private Sub TableTwoTextBox52_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableTwoTextBox52.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -658,10 +658,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter23(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox27.KeyPress
+    Private Sub TableThreeTextBox80_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableThreeTextBox80.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -687,10 +687,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter24(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox28.KeyPress
+    Private Sub TableTwoTextBox80_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableTwoTextBox80.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -716,10 +716,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter25(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox29.KeyPress
+    Private Sub TableThreeTextBox144_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableThreeTextBox144.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -745,10 +745,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter26(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox30.KeyPress
+    Private Sub TableOneTextBox120_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableOneTextBox120.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar
@@ -774,10 +774,10 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Same rules and order as NumericKeyPressFilter012, with the minus and period tests also
+    ''' Same rules and order as TableThreeTextBox112_KeyPress, with the minus and period tests also
     ''' reading the sender's text. Editing one filter changes only that filter.
     ''' </summary>
-    Private Sub NumericKeyPressFilter27(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles KeyFilteredBox31.KeyPress
+    Private Sub TableTwoTextBox144_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TableTwoTextBox144.KeyPress
         Dim isAllowed As Boolean = False
         If e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.KeyChar = e.KeyChar

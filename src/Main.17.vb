@@ -1,7 +1,7 @@
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    Private Sub KeepNumericKeysFirst(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles InputBox122.KeyPress
+    Private Sub TableThreeTextBox148_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles TableThreeTextBox148.KeyPress
         Dim cancelallownumber As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -29,7 +29,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub KeepNumericKeysSecond(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles InputBox132.KeyPress
+    Private Sub TableOneTextBox0_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles TableOneTextBox0.KeyPress
         Dim cancelallownumber As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -57,7 +57,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub KeepNumericKeysThird(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles InputBox142.KeyPress
+    Private Sub TableOneTextBox12_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles TableOneTextBox12.KeyPress
         Dim cancelallownumber As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
@@ -85,7 +85,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub KeepNumericKeysFourth(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles InputBox152.KeyPress
+    Private Sub TableThreeTextBox56_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles TableThreeTextBox56.KeyPress
         Dim cancelallownumber As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar

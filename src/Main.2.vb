@@ -11,61 +11,61 @@ Partial Public Class Main
     ''' </summary>
     Friend WithEvents PlainBox1 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox44 As System.Windows.Forms.TextBox
+    Friend WithEvents FourthGroupTextBox24 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox43 As System.Windows.Forms.TextBox
+    Friend WithEvents FourthGroupTextBox36 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox37 As System.Windows.Forms.TextBox
+    Friend WithEvents FourthGroupTextBox48 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox40 As System.Windows.Forms.TextBox
+    Friend WithEvents FourthGroupTextBox52 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox082 As System.Windows.Forms.TextBox
+    Friend WithEvents ThirdGroupTextBox0 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox072 As System.Windows.Forms.TextBox
+    Friend WithEvents ThirdGroupTextBox4 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox112 As System.Windows.Forms.TextBox
+    Friend WithEvents ThirdGroupTextBox10 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox102 As System.Windows.Forms.TextBox
+    Friend WithEvents ThirdGroupTextBox11 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents ThirdGroupTextBox14 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox142 As System.Windows.Forms.TextBox
+    Friend WithEvents ThirdGroupTextBox15 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox172 As System.Windows.Forms.TextBox
+    Friend WithEvents ThirdGroupTextBox16 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox16 As System.Windows.Forms.TextBox
+    Friend WithEvents ThirdGroupTextBox20 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents ThirdGroupTextBox24 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox122 As System.Windows.Forms.TextBox
+    Friend WithEvents ThirdGroupTextBox36 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox062 As System.Windows.Forms.TextBox
+    Friend WithEvents ThirdGroupTextBox40 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox092 As System.Windows.Forms.TextBox
+    Friend WithEvents ThirdGroupTextBox52 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox202 As System.Windows.Forms.TextBox
+    Friend WithEvents SecondGroupTextBox0 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox192 As System.Windows.Forms.TextBox
+    Friend WithEvents SecondGroupTextBox4 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox232 As System.Windows.Forms.TextBox
+    Friend WithEvents SecondGroupTextBox10 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox222 As System.Windows.Forms.TextBox
+    Friend WithEvents SecondGroupTextBox11 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox272 As System.Windows.Forms.TextBox
+    Friend WithEvents SecondGroupTextBox14 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox262 As System.Windows.Forms.TextBox
+    Friend WithEvents SecondGroupTextBox15 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox292 As System.Windows.Forms.TextBox
+    Friend WithEvents SecondGroupTextBox16 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox282 As System.Windows.Forms.TextBox
+    Friend WithEvents SecondGroupTextBox20 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox252 As System.Windows.Forms.TextBox
+    Friend WithEvents SecondGroupTextBox24 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox24 As System.Windows.Forms.TextBox
+    Friend WithEvents SecondGroupTextBox36 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox182 As System.Windows.Forms.TextBox
+    Friend WithEvents SecondGroupTextBox40 As System.Windows.Forms.TextBox
 
-    Friend WithEvents GetInputBox212 As System.Windows.Forms.TextBox
+    Friend WithEvents SecondGroupTextBox52 As System.Windows.Forms.TextBox
 
     Friend WithEvents toolStrip1 As System.Windows.Forms.ToolStrip
 
@@ -82,34 +82,34 @@ Partial Public Class Main
     ''' reassignment rule applies. Because Main is partial, no other part of the class may declare a
     ''' field with one of these names. Renaming one breaks every Handles clause that names it.
     ''' </summary>
-    Friend WithEvents GetComboBox01 As System.Windows.Forms.ComboBox
-    Friend WithEvents GetInputBox302 As System.Windows.Forms.TextBox
-    Friend WithEvents GetComboBox05 As System.Windows.Forms.ComboBox
-    Friend WithEvents GetComboBox06 As System.Windows.Forms.ComboBox
-    Friend WithEvents GetInputBox352 As System.Windows.Forms.TextBox
-    Friend WithEvents GetInputBox342 As System.Windows.Forms.TextBox
-    Friend WithEvents GetInputBox312 As System.Windows.Forms.TextBox
-    Friend WithEvents GetComboBox04 As System.Windows.Forms.ComboBox
-    Friend WithEvents GetInputBox332 As System.Windows.Forms.TextBox
-    Friend WithEvents GetInputBox372 As System.Windows.Forms.TextBox
-    Friend WithEvents GetComboBox02 As System.Windows.Forms.ComboBox
-    Friend WithEvents GetComboBox03 As System.Windows.Forms.ComboBox
-    Friend WithEvents GetInputBox322 As System.Windows.Forms.TextBox
-    Friend WithEvents GetInputBox402 As System.Windows.Forms.TextBox
-    Friend WithEvents GetInputBox392 As System.Windows.Forms.TextBox
-    Friend WithEvents GetInputBox382 As System.Windows.Forms.TextBox
-    Friend WithEvents GetInputBox362 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox17 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox03 As System.Windows.Forms.TextBox
-    Friend WithEvents GetInputBox47 As System.Windows.Forms.TextBox
-    Friend WithEvents GetInputBox46 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox022 As System.Windows.Forms.TextBox
-    Friend WithEvents GetComboBox10 As System.Windows.Forms.ComboBox
-    Friend WithEvents GetComboBox07 As System.Windows.Forms.ComboBox
-    Friend WithEvents GetInputBox48 As System.Windows.Forms.TextBox
-    Friend WithEvents GetInputBox45 As System.Windows.Forms.TextBox
-    Friend WithEvents GetComboBox08 As System.Windows.Forms.ComboBox
-    Friend WithEvents GetInputBox49 As System.Windows.Forms.TextBox
-    Friend WithEvents GetInputBox412 As System.Windows.Forms.TextBox
+    Friend WithEvents SettingsComboBox0 As System.Windows.Forms.ComboBox
+    Friend WithEvents SettingsTextBox24 As System.Windows.Forms.TextBox
+    Friend WithEvents SettingsComboBox4 As System.Windows.Forms.ComboBox
+    Friend WithEvents SettingsComboBox8 As System.Windows.Forms.ComboBox
+    Friend WithEvents SettingsTextBox32 As System.Windows.Forms.TextBox
+    Friend WithEvents SettingsTextBox36 As System.Windows.Forms.TextBox
+    Friend WithEvents SettingsTextBox40 As System.Windows.Forms.TextBox
+    Friend WithEvents SettingsComboBox16 As System.Windows.Forms.ComboBox
+    Friend WithEvents SettingsTextBox44 As System.Windows.Forms.TextBox
+    Friend WithEvents SettingsTextBox52 As System.Windows.Forms.TextBox
+    Friend WithEvents SettingsComboBox28 As System.Windows.Forms.ComboBox
+    Friend WithEvents SettingsComboBox29 As System.Windows.Forms.ComboBox
+    Friend WithEvents SettingsTextBox56 As System.Windows.Forms.TextBox
+    Friend WithEvents SettingsTextBox700 As System.Windows.Forms.TextBox
+    Friend WithEvents SettingsTextBox712 As System.Windows.Forms.TextBox
+    Friend WithEvents SettingsTextBox716 As System.Windows.Forms.TextBox
+    Friend WithEvents SettingsTextBox752 As System.Windows.Forms.TextBox
+    Friend WithEvents SettingsTextBox3168 As System.Windows.Forms.TextBox
+    Friend WithEvents OptionsTextBox24 As System.Windows.Forms.TextBox
+    Friend WithEvents OptionsTextBox32 As System.Windows.Forms.TextBox
+    Friend WithEvents OptionsTextBox36 As System.Windows.Forms.TextBox
+    Friend WithEvents OptionsTextBox40 As System.Windows.Forms.TextBox
+    Friend WithEvents OptionsComboBox0 As System.Windows.Forms.ComboBox
+    Friend WithEvents OptionsComboBox4 As System.Windows.Forms.ComboBox
+    Friend WithEvents OptionsTextBox44 As System.Windows.Forms.TextBox
+    Friend WithEvents OptionsTextBox52 As System.Windows.Forms.TextBox
+    Friend WithEvents OptionsComboBox8 As System.Windows.Forms.ComboBox
+    Friend WithEvents OptionsTextBox56 As System.Windows.Forms.TextBox
+    Friend WithEvents OptionsTextBox700 As System.Windows.Forms.TextBox
 
 End Class

@@ -1,28 +1,28 @@
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents GetInputBox432 As System.Windows.Forms.TextBox
-    Friend WithEvents GetComboBox09 As System.Windows.Forms.ComboBox
-    Friend WithEvents ComboBox02 As System.Windows.Forms.ComboBox
-    Friend WithEvents GetInputBox422 As System.Windows.Forms.TextBox
-    Friend WithEvents ComboBox01 As System.Windows.Forms.ComboBox
-    Friend WithEvents GetInputBox442 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox16 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox14 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox10 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox09 As System.Windows.Forms.TextBox
-    Friend WithEvents ComboBox09 As System.Windows.Forms.ComboBox
-    Friend WithEvents ComboBox04 As System.Windows.Forms.ComboBox
-    Friend WithEvents InputBox13 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox11 As System.Windows.Forms.TextBox
-    Friend WithEvents GetComboBox11 As System.Windows.Forms.ComboBox
-    Friend WithEvents InputBox08 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox12 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox06 As System.Windows.Forms.TextBox
-    Friend WithEvents ComboBox06 As System.Windows.Forms.ComboBox
-    Friend WithEvents ComboBox08 As System.Windows.Forms.ComboBox
-    Friend WithEvents InputBox05 As System.Windows.Forms.TextBox
-    Friend WithEvents ComboBox07 As System.Windows.Forms.ComboBox
+    Friend WithEvents OptionsTextBox712 As System.Windows.Forms.TextBox
+    Friend WithEvents OptionsComboBox16 As System.Windows.Forms.ComboBox
+    Friend WithEvents OptionsComboBox28 As System.Windows.Forms.ComboBox
+    Friend WithEvents OptionsTextBox716 As System.Windows.Forms.TextBox
+    Friend WithEvents OptionsComboBox29 As System.Windows.Forms.ComboBox
+    Friend WithEvents OptionsTextBox752 As System.Windows.Forms.TextBox
+    Friend WithEvents OptionsTextBox7696 As System.Windows.Forms.TextBox
+    Friend WithEvents LayoutTextBox24 As System.Windows.Forms.TextBox
+    Friend WithEvents LayoutTextBox32 As System.Windows.Forms.TextBox
+    Friend WithEvents LayoutTextBox36 As System.Windows.Forms.TextBox
+    Friend WithEvents LayoutComboBox0 As System.Windows.Forms.ComboBox
+    Friend WithEvents LayoutComboBox4 As System.Windows.Forms.ComboBox
+    Friend WithEvents LayoutTextBox40 As System.Windows.Forms.TextBox
+    Friend WithEvents LayoutTextBox44 As System.Windows.Forms.TextBox
+    Friend WithEvents LayoutComboBox8 As System.Windows.Forms.ComboBox
+    Friend WithEvents LayoutTextBox52 As System.Windows.Forms.TextBox
+    Friend WithEvents LayoutTextBox56 As System.Windows.Forms.TextBox
+    Friend WithEvents LayoutTextBox524 As System.Windows.Forms.TextBox
+    Friend WithEvents LayoutComboBox16 As System.Windows.Forms.ComboBox
+    Friend WithEvents LayoutComboBox28 As System.Windows.Forms.ComboBox
+    Friend WithEvents LayoutTextBox528 As System.Windows.Forms.TextBox
+    Friend WithEvents LayoutComboBox29 As System.Windows.Forms.ComboBox
     Friend WithEvents label25 As System.Windows.Forms.Label
     Friend WithEvents label26 As System.Windows.Forms.Label
     Friend WithEvents label27 As System.Windows.Forms.Label
@@ -67,9 +67,9 @@ Partial Public Class Main
     Friend WithEvents label38 As System.Windows.Forms.Label
     Friend WithEvents label60 As System.Windows.Forms.Label
     Friend WithEvents label59 As System.Windows.Forms.Label
-    Friend WithEvents InputBox15 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox07 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox04 As System.Windows.Forms.TextBox
+    Friend WithEvents LayoutTextBox4016 As System.Windows.Forms.TextBox
+    Friend WithEvents LayoutTextBox600 As System.Windows.Forms.TextBox
+    Friend WithEvents LayoutTextBox548 As System.Windows.Forms.TextBox
     Friend WithEvents label63 As System.Windows.Forms.Label
     Friend WithEvents label62 As System.Windows.Forms.Label
     Friend WithEvents label61 As System.Windows.Forms.Label

@@ -4,38 +4,38 @@ Partial Public Class Main
     Private Sub SaveSettings2()
         ' SelectedIndex is -1 when nothing is chosen, so the +1 stores 0 in that case and the list
         ' index otherwise.
-        Dim selection1 As Integer = ComboBox09.SelectedIndex + 1
+        Dim selection1 As Integer = LayoutComboBox0.SelectedIndex + 1
         writeInt8(5925308, CStr(selection1))
         ' CSng throws on empty or non-numeric text, which ends the sub early. Writes above the
         ' failing box have already landed and those below it are skipped.
-        WriteSingle(5925332, CStr(CSng(InputBox14.Text)))
-        Dim selection2 As Integer = ComboBox08.SelectedIndex + 1
+        WriteSingle(5925332, CStr(CSng(LayoutTextBox24.Text)))
+        Dim selection2 As Integer = LayoutComboBox28.SelectedIndex + 1
         writeInt8(5925336, CStr(selection2))
         ' This is written as the raw index with no +1, so an empty selection writes -1.
-        writeInt8(5925337, CStr(ComboBox07.SelectedIndex))
+        writeInt8(5925337, CStr(LayoutComboBox29.SelectedIndex))
         ' Only the first two entries map to a stored value: index 0 writes 12 and index 1 writes
         ' 13. Any other index, including no selection, leaves that address unchanged.
-        If ComboBox06.SelectedIndex = 0 Then
+        If LayoutComboBox16.SelectedIndex = 0 Then
             writeInt8(5925324, CStr(12))
         End If
-        If ComboBox06.SelectedIndex = 1 Then
+        If LayoutComboBox16.SelectedIndex = 1 Then
             writeInt8(5925324, CStr(13))
         End If
         ' The text is parsed with the current culture and narrowed to Single precision before
         ' being passed on as a string.
-        WriteSingle(5925340, CStr(CSng(InputBox10.Text)))
-        WriteSingle(5925344, CStr(CSng(InputBox09.Text)))
-        writeInt8(5925316, CStr(GetComboBox11.SelectedIndex + 1))
-        writeInt8(5925312, CStr(ComboBox04.SelectedIndex + 1))
-        WriteSingle(5925360, CStr(CSng(InputBox08.Text)))
-        WriteSingle(5925908, CStr(CSng(InputBox07.Text)))
-        WriteSingle(5925832, CStr(CSng(InputBox06.Text)))
-        WriteSingle(5925836, CStr(CSng(InputBox05.Text)))
-        WriteSingle(5925856, CStr(CSng(InputBox04.Text)))
-        WriteSingle(5925348, CStr(CSng(InputBox13.Text)))
-        WriteSingle(5925364, CStr(CSng(InputBox12.Text)))
-        WriteSingle(5925352, CStr(CSng(InputBox11.Text)))
-        WriteSingle(5929324, CStr(CSng(InputBox15.Text)))
+        WriteSingle(5925340, CStr(CSng(LayoutTextBox32.Text)))
+        WriteSingle(5925344, CStr(CSng(LayoutTextBox36.Text)))
+        writeInt8(5925316, CStr(LayoutComboBox8.SelectedIndex + 1))
+        writeInt8(5925312, CStr(LayoutComboBox4.SelectedIndex + 1))
+        WriteSingle(5925360, CStr(CSng(LayoutTextBox52.Text)))
+        WriteSingle(5925908, CStr(CSng(LayoutTextBox600.Text)))
+        WriteSingle(5925832, CStr(CSng(LayoutTextBox524.Text)))
+        WriteSingle(5925836, CStr(CSng(LayoutTextBox528.Text)))
+        WriteSingle(5925856, CStr(CSng(LayoutTextBox548.Text)))
+        WriteSingle(5925348, CStr(CSng(LayoutTextBox40.Text)))
+        WriteSingle(5925364, CStr(CSng(LayoutTextBox56.Text)))
+        WriteSingle(5925352, CStr(CSng(LayoutTextBox44.Text)))
+        WriteSingle(5929324, CStr(CSng(LayoutTextBox4016.Text)))
     End Sub
 
     ''' <summary>
@@ -43,24 +43,24 @@ Partial Public Class Main
     ''' reads of memory, not from the box text.
     ''' </summary>
     Private Sub LoadTableOne()
-        KeyFilteredBox15.Text = ReadSingleText(6036920)
-        ' This address fills two boxes. SaveTableOne writes it back only from KeyFilteredBox15, so
-        ' edits made in InputBox02 are not stored.
-        InputBox02.Text = ReadSingleText(6036920)
-        InputBox01.Text = ReadSingleText(6036924)
-        ' Same pattern as above: InputBox042 shows this address, but only InputBox01 is saved.
-        InputBox042.Text = ReadSingleText(6036924)
-        KeyFilteredBox22.Text = ReadSingleText(6036932)
-        KeyFilteredBox19.Text = ReadSingleText(6036928)
-        ' InputBox062 and KeyFilteredBox25 mirror the addresses of KeyFilteredBox22 and
-        ' KeyFilteredBox19, and neither of them is saved.
-        InputBox062.Text = ReadSingleText(6036932)
-        KeyFilteredBox25.Text = ReadSingleText(6036928)
-        InputBox092.Text = ReadSingleText(6036960)
-        InputBox102.Text = ReadSingleText(6036900)
-        KeyFilteredBox30.Text = ReadSingleText(6036956)
-        InputBox132.Text = ReadSingleText(6036836)
-        InputBox142.Text = ReadSingleText(6036848)
+        TableOneTextBox84.Text = ReadSingleText(6036920)
+        ' This address fills two boxes. SaveTableOne writes it back only from TableOneTextBox84, so
+        ' edits made in TableOneTextBox84Mirror are not stored.
+        TableOneTextBox84Mirror.Text = ReadSingleText(6036920)
+        TableOneTextBox88.Text = ReadSingleText(6036924)
+        ' Same pattern as above: TableOneTextBox88Mirror shows this address, but only TableOneTextBox88 is saved.
+        TableOneTextBox88Mirror.Text = ReadSingleText(6036924)
+        TableOneTextBox96.Text = ReadSingleText(6036932)
+        TableOneTextBox92.Text = ReadSingleText(6036928)
+        ' TableOneTextBox96Mirror and TableOneTextBox92Mirror mirror the addresses of TableOneTextBox96 and
+        ' TableOneTextBox92, and neither of them is saved.
+        TableOneTextBox96Mirror.Text = ReadSingleText(6036932)
+        TableOneTextBox92Mirror.Text = ReadSingleText(6036928)
+        TableOneTextBox124.Text = ReadSingleText(6036960)
+        TableOneTextBox64.Text = ReadSingleText(6036900)
+        TableOneTextBox120.Text = ReadSingleText(6036956)
+        TableOneTextBox0.Text = ReadSingleText(6036836)
+        TableOneTextBox12.Text = ReadSingleText(6036848)
         ' Example: 1.2 * 1000 * 1.0001 = 1200.12, which shows as 1,200 with no decimals. Digit
         ' grouping follows regional settings.
         Dim firstValue As String = FormatNumber(CDbl(ReadSingleText(6036920)) * 1000 * 1.0001, 0).ToString
@@ -80,34 +80,34 @@ Partial Public Class Main
     ''' addresses keep their old values.
     ''' </summary>
     Private Sub SaveTableOne()
-        WriteSingle(6036920, CStr(CSng(KeyFilteredBox15.Text)))
-        WriteSingle(6036924, CStr(CSng(InputBox01.Text)))
-        WriteSingle(6036932, CStr(CSng(KeyFilteredBox22.Text)))
-        WriteSingle(6036928, CStr(CSng(KeyFilteredBox19.Text)))
-        WriteSingle(6036960, CStr(CSng(InputBox092.Text)))
-        WriteSingle(6036900, CStr(CSng(InputBox102.Text)))
-        WriteSingle(6036956, CStr(CSng(KeyFilteredBox30.Text)))
-        WriteSingle(6036836, CStr(CSng(InputBox132.Text)))
-        WriteSingle(6036848, CStr(CSng(InputBox142.Text)))
+        WriteSingle(6036920, CStr(CSng(TableOneTextBox84.Text)))
+        WriteSingle(6036924, CStr(CSng(TableOneTextBox88.Text)))
+        WriteSingle(6036932, CStr(CSng(TableOneTextBox96.Text)))
+        WriteSingle(6036928, CStr(CSng(TableOneTextBox92.Text)))
+        WriteSingle(6036960, CStr(CSng(TableOneTextBox124.Text)))
+        WriteSingle(6036900, CStr(CSng(TableOneTextBox64.Text)))
+        WriteSingle(6036956, CStr(CSng(TableOneTextBox120.Text)))
+        WriteSingle(6036836, CStr(CSng(TableOneTextBox0.Text)))
+        WriteSingle(6036848, CStr(CSng(TableOneTextBox12.Text)))
     End Sub
 
     Private Sub LoadTableTwo()
-        KeyFilteredBox16.Text = ReadSingleText(6042848)
-        KeyFilteredBox4.Text = ReadSingleText(6042852)
-        KeyFilteredBox23.Text = ReadSingleText(6042860)
-        KeyFilteredBox20.Text = ReadSingleText(6042856)
-        KeyFilteredBox6.Text = ReadSingleText(6042784)
-        KeyFilteredBox8.Text = ReadSingleText(6042788)
-        KeyFilteredBox10.Text = ReadSingleText(6042796)
-        KeyFilteredBox26.Text = ReadSingleText(6042792)
-        KeyFilteredBox13.Text = ReadSingleText(6042888)
-        KeyFilteredBox14.Text = ReadSingleText(6042824)
-        KeyFilteredBox31.Text = ReadSingleText(6042884)
-        KeyFilteredBox28.Text = ReadSingleText(6042820)
-        KeyFilteredBox12.Text = ReadSingleText(6042740)
-        KeyFilteredBox11.Text = ReadSingleText(6042752)
-        KeyFilteredBox9.Text = ReadSingleText(6042764)
-        KeyFilteredBox7.Text = ReadSingleText(6042776)
+        TableTwoTextBox108.Text = ReadSingleText(6042848)
+        TableTwoTextBox112.Text = ReadSingleText(6042852)
+        TableTwoTextBox120.Text = ReadSingleText(6042860)
+        TableTwoTextBox116.Text = ReadSingleText(6042856)
+        TableTwoTextBox44.Text = ReadSingleText(6042784)
+        TableTwoTextBox48.Text = ReadSingleText(6042788)
+        TableTwoTextBox56.Text = ReadSingleText(6042796)
+        TableTwoTextBox52.Text = ReadSingleText(6042792)
+        TableTwoTextBox148.Text = ReadSingleText(6042888)
+        TableTwoTextBox84.Text = ReadSingleText(6042824)
+        TableTwoTextBox144.Text = ReadSingleText(6042884)
+        TableTwoTextBox80.Text = ReadSingleText(6042820)
+        TableTwoTextBox0.Text = ReadSingleText(6042740)
+        TableTwoTextBox12.Text = ReadSingleText(6042752)
+        TableTwoTextBox24.Text = ReadSingleText(6042764)
+        TableTwoTextBox36.Text = ReadSingleText(6042776)
         ' Same four conversions as in LoadTableOne, applied once to each group of four addresses
         ' at offsets +0, +4, +12 and +8.
         Dim firstValue As String = FormatNumber(CDbl(ReadSingleText(6042848)) * 1000 * 1.0001, 0).ToString
@@ -126,41 +126,41 @@ Partial Public Class Main
     End Sub
 
     Private Sub SaveTableTwo()
-        WriteSingle(6042848, CStr(CSng(KeyFilteredBox16.Text)))
-        WriteSingle(6042852, CStr(CSng(KeyFilteredBox4.Text)))
-        WriteSingle(6042860, CStr(CSng(KeyFilteredBox23.Text)))
-        WriteSingle(6042856, CStr(CSng(KeyFilteredBox20.Text)))
-        WriteSingle(6042784, CStr(CSng(KeyFilteredBox6.Text)))
-        WriteSingle(6042788, CStr(CSng(KeyFilteredBox8.Text)))
-        WriteSingle(6042796, CStr(CSng(KeyFilteredBox10.Text)))
-        WriteSingle(6042792, CStr(CSng(KeyFilteredBox26.Text)))
-        WriteSingle(6042888, CStr(CSng(KeyFilteredBox13.Text)))
-        WriteSingle(6042824, CStr(CSng(KeyFilteredBox14.Text)))
-        WriteSingle(6042884, CStr(CSng(KeyFilteredBox31.Text)))
-        WriteSingle(6042820, CStr(CSng(KeyFilteredBox28.Text)))
-        WriteSingle(6042740, CStr(CSng(KeyFilteredBox12.Text)))
-        WriteSingle(6042752, CStr(CSng(KeyFilteredBox11.Text)))
-        WriteSingle(6042764, CStr(CSng(KeyFilteredBox9.Text)))
-        WriteSingle(6042776, CStr(CSng(KeyFilteredBox7.Text)))
+        WriteSingle(6042848, CStr(CSng(TableTwoTextBox108.Text)))
+        WriteSingle(6042852, CStr(CSng(TableTwoTextBox112.Text)))
+        WriteSingle(6042860, CStr(CSng(TableTwoTextBox120.Text)))
+        WriteSingle(6042856, CStr(CSng(TableTwoTextBox116.Text)))
+        WriteSingle(6042784, CStr(CSng(TableTwoTextBox44.Text)))
+        WriteSingle(6042788, CStr(CSng(TableTwoTextBox48.Text)))
+        WriteSingle(6042796, CStr(CSng(TableTwoTextBox56.Text)))
+        WriteSingle(6042792, CStr(CSng(TableTwoTextBox52.Text)))
+        WriteSingle(6042888, CStr(CSng(TableTwoTextBox148.Text)))
+        WriteSingle(6042824, CStr(CSng(TableTwoTextBox84.Text)))
+        WriteSingle(6042884, CStr(CSng(TableTwoTextBox144.Text)))
+        WriteSingle(6042820, CStr(CSng(TableTwoTextBox80.Text)))
+        WriteSingle(6042740, CStr(CSng(TableTwoTextBox0.Text)))
+        WriteSingle(6042752, CStr(CSng(TableTwoTextBox12.Text)))
+        WriteSingle(6042764, CStr(CSng(TableTwoTextBox24.Text)))
+        WriteSingle(6042776, CStr(CSng(TableTwoTextBox36.Text)))
     End Sub
 
     Private Sub LoadTableThree()
-        KeyFilteredBox17.Text = ReadSingleText(5927224)
-        KeyFilteredBox5.Text = ReadSingleText(5927228)
-        KeyFilteredBox21.Text = ReadSingleText(5927236)
-        KeyFilteredBox18.Text = ReadSingleText(5927232)
-        KeyFilteredBox3.Text = ReadSingleText(5927160)
-        KeyFilteredBox2.Text = ReadSingleText(5927164)
-        InputBox152.Text = ReadSingleText(5927172)
-        KeyFilteredBox24.Text = ReadSingleText(5927168)
-        InputBox122.Text = ReadSingleText(5927264)
-        InputBox112.Text = ReadSingleText(5927200)
-        KeyFilteredBox29.Text = ReadSingleText(5927260)
-        KeyFilteredBox27.Text = ReadSingleText(5927196)
-        InputBox082.Text = ReadSingleText(5927116)
-        InputBox072.Text = ReadSingleText(5927128)
-        InputBox052.Text = ReadSingleText(5927140)
-        InputBox032.Text = ReadSingleText(5927152)
+        TableThreeTextBox108.Text = ReadSingleText(5927224)
+        TableThreeTextBox112.Text = ReadSingleText(5927228)
+        TableThreeTextBox120.Text = ReadSingleText(5927236)
+        TableThreeTextBox116.Text = ReadSingleText(5927232)
+        TableThreeTextBox44.Text = ReadSingleText(5927160)
+        TableThreeTextBox48.Text = ReadSingleText(5927164)
+        TableThreeTextBox56.Text = ReadSingleText(5927172)
+        TableThreeTextBox52.Text = ReadSingleText(5927168)
+        TableThreeTextBox148.Text = ReadSingleText(5927264)
+        TableThreeTextBox84.Text = ReadSingleText(5927200)
+        TableThreeTextBox144.Text = ReadSingleText(5927260)
+        TableThreeTextBox80.Text = ReadSingleText(5927196)
+        TableThreeTextBox0.Text = ReadSingleText(5927116)
+        TableThreeTextBox12.Text = ReadSingleText(5927128)
+        TableThreeTextBox24.Text = ReadSingleText(5927140)
+        TableThreeTextBox36.Text = ReadSingleText(5927152)
         Dim firstValue As String = FormatNumber(CDbl(ReadSingleText(5927224)) * 1000 * 1.0001, 0).ToString
         Dim secondValue As String = FormatNumber(CDbl(ReadSingleText(5927228)) * 100 * 1.001, 0).ToString
         Dim thirdValue As String = FormatNumber(CDbl(ReadSingleText(5927236)) / 2.54 * 100 * 1.001, 1).ToString
@@ -176,22 +176,22 @@ Partial Public Class Main
     End Sub
 
     Private Sub SaveTableThree()
-        WriteSingle(5927224, CStr(CSng(KeyFilteredBox17.Text)))
-        WriteSingle(5927228, CStr(CSng(KeyFilteredBox5.Text)))
-        WriteSingle(5927236, CStr(CSng(KeyFilteredBox21.Text)))
-        WriteSingle(5927232, CStr(CSng(KeyFilteredBox18.Text)))
-        WriteSingle(5927160, CStr(CSng(KeyFilteredBox3.Text)))
-        WriteSingle(5927164, CStr(CSng(KeyFilteredBox2.Text)))
-        WriteSingle(5927172, CStr(CSng(InputBox152.Text)))
-        WriteSingle(5927168, CStr(CSng(KeyFilteredBox24.Text)))
-        WriteSingle(5927264, CStr(CSng(InputBox122.Text)))
-        WriteSingle(5927200, CStr(CSng(InputBox112.Text)))
-        WriteSingle(5927260, CStr(CSng(KeyFilteredBox29.Text)))
-        WriteSingle(5927196, CStr(CSng(KeyFilteredBox27.Text)))
-        WriteSingle(5927116, CStr(CSng(InputBox082.Text)))
-        WriteSingle(5927128, CStr(CSng(InputBox072.Text)))
-        WriteSingle(5927140, CStr(CSng(InputBox052.Text)))
-        WriteSingle(5927152, CStr(CSng(InputBox032.Text)))
+        WriteSingle(5927224, CStr(CSng(TableThreeTextBox108.Text)))
+        WriteSingle(5927228, CStr(CSng(TableThreeTextBox112.Text)))
+        WriteSingle(5927236, CStr(CSng(TableThreeTextBox120.Text)))
+        WriteSingle(5927232, CStr(CSng(TableThreeTextBox116.Text)))
+        WriteSingle(5927160, CStr(CSng(TableThreeTextBox44.Text)))
+        WriteSingle(5927164, CStr(CSng(TableThreeTextBox48.Text)))
+        WriteSingle(5927172, CStr(CSng(TableThreeTextBox56.Text)))
+        WriteSingle(5927168, CStr(CSng(TableThreeTextBox52.Text)))
+        WriteSingle(5927264, CStr(CSng(TableThreeTextBox148.Text)))
+        WriteSingle(5927200, CStr(CSng(TableThreeTextBox84.Text)))
+        WriteSingle(5927260, CStr(CSng(TableThreeTextBox144.Text)))
+        WriteSingle(5927196, CStr(CSng(TableThreeTextBox80.Text)))
+        WriteSingle(5927116, CStr(CSng(TableThreeTextBox0.Text)))
+        WriteSingle(5927128, CStr(CSng(TableThreeTextBox12.Text)))
+        WriteSingle(5927140, CStr(CSng(TableThreeTextBox24.Text)))
+        WriteSingle(5927152, CStr(CSng(TableThreeTextBox36.Text)))
     End Sub
 
     ''' <summary>

@@ -13,7 +13,7 @@ Partial Public Class Main
         ' for Nothing and for an empty string. This one test therefore catches a cleared box and a
         ' box that never got text. Text made only of spaces is not empty and passes. So does text
         ' that is not a number, because this method checks neither format nor range.
-        If GetInputBox12.Text = Nothing Then
+        If FirstGroupTextBox16.Text = Nothing Then
             ' Every check shows this same message from StringTable, with the form caption as the
             ' title, so the user is not told which box is empty. MsgBox is modal, so nothing else
             ' on the form runs until the message is dismissed.
@@ -23,515 +23,515 @@ Partial Public Class Main
             ' setting exactly as it was.
             Exit Sub
         End If
-        If GetInputBox11.Text = Nothing Then
+        If FirstGroupTextBox20.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox10.Text = Nothing Then
+        If FirstGroupTextBox14.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox09.Text = Nothing Then
+        If FirstGroupTextBox15.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox08.Text = Nothing Then
+        If FirstGroupTextBox24.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox07.Text = Nothing Then
+        If FirstGroupTextBox36.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox06.Text = Nothing Then
+        If FirstGroupTextBox10.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox05.Text = Nothing Then
+        If FirstGroupTextBox11.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox04.Text = Nothing Then
+        If FirstGroupTextBox52.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox03.Text = Nothing Then
+        If FirstGroupTextBox0.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox02.Text = Nothing Then
+        If FirstGroupTextBox4.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox01.Text = Nothing Then
+        If FirstGroupTextBox40.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox182.Text = Nothing Then
+        If SecondGroupTextBox40.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox192.Text = Nothing Then
+        If SecondGroupTextBox4.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox202.Text = Nothing Then
+        If SecondGroupTextBox0.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox212.Text = Nothing Then
+        If SecondGroupTextBox52.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox222.Text = Nothing Then
+        If SecondGroupTextBox11.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox232.Text = Nothing Then
+        If SecondGroupTextBox10.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox24.Text = Nothing Then
+        If SecondGroupTextBox36.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox252.Text = Nothing Then
+        If SecondGroupTextBox24.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox262.Text = Nothing Then
+        If SecondGroupTextBox15.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox272.Text = Nothing Then
+        If SecondGroupTextBox14.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox282.Text = Nothing Then
+        If SecondGroupTextBox20.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox292.Text = Nothing Then
+        If SecondGroupTextBox16.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox062.Text = Nothing Then
+        If ThirdGroupTextBox40.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox072.Text = Nothing Then
+        If ThirdGroupTextBox4.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox082.Text = Nothing Then
+        If ThirdGroupTextBox0.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox092.Text = Nothing Then
+        If ThirdGroupTextBox52.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox102.Text = Nothing Then
+        If ThirdGroupTextBox11.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox112.Text = Nothing Then
+        If ThirdGroupTextBox10.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox122.Text = Nothing Then
+        If ThirdGroupTextBox36.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox13.Text = Nothing Then
+        If ThirdGroupTextBox24.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox142.Text = Nothing Then
+        If ThirdGroupTextBox15.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox15.Text = Nothing Then
+        If ThirdGroupTextBox14.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox16.Text = Nothing Then
+        If ThirdGroupTextBox20.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox172.Text = Nothing Then
+        If ThirdGroupTextBox16.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox37.Text = Nothing Then
+        If FourthGroupTextBox48.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox38.Text = Nothing Then
+        If FourthGroupTextBox4.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox39.Text = Nothing Then
+        If FourthGroupTextBox0.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox40.Text = Nothing Then
+        If FourthGroupTextBox52.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox41.Text = Nothing Then
+        If FourthGroupTextBox11.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox42.Text = Nothing Then
+        If FourthGroupTextBox10.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox43.Text = Nothing Then
+        If FourthGroupTextBox36.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox44.Text = Nothing Then
+        If FourthGroupTextBox24.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        ' GetInputBox022 is a separate control from InputBox022 and InputBox02 further down. Each
+        ' FourthGroupTextBox15 is a separate control from OptionsTextBox40 and TableOneTextBox84Mirror further down. Each
         ' of these is checked on its own, so removing one check does not cover the others.
-        If GetInputBox022.Text = Nothing Then
+        If FourthGroupTextBox15.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox032.Text = Nothing Then
+        If FourthGroupTextBox14.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox042.Text = Nothing Then
+        If FourthGroupTextBox20.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox052.Text = Nothing Then
+        If FourthGroupTextBox16.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox25.Text = Nothing Then
+        If SixthGroupTextBox40.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox26.Text = Nothing Then
+        If SixthGroupTextBox4.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox27.Text = Nothing Then
+        If SixthGroupTextBox0.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox28.Text = Nothing Then
+        If SixthGroupTextBox52.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox29.Text = Nothing Then
+        If SixthGroupTextBox11.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox30.Text = Nothing Then
+        If SixthGroupTextBox10.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox31.Text = Nothing Then
+        If SixthGroupTextBox36.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox32.Text = Nothing Then
+        If SixthGroupTextBox24.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox33.Text = Nothing Then
+        If SixthGroupTextBox15.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox34.Text = Nothing Then
+        If SixthGroupTextBox14.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox35.Text = Nothing Then
+        If SixthGroupTextBox20.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox36.Text = Nothing Then
+        If SixthGroupTextBox16.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox53.Text = Nothing Then
+        If FifthGroupTextBox40.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox14.Text = Nothing Then
+        If FifthGroupTextBox4.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox52.Text = Nothing Then
+        If FifthGroupTextBox0.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox51.Text = Nothing Then
+        If FifthGroupTextBox52.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox17.Text = Nothing Then
+        If FifthGroupTextBox11.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox18.Text = Nothing Then
+        If FifthGroupTextBox10.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox19.Text = Nothing Then
+        If FifthGroupTextBox36.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox20.Text = Nothing Then
+        If FifthGroupTextBox24.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox21.Text = Nothing Then
+        If FifthGroupTextBox15.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox22.Text = Nothing Then
+        If FifthGroupTextBox14.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox23.Text = Nothing Then
+        If FifthGroupTextBox20.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox50.Text = Nothing Then
+        If FifthGroupTextBox16.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox302.Text = Nothing Then
+        If SettingsTextBox24.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox312.Text = Nothing Then
+        If SettingsTextBox40.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox322.Text = Nothing Then
+        If SettingsTextBox56.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox332.Text = Nothing Then
+        If SettingsTextBox44.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox342.Text = Nothing Then
+        If SettingsTextBox36.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox352.Text = Nothing Then
+        If SettingsTextBox32.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox362.Text = Nothing Then
+        If SettingsTextBox752.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox372.Text = Nothing Then
+        If SettingsTextBox52.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox382.Text = Nothing Then
+        If SettingsTextBox716.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox392.Text = Nothing Then
+        If SettingsTextBox712.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox402.Text = Nothing Then
+        If SettingsTextBox700.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox412.Text = Nothing Then
+        If OptionsTextBox700.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox422.Text = Nothing Then
+        If OptionsTextBox716.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox432.Text = Nothing Then
+        If OptionsTextBox712.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox442.Text = Nothing Then
+        If OptionsTextBox752.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox45.Text = Nothing Then
+        If OptionsTextBox52.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox46.Text = Nothing Then
+        If OptionsTextBox36.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox47.Text = Nothing Then
+        If OptionsTextBox32.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox48.Text = Nothing Then
+        If OptionsTextBox44.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If GetInputBox49.Text = Nothing Then
+        If OptionsTextBox56.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
         ' From here on, the InputBox, KeyFilteredBox and PlainBox controls are checked. Names like
-        ' InputBox03 and InputBox032 belong to different controls, and both need a check.
-        If InputBox022.Text = Nothing Then
+        ' OptionsTextBox24 and TableThreeTextBox36 belong to different controls, and both need a check.
+        If OptionsTextBox40.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox03.Text = Nothing Then
+        If OptionsTextBox24.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox04.Text = Nothing Then
+        If LayoutTextBox548.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox05.Text = Nothing Then
+        If LayoutTextBox528.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox06.Text = Nothing Then
+        If LayoutTextBox524.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox07.Text = Nothing Then
+        If LayoutTextBox600.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox08.Text = Nothing Then
+        If LayoutTextBox52.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox09.Text = Nothing Then
+        If LayoutTextBox36.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox10.Text = Nothing Then
+        If LayoutTextBox32.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox11.Text = Nothing Then
+        If LayoutTextBox44.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox12.Text = Nothing Then
+        If LayoutTextBox56.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox13.Text = Nothing Then
+        If LayoutTextBox40.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox14.Text = Nothing Then
+        If LayoutTextBox24.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        ' InputBox17 is checked before InputBox16 and InputBox15, and the rest of the list is not
+        ' SettingsTextBox3168 is checked before OptionsTextBox7696 and LayoutTextBox4016, and the rest of the list is not
         ' in numeric order either. Every failed check ends with the same message and the same
         ' exit. The order therefore only decides which empty box stops the run first, and the user
         ' cannot see that. Reordering these checks changes no outcome.
-        If InputBox17.Text = Nothing Then
+        If SettingsTextBox3168.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox16.Text = Nothing Then
+        If OptionsTextBox7696.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox15.Text = Nothing Then
+        If LayoutTextBox4016.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox29.Text = Nothing Then
+        If TableThreeTextBox144.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox30.Text = Nothing Then
+        If TableOneTextBox120.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox31.Text = Nothing Then
+        If TableTwoTextBox144.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox01.Text = Nothing Then
+        If TableOneTextBox88.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox27.Text = Nothing Then
+        If TableThreeTextBox80.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox02.Text = Nothing Then
+        If TableOneTextBox84Mirror.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox032.Text = Nothing Then
+        If TableThreeTextBox36.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox042.Text = Nothing Then
+        If TableOneTextBox88Mirror.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox052.Text = Nothing Then
+        If TableThreeTextBox24.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox062.Text = Nothing Then
+        If TableOneTextBox96Mirror.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox072.Text = Nothing Then
+        If TableThreeTextBox12.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox082.Text = Nothing Then
+        If TableThreeTextBox0.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox092.Text = Nothing Then
+        If TableOneTextBox124.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox102.Text = Nothing Then
+        If TableOneTextBox64.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox112.Text = Nothing Then
+        If TableThreeTextBox84.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox122.Text = Nothing Then
+        If TableThreeTextBox148.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox132.Text = Nothing Then
+        If TableOneTextBox0.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox142.Text = Nothing Then
+        If TableOneTextBox12.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If InputBox152.Text = Nothing Then
+        If TableThreeTextBox56.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
@@ -541,7 +541,7 @@ Partial Public Class Main
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox2.Text = Nothing Then
+        If TableThreeTextBox48.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
@@ -549,7 +549,7 @@ Partial Public Class Main
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox3.Text = Nothing Then
+        If TableThreeTextBox44.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
@@ -557,99 +557,99 @@ Partial Public Class Main
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox4.Text = Nothing Then
+        If TableTwoTextBox112.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox5.Text = Nothing Then
+        If TableThreeTextBox112.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox28.Text = Nothing Then
+        If TableTwoTextBox80.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox6.Text = Nothing Then
+        If TableTwoTextBox44.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox7.Text = Nothing Then
+        If TableTwoTextBox36.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox8.Text = Nothing Then
+        If TableTwoTextBox48.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox9.Text = Nothing Then
+        If TableTwoTextBox24.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox10.Text = Nothing Then
+        If TableTwoTextBox56.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox11.Text = Nothing Then
+        If TableTwoTextBox12.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox12.Text = Nothing Then
+        If TableTwoTextBox0.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox13.Text = Nothing Then
+        If TableTwoTextBox148.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox14.Text = Nothing Then
+        If TableTwoTextBox84.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox24.Text = Nothing Then
+        If TableThreeTextBox52.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox25.Text = Nothing Then
+        If TableOneTextBox92Mirror.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox26.Text = Nothing Then
+        If TableTwoTextBox52.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox21.Text = Nothing Then
+        If TableThreeTextBox120.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox22.Text = Nothing Then
+        If TableOneTextBox96.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox23.Text = Nothing Then
+        If TableTwoTextBox120.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox18.Text = Nothing Then
+        If TableThreeTextBox116.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox19.Text = Nothing Then
+        If TableOneTextBox92.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox20.Text = Nothing Then
+        If TableTwoTextBox116.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox15.Text = Nothing Then
+        If TableOneTextBox84.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox16.Text = Nothing Then
+        If TableTwoTextBox108.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        If KeyFilteredBox17.Text = Nothing Then
+        If TableThreeTextBox108.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If

@@ -38,77 +38,77 @@ Partial Public Class Main
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772970866))
                     ' Written as an integer. An empty selection is written as -1, and assigning -1
                     ' back on import clears the selection.
-                    xmlWrite.WriteValue(GetComboBox01().SelectedIndex)
+                    xmlWrite.WriteValue(SettingsComboBox0.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772970851))
                     ' The writer escapes the text, so markup characters in the field are saved as
                     ' plain text and read back unchanged.
-                    xmlWrite.WriteValue(GetInputBox302().Text)
+                    xmlWrite.WriteValue(SettingsTextBox24.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772970835))
-                    xmlWrite.WriteValue(GetComboBox02().SelectedIndex)
+                    xmlWrite.WriteValue(SettingsComboBox28.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772970824))
-                    xmlWrite.WriteValue(GetComboBox03().SelectedIndex)
+                    xmlWrite.WriteValue(SettingsComboBox29.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973242))
-                    xmlWrite.WriteValue(GetInputBox312().Text)
+                    xmlWrite.WriteValue(SettingsTextBox40.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973210))
-                    xmlWrite.WriteValue(GetInputBox322().Text)
+                    xmlWrite.WriteValue(SettingsTextBox56.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973306))
-                    xmlWrite.WriteValue(GetInputBox332().Text)
+                    xmlWrite.WriteValue(SettingsTextBox44.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973274))
-                    xmlWrite.WriteValue(GetComboBox04().SelectedIndex)
+                    xmlWrite.WriteValue(SettingsComboBox16.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973262))
-                    xmlWrite.WriteValue(GetInputBox352().Text)
+                    xmlWrite.WriteValue(SettingsTextBox32.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973114))
-                    xmlWrite.WriteValue(GetInputBox342().Text)
+                    xmlWrite.WriteValue(SettingsTextBox36.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973098))
-                    xmlWrite.WriteValue(GetComboBox06().SelectedIndex)
+                    xmlWrite.WriteValue(SettingsComboBox8.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973061))
-                    xmlWrite.WriteValue(GetComboBox05().SelectedIndex)
+                    xmlWrite.WriteValue(SettingsComboBox4.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973174))
-                    xmlWrite.WriteValue(GetInputBox372().Text)
+                    xmlWrite.WriteValue(SettingsTextBox52.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973156))
-                    xmlWrite.WriteValue(GetInputBox362().Text)
+                    xmlWrite.WriteValue(SettingsTextBox752.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973151))
-                    xmlWrite.WriteValue(GetInputBox392().Text)
+                    xmlWrite.WriteValue(SettingsTextBox712.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973493))
-                    xmlWrite.WriteValue(GetInputBox382().Text)
+                    xmlWrite.WriteValue(SettingsTextBox716.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973486))
-                    xmlWrite.WriteValue(GetInputBox402().Text)
+                    xmlWrite.WriteValue(SettingsTextBox700.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973440))
-                    xmlWrite.WriteValue(InputBox17().Text)
+                    xmlWrite.WriteValue(SettingsTextBox3168.Text)
                     xmlWrite.WriteEndAttribute()
 
                     ' Closes only the inner settings element.
@@ -166,43 +166,43 @@ Partial Public Class Main
                 ' item and "-1" clears the selection. Non-numeric or empty text throws
                 ' InvalidCastException, and an index past the last item throws
                 ' ArgumentOutOfRangeException.
-                GetComboBox01().SelectedIndex = attrib.InnerText
+                SettingsComboBox0.SelectedIndex = attrib.InnerText
                 attrib1 = settingsNode.Attributes(StringTable.ag(1772970851))
                 ' Text fields take any string, including an empty one, so these assignments fail
                 ' only when the attribute is missing.
-                GetInputBox302().Text = attrib1.InnerText
+                SettingsTextBox24.Text = attrib1.InnerText
                 attrib2 = settingsNode.Attributes(StringTable.ag(1772970835))
-                GetComboBox02().SelectedIndex = attrib2.InnerText
+                SettingsComboBox28.SelectedIndex = attrib2.InnerText
                 attrib3 = settingsNode.Attributes(StringTable.ag(1772970824))
-                GetComboBox03().SelectedIndex = attrib3.InnerText
+                SettingsComboBox29.SelectedIndex = attrib3.InnerText
                 attrib4 = settingsNode.Attributes(StringTable.ag(1772973242))
-                GetInputBox312().Text = attrib4.InnerText
+                SettingsTextBox40.Text = attrib4.InnerText
                 attrib5 = settingsNode.Attributes(StringTable.ag(1772973210))
-                GetInputBox322().Text = attrib5.InnerText
+                SettingsTextBox56.Text = attrib5.InnerText
                 attrib6 = settingsNode.Attributes(StringTable.ag(1772973306))
-                GetInputBox332().Text = attrib6.InnerText
+                SettingsTextBox44.Text = attrib6.InnerText
                 attrib7 = settingsNode.Attributes(StringTable.ag(1772973274))
-                GetComboBox04().SelectedIndex = attrib7.InnerText
+                SettingsComboBox16.SelectedIndex = attrib7.InnerText
                 attrib8 = settingsNode.Attributes(StringTable.ag(1772973262))
-                GetInputBox352().Text = attrib8.InnerText
+                SettingsTextBox32.Text = attrib8.InnerText
                 attrib9 = settingsNode.Attributes(StringTable.ag(1772973114))
-                GetInputBox342().Text = attrib9.InnerText
+                SettingsTextBox36.Text = attrib9.InnerText
                 attrib10 = settingsNode.Attributes(StringTable.ag(1772973098))
-                GetComboBox06().SelectedIndex = attrib10.InnerText
+                SettingsComboBox8.SelectedIndex = attrib10.InnerText
                 attrib11 = settingsNode.Attributes(StringTable.ag(1772973061))
-                GetComboBox05().SelectedIndex = attrib11.InnerText
+                SettingsComboBox4.SelectedIndex = attrib11.InnerText
                 attrib12 = settingsNode.Attributes(StringTable.ag(1772973174))
-                GetInputBox372().Text = attrib12.InnerText
+                SettingsTextBox52.Text = attrib12.InnerText
                 attrib13 = settingsNode.Attributes(StringTable.ag(1772973156))
-                GetInputBox362().Text = attrib13.InnerText
+                SettingsTextBox752.Text = attrib13.InnerText
                 attrib14 = settingsNode.Attributes(StringTable.ag(1772973151))
-                GetInputBox392().Text = attrib14.InnerText
+                SettingsTextBox712.Text = attrib14.InnerText
                 attrib15 = settingsNode.Attributes(StringTable.ag(1772973493))
-                GetInputBox382().Text = attrib15.InnerText
+                SettingsTextBox716.Text = attrib15.InnerText
                 attrib16 = settingsNode.Attributes(StringTable.ag(1772973486))
-                GetInputBox402().Text = attrib16.InnerText
+                SettingsTextBox700.Text = attrib16.InnerText
                 attrib17 = settingsNode.Attributes(StringTable.ag(1772973440))
-                InputBox17().Text = attrib17.InnerText
+                SettingsTextBox3168.Text = attrib17.InnerText
 
                 ' Reached only after all eighteen attributes were applied; any exception above
                 ' skips both calls.
@@ -248,75 +248,75 @@ Partial Public Class Main
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772970866))
                     ' An empty selection is written as -1, as in the primary group.
-                    xmlWrite.WriteValue(GetComboBox10().SelectedIndex)
+                    xmlWrite.WriteValue(OptionsComboBox0.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772970851))
-                    xmlWrite.WriteValue(InputBox03().Text)
+                    xmlWrite.WriteValue(OptionsTextBox24.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772970835))
-                    xmlWrite.WriteValue(ComboBox02().SelectedIndex)
+                    xmlWrite.WriteValue(OptionsComboBox28.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772970824))
-                    xmlWrite.WriteValue(ComboBox01().SelectedIndex)
+                    xmlWrite.WriteValue(OptionsComboBox29.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973242))
-                    xmlWrite.WriteValue(InputBox022().Text)
+                    xmlWrite.WriteValue(OptionsTextBox40.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973210))
-                    xmlWrite.WriteValue(GetInputBox49().Text)
+                    xmlWrite.WriteValue(OptionsTextBox56.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973306))
-                    xmlWrite.WriteValue(GetInputBox48().Text)
+                    xmlWrite.WriteValue(OptionsTextBox44.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973274))
-                    xmlWrite.WriteValue(GetComboBox09().SelectedIndex)
+                    xmlWrite.WriteValue(OptionsComboBox16.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973262))
-                    xmlWrite.WriteValue(GetInputBox47().Text)
+                    xmlWrite.WriteValue(OptionsTextBox32.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973114))
-                    xmlWrite.WriteValue(GetInputBox46().Text)
+                    xmlWrite.WriteValue(OptionsTextBox36.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973098))
-                    xmlWrite.WriteValue(GetComboBox08().SelectedIndex)
+                    xmlWrite.WriteValue(OptionsComboBox8.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973061))
-                    xmlWrite.WriteValue(GetComboBox07().SelectedIndex)
+                    xmlWrite.WriteValue(OptionsComboBox4.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973174))
-                    xmlWrite.WriteValue(GetInputBox45().Text)
+                    xmlWrite.WriteValue(OptionsTextBox52.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973156))
-                    xmlWrite.WriteValue(GetInputBox442().Text)
+                    xmlWrite.WriteValue(OptionsTextBox752.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973151))
-                    xmlWrite.WriteValue(GetInputBox432().Text)
+                    xmlWrite.WriteValue(OptionsTextBox712.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973493))
-                    xmlWrite.WriteValue(GetInputBox422().Text)
+                    xmlWrite.WriteValue(OptionsTextBox716.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973486))
-                    xmlWrite.WriteValue(GetInputBox412().Text)
+                    xmlWrite.WriteValue(OptionsTextBox700.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973440))
-                    xmlWrite.WriteValue(InputBox16().Text)
+                    xmlWrite.WriteValue(OptionsTextBox7696.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteEndElement()
@@ -363,41 +363,41 @@ Partial Public Class Main
                 attrib = settingsNode.Attributes(StringTable.ag(1772970866))
                 ' Same conversion as the primary import: digits select an item, "-1" clears it,
                 ' anything else throws.
-                GetComboBox10().SelectedIndex = attrib.InnerText
+                OptionsComboBox0.SelectedIndex = attrib.InnerText
                 attrib1 = settingsNode.Attributes(StringTable.ag(1772970851))
-                InputBox03().Text = attrib1.InnerText
+                OptionsTextBox24.Text = attrib1.InnerText
                 attrib2 = settingsNode.Attributes(StringTable.ag(1772970835))
-                ComboBox02().SelectedIndex = attrib2.InnerText
+                OptionsComboBox28.SelectedIndex = attrib2.InnerText
                 attrib3 = settingsNode.Attributes(StringTable.ag(1772970824))
-                ComboBox01().SelectedIndex = attrib3.InnerText
+                OptionsComboBox29.SelectedIndex = attrib3.InnerText
                 attrib4 = settingsNode.Attributes(StringTable.ag(1772973242))
-                InputBox022().Text = attrib4.InnerText
+                OptionsTextBox40.Text = attrib4.InnerText
                 attrib5 = settingsNode.Attributes(StringTable.ag(1772973210))
-                GetInputBox49().Text = attrib5.InnerText
+                OptionsTextBox56.Text = attrib5.InnerText
                 attrib6 = settingsNode.Attributes(StringTable.ag(1772973306))
-                GetInputBox48().Text = attrib6.InnerText
+                OptionsTextBox44.Text = attrib6.InnerText
                 attrib7 = settingsNode.Attributes(StringTable.ag(1772973274))
-                GetComboBox09().SelectedIndex = attrib7.InnerText
+                OptionsComboBox16.SelectedIndex = attrib7.InnerText
                 attrib8 = settingsNode.Attributes(StringTable.ag(1772973262))
-                GetInputBox47().Text = attrib8.InnerText
+                OptionsTextBox32.Text = attrib8.InnerText
                 attrib9 = settingsNode.Attributes(StringTable.ag(1772973114))
-                GetInputBox46().Text = attrib9.InnerText
+                OptionsTextBox36.Text = attrib9.InnerText
                 attrib10 = settingsNode.Attributes(StringTable.ag(1772973098))
-                GetComboBox08().SelectedIndex = attrib10.InnerText
+                OptionsComboBox8.SelectedIndex = attrib10.InnerText
                 attrib11 = settingsNode.Attributes(StringTable.ag(1772973061))
-                GetComboBox07().SelectedIndex = attrib11.InnerText
+                OptionsComboBox4.SelectedIndex = attrib11.InnerText
                 attrib12 = settingsNode.Attributes(StringTable.ag(1772973174))
-                GetInputBox45().Text = attrib12.InnerText
+                OptionsTextBox52.Text = attrib12.InnerText
                 attrib13 = settingsNode.Attributes(StringTable.ag(1772973156))
-                GetInputBox442().Text = attrib13.InnerText
+                OptionsTextBox752.Text = attrib13.InnerText
                 attrib14 = settingsNode.Attributes(StringTable.ag(1772973151))
-                GetInputBox432().Text = attrib14.InnerText
+                OptionsTextBox712.Text = attrib14.InnerText
                 attrib15 = settingsNode.Attributes(StringTable.ag(1772973493))
-                GetInputBox422().Text = attrib15.InnerText
+                OptionsTextBox716.Text = attrib15.InnerText
                 attrib16 = settingsNode.Attributes(StringTable.ag(1772973486))
-                GetInputBox412().Text = attrib16.InnerText
+                OptionsTextBox700.Text = attrib16.InnerText
                 attrib17 = settingsNode.Attributes(StringTable.ag(1772973440))
-                InputBox16().Text = attrib17.InnerText
+                OptionsTextBox7696.Text = attrib17.InnerText
 
                 ' Reached only after all eighteen attributes were applied.
                 SaveOptions()
@@ -439,75 +439,75 @@ Partial Public Class Main
                     xmlWrite.WriteStartElement(StringTable.ag(1772972487))
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772970866))
-                    xmlWrite.WriteValue(ComboBox09().SelectedIndex)
+                    xmlWrite.WriteValue(LayoutComboBox0.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772970851))
-                    xmlWrite.WriteValue(InputBox14().Text)
+                    xmlWrite.WriteValue(LayoutTextBox24.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772970835))
-                    xmlWrite.WriteValue(ComboBox08().SelectedIndex)
+                    xmlWrite.WriteValue(LayoutComboBox28.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772970824))
-                    xmlWrite.WriteValue(ComboBox07().SelectedIndex)
+                    xmlWrite.WriteValue(LayoutComboBox29.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973242))
-                    xmlWrite.WriteValue(InputBox13().Text)
+                    xmlWrite.WriteValue(LayoutTextBox40.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973210))
-                    xmlWrite.WriteValue(InputBox12().Text)
+                    xmlWrite.WriteValue(LayoutTextBox56.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973306))
-                    xmlWrite.WriteValue(InputBox11().Text)
+                    xmlWrite.WriteValue(LayoutTextBox44.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973274))
-                    xmlWrite.WriteValue(ComboBox06().SelectedIndex)
+                    xmlWrite.WriteValue(LayoutComboBox16.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973262))
-                    xmlWrite.WriteValue(InputBox10().Text)
+                    xmlWrite.WriteValue(LayoutTextBox32.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973114))
-                    xmlWrite.WriteValue(InputBox09().Text)
+                    xmlWrite.WriteValue(LayoutTextBox36.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973098))
-                    xmlWrite.WriteValue(GetComboBox11().SelectedIndex)
+                    xmlWrite.WriteValue(LayoutComboBox8.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973061))
-                    xmlWrite.WriteValue(ComboBox04().SelectedIndex)
+                    xmlWrite.WriteValue(LayoutComboBox4.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973174))
-                    xmlWrite.WriteValue(InputBox08().Text)
+                    xmlWrite.WriteValue(LayoutTextBox52.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973156))
-                    xmlWrite.WriteValue(InputBox07().Text)
+                    xmlWrite.WriteValue(LayoutTextBox600.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973151))
-                    xmlWrite.WriteValue(InputBox06().Text)
+                    xmlWrite.WriteValue(LayoutTextBox524.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973493))
-                    xmlWrite.WriteValue(InputBox05().Text)
+                    xmlWrite.WriteValue(LayoutTextBox528.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973486))
-                    xmlWrite.WriteValue(InputBox04().Text)
+                    xmlWrite.WriteValue(LayoutTextBox548.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973440))
-                    xmlWrite.WriteValue(InputBox15().Text)
+                    xmlWrite.WriteValue(LayoutTextBox4016.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteEndElement()
@@ -553,41 +553,41 @@ Partial Public Class Main
                 attrib = settingsNode.Attributes(StringTable.ag(1772970866))
                 ' Implicit string-to-integer conversion. Non-numeric text or an index past the
                 ' last item throws, and "-1" clears the selection.
-                ComboBox09().SelectedIndex = attrib.InnerText
+                LayoutComboBox0.SelectedIndex = attrib.InnerText
                 attrib1 = settingsNode.Attributes(StringTable.ag(1772970851))
-                InputBox14().Text = attrib1.InnerText
+                LayoutTextBox24.Text = attrib1.InnerText
                 attrib2 = settingsNode.Attributes(StringTable.ag(1772970835))
-                ComboBox08().SelectedIndex = attrib2.InnerText
+                LayoutComboBox28.SelectedIndex = attrib2.InnerText
                 attrib3 = settingsNode.Attributes(StringTable.ag(1772970824))
-                ComboBox07().SelectedIndex = attrib3.InnerText
+                LayoutComboBox29.SelectedIndex = attrib3.InnerText
                 attrib4 = settingsNode.Attributes(StringTable.ag(1772973242))
-                InputBox13().Text = attrib4.InnerText
+                LayoutTextBox40.Text = attrib4.InnerText
                 attrib5 = settingsNode.Attributes(StringTable.ag(1772973210))
-                InputBox12().Text = attrib5.InnerText
+                LayoutTextBox56.Text = attrib5.InnerText
                 attrib6 = settingsNode.Attributes(StringTable.ag(1772973306))
-                InputBox11().Text = attrib6.InnerText
+                LayoutTextBox44.Text = attrib6.InnerText
                 attrib7 = settingsNode.Attributes(StringTable.ag(1772973274))
-                ComboBox06().SelectedIndex = attrib7.InnerText
+                LayoutComboBox16.SelectedIndex = attrib7.InnerText
                 attrib8 = settingsNode.Attributes(StringTable.ag(1772973262))
-                InputBox10().Text = attrib8.InnerText
+                LayoutTextBox32.Text = attrib8.InnerText
                 attrib9 = settingsNode.Attributes(StringTable.ag(1772973114))
-                InputBox09().Text = attrib9.InnerText
+                LayoutTextBox36.Text = attrib9.InnerText
                 attrib10 = settingsNode.Attributes(StringTable.ag(1772973098))
-                GetComboBox11().SelectedIndex = attrib10.InnerText
+                LayoutComboBox8.SelectedIndex = attrib10.InnerText
                 attrib11 = settingsNode.Attributes(StringTable.ag(1772973061))
-                ComboBox04().SelectedIndex = attrib11.InnerText
+                LayoutComboBox4.SelectedIndex = attrib11.InnerText
                 attrib12 = settingsNode.Attributes(StringTable.ag(1772973174))
-                InputBox08().Text = attrib12.InnerText
+                LayoutTextBox52.Text = attrib12.InnerText
                 attrib13 = settingsNode.Attributes(StringTable.ag(1772973156))
-                InputBox07().Text = attrib13.InnerText
+                LayoutTextBox600.Text = attrib13.InnerText
                 attrib14 = settingsNode.Attributes(StringTable.ag(1772973151))
-                InputBox06().Text = attrib14.InnerText
+                LayoutTextBox524.Text = attrib14.InnerText
                 attrib15 = settingsNode.Attributes(StringTable.ag(1772973493))
-                InputBox05().Text = attrib15.InnerText
+                LayoutTextBox528.Text = attrib15.InnerText
                 attrib16 = settingsNode.Attributes(StringTable.ag(1772973486))
-                InputBox04().Text = attrib16.InnerText
+                LayoutTextBox548.Text = attrib16.InnerText
                 attrib17 = settingsNode.Attributes(StringTable.ag(1772973440))
-                InputBox15().Text = attrib17.InnerText
+                LayoutTextBox4016.Text = attrib17.InnerText
 
                 ' Reached only after all eighteen attributes were applied.
                 SaveSettings2()
@@ -630,52 +630,52 @@ Partial Public Class Main
                     xmlWrite.WriteStartElement(StringTable.ag(1772970866))
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772972887))
-                    xmlWrite.WriteValue(GetInputBox12().Text)
+                    xmlWrite.WriteValue(FirstGroupTextBox16.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772972867))
-                    xmlWrite.WriteValue(GetInputBox11().Text)
+                    xmlWrite.WriteValue(FirstGroupTextBox20.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772975295))
-                    xmlWrite.WriteValue(GetInputBox10().Text)
+                    xmlWrite.WriteValue(FirstGroupTextBox14.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772975248))
-                    xmlWrite.WriteValue(GetInputBox09().Text)
+                    xmlWrite.WriteValue(FirstGroupTextBox15.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772975349))
-                    xmlWrite.WriteValue(GetInputBox08().Text)
+                    xmlWrite.WriteValue(FirstGroupTextBox24.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772975329))
-                    xmlWrite.WriteValue(GetInputBox07().Text)
+                    xmlWrite.WriteValue(FirstGroupTextBox36.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772975314))
-                    xmlWrite.WriteValue(GetInputBox06().Text)
+                    xmlWrite.WriteValue(FirstGroupTextBox10.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772975298))
-                    xmlWrite.WriteValue(GetInputBox05().Text)
+                    xmlWrite.WriteValue(FirstGroupTextBox11.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772975154))
-                    xmlWrite.WriteValue(GetInputBox04().Text)
+                    xmlWrite.WriteValue(FirstGroupTextBox52.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772975143))
-                    xmlWrite.WriteValue(GetInputBox03().Text)
+                    xmlWrite.WriteValue(FirstGroupTextBox0.Text)
                     xmlWrite.WriteEndAttribute()
 
                     ' This attribute key is also used by the other three groups.
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772973098))
-                    xmlWrite.WriteValue(GetInputBox02().Text)
+                    xmlWrite.WriteValue(FirstGroupTextBox4.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteStartAttribute(StringTable.ag(1772975146))
-                    xmlWrite.WriteValue(GetInputBox01().Text)
+                    xmlWrite.WriteValue(FirstGroupTextBox40.Text)
                     xmlWrite.WriteEndAttribute()
 
                     xmlWrite.WriteEndElement()
@@ -721,29 +721,29 @@ Partial Public Class Main
                 settingsNode = xmlDoc.SelectSingleNode(StringTable.ag(1772975462))
 
                 attrib = settingsNode.Attributes(StringTable.ag(1772972887))
-                GetInputBox12().Text = attrib.InnerText
+                FirstGroupTextBox16.Text = attrib.InnerText
                 attrib1 = settingsNode.Attributes(StringTable.ag(1772972867))
-                GetInputBox11().Text = attrib1.InnerText
+                FirstGroupTextBox20.Text = attrib1.InnerText
                 attrib2 = settingsNode.Attributes(StringTable.ag(1772975295))
-                GetInputBox10().Text = attrib2.InnerText
+                FirstGroupTextBox14.Text = attrib2.InnerText
                 attrib3 = settingsNode.Attributes(StringTable.ag(1772975248))
-                GetInputBox09().Text = attrib3.InnerText
+                FirstGroupTextBox15.Text = attrib3.InnerText
                 attrib4 = settingsNode.Attributes(StringTable.ag(1772975349))
-                GetInputBox08().Text = attrib4.InnerText
+                FirstGroupTextBox24.Text = attrib4.InnerText
                 attrib5 = settingsNode.Attributes(StringTable.ag(1772975329))
-                GetInputBox07().Text = attrib5.InnerText
+                FirstGroupTextBox36.Text = attrib5.InnerText
                 attrib6 = settingsNode.Attributes(StringTable.ag(1772975314))
-                GetInputBox06().Text = attrib6.InnerText
+                FirstGroupTextBox10.Text = attrib6.InnerText
                 attrib7 = settingsNode.Attributes(StringTable.ag(1772975298))
-                GetInputBox05().Text = attrib7.InnerText
+                FirstGroupTextBox11.Text = attrib7.InnerText
                 attrib8 = settingsNode.Attributes(StringTable.ag(1772975154))
-                GetInputBox04().Text = attrib8.InnerText
+                FirstGroupTextBox52.Text = attrib8.InnerText
                 attrib9 = settingsNode.Attributes(StringTable.ag(1772975143))
-                GetInputBox03().Text = attrib9.InnerText
+                FirstGroupTextBox0.Text = attrib9.InnerText
                 attrib10 = settingsNode.Attributes(StringTable.ag(1772973098))
-                GetInputBox02().Text = attrib10.InnerText
+                FirstGroupTextBox4.Text = attrib10.InnerText
                 attrib11 = settingsNode.Attributes(StringTable.ag(1772975146))
-                GetInputBox01().Text = attrib11.InnerText
+                FirstGroupTextBox40.Text = attrib11.InnerText
 
                 ' Reached only after all twelve fields were filled.
                 SaveFirstGroup()

@@ -9,7 +9,7 @@ Partial Public Class Main
     ''' Writes one XML file holding a declaration, a comment and a str12_extt element. Inside is one
     ''' str13_Comput element whose twelve attributes carry this group's box texts. Each attribute
     ''' name must stay paired with the same box as in ImportGroupOneXml, or a round trip puts values
-    ''' in the wrong boxes. For example, GetInputBox24 is written under str63 and read back from
+    ''' in the wrong boxes. For example, SecondGroupTextBox36 is written under str63 and read back from
     ''' str63.
     ''' </summary>
     Private Sub ExportGroupOneXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button13.Click
@@ -43,40 +43,40 @@ Partial Public Class Main
                     writer.WriteStartAttribute(My.Resources.str14_avail)
                     ' WriteValue escapes the text for use in an attribute. An empty box gives an
                     ' empty attribute, which import reads back as an empty string.
-                    writer.WriteValue(GetInputBox292().Text)
+                    writer.WriteValue(SecondGroupTextBox16.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str16_time)
-                    writer.WriteValue(GetInputBox282().Text)
+                    writer.WriteValue(SecondGroupTextBox20.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str60)
-                    writer.WriteValue(GetInputBox272().Text)
+                    writer.WriteValue(SecondGroupTextBox14.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str61)
-                    writer.WriteValue(GetInputBox262().Text)
+                    writer.WriteValue(SecondGroupTextBox15.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str62)
-                    writer.WriteValue(GetInputBox252().Text)
+                    writer.WriteValue(SecondGroupTextBox24.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str63)
-                    writer.WriteValue(GetInputBox24().Text)
+                    writer.WriteValue(SecondGroupTextBox36.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str64)
-                    writer.WriteValue(GetInputBox232().Text)
+                    writer.WriteValue(SecondGroupTextBox10.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str65)
-                    writer.WriteValue(GetInputBox222().Text)
+                    writer.WriteValue(SecondGroupTextBox11.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str66)
-                    writer.WriteValue(GetInputBox212().Text)
+                    writer.WriteValue(SecondGroupTextBox52.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str67)
-                    writer.WriteValue(GetInputBox202().Text)
+                    writer.WriteValue(SecondGroupTextBox0.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str68)
-                    writer.WriteValue(GetInputBox192().Text)
+                    writer.WriteValue(SecondGroupTextBox4.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str69)
-                    writer.WriteValue(GetInputBox182().Text)
+                    writer.WriteValue(SecondGroupTextBox40.Text)
                     writer.WriteEndAttribute()
                     writer.WriteEndElement()
                     ' WriteEndDocument closes every element still open, so the outer str12_extt
@@ -128,39 +128,39 @@ Partial Public Class Main
                 ' then throws. Boxes filled before the missing attribute keep their new text,
                 ' later boxes keep their old text, and the save below does not run.
                 Dim cbAV2Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str14_avail)
-                GetInputBox292().Text = cbAV2Att.InnerText
+                SecondGroupTextBox16.Text = cbAV2Att.InnerText
 
                 Dim cbTimeOuts2Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str16_time)
-                GetInputBox282().Text = cbTimeOuts2Att.InnerText
+                SecondGroupTextBox20.Text = cbTimeOuts2Att.InnerText
 
                 Dim cbRR11Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str60)
-                GetInputBox272().Text = cbRR11Att.InnerText
+                SecondGroupTextBox14.Text = cbRR11Att.InnerText
                 Dim cbRR12Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str61)
-                GetInputBox262().Text = cbRR12Att.InnerText
+                SecondGroupTextBox15.Text = cbRR12Att.InnerText
 
                 Dim cbRR13Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str62)
-                GetInputBox252().Text = cbRR13Att.InnerText
+                SecondGroupTextBox24.Text = cbRR13Att.InnerText
 
                 Dim cbRR14Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str63)
-                GetInputBox24().Text = cbRR14Att.InnerText
+                SecondGroupTextBox36.Text = cbRR14Att.InnerText
 
                 Dim cbRR15Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str64)
-                GetInputBox232().Text = cbRR15Att.InnerText
+                SecondGroupTextBox10.Text = cbRR15Att.InnerText
 
                 Dim cbRR16Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str65)
-                GetInputBox222().Text = cbRR16Att.InnerText
+                SecondGroupTextBox11.Text = cbRR16Att.InnerText
 
                 Dim cbRR17Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str66)
-                GetInputBox212().Text = cbRR17Att.InnerText
+                SecondGroupTextBox52.Text = cbRR17Att.InnerText
 
                 Dim cbRR18Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str67)
-                GetInputBox202().Text = cbRR18Att.InnerText
+                SecondGroupTextBox0.Text = cbRR18Att.InnerText
 
                 Dim cbRR19Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str68)
-                GetInputBox192().Text = cbRR19Att.InnerText
+                SecondGroupTextBox4.Text = cbRR19Att.InnerText
 
                 Dim cbSound2Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str69)
-                GetInputBox182().Text = cbSound2Att.InnerText
+                SecondGroupTextBox40.Text = cbSound2Att.InnerText
 
                 ' This is reached only when all twelve attributes were found and assigned. This
                 ' handler feeds SaveSecondGroup and ShowSecondGroup, and each later import handler
@@ -204,40 +204,40 @@ Partial Public Class Main
                     writer.WriteStartElement(My.Resources.str12_extt)
                     writer.WriteStartElement(My.Resources.str13_Comput)
                     writer.WriteStartAttribute(My.Resources.str14_avail)
-                    writer.WriteValue(GetInputBox172().Text)
+                    writer.WriteValue(ThirdGroupTextBox16.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str16_time)
-                    writer.WriteValue(GetInputBox16().Text)
+                    writer.WriteValue(ThirdGroupTextBox20.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str60)
-                    writer.WriteValue(GetInputBox15().Text)
+                    writer.WriteValue(ThirdGroupTextBox14.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str61)
-                    writer.WriteValue(GetInputBox142().Text)
+                    writer.WriteValue(ThirdGroupTextBox15.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str62)
-                    writer.WriteValue(GetInputBox13().Text)
+                    writer.WriteValue(ThirdGroupTextBox24.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str63)
-                    writer.WriteValue(GetInputBox122().Text)
+                    writer.WriteValue(ThirdGroupTextBox36.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str64)
-                    writer.WriteValue(GetInputBox112().Text)
+                    writer.WriteValue(ThirdGroupTextBox10.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str65)
-                    writer.WriteValue(GetInputBox102().Text)
+                    writer.WriteValue(ThirdGroupTextBox11.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str66)
-                    writer.WriteValue(GetInputBox092().Text)
+                    writer.WriteValue(ThirdGroupTextBox52.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str67)
-                    writer.WriteValue(GetInputBox082().Text)
+                    writer.WriteValue(ThirdGroupTextBox0.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str68)
-                    writer.WriteValue(GetInputBox072().Text)
+                    writer.WriteValue(ThirdGroupTextBox4.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str69)
-                    writer.WriteValue(GetInputBox062().Text)
+                    writer.WriteValue(ThirdGroupTextBox40.Text)
                     writer.WriteEndAttribute()
                     writer.WriteEndElement()
                     writer.WriteEndDocument()
@@ -272,39 +272,39 @@ Partial Public Class Main
                 Dim xmlAttributeCollection As XmlAttributeCollection = node.Attributes
 
                 Dim cbAV3Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str14_avail)
-                GetInputBox172().Text = cbAV3Att.InnerText
+                ThirdGroupTextBox16.Text = cbAV3Att.InnerText
 
                 Dim cbTimeOuts3Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str16_time)
-                GetInputBox16().Text = cbTimeOuts3Att.InnerText
+                ThirdGroupTextBox20.Text = cbTimeOuts3Att.InnerText
 
                 Dim cbRR21Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str60)
-                GetInputBox15().Text = cbRR21Att.InnerText
+                ThirdGroupTextBox14.Text = cbRR21Att.InnerText
                 Dim cbRR22Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str61)
-                GetInputBox142().Text = cbRR22Att.InnerText
+                ThirdGroupTextBox15.Text = cbRR22Att.InnerText
 
                 Dim cbRR23Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str62)
-                GetInputBox13().Text = cbRR23Att.InnerText
+                ThirdGroupTextBox24.Text = cbRR23Att.InnerText
 
                 Dim cbRR24Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str63)
-                GetInputBox122().Text = cbRR24Att.InnerText
+                ThirdGroupTextBox36.Text = cbRR24Att.InnerText
 
                 Dim cbRR25Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str64)
-                GetInputBox112().Text = cbRR25Att.InnerText
+                ThirdGroupTextBox10.Text = cbRR25Att.InnerText
 
                 Dim cbRR26Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str65)
-                GetInputBox102().Text = cbRR26Att.InnerText
+                ThirdGroupTextBox11.Text = cbRR26Att.InnerText
 
                 Dim cbRR27Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str66)
-                GetInputBox092().Text = cbRR27Att.InnerText
+                ThirdGroupTextBox52.Text = cbRR27Att.InnerText
 
                 Dim cbRR28Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str67)
-                GetInputBox082().Text = cbRR28Att.InnerText
+                ThirdGroupTextBox0.Text = cbRR28Att.InnerText
 
                 Dim cbRR29Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str68)
-                GetInputBox072().Text = cbRR29Att.InnerText
+                ThirdGroupTextBox4.Text = cbRR29Att.InnerText
 
                 Dim cbSound3Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str69)
-                GetInputBox062().Text = cbSound3Att.InnerText
+                ThirdGroupTextBox40.Text = cbSound3Att.InnerText
 
                 Call SaveThirdGroup()
                 Call ShowThirdGroup()
@@ -321,7 +321,7 @@ Partial Public Class Main
 
     ''' <summary>
     ''' Same layout as ExportGroupOneXml. The box for each attribute must match ImportGroupThreeXml,
-    ''' for example GetInputBox44 under str62.
+    ''' for example FourthGroupTextBox24 under str62.
     ''' </summary>
     Private Sub ExportGroupThreeXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button17.Click
         Dim saveFileDialog1 As New SaveFileDialog()
@@ -343,40 +343,40 @@ Partial Public Class Main
                     writer.WriteStartElement(My.Resources.str12_extt)
                     writer.WriteStartElement(My.Resources.str13_Comput)
                     writer.WriteStartAttribute(My.Resources.str14_avail)
-                    writer.WriteValue(GetInputBox052().Text)
+                    writer.WriteValue(FourthGroupTextBox16.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str16_time)
-                    writer.WriteValue(GetInputBox042().Text)
+                    writer.WriteValue(FourthGroupTextBox20.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str60)
-                    writer.WriteValue(GetInputBox032().Text)
+                    writer.WriteValue(FourthGroupTextBox14.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str61)
-                    writer.WriteValue(GetInputBox022().Text)
+                    writer.WriteValue(FourthGroupTextBox15.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str62)
-                    writer.WriteValue(GetInputBox44().Text)
+                    writer.WriteValue(FourthGroupTextBox24.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str63)
-                    writer.WriteValue(GetInputBox43().Text)
+                    writer.WriteValue(FourthGroupTextBox36.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str64)
-                    writer.WriteValue(GetInputBox42().Text)
+                    writer.WriteValue(FourthGroupTextBox10.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str65)
-                    writer.WriteValue(GetInputBox41().Text)
+                    writer.WriteValue(FourthGroupTextBox11.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str66)
-                    writer.WriteValue(GetInputBox40().Text)
+                    writer.WriteValue(FourthGroupTextBox52.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str67)
-                    writer.WriteValue(GetInputBox39().Text)
+                    writer.WriteValue(FourthGroupTextBox0.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str68)
-                    writer.WriteValue(GetInputBox38().Text)
+                    writer.WriteValue(FourthGroupTextBox4.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str69)
-                    writer.WriteValue(GetInputBox37().Text)
+                    writer.WriteValue(FourthGroupTextBox48.Text)
                     writer.WriteEndAttribute()
                     writer.WriteEndElement()
                     writer.WriteEndDocument()
@@ -411,39 +411,39 @@ Partial Public Class Main
                 Dim xmlAttributeCollection As XmlAttributeCollection = node.Attributes
 
                 Dim cbAV4Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str14_avail)
-                GetInputBox052().Text = cbAV4Att.InnerText
+                FourthGroupTextBox16.Text = cbAV4Att.InnerText
 
                 Dim cbTimeOuts4Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str16_time)
-                GetInputBox042().Text = cbTimeOuts4Att.InnerText
+                FourthGroupTextBox20.Text = cbTimeOuts4Att.InnerText
 
                 Dim cbRR31Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str60)
-                GetInputBox032().Text = cbRR31Att.InnerText
+                FourthGroupTextBox14.Text = cbRR31Att.InnerText
                 Dim cbRR32Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str61)
-                GetInputBox022().Text = cbRR32Att.InnerText
+                FourthGroupTextBox15.Text = cbRR32Att.InnerText
 
                 Dim cbRR33Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str62)
-                GetInputBox44().Text = cbRR33Att.InnerText
+                FourthGroupTextBox24.Text = cbRR33Att.InnerText
 
                 Dim cbRR34Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str63)
-                GetInputBox43().Text = cbRR34Att.InnerText
+                FourthGroupTextBox36.Text = cbRR34Att.InnerText
 
                 Dim cbRR35Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str64)
-                GetInputBox42().Text = cbRR35Att.InnerText
+                FourthGroupTextBox10.Text = cbRR35Att.InnerText
 
                 Dim cbRR36Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str65)
-                GetInputBox41().Text = cbRR36Att.InnerText
+                FourthGroupTextBox11.Text = cbRR36Att.InnerText
 
                 Dim cbRR37Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str66)
-                GetInputBox40().Text = cbRR37Att.InnerText
+                FourthGroupTextBox52.Text = cbRR37Att.InnerText
 
                 Dim cbRR38Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str67)
-                GetInputBox39().Text = cbRR38Att.InnerText
+                FourthGroupTextBox0.Text = cbRR38Att.InnerText
 
                 Dim cbRR39Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str68)
-                GetInputBox38().Text = cbRR39Att.InnerText
+                FourthGroupTextBox4.Text = cbRR39Att.InnerText
 
                 Dim cbSound4Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str69)
-                GetInputBox37().Text = cbSound4Att.InnerText
+                FourthGroupTextBox48.Text = cbSound4Att.InnerText
 
                 Call SaveFourthGroup()
                 Call ShowFourthGroup()
@@ -459,7 +459,7 @@ Partial Public Class Main
 #Region ".xmlImpExp copy cfg rnk"
 
     ''' <summary>
-    ''' This group mixes GetInputBox50 to GetInputBox53 with the other
+    ''' This group mixes FifthGroupTextBox16 to FifthGroupTextBox40 with the other
     ''' InputBox getters. The pairing of each with its attribute must still match
     ''' ImportGroupFourXml.
     ''' </summary>
@@ -483,40 +483,40 @@ Partial Public Class Main
                     writer.WriteStartElement(My.Resources.str12_extt)
                     writer.WriteStartElement(My.Resources.str13_Comput)
                     writer.WriteStartAttribute(My.Resources.str14_avail)
-                    writer.WriteValue(GetInputBox50().Text)
+                    writer.WriteValue(FifthGroupTextBox16.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str16_time)
-                    writer.WriteValue(GetInputBox23().Text)
+                    writer.WriteValue(FifthGroupTextBox20.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str60)
-                    writer.WriteValue(GetInputBox22().Text)
+                    writer.WriteValue(FifthGroupTextBox14.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str61)
-                    writer.WriteValue(GetInputBox21().Text)
+                    writer.WriteValue(FifthGroupTextBox15.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str62)
-                    writer.WriteValue(GetInputBox20().Text)
+                    writer.WriteValue(FifthGroupTextBox24.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str63)
-                    writer.WriteValue(GetInputBox19().Text)
+                    writer.WriteValue(FifthGroupTextBox36.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str64)
-                    writer.WriteValue(GetInputBox18().Text)
+                    writer.WriteValue(FifthGroupTextBox10.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str65)
-                    writer.WriteValue(GetInputBox17().Text)
+                    writer.WriteValue(FifthGroupTextBox11.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str66)
-                    writer.WriteValue(GetInputBox51().Text)
+                    writer.WriteValue(FifthGroupTextBox52.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str67)
-                    writer.WriteValue(GetInputBox52().Text)
+                    writer.WriteValue(FifthGroupTextBox0.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str68)
-                    writer.WriteValue(GetInputBox14().Text)
+                    writer.WriteValue(FifthGroupTextBox4.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str69)
-                    writer.WriteValue(GetInputBox53().Text)
+                    writer.WriteValue(FifthGroupTextBox40.Text)
                     writer.WriteEndAttribute()
                     writer.WriteEndElement()
                     writer.WriteEndDocument()
@@ -551,39 +551,39 @@ Partial Public Class Main
                 Dim xmlAttributeCollection As XmlAttributeCollection = node.Attributes
 
                 Dim cbAV4Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str14_avail)
-                GetInputBox50().Text = cbAV4Att.InnerText
+                FifthGroupTextBox16.Text = cbAV4Att.InnerText
 
                 Dim cbTimeOuts4Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str16_time)
-                GetInputBox23().Text = cbTimeOuts4Att.InnerText
+                FifthGroupTextBox20.Text = cbTimeOuts4Att.InnerText
 
                 Dim cbRR41Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str60)
-                GetInputBox22().Text = cbRR41Att.InnerText
+                FifthGroupTextBox14.Text = cbRR41Att.InnerText
                 Dim cbRR42Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str61)
-                GetInputBox21().Text = cbRR42Att.InnerText
+                FifthGroupTextBox15.Text = cbRR42Att.InnerText
 
                 Dim cbRR43Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str62)
-                GetInputBox20().Text = cbRR43Att.InnerText
+                FifthGroupTextBox24.Text = cbRR43Att.InnerText
 
                 Dim cbRR44Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str63)
-                GetInputBox19().Text = cbRR44Att.InnerText
+                FifthGroupTextBox36.Text = cbRR44Att.InnerText
 
                 Dim cbRR45Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str64)
-                GetInputBox18().Text = cbRR45Att.InnerText
+                FifthGroupTextBox10.Text = cbRR45Att.InnerText
 
                 Dim cbRR46Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str65)
-                GetInputBox17().Text = cbRR46Att.InnerText
+                FifthGroupTextBox11.Text = cbRR46Att.InnerText
 
                 Dim cbRR47Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str66)
-                GetInputBox51().Text = cbRR47Att.InnerText
+                FifthGroupTextBox52.Text = cbRR47Att.InnerText
 
                 Dim cbRR48Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str67)
-                GetInputBox52().Text = cbRR48Att.InnerText
+                FifthGroupTextBox0.Text = cbRR48Att.InnerText
 
                 Dim cbRR49Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str68)
-                GetInputBox14().Text = cbRR49Att.InnerText
+                FifthGroupTextBox4.Text = cbRR49Att.InnerText
 
                 Dim cbSound4Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str69)
-                GetInputBox53().Text = cbSound4Att.InnerText
+                FifthGroupTextBox40.Text = cbSound4Att.InnerText
 
                 Call SaveFifthGroup()
                 Call ShowFifthGroup()
@@ -599,7 +599,7 @@ Partial Public Class Main
 #Region ".xmlImpExp copy cfg rnk"
 
     ''' <summary>
-    ''' Same layout as ExportGroupOneXml. GetInputBox36 down to GetInputBox25 go to str14_avail
+    ''' Same layout as ExportGroupOneXml. SixthGroupTextBox16 down to SixthGroupTextBox40 go to str14_avail
     ''' through str69 in that order, and ImportGroupFiveXml must read them back in the same order.
     ''' </summary>
     Private Sub ExportGroupFiveXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button21.Click
@@ -622,40 +622,40 @@ Partial Public Class Main
                     writer.WriteStartElement(My.Resources.str12_extt)
                     writer.WriteStartElement(My.Resources.str13_Comput)
                     writer.WriteStartAttribute(My.Resources.str14_avail)
-                    writer.WriteValue(GetInputBox36().Text)
+                    writer.WriteValue(SixthGroupTextBox16.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str16_time)
-                    writer.WriteValue(GetInputBox35().Text)
+                    writer.WriteValue(SixthGroupTextBox20.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str60)
-                    writer.WriteValue(GetInputBox34().Text)
+                    writer.WriteValue(SixthGroupTextBox14.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str61)
-                    writer.WriteValue(GetInputBox33().Text)
+                    writer.WriteValue(SixthGroupTextBox15.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str62)
-                    writer.WriteValue(GetInputBox32().Text)
+                    writer.WriteValue(SixthGroupTextBox24.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str63)
-                    writer.WriteValue(GetInputBox31().Text)
+                    writer.WriteValue(SixthGroupTextBox36.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str64)
-                    writer.WriteValue(GetInputBox30().Text)
+                    writer.WriteValue(SixthGroupTextBox10.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str65)
-                    writer.WriteValue(GetInputBox29().Text)
+                    writer.WriteValue(SixthGroupTextBox11.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str66)
-                    writer.WriteValue(GetInputBox28().Text)
+                    writer.WriteValue(SixthGroupTextBox52.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str67)
-                    writer.WriteValue(GetInputBox27().Text)
+                    writer.WriteValue(SixthGroupTextBox0.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str68)
-                    writer.WriteValue(GetInputBox26().Text)
+                    writer.WriteValue(SixthGroupTextBox4.Text)
                     writer.WriteEndAttribute()
                     writer.WriteStartAttribute(My.Resources.str69)
-                    writer.WriteValue(GetInputBox25().Text)
+                    writer.WriteValue(SixthGroupTextBox40.Text)
                     writer.WriteEndAttribute()
                     writer.WriteEndElement()
                     writer.WriteEndDocument()
@@ -690,39 +690,39 @@ Partial Public Class Main
                 Dim xmlAttributeCollection As XmlAttributeCollection = node.Attributes
 
                 Dim cbAV5Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str14_avail)
-                GetInputBox36().Text = cbAV5Att.InnerText
+                SixthGroupTextBox16.Text = cbAV5Att.InnerText
 
                 Dim cbTimeOuts5Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str16_time)
-                GetInputBox35().Text = cbTimeOuts5Att.InnerText
+                SixthGroupTextBox20.Text = cbTimeOuts5Att.InnerText
 
                 Dim cbRR51Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str60)
-                GetInputBox34().Text = cbRR51Att.InnerText
+                SixthGroupTextBox14.Text = cbRR51Att.InnerText
                 Dim cbRR52Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str61)
-                GetInputBox33().Text = cbRR52Att.InnerText
+                SixthGroupTextBox15.Text = cbRR52Att.InnerText
 
                 Dim cbRR53Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str62)
-                GetInputBox32().Text = cbRR53Att.InnerText
+                SixthGroupTextBox24.Text = cbRR53Att.InnerText
 
                 Dim cbRR54Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str63)
-                GetInputBox31().Text = cbRR54Att.InnerText
+                SixthGroupTextBox36.Text = cbRR54Att.InnerText
 
                 Dim cbRR55Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str64)
-                GetInputBox30().Text = cbRR55Att.InnerText
+                SixthGroupTextBox10.Text = cbRR55Att.InnerText
 
                 Dim cbRR56Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str65)
-                GetInputBox29().Text = cbRR56Att.InnerText
+                SixthGroupTextBox11.Text = cbRR56Att.InnerText
 
                 Dim cbRR57Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str66)
-                GetInputBox28().Text = cbRR57Att.InnerText
+                SixthGroupTextBox52.Text = cbRR57Att.InnerText
 
                 Dim cbRR58Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str67)
-                GetInputBox27().Text = cbRR58Att.InnerText
+                SixthGroupTextBox0.Text = cbRR58Att.InnerText
 
                 Dim cbRR59Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str68)
-                GetInputBox26().Text = cbRR59Att.InnerText
+                SixthGroupTextBox4.Text = cbRR59Att.InnerText
 
                 Dim cbSound5Att As XmlAttribute = xmlAttributeCollection.ItemOf(My.Resources.str69)
-                GetInputBox25().Text = cbSound5Att.InnerText
+                SixthGroupTextBox40.Text = cbSound5Att.InnerText
 
                 Call SaveSixthGroup()
                 Call ShowSixthGroup()

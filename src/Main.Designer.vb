@@ -3,18 +3,18 @@ Partial Class Main
 
 #Region "Controls"
     Friend WithEvents Label1 As Label
-    Friend WithEvents GetInputBox04 As TextBox
-    Friend WithEvents GetInputBox01 As TextBox
-    Friend WithEvents GetInputBox07 As TextBox
-    Friend WithEvents GetInputBox08 As TextBox
-    Friend WithEvents GetInputBox11 As TextBox
-    Friend WithEvents GetInputBox12 As TextBox
-    Friend WithEvents GetInputBox09 As TextBox
-    Friend WithEvents GetInputBox10 As TextBox
-    Friend WithEvents GetInputBox05 As TextBox
-    Friend WithEvents GetInputBox06 As TextBox
-    Friend WithEvents GetInputBox02 As TextBox
-    Friend WithEvents GetInputBox03 As TextBox
+    Friend WithEvents FirstGroupTextBox52 As TextBox
+    Friend WithEvents FirstGroupTextBox40 As TextBox
+    Friend WithEvents FirstGroupTextBox36 As TextBox
+    Friend WithEvents FirstGroupTextBox24 As TextBox
+    Friend WithEvents FirstGroupTextBox20 As TextBox
+    Friend WithEvents FirstGroupTextBox16 As TextBox
+    Friend WithEvents FirstGroupTextBox15 As TextBox
+    Friend WithEvents FirstGroupTextBox14 As TextBox
+    Friend WithEvents FirstGroupTextBox11 As TextBox
+    Friend WithEvents FirstGroupTextBox10 As TextBox
+    Friend WithEvents FirstGroupTextBox4 As TextBox
+    Friend WithEvents FirstGroupTextBox0 As TextBox
     Friend WithEvents _label12 As Label
     Friend WithEvents _label11 As Label
     Friend WithEvents Label10 As Label
@@ -38,89 +38,89 @@ Partial Class Main
     Friend WithEvents _label22 As Label
     Friend WithEvents _label23 As Label
     Friend WithEvents _label24 As Label
-    Friend WithEvents GetInputBox27 As TextBox
-    Friend WithEvents GetInputBox26 As TextBox
-    Friend WithEvents GetInputBox30 As TextBox
-    Friend WithEvents GetInputBox29 As TextBox
-    Friend WithEvents GetInputBox34 As TextBox
-    Friend WithEvents GetInputBox33 As TextBox
-    Friend WithEvents GetInputBox36 As TextBox
-    Friend WithEvents GetInputBox35 As TextBox
-    Friend WithEvents GetInputBox32 As TextBox
-    Friend WithEvents GetInputBox31 As TextBox
-    Friend WithEvents GetInputBox25 As TextBox
-    Friend WithEvents GetInputBox28 As TextBox
-    Friend WithEvents GetInputBox52 As TextBox
-    Friend WithEvents GetInputBox14 As TextBox
-    Friend WithEvents GetInputBox18 As TextBox
-    Friend WithEvents GetInputBox17 As TextBox
-    Friend WithEvents GetInputBox22 As TextBox
-    Friend WithEvents GetInputBox21 As TextBox
-    Friend WithEvents GetInputBox50 As TextBox
-    Friend WithEvents GetInputBox23 As TextBox
-    Friend WithEvents GetInputBox20 As TextBox
-    Friend WithEvents GetInputBox19 As TextBox
-    Friend WithEvents GetInputBox53 As TextBox
-    Friend WithEvents GetInputBox51 As TextBox
-    Friend WithEvents GetInputBox39 As TextBox
-    Friend WithEvents GetInputBox38 As TextBox
-    Friend WithEvents GetInputBox42 As TextBox
-    Friend WithEvents GetInputBox41 As TextBox
-    Friend WithEvents GetInputBox032 As TextBox
-    Friend WithEvents GetInputBox022 As TextBox
-    Friend WithEvents GetInputBox052 As TextBox
-    Friend WithEvents GetInputBox042 As TextBox
+    Friend WithEvents SixthGroupTextBox0 As TextBox
+    Friend WithEvents SixthGroupTextBox4 As TextBox
+    Friend WithEvents SixthGroupTextBox10 As TextBox
+    Friend WithEvents SixthGroupTextBox11 As TextBox
+    Friend WithEvents SixthGroupTextBox14 As TextBox
+    Friend WithEvents SixthGroupTextBox15 As TextBox
+    Friend WithEvents SixthGroupTextBox16 As TextBox
+    Friend WithEvents SixthGroupTextBox20 As TextBox
+    Friend WithEvents SixthGroupTextBox24 As TextBox
+    Friend WithEvents SixthGroupTextBox36 As TextBox
+    Friend WithEvents SixthGroupTextBox40 As TextBox
+    Friend WithEvents SixthGroupTextBox52 As TextBox
+    Friend WithEvents FifthGroupTextBox0 As TextBox
+    Friend WithEvents FifthGroupTextBox4 As TextBox
+    Friend WithEvents FifthGroupTextBox10 As TextBox
+    Friend WithEvents FifthGroupTextBox11 As TextBox
+    Friend WithEvents FifthGroupTextBox14 As TextBox
+    Friend WithEvents FifthGroupTextBox15 As TextBox
+    Friend WithEvents FifthGroupTextBox16 As TextBox
+    Friend WithEvents FifthGroupTextBox20 As TextBox
+    Friend WithEvents FifthGroupTextBox24 As TextBox
+    Friend WithEvents FifthGroupTextBox36 As TextBox
+    Friend WithEvents FifthGroupTextBox40 As TextBox
+    Friend WithEvents FifthGroupTextBox52 As TextBox
+    Friend WithEvents FourthGroupTextBox0 As TextBox
+    Friend WithEvents FourthGroupTextBox4 As TextBox
+    Friend WithEvents FourthGroupTextBox10 As TextBox
+    Friend WithEvents FourthGroupTextBox11 As TextBox
+    Friend WithEvents FourthGroupTextBox14 As TextBox
+    Friend WithEvents FourthGroupTextBox15 As TextBox
+    Friend WithEvents FourthGroupTextBox16 As TextBox
+    Friend WithEvents FourthGroupTextBox20 As TextBox
 #End Region
 
-    Friend WithEvents InputBox132 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox142 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox102 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox15 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox02 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox01 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox042 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox19 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox25 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox22 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox062 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox30 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox092 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox12 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox11 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox9 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox7 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox6 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox8 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox26 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox10 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox28 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox14 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox16 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox4 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox20 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox23 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox31 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox13 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox082 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox072 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox052 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox032 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox3 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox24 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox152 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox27 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox112 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox17 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox5 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox18 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox21 As System.Windows.Forms.TextBox
-    Friend WithEvents KeyFilteredBox29 As System.Windows.Forms.TextBox
-    Friend WithEvents InputBox122 As System.Windows.Forms.TextBox
-    Friend WithEvents ChangeWatchedBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents PlainBox4 As System.Windows.Forms.TextBox
-    Friend WithEvents ChangeWatchedBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents PlainBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents TableOneTextBox0 As System.Windows.Forms.TextBox
+    Friend WithEvents TableOneTextBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents TableOneTextBox64 As System.Windows.Forms.TextBox
+    Friend WithEvents TableOneTextBox84 As System.Windows.Forms.TextBox
+    Friend WithEvents TableOneTextBox84Mirror As System.Windows.Forms.TextBox
+    Friend WithEvents TableOneTextBox88 As System.Windows.Forms.TextBox
+    Friend WithEvents TableOneTextBox88Mirror As System.Windows.Forms.TextBox
+    Friend WithEvents TableOneTextBox92 As System.Windows.Forms.TextBox
+    Friend WithEvents TableOneTextBox92Mirror As System.Windows.Forms.TextBox
+    Friend WithEvents TableOneTextBox96 As System.Windows.Forms.TextBox
+    Friend WithEvents TableOneTextBox96Mirror As System.Windows.Forms.TextBox
+    Friend WithEvents TableOneTextBox120 As System.Windows.Forms.TextBox
+    Friend WithEvents TableOneTextBox124 As System.Windows.Forms.TextBox
+    Friend WithEvents TableTwoTextBox0 As System.Windows.Forms.TextBox
+    Friend WithEvents TableTwoTextBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents TableTwoTextBox24 As System.Windows.Forms.TextBox
+    Friend WithEvents TableTwoTextBox36 As System.Windows.Forms.TextBox
+    Friend WithEvents TableTwoTextBox44 As System.Windows.Forms.TextBox
+    Friend WithEvents TableTwoTextBox48 As System.Windows.Forms.TextBox
+    Friend WithEvents TableTwoTextBox52 As System.Windows.Forms.TextBox
+    Friend WithEvents TableTwoTextBox56 As System.Windows.Forms.TextBox
+    Friend WithEvents TableTwoTextBox80 As System.Windows.Forms.TextBox
+    Friend WithEvents TableTwoTextBox84 As System.Windows.Forms.TextBox
+    Friend WithEvents TableTwoTextBox108 As System.Windows.Forms.TextBox
+    Friend WithEvents TableTwoTextBox112 As System.Windows.Forms.TextBox
+    Friend WithEvents TableTwoTextBox116 As System.Windows.Forms.TextBox
+    Friend WithEvents TableTwoTextBox120 As System.Windows.Forms.TextBox
+    Friend WithEvents TableTwoTextBox144 As System.Windows.Forms.TextBox
+    Friend WithEvents TableTwoTextBox148 As System.Windows.Forms.TextBox
+    Friend WithEvents TableThreeTextBox0 As System.Windows.Forms.TextBox
+    Friend WithEvents TableThreeTextBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents TableThreeTextBox24 As System.Windows.Forms.TextBox
+    Friend WithEvents TableThreeTextBox36 As System.Windows.Forms.TextBox
+    Friend WithEvents TableThreeTextBox44 As System.Windows.Forms.TextBox
+    Friend WithEvents TableThreeTextBox48 As System.Windows.Forms.TextBox
+    Friend WithEvents TableThreeTextBox52 As System.Windows.Forms.TextBox
+    Friend WithEvents TableThreeTextBox56 As System.Windows.Forms.TextBox
+    Friend WithEvents TableThreeTextBox80 As System.Windows.Forms.TextBox
+    Friend WithEvents TableThreeTextBox84 As System.Windows.Forms.TextBox
+    Friend WithEvents TableThreeTextBox108 As System.Windows.Forms.TextBox
+    Friend WithEvents TableThreeTextBox112 As System.Windows.Forms.TextBox
+    Friend WithEvents TableThreeTextBox116 As System.Windows.Forms.TextBox
+    Friend WithEvents TableThreeTextBox120 As System.Windows.Forms.TextBox
+    Friend WithEvents TableThreeTextBox144 As System.Windows.Forms.TextBox
+    Friend WithEvents TableThreeTextBox148 As System.Windows.Forms.TextBox
+    Friend WithEvents InchesTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MetersTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DiameterTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RadiusTextBox As System.Windows.Forms.TextBox
     Friend WithEvents PlainBox2 As System.Windows.Forms.TextBox
     Friend WithEvents PlainBox3 As System.Windows.Forms.TextBox
     Friend WithEvents label76 As System.Windows.Forms.Label
@@ -282,384 +282,384 @@ Partial Class Main
         Me.button1 = New System.Windows.Forms.Button()
         Me.button2 = New System.Windows.Forms.Button()
         Me._label12 = New System.Windows.Forms.Label()
-        Me.GetComboBox01 = New System.Windows.Forms.ComboBox()
+        Me.SettingsComboBox0 = New System.Windows.Forms.ComboBox()
         Me._label13 = New System.Windows.Forms.Label()
-        Me.GetComboBox05 = New System.Windows.Forms.ComboBox()
+        Me.SettingsComboBox4 = New System.Windows.Forms.ComboBox()
         Me._label14 = New System.Windows.Forms.Label()
-        Me.GetComboBox06 = New System.Windows.Forms.ComboBox()
+        Me.SettingsComboBox8 = New System.Windows.Forms.ComboBox()
         Me._label15 = New System.Windows.Forms.Label()
-        Me.GetComboBox04 = New System.Windows.Forms.ComboBox()
+        Me.SettingsComboBox16 = New System.Windows.Forms.ComboBox()
         Me._label16 = New System.Windows.Forms.Label()
-        Me.GetInputBox302 = New System.Windows.Forms.TextBox()
+        Me.SettingsTextBox24 = New System.Windows.Forms.TextBox()
         Me._label17 = New System.Windows.Forms.Label()
-        Me.GetComboBox02 = New System.Windows.Forms.ComboBox()
+        Me.SettingsComboBox28 = New System.Windows.Forms.ComboBox()
         Me._label18 = New System.Windows.Forms.Label()
-        Me.GetComboBox03 = New System.Windows.Forms.ComboBox()
+        Me.SettingsComboBox29 = New System.Windows.Forms.ComboBox()
         Me._label19 = New System.Windows.Forms.Label()
-        Me.GetInputBox352 = New System.Windows.Forms.TextBox()
+        Me.SettingsTextBox32 = New System.Windows.Forms.TextBox()
         Me._label20 = New System.Windows.Forms.Label()
-        Me.GetInputBox342 = New System.Windows.Forms.TextBox()
+        Me.SettingsTextBox36 = New System.Windows.Forms.TextBox()
         Me._label21 = New System.Windows.Forms.Label()
-        Me.GetInputBox312 = New System.Windows.Forms.TextBox()
+        Me.SettingsTextBox40 = New System.Windows.Forms.TextBox()
         Me._label22 = New System.Windows.Forms.Label()
-        Me.GetInputBox332 = New System.Windows.Forms.TextBox()
+        Me.SettingsTextBox44 = New System.Windows.Forms.TextBox()
         Me._label23 = New System.Windows.Forms.Label()
-        Me.GetInputBox372 = New System.Windows.Forms.TextBox()
+        Me.SettingsTextBox52 = New System.Windows.Forms.TextBox()
         Me._label24 = New System.Windows.Forms.Label()
-        Me.GetInputBox322 = New System.Windows.Forms.TextBox()
+        Me.SettingsTextBox56 = New System.Windows.Forms.TextBox()
         Me.label25 = New System.Windows.Forms.Label()
-        Me.GetInputBox402 = New System.Windows.Forms.TextBox()
+        Me.SettingsTextBox700 = New System.Windows.Forms.TextBox()
         Me.label26 = New System.Windows.Forms.Label()
-        Me.GetInputBox392 = New System.Windows.Forms.TextBox()
+        Me.SettingsTextBox712 = New System.Windows.Forms.TextBox()
         Me.label27 = New System.Windows.Forms.Label()
-        Me.GetInputBox382 = New System.Windows.Forms.TextBox()
+        Me.SettingsTextBox716 = New System.Windows.Forms.TextBox()
         Me.label28 = New System.Windows.Forms.Label()
-        Me.GetInputBox362 = New System.Windows.Forms.TextBox()
+        Me.SettingsTextBox752 = New System.Windows.Forms.TextBox()
         Me.label29 = New System.Windows.Forms.Label()
-        Me.InputBox17 = New System.Windows.Forms.TextBox()
+        Me.SettingsTextBox3168 = New System.Windows.Forms.TextBox()
         Me.label30 = New System.Windows.Forms.Label()
         Me.button3 = New System.Windows.Forms.Button()
         Me.button4 = New System.Windows.Forms.Button()
         Me.label31 = New System.Windows.Forms.Label()
-        Me.GetComboBox10 = New System.Windows.Forms.ComboBox()
+        Me.OptionsComboBox0 = New System.Windows.Forms.ComboBox()
         Me.label32 = New System.Windows.Forms.Label()
-        Me.GetComboBox07 = New System.Windows.Forms.ComboBox()
+        Me.OptionsComboBox4 = New System.Windows.Forms.ComboBox()
         Me.label33 = New System.Windows.Forms.Label()
-        Me.GetComboBox08 = New System.Windows.Forms.ComboBox()
+        Me.OptionsComboBox8 = New System.Windows.Forms.ComboBox()
         Me.label34 = New System.Windows.Forms.Label()
-        Me.GetComboBox09 = New System.Windows.Forms.ComboBox()
+        Me.OptionsComboBox16 = New System.Windows.Forms.ComboBox()
         Me.label35 = New System.Windows.Forms.Label()
-        Me.InputBox03 = New System.Windows.Forms.TextBox()
+        Me.OptionsTextBox24 = New System.Windows.Forms.TextBox()
         Me.label36 = New System.Windows.Forms.Label()
-        Me.ComboBox02 = New System.Windows.Forms.ComboBox()
+        Me.OptionsComboBox28 = New System.Windows.Forms.ComboBox()
         Me.label37 = New System.Windows.Forms.Label()
-        Me.ComboBox01 = New System.Windows.Forms.ComboBox()
+        Me.OptionsComboBox29 = New System.Windows.Forms.ComboBox()
         Me.label38 = New System.Windows.Forms.Label()
-        Me.GetInputBox47 = New System.Windows.Forms.TextBox()
+        Me.OptionsTextBox32 = New System.Windows.Forms.TextBox()
         Me.label39 = New System.Windows.Forms.Label()
-        Me.GetInputBox46 = New System.Windows.Forms.TextBox()
+        Me.OptionsTextBox36 = New System.Windows.Forms.TextBox()
         Me.label40 = New System.Windows.Forms.Label()
-        Me.InputBox022 = New System.Windows.Forms.TextBox()
+        Me.OptionsTextBox40 = New System.Windows.Forms.TextBox()
         Me.label41 = New System.Windows.Forms.Label()
-        Me.GetInputBox48 = New System.Windows.Forms.TextBox()
+        Me.OptionsTextBox44 = New System.Windows.Forms.TextBox()
         Me.label42 = New System.Windows.Forms.Label()
-        Me.GetInputBox45 = New System.Windows.Forms.TextBox()
+        Me.OptionsTextBox52 = New System.Windows.Forms.TextBox()
         Me.label43 = New System.Windows.Forms.Label()
-        Me.GetInputBox49 = New System.Windows.Forms.TextBox()
+        Me.OptionsTextBox56 = New System.Windows.Forms.TextBox()
         Me.label44 = New System.Windows.Forms.Label()
-        Me.GetInputBox412 = New System.Windows.Forms.TextBox()
+        Me.OptionsTextBox700 = New System.Windows.Forms.TextBox()
         Me.label45 = New System.Windows.Forms.Label()
-        Me.GetInputBox432 = New System.Windows.Forms.TextBox()
+        Me.OptionsTextBox712 = New System.Windows.Forms.TextBox()
         Me.label46 = New System.Windows.Forms.Label()
-        Me.GetInputBox422 = New System.Windows.Forms.TextBox()
+        Me.OptionsTextBox716 = New System.Windows.Forms.TextBox()
         Me.label47 = New System.Windows.Forms.Label()
-        Me.GetInputBox442 = New System.Windows.Forms.TextBox()
+        Me.OptionsTextBox752 = New System.Windows.Forms.TextBox()
         Me.label48 = New System.Windows.Forms.Label()
-        Me.InputBox16 = New System.Windows.Forms.TextBox()
+        Me.OptionsTextBox7696 = New System.Windows.Forms.TextBox()
         Me.label49 = New System.Windows.Forms.Label()
         Me.button5 = New System.Windows.Forms.Button()
         Me.button6 = New System.Windows.Forms.Button()
         Me.label50 = New System.Windows.Forms.Label()
-        Me.ComboBox09 = New System.Windows.Forms.ComboBox()
+        Me.LayoutComboBox0 = New System.Windows.Forms.ComboBox()
         Me.label51 = New System.Windows.Forms.Label()
-        Me.ComboBox04 = New System.Windows.Forms.ComboBox()
+        Me.LayoutComboBox4 = New System.Windows.Forms.ComboBox()
         Me.label52 = New System.Windows.Forms.Label()
-        Me.GetComboBox11 = New System.Windows.Forms.ComboBox()
+        Me.LayoutComboBox8 = New System.Windows.Forms.ComboBox()
         Me.label53 = New System.Windows.Forms.Label()
-        Me.ComboBox06 = New System.Windows.Forms.ComboBox()
+        Me.LayoutComboBox16 = New System.Windows.Forms.ComboBox()
         Me.label54 = New System.Windows.Forms.Label()
-        Me.InputBox14 = New System.Windows.Forms.TextBox()
+        Me.LayoutTextBox24 = New System.Windows.Forms.TextBox()
         Me.label55 = New System.Windows.Forms.Label()
-        Me.ComboBox08 = New System.Windows.Forms.ComboBox()
+        Me.LayoutComboBox28 = New System.Windows.Forms.ComboBox()
         Me.label56 = New System.Windows.Forms.Label()
-        Me.ComboBox07 = New System.Windows.Forms.ComboBox()
+        Me.LayoutComboBox29 = New System.Windows.Forms.ComboBox()
         Me.label57 = New System.Windows.Forms.Label()
-        Me.InputBox10 = New System.Windows.Forms.TextBox()
+        Me.LayoutTextBox32 = New System.Windows.Forms.TextBox()
         Me.label58 = New System.Windows.Forms.Label()
-        Me.InputBox09 = New System.Windows.Forms.TextBox()
+        Me.LayoutTextBox36 = New System.Windows.Forms.TextBox()
         Me.label59 = New System.Windows.Forms.Label()
-        Me.InputBox13 = New System.Windows.Forms.TextBox()
+        Me.LayoutTextBox40 = New System.Windows.Forms.TextBox()
         Me.label60 = New System.Windows.Forms.Label()
-        Me.InputBox11 = New System.Windows.Forms.TextBox()
+        Me.LayoutTextBox44 = New System.Windows.Forms.TextBox()
         Me.label61 = New System.Windows.Forms.Label()
-        Me.InputBox08 = New System.Windows.Forms.TextBox()
+        Me.LayoutTextBox52 = New System.Windows.Forms.TextBox()
         Me.label62 = New System.Windows.Forms.Label()
-        Me.InputBox12 = New System.Windows.Forms.TextBox()
+        Me.LayoutTextBox56 = New System.Windows.Forms.TextBox()
         Me.label63 = New System.Windows.Forms.Label()
-        Me.InputBox06 = New System.Windows.Forms.TextBox()
+        Me.LayoutTextBox524 = New System.Windows.Forms.TextBox()
         Me.label64 = New System.Windows.Forms.Label()
-        Me.InputBox05 = New System.Windows.Forms.TextBox()
+        Me.LayoutTextBox528 = New System.Windows.Forms.TextBox()
         Me.label65 = New System.Windows.Forms.Label()
-        Me.InputBox04 = New System.Windows.Forms.TextBox()
+        Me.LayoutTextBox548 = New System.Windows.Forms.TextBox()
         Me.label66 = New System.Windows.Forms.Label()
-        Me.InputBox07 = New System.Windows.Forms.TextBox()
+        Me.LayoutTextBox600 = New System.Windows.Forms.TextBox()
         Me.label67 = New System.Windows.Forms.Label()
-        Me.InputBox15 = New System.Windows.Forms.TextBox()
+        Me.LayoutTextBox4016 = New System.Windows.Forms.TextBox()
         Me.label68 = New System.Windows.Forms.Label()
         Me.button7 = New System.Windows.Forms.Button()
         Me.label69 = New System.Windows.Forms.Label()
-        Me.InputBox132 = New System.Windows.Forms.TextBox()
+        Me.TableOneTextBox0 = New System.Windows.Forms.TextBox()
         Me.label70 = New System.Windows.Forms.Label()
-        Me.InputBox142 = New System.Windows.Forms.TextBox()
+        Me.TableOneTextBox12 = New System.Windows.Forms.TextBox()
         Me.label71 = New System.Windows.Forms.Label()
-        Me.InputBox102 = New System.Windows.Forms.TextBox()
+        Me.TableOneTextBox64 = New System.Windows.Forms.TextBox()
         Me.label72 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox15 = New System.Windows.Forms.TextBox()
+        Me.TableOneTextBox84 = New System.Windows.Forms.TextBox()
         Me.label73 = New System.Windows.Forms.Label()
-        Me.InputBox02 = New System.Windows.Forms.TextBox()
+        Me.TableOneTextBox84Mirror = New System.Windows.Forms.TextBox()
         Me.label74 = New System.Windows.Forms.Label()
-        Me.InputBox01 = New System.Windows.Forms.TextBox()
+        Me.TableOneTextBox88 = New System.Windows.Forms.TextBox()
         Me.label75 = New System.Windows.Forms.Label()
-        Me.InputBox042 = New System.Windows.Forms.TextBox()
+        Me.TableOneTextBox88Mirror = New System.Windows.Forms.TextBox()
         Me.label76 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox19 = New System.Windows.Forms.TextBox()
+        Me.TableOneTextBox92 = New System.Windows.Forms.TextBox()
         Me.label77 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox25 = New System.Windows.Forms.TextBox()
+        Me.TableOneTextBox92Mirror = New System.Windows.Forms.TextBox()
         Me.label78 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox22 = New System.Windows.Forms.TextBox()
+        Me.TableOneTextBox96 = New System.Windows.Forms.TextBox()
         Me.label79 = New System.Windows.Forms.Label()
-        Me.InputBox062 = New System.Windows.Forms.TextBox()
+        Me.TableOneTextBox96Mirror = New System.Windows.Forms.TextBox()
         Me.label80 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox30 = New System.Windows.Forms.TextBox()
+        Me.TableOneTextBox120 = New System.Windows.Forms.TextBox()
         Me.label81 = New System.Windows.Forms.Label()
-        Me.InputBox092 = New System.Windows.Forms.TextBox()
+        Me.TableOneTextBox124 = New System.Windows.Forms.TextBox()
         Me.label82 = New System.Windows.Forms.Label()
         Me.button8 = New System.Windows.Forms.Button()
         Me.label83 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox12 = New System.Windows.Forms.TextBox()
+        Me.TableTwoTextBox0 = New System.Windows.Forms.TextBox()
         Me.label84 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox11 = New System.Windows.Forms.TextBox()
+        Me.TableTwoTextBox12 = New System.Windows.Forms.TextBox()
         Me.label85 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox9 = New System.Windows.Forms.TextBox()
+        Me.TableTwoTextBox24 = New System.Windows.Forms.TextBox()
         Me.label86 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox7 = New System.Windows.Forms.TextBox()
+        Me.TableTwoTextBox36 = New System.Windows.Forms.TextBox()
         Me.label87 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox6 = New System.Windows.Forms.TextBox()
+        Me.TableTwoTextBox44 = New System.Windows.Forms.TextBox()
         Me.label88 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox8 = New System.Windows.Forms.TextBox()
+        Me.TableTwoTextBox48 = New System.Windows.Forms.TextBox()
         Me.label89 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox26 = New System.Windows.Forms.TextBox()
+        Me.TableTwoTextBox52 = New System.Windows.Forms.TextBox()
         Me.label90 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox10 = New System.Windows.Forms.TextBox()
+        Me.TableTwoTextBox56 = New System.Windows.Forms.TextBox()
         Me.label91 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox28 = New System.Windows.Forms.TextBox()
+        Me.TableTwoTextBox80 = New System.Windows.Forms.TextBox()
         Me.label92 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox14 = New System.Windows.Forms.TextBox()
+        Me.TableTwoTextBox84 = New System.Windows.Forms.TextBox()
         Me.label93 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox16 = New System.Windows.Forms.TextBox()
+        Me.TableTwoTextBox108 = New System.Windows.Forms.TextBox()
         Me.label94 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox4 = New System.Windows.Forms.TextBox()
+        Me.TableTwoTextBox112 = New System.Windows.Forms.TextBox()
         Me.label95 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox20 = New System.Windows.Forms.TextBox()
+        Me.TableTwoTextBox116 = New System.Windows.Forms.TextBox()
         Me.label96 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox23 = New System.Windows.Forms.TextBox()
+        Me.TableTwoTextBox120 = New System.Windows.Forms.TextBox()
         Me.label97 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox31 = New System.Windows.Forms.TextBox()
+        Me.TableTwoTextBox144 = New System.Windows.Forms.TextBox()
         Me.label98 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox13 = New System.Windows.Forms.TextBox()
+        Me.TableTwoTextBox148 = New System.Windows.Forms.TextBox()
         Me.label99 = New System.Windows.Forms.Label()
         Me.button9 = New System.Windows.Forms.Button()
         Me.button10 = New System.Windows.Forms.Button()
         Me.label100 = New System.Windows.Forms.Label()
-        Me.InputBox082 = New System.Windows.Forms.TextBox()
+        Me.TableThreeTextBox0 = New System.Windows.Forms.TextBox()
         Me.label101 = New System.Windows.Forms.Label()
-        Me.InputBox072 = New System.Windows.Forms.TextBox()
+        Me.TableThreeTextBox12 = New System.Windows.Forms.TextBox()
         Me.label102 = New System.Windows.Forms.Label()
-        Me.InputBox052 = New System.Windows.Forms.TextBox()
+        Me.TableThreeTextBox24 = New System.Windows.Forms.TextBox()
         Me.label103 = New System.Windows.Forms.Label()
-        Me.InputBox032 = New System.Windows.Forms.TextBox()
+        Me.TableThreeTextBox36 = New System.Windows.Forms.TextBox()
         Me.label104 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox3 = New System.Windows.Forms.TextBox()
+        Me.TableThreeTextBox44 = New System.Windows.Forms.TextBox()
         Me.label105 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox2 = New System.Windows.Forms.TextBox()
+        Me.TableThreeTextBox48 = New System.Windows.Forms.TextBox()
         Me.label106 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox24 = New System.Windows.Forms.TextBox()
+        Me.TableThreeTextBox52 = New System.Windows.Forms.TextBox()
         Me.label107 = New System.Windows.Forms.Label()
-        Me.InputBox152 = New System.Windows.Forms.TextBox()
+        Me.TableThreeTextBox56 = New System.Windows.Forms.TextBox()
         Me.label108 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox27 = New System.Windows.Forms.TextBox()
+        Me.TableThreeTextBox80 = New System.Windows.Forms.TextBox()
         Me.label109 = New System.Windows.Forms.Label()
-        Me.InputBox112 = New System.Windows.Forms.TextBox()
+        Me.TableThreeTextBox84 = New System.Windows.Forms.TextBox()
         Me.label110 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox17 = New System.Windows.Forms.TextBox()
+        Me.TableThreeTextBox108 = New System.Windows.Forms.TextBox()
         Me.label111 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox5 = New System.Windows.Forms.TextBox()
+        Me.TableThreeTextBox112 = New System.Windows.Forms.TextBox()
         Me.label112 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox18 = New System.Windows.Forms.TextBox()
+        Me.TableThreeTextBox116 = New System.Windows.Forms.TextBox()
         Me.label113 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox21 = New System.Windows.Forms.TextBox()
+        Me.TableThreeTextBox120 = New System.Windows.Forms.TextBox()
         Me.label114 = New System.Windows.Forms.Label()
-        Me.KeyFilteredBox29 = New System.Windows.Forms.TextBox()
+        Me.TableThreeTextBox144 = New System.Windows.Forms.TextBox()
         Me.label115 = New System.Windows.Forms.Label()
-        Me.InputBox122 = New System.Windows.Forms.TextBox()
+        Me.TableThreeTextBox148 = New System.Windows.Forms.TextBox()
         Me.label116 = New System.Windows.Forms.Label()
         Me.button11 = New System.Windows.Forms.Button()
         Me.button12 = New System.Windows.Forms.Button()
         Me.label117 = New System.Windows.Forms.Label()
-        Me.GetInputBox03 = New System.Windows.Forms.TextBox()
+        Me.FirstGroupTextBox0 = New System.Windows.Forms.TextBox()
         Me.label118 = New System.Windows.Forms.Label()
-        Me.GetInputBox02 = New System.Windows.Forms.TextBox()
+        Me.FirstGroupTextBox4 = New System.Windows.Forms.TextBox()
         Me.label119 = New System.Windows.Forms.Label()
-        Me.GetInputBox06 = New System.Windows.Forms.TextBox()
+        Me.FirstGroupTextBox10 = New System.Windows.Forms.TextBox()
         Me.label120 = New System.Windows.Forms.Label()
-        Me.GetInputBox05 = New System.Windows.Forms.TextBox()
+        Me.FirstGroupTextBox11 = New System.Windows.Forms.TextBox()
         Me.label121 = New System.Windows.Forms.Label()
-        Me.GetInputBox10 = New System.Windows.Forms.TextBox()
+        Me.FirstGroupTextBox14 = New System.Windows.Forms.TextBox()
         Me.label122 = New System.Windows.Forms.Label()
-        Me.GetInputBox09 = New System.Windows.Forms.TextBox()
+        Me.FirstGroupTextBox15 = New System.Windows.Forms.TextBox()
         Me.label123 = New System.Windows.Forms.Label()
-        Me.GetInputBox12 = New System.Windows.Forms.TextBox()
+        Me.FirstGroupTextBox16 = New System.Windows.Forms.TextBox()
         Me.label124 = New System.Windows.Forms.Label()
-        Me.GetInputBox11 = New System.Windows.Forms.TextBox()
+        Me.FirstGroupTextBox20 = New System.Windows.Forms.TextBox()
         Me.label125 = New System.Windows.Forms.Label()
-        Me.GetInputBox08 = New System.Windows.Forms.TextBox()
+        Me.FirstGroupTextBox24 = New System.Windows.Forms.TextBox()
         Me.label126 = New System.Windows.Forms.Label()
-        Me.GetInputBox07 = New System.Windows.Forms.TextBox()
+        Me.FirstGroupTextBox36 = New System.Windows.Forms.TextBox()
         Me.label127 = New System.Windows.Forms.Label()
-        Me.GetInputBox01 = New System.Windows.Forms.TextBox()
+        Me.FirstGroupTextBox40 = New System.Windows.Forms.TextBox()
         Me.label128 = New System.Windows.Forms.Label()
-        Me.GetInputBox04 = New System.Windows.Forms.TextBox()
+        Me.FirstGroupTextBox52 = New System.Windows.Forms.TextBox()
         Me.label129 = New System.Windows.Forms.Label()
         Me.button13 = New System.Windows.Forms.Button()
         Me.button14 = New System.Windows.Forms.Button()
         Me.label130 = New System.Windows.Forms.Label()
-        Me.GetInputBox202 = New System.Windows.Forms.TextBox()
+        Me.SecondGroupTextBox0 = New System.Windows.Forms.TextBox()
         Me.label131 = New System.Windows.Forms.Label()
-        Me.GetInputBox192 = New System.Windows.Forms.TextBox()
+        Me.SecondGroupTextBox4 = New System.Windows.Forms.TextBox()
         Me.label132 = New System.Windows.Forms.Label()
-        Me.GetInputBox232 = New System.Windows.Forms.TextBox()
+        Me.SecondGroupTextBox10 = New System.Windows.Forms.TextBox()
         Me.label133 = New System.Windows.Forms.Label()
-        Me.GetInputBox222 = New System.Windows.Forms.TextBox()
+        Me.SecondGroupTextBox11 = New System.Windows.Forms.TextBox()
         Me.label134 = New System.Windows.Forms.Label()
-        Me.GetInputBox272 = New System.Windows.Forms.TextBox()
+        Me.SecondGroupTextBox14 = New System.Windows.Forms.TextBox()
         Me.label135 = New System.Windows.Forms.Label()
-        Me.GetInputBox262 = New System.Windows.Forms.TextBox()
+        Me.SecondGroupTextBox15 = New System.Windows.Forms.TextBox()
         Me.label136 = New System.Windows.Forms.Label()
-        Me.GetInputBox292 = New System.Windows.Forms.TextBox()
+        Me.SecondGroupTextBox16 = New System.Windows.Forms.TextBox()
         Me.label137 = New System.Windows.Forms.Label()
-        Me.GetInputBox282 = New System.Windows.Forms.TextBox()
+        Me.SecondGroupTextBox20 = New System.Windows.Forms.TextBox()
         Me.label138 = New System.Windows.Forms.Label()
-        Me.GetInputBox252 = New System.Windows.Forms.TextBox()
+        Me.SecondGroupTextBox24 = New System.Windows.Forms.TextBox()
         Me.label139 = New System.Windows.Forms.Label()
-        Me.GetInputBox24 = New System.Windows.Forms.TextBox()
+        Me.SecondGroupTextBox36 = New System.Windows.Forms.TextBox()
         Me.label140 = New System.Windows.Forms.Label()
-        Me.GetInputBox182 = New System.Windows.Forms.TextBox()
+        Me.SecondGroupTextBox40 = New System.Windows.Forms.TextBox()
         Me.label141 = New System.Windows.Forms.Label()
-        Me.GetInputBox212 = New System.Windows.Forms.TextBox()
+        Me.SecondGroupTextBox52 = New System.Windows.Forms.TextBox()
         Me.label142 = New System.Windows.Forms.Label()
         Me.button15 = New System.Windows.Forms.Button()
         Me.button16 = New System.Windows.Forms.Button()
         Me.label143 = New System.Windows.Forms.Label()
-        Me.GetInputBox082 = New System.Windows.Forms.TextBox()
+        Me.ThirdGroupTextBox0 = New System.Windows.Forms.TextBox()
         Me.label144 = New System.Windows.Forms.Label()
-        Me.GetInputBox072 = New System.Windows.Forms.TextBox()
+        Me.ThirdGroupTextBox4 = New System.Windows.Forms.TextBox()
         Me.label145 = New System.Windows.Forms.Label()
-        Me.GetInputBox112 = New System.Windows.Forms.TextBox()
+        Me.ThirdGroupTextBox10 = New System.Windows.Forms.TextBox()
         Me.label146 = New System.Windows.Forms.Label()
-        Me.GetInputBox102 = New System.Windows.Forms.TextBox()
+        Me.ThirdGroupTextBox11 = New System.Windows.Forms.TextBox()
         Me.label147 = New System.Windows.Forms.Label()
-        Me.GetInputBox15 = New System.Windows.Forms.TextBox()
+        Me.ThirdGroupTextBox14 = New System.Windows.Forms.TextBox()
         Me.label148 = New System.Windows.Forms.Label()
-        Me.GetInputBox142 = New System.Windows.Forms.TextBox()
+        Me.ThirdGroupTextBox15 = New System.Windows.Forms.TextBox()
         Me.label149 = New System.Windows.Forms.Label()
-        Me.GetInputBox172 = New System.Windows.Forms.TextBox()
+        Me.ThirdGroupTextBox16 = New System.Windows.Forms.TextBox()
         Me.label150 = New System.Windows.Forms.Label()
-        Me.GetInputBox16 = New System.Windows.Forms.TextBox()
+        Me.ThirdGroupTextBox20 = New System.Windows.Forms.TextBox()
         Me.label151 = New System.Windows.Forms.Label()
-        Me.GetInputBox13 = New System.Windows.Forms.TextBox()
+        Me.ThirdGroupTextBox24 = New System.Windows.Forms.TextBox()
         Me.label152 = New System.Windows.Forms.Label()
-        Me.GetInputBox122 = New System.Windows.Forms.TextBox()
+        Me.ThirdGroupTextBox36 = New System.Windows.Forms.TextBox()
         Me.label153 = New System.Windows.Forms.Label()
-        Me.GetInputBox062 = New System.Windows.Forms.TextBox()
+        Me.ThirdGroupTextBox40 = New System.Windows.Forms.TextBox()
         Me.label154 = New System.Windows.Forms.Label()
-        Me.GetInputBox092 = New System.Windows.Forms.TextBox()
+        Me.ThirdGroupTextBox52 = New System.Windows.Forms.TextBox()
         Me.label155 = New System.Windows.Forms.Label()
         Me.button17 = New System.Windows.Forms.Button()
         Me.button18 = New System.Windows.Forms.Button()
         Me.label156 = New System.Windows.Forms.Label()
-        Me.GetInputBox39 = New System.Windows.Forms.TextBox()
+        Me.FourthGroupTextBox0 = New System.Windows.Forms.TextBox()
         Me.label157 = New System.Windows.Forms.Label()
-        Me.GetInputBox38 = New System.Windows.Forms.TextBox()
+        Me.FourthGroupTextBox4 = New System.Windows.Forms.TextBox()
         Me.label158 = New System.Windows.Forms.Label()
-        Me.GetInputBox42 = New System.Windows.Forms.TextBox()
+        Me.FourthGroupTextBox10 = New System.Windows.Forms.TextBox()
         Me.label159 = New System.Windows.Forms.Label()
-        Me.GetInputBox41 = New System.Windows.Forms.TextBox()
+        Me.FourthGroupTextBox11 = New System.Windows.Forms.TextBox()
         Me.label160 = New System.Windows.Forms.Label()
-        Me.GetInputBox032 = New System.Windows.Forms.TextBox()
+        Me.FourthGroupTextBox14 = New System.Windows.Forms.TextBox()
         Me.label161 = New System.Windows.Forms.Label()
-        Me.GetInputBox022 = New System.Windows.Forms.TextBox()
+        Me.FourthGroupTextBox15 = New System.Windows.Forms.TextBox()
         Me.label162 = New System.Windows.Forms.Label()
-        Me.GetInputBox052 = New System.Windows.Forms.TextBox()
+        Me.FourthGroupTextBox16 = New System.Windows.Forms.TextBox()
         Me.label163 = New System.Windows.Forms.Label()
-        Me.GetInputBox042 = New System.Windows.Forms.TextBox()
+        Me.FourthGroupTextBox20 = New System.Windows.Forms.TextBox()
         Me.label164 = New System.Windows.Forms.Label()
-        Me.GetInputBox44 = New System.Windows.Forms.TextBox()
+        Me.FourthGroupTextBox24 = New System.Windows.Forms.TextBox()
         Me.label165 = New System.Windows.Forms.Label()
-        Me.GetInputBox43 = New System.Windows.Forms.TextBox()
+        Me.FourthGroupTextBox36 = New System.Windows.Forms.TextBox()
         Me.label166 = New System.Windows.Forms.Label()
-        Me.GetInputBox37 = New System.Windows.Forms.TextBox()
+        Me.FourthGroupTextBox48 = New System.Windows.Forms.TextBox()
         Me.label167 = New System.Windows.Forms.Label()
-        Me.GetInputBox40 = New System.Windows.Forms.TextBox()
+        Me.FourthGroupTextBox52 = New System.Windows.Forms.TextBox()
         Me.label168 = New System.Windows.Forms.Label()
         Me.button19 = New System.Windows.Forms.Button()
         Me.button20 = New System.Windows.Forms.Button()
         Me.label169 = New System.Windows.Forms.Label()
-        Me.GetInputBox52 = New System.Windows.Forms.TextBox()
+        Me.FifthGroupTextBox0 = New System.Windows.Forms.TextBox()
         Me.label170 = New System.Windows.Forms.Label()
-        Me.GetInputBox14 = New System.Windows.Forms.TextBox()
+        Me.FifthGroupTextBox4 = New System.Windows.Forms.TextBox()
         Me.label171 = New System.Windows.Forms.Label()
-        Me.GetInputBox18 = New System.Windows.Forms.TextBox()
+        Me.FifthGroupTextBox10 = New System.Windows.Forms.TextBox()
         Me.label172 = New System.Windows.Forms.Label()
-        Me.GetInputBox17 = New System.Windows.Forms.TextBox()
+        Me.FifthGroupTextBox11 = New System.Windows.Forms.TextBox()
         Me.label173 = New System.Windows.Forms.Label()
-        Me.GetInputBox22 = New System.Windows.Forms.TextBox()
+        Me.FifthGroupTextBox14 = New System.Windows.Forms.TextBox()
         Me.label174 = New System.Windows.Forms.Label()
-        Me.GetInputBox21 = New System.Windows.Forms.TextBox()
+        Me.FifthGroupTextBox15 = New System.Windows.Forms.TextBox()
         Me.label175 = New System.Windows.Forms.Label()
-        Me.GetInputBox50 = New System.Windows.Forms.TextBox()
+        Me.FifthGroupTextBox16 = New System.Windows.Forms.TextBox()
         Me.label176 = New System.Windows.Forms.Label()
-        Me.GetInputBox23 = New System.Windows.Forms.TextBox()
+        Me.FifthGroupTextBox20 = New System.Windows.Forms.TextBox()
         Me.label177 = New System.Windows.Forms.Label()
-        Me.GetInputBox20 = New System.Windows.Forms.TextBox()
+        Me.FifthGroupTextBox24 = New System.Windows.Forms.TextBox()
         Me.label178 = New System.Windows.Forms.Label()
-        Me.GetInputBox19 = New System.Windows.Forms.TextBox()
+        Me.FifthGroupTextBox36 = New System.Windows.Forms.TextBox()
         Me.label179 = New System.Windows.Forms.Label()
-        Me.GetInputBox53 = New System.Windows.Forms.TextBox()
+        Me.FifthGroupTextBox40 = New System.Windows.Forms.TextBox()
         Me.label180 = New System.Windows.Forms.Label()
-        Me.GetInputBox51 = New System.Windows.Forms.TextBox()
+        Me.FifthGroupTextBox52 = New System.Windows.Forms.TextBox()
         Me.label181 = New System.Windows.Forms.Label()
         Me.button21 = New System.Windows.Forms.Button()
         Me.button22 = New System.Windows.Forms.Button()
         Me.label182 = New System.Windows.Forms.Label()
-        Me.GetInputBox27 = New System.Windows.Forms.TextBox()
+        Me.SixthGroupTextBox0 = New System.Windows.Forms.TextBox()
         Me.label183 = New System.Windows.Forms.Label()
-        Me.GetInputBox26 = New System.Windows.Forms.TextBox()
+        Me.SixthGroupTextBox4 = New System.Windows.Forms.TextBox()
         Me.label184 = New System.Windows.Forms.Label()
-        Me.GetInputBox30 = New System.Windows.Forms.TextBox()
+        Me.SixthGroupTextBox10 = New System.Windows.Forms.TextBox()
         Me.label185 = New System.Windows.Forms.Label()
-        Me.GetInputBox29 = New System.Windows.Forms.TextBox()
+        Me.SixthGroupTextBox11 = New System.Windows.Forms.TextBox()
         Me.label186 = New System.Windows.Forms.Label()
-        Me.GetInputBox34 = New System.Windows.Forms.TextBox()
+        Me.SixthGroupTextBox14 = New System.Windows.Forms.TextBox()
         Me.label187 = New System.Windows.Forms.Label()
-        Me.GetInputBox33 = New System.Windows.Forms.TextBox()
+        Me.SixthGroupTextBox15 = New System.Windows.Forms.TextBox()
         Me.label188 = New System.Windows.Forms.Label()
-        Me.GetInputBox36 = New System.Windows.Forms.TextBox()
+        Me.SixthGroupTextBox16 = New System.Windows.Forms.TextBox()
         Me.label189 = New System.Windows.Forms.Label()
-        Me.GetInputBox35 = New System.Windows.Forms.TextBox()
+        Me.SixthGroupTextBox20 = New System.Windows.Forms.TextBox()
         Me.label190 = New System.Windows.Forms.Label()
-        Me.GetInputBox32 = New System.Windows.Forms.TextBox()
+        Me.SixthGroupTextBox24 = New System.Windows.Forms.TextBox()
         Me.label191 = New System.Windows.Forms.Label()
-        Me.GetInputBox31 = New System.Windows.Forms.TextBox()
+        Me.SixthGroupTextBox36 = New System.Windows.Forms.TextBox()
         Me.label192 = New System.Windows.Forms.Label()
-        Me.GetInputBox25 = New System.Windows.Forms.TextBox()
+        Me.SixthGroupTextBox40 = New System.Windows.Forms.TextBox()
         Me.label193 = New System.Windows.Forms.Label()
-        Me.GetInputBox28 = New System.Windows.Forms.TextBox()
+        Me.SixthGroupTextBox52 = New System.Windows.Forms.TextBox()
         Me.button23 = New System.Windows.Forms.Button()
         Me.button24 = New System.Windows.Forms.Button()
-        Me.ChangeWatchedBox1 = New System.Windows.Forms.TextBox()
-        Me.PlainBox4 = New System.Windows.Forms.TextBox()
-        Me.ChangeWatchedBox2 = New System.Windows.Forms.TextBox()
-        Me.PlainBox5 = New System.Windows.Forms.TextBox()
+        Me.InchesTextBox = New System.Windows.Forms.TextBox()
+        Me.MetersTextBox = New System.Windows.Forms.TextBox()
+        Me.DiameterTextBox = New System.Windows.Forms.TextBox()
+        Me.RadiusTextBox = New System.Windows.Forms.TextBox()
         Me.PlainBox1 = New System.Windows.Forms.TextBox()
         Me.PlainBox2 = New System.Windows.Forms.TextBox()
         Me.PlainBox3 = New System.Windows.Forms.TextBox()
@@ -747,222 +747,222 @@ Partial Class Main
         Me.tabPage1.Controls.Add(Me.button1)
         Me.tabPage1.Controls.Add(Me.button2)
         Me.tabPage1.Controls.Add(Me._label12)
-        Me.tabPage1.Controls.Add(Me.GetComboBox01)
+        Me.tabPage1.Controls.Add(Me.SettingsComboBox0)
         Me.tabPage1.Controls.Add(Me._label13)
-        Me.tabPage1.Controls.Add(Me.GetComboBox05)
+        Me.tabPage1.Controls.Add(Me.SettingsComboBox4)
         Me.tabPage1.Controls.Add(Me._label14)
-        Me.tabPage1.Controls.Add(Me.GetComboBox06)
+        Me.tabPage1.Controls.Add(Me.SettingsComboBox8)
         Me.tabPage1.Controls.Add(Me._label15)
-        Me.tabPage1.Controls.Add(Me.GetComboBox04)
+        Me.tabPage1.Controls.Add(Me.SettingsComboBox16)
         Me.tabPage1.Controls.Add(Me._label16)
-        Me.tabPage1.Controls.Add(Me.GetInputBox302)
+        Me.tabPage1.Controls.Add(Me.SettingsTextBox24)
         Me.tabPage1.Controls.Add(Me._label17)
-        Me.tabPage1.Controls.Add(Me.GetComboBox02)
+        Me.tabPage1.Controls.Add(Me.SettingsComboBox28)
         Me.tabPage1.Controls.Add(Me._label18)
-        Me.tabPage1.Controls.Add(Me.GetComboBox03)
+        Me.tabPage1.Controls.Add(Me.SettingsComboBox29)
         Me.tabPage1.Controls.Add(Me._label19)
-        Me.tabPage1.Controls.Add(Me.GetInputBox352)
+        Me.tabPage1.Controls.Add(Me.SettingsTextBox32)
         Me.tabPage1.Controls.Add(Me._label20)
-        Me.tabPage1.Controls.Add(Me.GetInputBox342)
+        Me.tabPage1.Controls.Add(Me.SettingsTextBox36)
         Me.tabPage1.Controls.Add(Me._label21)
-        Me.tabPage1.Controls.Add(Me.GetInputBox312)
+        Me.tabPage1.Controls.Add(Me.SettingsTextBox40)
         Me.tabPage1.Controls.Add(Me._label22)
-        Me.tabPage1.Controls.Add(Me.GetInputBox332)
+        Me.tabPage1.Controls.Add(Me.SettingsTextBox44)
         Me.tabPage1.Controls.Add(Me._label23)
-        Me.tabPage1.Controls.Add(Me.GetInputBox372)
+        Me.tabPage1.Controls.Add(Me.SettingsTextBox52)
         Me.tabPage1.Controls.Add(Me._label24)
-        Me.tabPage1.Controls.Add(Me.GetInputBox322)
+        Me.tabPage1.Controls.Add(Me.SettingsTextBox56)
         Me.tabPage1.Controls.Add(Me.label25)
-        Me.tabPage1.Controls.Add(Me.GetInputBox402)
+        Me.tabPage1.Controls.Add(Me.SettingsTextBox700)
         Me.tabPage1.Controls.Add(Me.label26)
-        Me.tabPage1.Controls.Add(Me.GetInputBox392)
+        Me.tabPage1.Controls.Add(Me.SettingsTextBox712)
         Me.tabPage1.Controls.Add(Me.label27)
-        Me.tabPage1.Controls.Add(Me.GetInputBox382)
+        Me.tabPage1.Controls.Add(Me.SettingsTextBox716)
         Me.tabPage1.Controls.Add(Me.label28)
-        Me.tabPage1.Controls.Add(Me.GetInputBox362)
+        Me.tabPage1.Controls.Add(Me.SettingsTextBox752)
         Me.tabPage1.Controls.Add(Me.label29)
-        Me.tabPage1.Controls.Add(Me.InputBox17)
+        Me.tabPage1.Controls.Add(Me.SettingsTextBox3168)
         Me.tabPage1.Controls.Add(Me.label30)
         Me.tabPage1.Controls.Add(Me.button3)
         Me.tabPage1.Controls.Add(Me.button4)
         Me.tabPage1.Controls.Add(Me.label31)
-        Me.tabPage1.Controls.Add(Me.GetComboBox10)
+        Me.tabPage1.Controls.Add(Me.OptionsComboBox0)
         Me.tabPage1.Controls.Add(Me.label32)
-        Me.tabPage1.Controls.Add(Me.GetComboBox07)
+        Me.tabPage1.Controls.Add(Me.OptionsComboBox4)
         Me.tabPage1.Controls.Add(Me.label33)
-        Me.tabPage1.Controls.Add(Me.GetComboBox08)
+        Me.tabPage1.Controls.Add(Me.OptionsComboBox8)
         Me.tabPage1.Controls.Add(Me.label34)
-        Me.tabPage1.Controls.Add(Me.GetComboBox09)
+        Me.tabPage1.Controls.Add(Me.OptionsComboBox16)
         Me.tabPage1.Controls.Add(Me.label35)
-        Me.tabPage1.Controls.Add(Me.InputBox03)
+        Me.tabPage1.Controls.Add(Me.OptionsTextBox24)
         Me.tabPage1.Controls.Add(Me.label36)
-        Me.tabPage1.Controls.Add(Me.ComboBox02)
+        Me.tabPage1.Controls.Add(Me.OptionsComboBox28)
         Me.tabPage1.Controls.Add(Me.label37)
-        Me.tabPage1.Controls.Add(Me.ComboBox01)
+        Me.tabPage1.Controls.Add(Me.OptionsComboBox29)
         Me.tabPage1.Controls.Add(Me.label38)
-        Me.tabPage1.Controls.Add(Me.GetInputBox47)
+        Me.tabPage1.Controls.Add(Me.OptionsTextBox32)
         Me.tabPage1.Controls.Add(Me.label39)
-        Me.tabPage1.Controls.Add(Me.GetInputBox46)
+        Me.tabPage1.Controls.Add(Me.OptionsTextBox36)
         Me.tabPage1.Controls.Add(Me.label40)
-        Me.tabPage1.Controls.Add(Me.InputBox022)
+        Me.tabPage1.Controls.Add(Me.OptionsTextBox40)
         Me.tabPage1.Controls.Add(Me.label41)
-        Me.tabPage1.Controls.Add(Me.GetInputBox48)
+        Me.tabPage1.Controls.Add(Me.OptionsTextBox44)
         Me.tabPage1.Controls.Add(Me.label42)
-        Me.tabPage1.Controls.Add(Me.GetInputBox45)
+        Me.tabPage1.Controls.Add(Me.OptionsTextBox52)
         Me.tabPage1.Controls.Add(Me.label43)
-        Me.tabPage1.Controls.Add(Me.GetInputBox49)
+        Me.tabPage1.Controls.Add(Me.OptionsTextBox56)
         Me.tabPage1.Controls.Add(Me.label44)
-        Me.tabPage1.Controls.Add(Me.GetInputBox412)
+        Me.tabPage1.Controls.Add(Me.OptionsTextBox700)
         Me.tabPage1.Controls.Add(Me.label45)
-        Me.tabPage1.Controls.Add(Me.GetInputBox432)
+        Me.tabPage1.Controls.Add(Me.OptionsTextBox712)
         Me.tabPage1.Controls.Add(Me.label46)
-        Me.tabPage1.Controls.Add(Me.GetInputBox422)
+        Me.tabPage1.Controls.Add(Me.OptionsTextBox716)
         Me.tabPage1.Controls.Add(Me.label47)
-        Me.tabPage1.Controls.Add(Me.GetInputBox442)
+        Me.tabPage1.Controls.Add(Me.OptionsTextBox752)
         Me.tabPage1.Controls.Add(Me.label48)
-        Me.tabPage1.Controls.Add(Me.InputBox16)
+        Me.tabPage1.Controls.Add(Me.OptionsTextBox7696)
         Me.tabPage1.Controls.Add(Me.label49)
         Me.tabPage1.Controls.Add(Me.button5)
         Me.tabPage1.Controls.Add(Me.button6)
         Me.tabPage1.Controls.Add(Me.label50)
-        Me.tabPage1.Controls.Add(Me.ComboBox09)
+        Me.tabPage1.Controls.Add(Me.LayoutComboBox0)
         Me.tabPage1.Controls.Add(Me.label51)
-        Me.tabPage1.Controls.Add(Me.ComboBox04)
+        Me.tabPage1.Controls.Add(Me.LayoutComboBox4)
         Me.tabPage1.Controls.Add(Me.label52)
-        Me.tabPage1.Controls.Add(Me.GetComboBox11)
+        Me.tabPage1.Controls.Add(Me.LayoutComboBox8)
         Me.tabPage1.Controls.Add(Me.label53)
-        Me.tabPage1.Controls.Add(Me.ComboBox06)
+        Me.tabPage1.Controls.Add(Me.LayoutComboBox16)
         Me.tabPage1.Controls.Add(Me.label54)
-        Me.tabPage1.Controls.Add(Me.InputBox14)
+        Me.tabPage1.Controls.Add(Me.LayoutTextBox24)
         Me.tabPage1.Controls.Add(Me.label55)
-        Me.tabPage1.Controls.Add(Me.ComboBox08)
+        Me.tabPage1.Controls.Add(Me.LayoutComboBox28)
         Me.tabPage1.Controls.Add(Me.label56)
-        Me.tabPage1.Controls.Add(Me.ComboBox07)
+        Me.tabPage1.Controls.Add(Me.LayoutComboBox29)
         Me.tabPage1.Controls.Add(Me.label57)
-        Me.tabPage1.Controls.Add(Me.InputBox10)
+        Me.tabPage1.Controls.Add(Me.LayoutTextBox32)
         Me.tabPage1.Controls.Add(Me.label58)
-        Me.tabPage1.Controls.Add(Me.InputBox09)
+        Me.tabPage1.Controls.Add(Me.LayoutTextBox36)
         Me.tabPage1.Controls.Add(Me.label59)
-        Me.tabPage1.Controls.Add(Me.InputBox13)
+        Me.tabPage1.Controls.Add(Me.LayoutTextBox40)
         Me.tabPage1.Controls.Add(Me.label60)
-        Me.tabPage1.Controls.Add(Me.InputBox11)
+        Me.tabPage1.Controls.Add(Me.LayoutTextBox44)
         Me.tabPage1.Controls.Add(Me.label61)
-        Me.tabPage1.Controls.Add(Me.InputBox08)
+        Me.tabPage1.Controls.Add(Me.LayoutTextBox52)
         Me.tabPage1.Controls.Add(Me.label62)
-        Me.tabPage1.Controls.Add(Me.InputBox12)
+        Me.tabPage1.Controls.Add(Me.LayoutTextBox56)
         Me.tabPage1.Controls.Add(Me.label63)
-        Me.tabPage1.Controls.Add(Me.InputBox06)
+        Me.tabPage1.Controls.Add(Me.LayoutTextBox524)
         Me.tabPage1.Controls.Add(Me.label64)
-        Me.tabPage1.Controls.Add(Me.InputBox05)
+        Me.tabPage1.Controls.Add(Me.LayoutTextBox528)
         Me.tabPage1.Controls.Add(Me.label65)
-        Me.tabPage1.Controls.Add(Me.InputBox04)
+        Me.tabPage1.Controls.Add(Me.LayoutTextBox548)
         Me.tabPage1.Controls.Add(Me.label66)
-        Me.tabPage1.Controls.Add(Me.InputBox07)
+        Me.tabPage1.Controls.Add(Me.LayoutTextBox600)
         Me.tabPage1.Controls.Add(Me.label67)
-        Me.tabPage1.Controls.Add(Me.InputBox15)
+        Me.tabPage1.Controls.Add(Me.LayoutTextBox4016)
         Me.tabPage1.Controls.Add(Me.label68)
         Me.tabPage1.Controls.Add(Me.button7)
         Me.tabPage1.Controls.Add(Me.label69)
-        Me.tabPage1.Controls.Add(Me.InputBox132)
+        Me.tabPage1.Controls.Add(Me.TableOneTextBox0)
         Me.tabPage1.Controls.Add(Me.label70)
-        Me.tabPage1.Controls.Add(Me.InputBox142)
+        Me.tabPage1.Controls.Add(Me.TableOneTextBox12)
         Me.tabPage1.Controls.Add(Me.label71)
-        Me.tabPage1.Controls.Add(Me.InputBox102)
+        Me.tabPage1.Controls.Add(Me.TableOneTextBox64)
         Me.tabPage1.Controls.Add(Me.label72)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox15)
+        Me.tabPage1.Controls.Add(Me.TableOneTextBox84)
         Me.tabPage1.Controls.Add(Me.label73)
-        Me.tabPage1.Controls.Add(Me.InputBox02)
+        Me.tabPage1.Controls.Add(Me.TableOneTextBox84Mirror)
         Me.tabPage1.Controls.Add(Me.label74)
-        Me.tabPage1.Controls.Add(Me.InputBox01)
+        Me.tabPage1.Controls.Add(Me.TableOneTextBox88)
         Me.tabPage1.Controls.Add(Me.label75)
-        Me.tabPage1.Controls.Add(Me.InputBox042)
+        Me.tabPage1.Controls.Add(Me.TableOneTextBox88Mirror)
         Me.tabPage1.Controls.Add(Me.label76)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox19)
+        Me.tabPage1.Controls.Add(Me.TableOneTextBox92)
         Me.tabPage1.Controls.Add(Me.label77)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox25)
+        Me.tabPage1.Controls.Add(Me.TableOneTextBox92Mirror)
         Me.tabPage1.Controls.Add(Me.label78)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox22)
+        Me.tabPage1.Controls.Add(Me.TableOneTextBox96)
         Me.tabPage1.Controls.Add(Me.label79)
-        Me.tabPage1.Controls.Add(Me.InputBox062)
+        Me.tabPage1.Controls.Add(Me.TableOneTextBox96Mirror)
         Me.tabPage1.Controls.Add(Me.label80)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox30)
+        Me.tabPage1.Controls.Add(Me.TableOneTextBox120)
         Me.tabPage1.Controls.Add(Me.label81)
-        Me.tabPage1.Controls.Add(Me.InputBox092)
+        Me.tabPage1.Controls.Add(Me.TableOneTextBox124)
         Me.tabPage1.Controls.Add(Me.label82)
         Me.tabPage1.Controls.Add(Me.button8)
         Me.tabPage1.Controls.Add(Me.label83)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox12)
+        Me.tabPage1.Controls.Add(Me.TableTwoTextBox0)
         Me.tabPage1.Controls.Add(Me.label84)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox11)
+        Me.tabPage1.Controls.Add(Me.TableTwoTextBox12)
         Me.tabPage1.Controls.Add(Me.label85)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox9)
+        Me.tabPage1.Controls.Add(Me.TableTwoTextBox24)
         Me.tabPage1.Controls.Add(Me.label86)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox7)
+        Me.tabPage1.Controls.Add(Me.TableTwoTextBox36)
         Me.tabPage1.Controls.Add(Me.label87)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox6)
+        Me.tabPage1.Controls.Add(Me.TableTwoTextBox44)
         Me.tabPage1.Controls.Add(Me.label88)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox8)
+        Me.tabPage1.Controls.Add(Me.TableTwoTextBox48)
         Me.tabPage1.Controls.Add(Me.label89)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox26)
+        Me.tabPage1.Controls.Add(Me.TableTwoTextBox52)
         Me.tabPage1.Controls.Add(Me.label90)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox10)
+        Me.tabPage1.Controls.Add(Me.TableTwoTextBox56)
         Me.tabPage1.Controls.Add(Me.label91)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox28)
+        Me.tabPage1.Controls.Add(Me.TableTwoTextBox80)
         Me.tabPage1.Controls.Add(Me.label92)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox14)
+        Me.tabPage1.Controls.Add(Me.TableTwoTextBox84)
         Me.tabPage1.Controls.Add(Me.label93)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox16)
+        Me.tabPage1.Controls.Add(Me.TableTwoTextBox108)
         Me.tabPage1.Controls.Add(Me.label94)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox4)
+        Me.tabPage1.Controls.Add(Me.TableTwoTextBox112)
         Me.tabPage1.Controls.Add(Me.label95)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox20)
+        Me.tabPage1.Controls.Add(Me.TableTwoTextBox116)
         Me.tabPage1.Controls.Add(Me.label96)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox23)
+        Me.tabPage1.Controls.Add(Me.TableTwoTextBox120)
         Me.tabPage1.Controls.Add(Me.label97)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox31)
+        Me.tabPage1.Controls.Add(Me.TableTwoTextBox144)
         Me.tabPage1.Controls.Add(Me.label98)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox13)
+        Me.tabPage1.Controls.Add(Me.TableTwoTextBox148)
         Me.tabPage1.Controls.Add(Me.label99)
         Me.tabPage1.Controls.Add(Me.button9)
         Me.tabPage1.Controls.Add(Me.button10)
         Me.tabPage1.Controls.Add(Me.label100)
-        Me.tabPage1.Controls.Add(Me.InputBox082)
+        Me.tabPage1.Controls.Add(Me.TableThreeTextBox0)
         Me.tabPage1.Controls.Add(Me.label101)
-        Me.tabPage1.Controls.Add(Me.InputBox072)
+        Me.tabPage1.Controls.Add(Me.TableThreeTextBox12)
         Me.tabPage1.Controls.Add(Me.label102)
-        Me.tabPage1.Controls.Add(Me.InputBox052)
+        Me.tabPage1.Controls.Add(Me.TableThreeTextBox24)
         Me.tabPage1.Controls.Add(Me.label103)
-        Me.tabPage1.Controls.Add(Me.InputBox032)
+        Me.tabPage1.Controls.Add(Me.TableThreeTextBox36)
         Me.tabPage1.Controls.Add(Me.label104)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox3)
+        Me.tabPage1.Controls.Add(Me.TableThreeTextBox44)
         Me.tabPage1.Controls.Add(Me.label105)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox2)
+        Me.tabPage1.Controls.Add(Me.TableThreeTextBox48)
         Me.tabPage1.Controls.Add(Me.label106)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox24)
+        Me.tabPage1.Controls.Add(Me.TableThreeTextBox52)
         Me.tabPage1.Controls.Add(Me.label107)
-        Me.tabPage1.Controls.Add(Me.InputBox152)
+        Me.tabPage1.Controls.Add(Me.TableThreeTextBox56)
         Me.tabPage1.Controls.Add(Me.label108)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox27)
+        Me.tabPage1.Controls.Add(Me.TableThreeTextBox80)
         Me.tabPage1.Controls.Add(Me.label109)
-        Me.tabPage1.Controls.Add(Me.InputBox112)
+        Me.tabPage1.Controls.Add(Me.TableThreeTextBox84)
         Me.tabPage1.Controls.Add(Me.label110)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox17)
+        Me.tabPage1.Controls.Add(Me.TableThreeTextBox108)
         Me.tabPage1.Controls.Add(Me.label111)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox5)
+        Me.tabPage1.Controls.Add(Me.TableThreeTextBox112)
         Me.tabPage1.Controls.Add(Me.label112)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox18)
+        Me.tabPage1.Controls.Add(Me.TableThreeTextBox116)
         Me.tabPage1.Controls.Add(Me.label113)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox21)
+        Me.tabPage1.Controls.Add(Me.TableThreeTextBox120)
         Me.tabPage1.Controls.Add(Me.label114)
-        Me.tabPage1.Controls.Add(Me.KeyFilteredBox29)
+        Me.tabPage1.Controls.Add(Me.TableThreeTextBox144)
         Me.tabPage1.Controls.Add(Me.label115)
-        Me.tabPage1.Controls.Add(Me.InputBox122)
+        Me.tabPage1.Controls.Add(Me.TableThreeTextBox148)
         Me.tabPage1.Controls.Add(Me.button23)
         Me.tabPage1.Controls.Add(Me.button24)
-        Me.tabPage1.Controls.Add(Me.ChangeWatchedBox1)
-        Me.tabPage1.Controls.Add(Me.PlainBox4)
-        Me.tabPage1.Controls.Add(Me.ChangeWatchedBox2)
-        Me.tabPage1.Controls.Add(Me.PlainBox5)
+        Me.tabPage1.Controls.Add(Me.InchesTextBox)
+        Me.tabPage1.Controls.Add(Me.MetersTextBox)
+        Me.tabPage1.Controls.Add(Me.DiameterTextBox)
+        Me.tabPage1.Controls.Add(Me.RadiusTextBox)
         Me.tabPage1.Controls.Add(Me.PlainBox1)
         Me.tabPage1.Controls.Add(Me.PlainBox2)
         Me.tabPage1.Controls.Add(Me.PlainBox3)
@@ -991,164 +991,164 @@ Partial Class Main
         Me.tabPage2.Controls.Add(Me.button11)
         Me.tabPage2.Controls.Add(Me.button12)
         Me.tabPage2.Controls.Add(Me.label117)
-        Me.tabPage2.Controls.Add(Me.GetInputBox03)
+        Me.tabPage2.Controls.Add(Me.FirstGroupTextBox0)
         Me.tabPage2.Controls.Add(Me.label118)
-        Me.tabPage2.Controls.Add(Me.GetInputBox02)
+        Me.tabPage2.Controls.Add(Me.FirstGroupTextBox4)
         Me.tabPage2.Controls.Add(Me.label119)
-        Me.tabPage2.Controls.Add(Me.GetInputBox06)
+        Me.tabPage2.Controls.Add(Me.FirstGroupTextBox10)
         Me.tabPage2.Controls.Add(Me.label120)
-        Me.tabPage2.Controls.Add(Me.GetInputBox05)
+        Me.tabPage2.Controls.Add(Me.FirstGroupTextBox11)
         Me.tabPage2.Controls.Add(Me.label121)
-        Me.tabPage2.Controls.Add(Me.GetInputBox10)
+        Me.tabPage2.Controls.Add(Me.FirstGroupTextBox14)
         Me.tabPage2.Controls.Add(Me.label122)
-        Me.tabPage2.Controls.Add(Me.GetInputBox09)
+        Me.tabPage2.Controls.Add(Me.FirstGroupTextBox15)
         Me.tabPage2.Controls.Add(Me.label123)
-        Me.tabPage2.Controls.Add(Me.GetInputBox12)
+        Me.tabPage2.Controls.Add(Me.FirstGroupTextBox16)
         Me.tabPage2.Controls.Add(Me.label124)
-        Me.tabPage2.Controls.Add(Me.GetInputBox11)
+        Me.tabPage2.Controls.Add(Me.FirstGroupTextBox20)
         Me.tabPage2.Controls.Add(Me.label125)
-        Me.tabPage2.Controls.Add(Me.GetInputBox08)
+        Me.tabPage2.Controls.Add(Me.FirstGroupTextBox24)
         Me.tabPage2.Controls.Add(Me.label126)
-        Me.tabPage2.Controls.Add(Me.GetInputBox07)
+        Me.tabPage2.Controls.Add(Me.FirstGroupTextBox36)
         Me.tabPage2.Controls.Add(Me.label127)
-        Me.tabPage2.Controls.Add(Me.GetInputBox01)
+        Me.tabPage2.Controls.Add(Me.FirstGroupTextBox40)
         Me.tabPage2.Controls.Add(Me.label128)
-        Me.tabPage2.Controls.Add(Me.GetInputBox04)
+        Me.tabPage2.Controls.Add(Me.FirstGroupTextBox52)
         Me.tabPage2.Controls.Add(Me.label129)
         Me.tabPage2.Controls.Add(Me.button13)
         Me.tabPage2.Controls.Add(Me.button14)
         Me.tabPage2.Controls.Add(Me.label130)
-        Me.tabPage2.Controls.Add(Me.GetInputBox202)
+        Me.tabPage2.Controls.Add(Me.SecondGroupTextBox0)
         Me.tabPage2.Controls.Add(Me.label131)
-        Me.tabPage2.Controls.Add(Me.GetInputBox192)
+        Me.tabPage2.Controls.Add(Me.SecondGroupTextBox4)
         Me.tabPage2.Controls.Add(Me.label132)
-        Me.tabPage2.Controls.Add(Me.GetInputBox232)
+        Me.tabPage2.Controls.Add(Me.SecondGroupTextBox10)
         Me.tabPage2.Controls.Add(Me.label133)
-        Me.tabPage2.Controls.Add(Me.GetInputBox222)
+        Me.tabPage2.Controls.Add(Me.SecondGroupTextBox11)
         Me.tabPage2.Controls.Add(Me.label134)
-        Me.tabPage2.Controls.Add(Me.GetInputBox272)
+        Me.tabPage2.Controls.Add(Me.SecondGroupTextBox14)
         Me.tabPage2.Controls.Add(Me.label135)
-        Me.tabPage2.Controls.Add(Me.GetInputBox262)
+        Me.tabPage2.Controls.Add(Me.SecondGroupTextBox15)
         Me.tabPage2.Controls.Add(Me.label136)
-        Me.tabPage2.Controls.Add(Me.GetInputBox292)
+        Me.tabPage2.Controls.Add(Me.SecondGroupTextBox16)
         Me.tabPage2.Controls.Add(Me.label137)
-        Me.tabPage2.Controls.Add(Me.GetInputBox282)
+        Me.tabPage2.Controls.Add(Me.SecondGroupTextBox20)
         Me.tabPage2.Controls.Add(Me.label138)
-        Me.tabPage2.Controls.Add(Me.GetInputBox252)
+        Me.tabPage2.Controls.Add(Me.SecondGroupTextBox24)
         Me.tabPage2.Controls.Add(Me.label139)
-        Me.tabPage2.Controls.Add(Me.GetInputBox24)
+        Me.tabPage2.Controls.Add(Me.SecondGroupTextBox36)
         Me.tabPage2.Controls.Add(Me.label140)
-        Me.tabPage2.Controls.Add(Me.GetInputBox182)
+        Me.tabPage2.Controls.Add(Me.SecondGroupTextBox40)
         Me.tabPage2.Controls.Add(Me.label141)
-        Me.tabPage2.Controls.Add(Me.GetInputBox212)
+        Me.tabPage2.Controls.Add(Me.SecondGroupTextBox52)
         Me.tabPage2.Controls.Add(Me.label142)
         Me.tabPage2.Controls.Add(Me.button15)
         Me.tabPage2.Controls.Add(Me.button16)
         Me.tabPage2.Controls.Add(Me.label143)
-        Me.tabPage2.Controls.Add(Me.GetInputBox082)
+        Me.tabPage2.Controls.Add(Me.ThirdGroupTextBox0)
         Me.tabPage2.Controls.Add(Me.label144)
-        Me.tabPage2.Controls.Add(Me.GetInputBox072)
+        Me.tabPage2.Controls.Add(Me.ThirdGroupTextBox4)
         Me.tabPage2.Controls.Add(Me.label145)
-        Me.tabPage2.Controls.Add(Me.GetInputBox112)
+        Me.tabPage2.Controls.Add(Me.ThirdGroupTextBox10)
         Me.tabPage2.Controls.Add(Me.label146)
-        Me.tabPage2.Controls.Add(Me.GetInputBox102)
+        Me.tabPage2.Controls.Add(Me.ThirdGroupTextBox11)
         Me.tabPage2.Controls.Add(Me.label147)
-        Me.tabPage2.Controls.Add(Me.GetInputBox15)
+        Me.tabPage2.Controls.Add(Me.ThirdGroupTextBox14)
         Me.tabPage2.Controls.Add(Me.label148)
-        Me.tabPage2.Controls.Add(Me.GetInputBox142)
+        Me.tabPage2.Controls.Add(Me.ThirdGroupTextBox15)
         Me.tabPage2.Controls.Add(Me.label149)
-        Me.tabPage2.Controls.Add(Me.GetInputBox172)
+        Me.tabPage2.Controls.Add(Me.ThirdGroupTextBox16)
         Me.tabPage2.Controls.Add(Me.label150)
-        Me.tabPage2.Controls.Add(Me.GetInputBox16)
+        Me.tabPage2.Controls.Add(Me.ThirdGroupTextBox20)
         Me.tabPage2.Controls.Add(Me.label151)
-        Me.tabPage2.Controls.Add(Me.GetInputBox13)
+        Me.tabPage2.Controls.Add(Me.ThirdGroupTextBox24)
         Me.tabPage2.Controls.Add(Me.label152)
-        Me.tabPage2.Controls.Add(Me.GetInputBox122)
+        Me.tabPage2.Controls.Add(Me.ThirdGroupTextBox36)
         Me.tabPage2.Controls.Add(Me.label153)
-        Me.tabPage2.Controls.Add(Me.GetInputBox062)
+        Me.tabPage2.Controls.Add(Me.ThirdGroupTextBox40)
         Me.tabPage2.Controls.Add(Me.label154)
-        Me.tabPage2.Controls.Add(Me.GetInputBox092)
+        Me.tabPage2.Controls.Add(Me.ThirdGroupTextBox52)
         Me.tabPage2.Controls.Add(Me.label155)
         Me.tabPage2.Controls.Add(Me.button17)
         Me.tabPage2.Controls.Add(Me.button18)
         Me.tabPage2.Controls.Add(Me.label156)
-        Me.tabPage2.Controls.Add(Me.GetInputBox39)
+        Me.tabPage2.Controls.Add(Me.FourthGroupTextBox0)
         Me.tabPage2.Controls.Add(Me.label157)
-        Me.tabPage2.Controls.Add(Me.GetInputBox38)
+        Me.tabPage2.Controls.Add(Me.FourthGroupTextBox4)
         Me.tabPage2.Controls.Add(Me.label158)
-        Me.tabPage2.Controls.Add(Me.GetInputBox42)
+        Me.tabPage2.Controls.Add(Me.FourthGroupTextBox10)
         Me.tabPage2.Controls.Add(Me.label159)
-        Me.tabPage2.Controls.Add(Me.GetInputBox41)
+        Me.tabPage2.Controls.Add(Me.FourthGroupTextBox11)
         Me.tabPage2.Controls.Add(Me.label160)
-        Me.tabPage2.Controls.Add(Me.GetInputBox032)
+        Me.tabPage2.Controls.Add(Me.FourthGroupTextBox14)
         Me.tabPage2.Controls.Add(Me.label161)
-        Me.tabPage2.Controls.Add(Me.GetInputBox022)
+        Me.tabPage2.Controls.Add(Me.FourthGroupTextBox15)
         Me.tabPage2.Controls.Add(Me.label162)
-        Me.tabPage2.Controls.Add(Me.GetInputBox052)
+        Me.tabPage2.Controls.Add(Me.FourthGroupTextBox16)
         Me.tabPage2.Controls.Add(Me.label163)
-        Me.tabPage2.Controls.Add(Me.GetInputBox042)
+        Me.tabPage2.Controls.Add(Me.FourthGroupTextBox20)
         Me.tabPage2.Controls.Add(Me.label164)
-        Me.tabPage2.Controls.Add(Me.GetInputBox44)
+        Me.tabPage2.Controls.Add(Me.FourthGroupTextBox24)
         Me.tabPage2.Controls.Add(Me.label165)
-        Me.tabPage2.Controls.Add(Me.GetInputBox43)
+        Me.tabPage2.Controls.Add(Me.FourthGroupTextBox36)
         Me.tabPage2.Controls.Add(Me.label166)
-        Me.tabPage2.Controls.Add(Me.GetInputBox37)
+        Me.tabPage2.Controls.Add(Me.FourthGroupTextBox48)
         Me.tabPage2.Controls.Add(Me.label167)
-        Me.tabPage2.Controls.Add(Me.GetInputBox40)
+        Me.tabPage2.Controls.Add(Me.FourthGroupTextBox52)
         Me.tabPage2.Controls.Add(Me.label168)
         Me.tabPage2.Controls.Add(Me.button19)
         Me.tabPage2.Controls.Add(Me.button20)
         Me.tabPage2.Controls.Add(Me.label169)
-        Me.tabPage2.Controls.Add(Me.GetInputBox52)
+        Me.tabPage2.Controls.Add(Me.FifthGroupTextBox0)
         Me.tabPage2.Controls.Add(Me.label170)
-        Me.tabPage2.Controls.Add(Me.GetInputBox14)
+        Me.tabPage2.Controls.Add(Me.FifthGroupTextBox4)
         Me.tabPage2.Controls.Add(Me.label171)
-        Me.tabPage2.Controls.Add(Me.GetInputBox18)
+        Me.tabPage2.Controls.Add(Me.FifthGroupTextBox10)
         Me.tabPage2.Controls.Add(Me.label172)
-        Me.tabPage2.Controls.Add(Me.GetInputBox17)
+        Me.tabPage2.Controls.Add(Me.FifthGroupTextBox11)
         Me.tabPage2.Controls.Add(Me.label173)
-        Me.tabPage2.Controls.Add(Me.GetInputBox22)
+        Me.tabPage2.Controls.Add(Me.FifthGroupTextBox14)
         Me.tabPage2.Controls.Add(Me.label174)
-        Me.tabPage2.Controls.Add(Me.GetInputBox21)
+        Me.tabPage2.Controls.Add(Me.FifthGroupTextBox15)
         Me.tabPage2.Controls.Add(Me.label175)
-        Me.tabPage2.Controls.Add(Me.GetInputBox50)
+        Me.tabPage2.Controls.Add(Me.FifthGroupTextBox16)
         Me.tabPage2.Controls.Add(Me.label176)
-        Me.tabPage2.Controls.Add(Me.GetInputBox23)
+        Me.tabPage2.Controls.Add(Me.FifthGroupTextBox20)
         Me.tabPage2.Controls.Add(Me.label177)
-        Me.tabPage2.Controls.Add(Me.GetInputBox20)
+        Me.tabPage2.Controls.Add(Me.FifthGroupTextBox24)
         Me.tabPage2.Controls.Add(Me.label178)
-        Me.tabPage2.Controls.Add(Me.GetInputBox19)
+        Me.tabPage2.Controls.Add(Me.FifthGroupTextBox36)
         Me.tabPage2.Controls.Add(Me.label179)
-        Me.tabPage2.Controls.Add(Me.GetInputBox53)
+        Me.tabPage2.Controls.Add(Me.FifthGroupTextBox40)
         Me.tabPage2.Controls.Add(Me.label180)
-        Me.tabPage2.Controls.Add(Me.GetInputBox51)
+        Me.tabPage2.Controls.Add(Me.FifthGroupTextBox52)
         Me.tabPage2.Controls.Add(Me.label181)
         Me.tabPage2.Controls.Add(Me.button21)
         Me.tabPage2.Controls.Add(Me.button22)
         Me.tabPage2.Controls.Add(Me.label182)
-        Me.tabPage2.Controls.Add(Me.GetInputBox27)
+        Me.tabPage2.Controls.Add(Me.SixthGroupTextBox0)
         Me.tabPage2.Controls.Add(Me.label183)
-        Me.tabPage2.Controls.Add(Me.GetInputBox26)
+        Me.tabPage2.Controls.Add(Me.SixthGroupTextBox4)
         Me.tabPage2.Controls.Add(Me.label184)
-        Me.tabPage2.Controls.Add(Me.GetInputBox30)
+        Me.tabPage2.Controls.Add(Me.SixthGroupTextBox10)
         Me.tabPage2.Controls.Add(Me.label185)
-        Me.tabPage2.Controls.Add(Me.GetInputBox29)
+        Me.tabPage2.Controls.Add(Me.SixthGroupTextBox11)
         Me.tabPage2.Controls.Add(Me.label186)
-        Me.tabPage2.Controls.Add(Me.GetInputBox34)
+        Me.tabPage2.Controls.Add(Me.SixthGroupTextBox14)
         Me.tabPage2.Controls.Add(Me.label187)
-        Me.tabPage2.Controls.Add(Me.GetInputBox33)
+        Me.tabPage2.Controls.Add(Me.SixthGroupTextBox15)
         Me.tabPage2.Controls.Add(Me.label188)
-        Me.tabPage2.Controls.Add(Me.GetInputBox36)
+        Me.tabPage2.Controls.Add(Me.SixthGroupTextBox16)
         Me.tabPage2.Controls.Add(Me.label189)
-        Me.tabPage2.Controls.Add(Me.GetInputBox35)
+        Me.tabPage2.Controls.Add(Me.SixthGroupTextBox20)
         Me.tabPage2.Controls.Add(Me.label190)
-        Me.tabPage2.Controls.Add(Me.GetInputBox32)
+        Me.tabPage2.Controls.Add(Me.SixthGroupTextBox24)
         Me.tabPage2.Controls.Add(Me.label191)
-        Me.tabPage2.Controls.Add(Me.GetInputBox31)
+        Me.tabPage2.Controls.Add(Me.SixthGroupTextBox36)
         Me.tabPage2.Controls.Add(Me.label192)
-        Me.tabPage2.Controls.Add(Me.GetInputBox25)
+        Me.tabPage2.Controls.Add(Me.SixthGroupTextBox40)
         Me.tabPage2.Controls.Add(Me.label193)
-        Me.tabPage2.Controls.Add(Me.GetInputBox28)
+        Me.tabPage2.Controls.Add(Me.SixthGroupTextBox52)
         Me.tabPage2.Location = New System.Drawing.Point(4, 22)
         Me.tabPage2.Name = "tabPage2"
         Me.tabPage2.Padding = New System.Windows.Forms.Padding(3)
@@ -1193,15 +1193,15 @@ Partial Class Main
         Me._label12.TabIndex = 3
         Me._label12.Text = "+0"
         '
-        'GetComboBox01
+        'SettingsComboBox0
         '
-        Me.GetComboBox01.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.GetComboBox01.FormattingEnabled = True
-        Me.GetComboBox01.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
-        Me.GetComboBox01.Location = New System.Drawing.Point(56, 58)
-        Me.GetComboBox01.Name = "GetComboBox01"
-        Me.GetComboBox01.Size = New System.Drawing.Size(100, 21)
-        Me.GetComboBox01.TabIndex = 4
+        Me.SettingsComboBox0.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.SettingsComboBox0.FormattingEnabled = True
+        Me.SettingsComboBox0.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
+        Me.SettingsComboBox0.Location = New System.Drawing.Point(56, 58)
+        Me.SettingsComboBox0.Name = "SettingsComboBox0"
+        Me.SettingsComboBox0.Size = New System.Drawing.Size(100, 21)
+        Me.SettingsComboBox0.TabIndex = 4
         '
         '_label13
         '
@@ -1212,15 +1212,15 @@ Partial Class Main
         Me._label13.TabIndex = 5
         Me._label13.Text = "+4"
         '
-        'GetComboBox05
+        'SettingsComboBox4
         '
-        Me.GetComboBox05.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.GetComboBox05.FormattingEnabled = True
-        Me.GetComboBox05.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
-        Me.GetComboBox05.Location = New System.Drawing.Point(56, 82)
-        Me.GetComboBox05.Name = "GetComboBox05"
-        Me.GetComboBox05.Size = New System.Drawing.Size(100, 21)
-        Me.GetComboBox05.TabIndex = 6
+        Me.SettingsComboBox4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.SettingsComboBox4.FormattingEnabled = True
+        Me.SettingsComboBox4.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
+        Me.SettingsComboBox4.Location = New System.Drawing.Point(56, 82)
+        Me.SettingsComboBox4.Name = "SettingsComboBox4"
+        Me.SettingsComboBox4.Size = New System.Drawing.Size(100, 21)
+        Me.SettingsComboBox4.TabIndex = 6
         '
         '_label14
         '
@@ -1231,15 +1231,15 @@ Partial Class Main
         Me._label14.TabIndex = 7
         Me._label14.Text = "+8"
         '
-        'GetComboBox06
+        'SettingsComboBox8
         '
-        Me.GetComboBox06.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.GetComboBox06.FormattingEnabled = True
-        Me.GetComboBox06.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
-        Me.GetComboBox06.Location = New System.Drawing.Point(56, 106)
-        Me.GetComboBox06.Name = "GetComboBox06"
-        Me.GetComboBox06.Size = New System.Drawing.Size(100, 21)
-        Me.GetComboBox06.TabIndex = 8
+        Me.SettingsComboBox8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.SettingsComboBox8.FormattingEnabled = True
+        Me.SettingsComboBox8.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
+        Me.SettingsComboBox8.Location = New System.Drawing.Point(56, 106)
+        Me.SettingsComboBox8.Name = "SettingsComboBox8"
+        Me.SettingsComboBox8.Size = New System.Drawing.Size(100, 21)
+        Me.SettingsComboBox8.TabIndex = 8
         '
         '_label15
         '
@@ -1250,15 +1250,15 @@ Partial Class Main
         Me._label15.TabIndex = 9
         Me._label15.Text = "+16"
         '
-        'GetComboBox04
+        'SettingsComboBox16
         '
-        Me.GetComboBox04.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.GetComboBox04.FormattingEnabled = True
-        Me.GetComboBox04.Items.AddRange(New Object() {"12", "13"})
-        Me.GetComboBox04.Location = New System.Drawing.Point(56, 130)
-        Me.GetComboBox04.Name = "GetComboBox04"
-        Me.GetComboBox04.Size = New System.Drawing.Size(100, 21)
-        Me.GetComboBox04.TabIndex = 10
+        Me.SettingsComboBox16.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.SettingsComboBox16.FormattingEnabled = True
+        Me.SettingsComboBox16.Items.AddRange(New Object() {"12", "13"})
+        Me.SettingsComboBox16.Location = New System.Drawing.Point(56, 130)
+        Me.SettingsComboBox16.Name = "SettingsComboBox16"
+        Me.SettingsComboBox16.Size = New System.Drawing.Size(100, 21)
+        Me.SettingsComboBox16.TabIndex = 10
         '
         '_label16
         '
@@ -1269,12 +1269,12 @@ Partial Class Main
         Me._label16.TabIndex = 11
         Me._label16.Text = "+24"
         '
-        'GetInputBox302
+        'SettingsTextBox24
         '
-        Me.GetInputBox302.Location = New System.Drawing.Point(56, 154)
-        Me.GetInputBox302.Name = "GetInputBox302"
-        Me.GetInputBox302.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox302.TabIndex = 12
+        Me.SettingsTextBox24.Location = New System.Drawing.Point(56, 154)
+        Me.SettingsTextBox24.Name = "SettingsTextBox24"
+        Me.SettingsTextBox24.Size = New System.Drawing.Size(100, 20)
+        Me.SettingsTextBox24.TabIndex = 12
         '
         '_label17
         '
@@ -1285,15 +1285,15 @@ Partial Class Main
         Me._label17.TabIndex = 13
         Me._label17.Text = "+28"
         '
-        'GetComboBox02
+        'SettingsComboBox28
         '
-        Me.GetComboBox02.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.GetComboBox02.FormattingEnabled = True
-        Me.GetComboBox02.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
-        Me.GetComboBox02.Location = New System.Drawing.Point(56, 178)
-        Me.GetComboBox02.Name = "GetComboBox02"
-        Me.GetComboBox02.Size = New System.Drawing.Size(100, 21)
-        Me.GetComboBox02.TabIndex = 14
+        Me.SettingsComboBox28.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.SettingsComboBox28.FormattingEnabled = True
+        Me.SettingsComboBox28.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
+        Me.SettingsComboBox28.Location = New System.Drawing.Point(56, 178)
+        Me.SettingsComboBox28.Name = "SettingsComboBox28"
+        Me.SettingsComboBox28.Size = New System.Drawing.Size(100, 21)
+        Me.SettingsComboBox28.TabIndex = 14
         '
         '_label18
         '
@@ -1304,15 +1304,15 @@ Partial Class Main
         Me._label18.TabIndex = 15
         Me._label18.Text = "+29"
         '
-        'GetComboBox03
+        'SettingsComboBox29
         '
-        Me.GetComboBox03.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.GetComboBox03.FormattingEnabled = True
-        Me.GetComboBox03.Items.AddRange(New Object() {"0", "1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
-        Me.GetComboBox03.Location = New System.Drawing.Point(56, 202)
-        Me.GetComboBox03.Name = "GetComboBox03"
-        Me.GetComboBox03.Size = New System.Drawing.Size(100, 21)
-        Me.GetComboBox03.TabIndex = 16
+        Me.SettingsComboBox29.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.SettingsComboBox29.FormattingEnabled = True
+        Me.SettingsComboBox29.Items.AddRange(New Object() {"0", "1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
+        Me.SettingsComboBox29.Location = New System.Drawing.Point(56, 202)
+        Me.SettingsComboBox29.Name = "SettingsComboBox29"
+        Me.SettingsComboBox29.Size = New System.Drawing.Size(100, 21)
+        Me.SettingsComboBox29.TabIndex = 16
         '
         '_label19
         '
@@ -1323,12 +1323,12 @@ Partial Class Main
         Me._label19.TabIndex = 17
         Me._label19.Text = "+32"
         '
-        'GetInputBox352
+        'SettingsTextBox32
         '
-        Me.GetInputBox352.Location = New System.Drawing.Point(56, 226)
-        Me.GetInputBox352.Name = "GetInputBox352"
-        Me.GetInputBox352.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox352.TabIndex = 18
+        Me.SettingsTextBox32.Location = New System.Drawing.Point(56, 226)
+        Me.SettingsTextBox32.Name = "SettingsTextBox32"
+        Me.SettingsTextBox32.Size = New System.Drawing.Size(100, 20)
+        Me.SettingsTextBox32.TabIndex = 18
         '
         '_label20
         '
@@ -1339,12 +1339,12 @@ Partial Class Main
         Me._label20.TabIndex = 19
         Me._label20.Text = "+36"
         '
-        'GetInputBox342
+        'SettingsTextBox36
         '
-        Me.GetInputBox342.Location = New System.Drawing.Point(56, 250)
-        Me.GetInputBox342.Name = "GetInputBox342"
-        Me.GetInputBox342.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox342.TabIndex = 20
+        Me.SettingsTextBox36.Location = New System.Drawing.Point(56, 250)
+        Me.SettingsTextBox36.Name = "SettingsTextBox36"
+        Me.SettingsTextBox36.Size = New System.Drawing.Size(100, 20)
+        Me.SettingsTextBox36.TabIndex = 20
         '
         '_label21
         '
@@ -1355,12 +1355,12 @@ Partial Class Main
         Me._label21.TabIndex = 21
         Me._label21.Text = "+40"
         '
-        'GetInputBox312
+        'SettingsTextBox40
         '
-        Me.GetInputBox312.Location = New System.Drawing.Point(56, 274)
-        Me.GetInputBox312.Name = "GetInputBox312"
-        Me.GetInputBox312.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox312.TabIndex = 22
+        Me.SettingsTextBox40.Location = New System.Drawing.Point(56, 274)
+        Me.SettingsTextBox40.Name = "SettingsTextBox40"
+        Me.SettingsTextBox40.Size = New System.Drawing.Size(100, 20)
+        Me.SettingsTextBox40.TabIndex = 22
         '
         '_label22
         '
@@ -1371,12 +1371,12 @@ Partial Class Main
         Me._label22.TabIndex = 23
         Me._label22.Text = "+44"
         '
-        'GetInputBox332
+        'SettingsTextBox44
         '
-        Me.GetInputBox332.Location = New System.Drawing.Point(56, 298)
-        Me.GetInputBox332.Name = "GetInputBox332"
-        Me.GetInputBox332.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox332.TabIndex = 24
+        Me.SettingsTextBox44.Location = New System.Drawing.Point(56, 298)
+        Me.SettingsTextBox44.Name = "SettingsTextBox44"
+        Me.SettingsTextBox44.Size = New System.Drawing.Size(100, 20)
+        Me.SettingsTextBox44.TabIndex = 24
         '
         '_label23
         '
@@ -1387,12 +1387,12 @@ Partial Class Main
         Me._label23.TabIndex = 25
         Me._label23.Text = "+52"
         '
-        'GetInputBox372
+        'SettingsTextBox52
         '
-        Me.GetInputBox372.Location = New System.Drawing.Point(56, 322)
-        Me.GetInputBox372.Name = "GetInputBox372"
-        Me.GetInputBox372.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox372.TabIndex = 26
+        Me.SettingsTextBox52.Location = New System.Drawing.Point(56, 322)
+        Me.SettingsTextBox52.Name = "SettingsTextBox52"
+        Me.SettingsTextBox52.Size = New System.Drawing.Size(100, 20)
+        Me.SettingsTextBox52.TabIndex = 26
         '
         '_label24
         '
@@ -1403,12 +1403,12 @@ Partial Class Main
         Me._label24.TabIndex = 27
         Me._label24.Text = "+56"
         '
-        'GetInputBox322
+        'SettingsTextBox56
         '
-        Me.GetInputBox322.Location = New System.Drawing.Point(56, 346)
-        Me.GetInputBox322.Name = "GetInputBox322"
-        Me.GetInputBox322.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox322.TabIndex = 28
+        Me.SettingsTextBox56.Location = New System.Drawing.Point(56, 346)
+        Me.SettingsTextBox56.Name = "SettingsTextBox56"
+        Me.SettingsTextBox56.Size = New System.Drawing.Size(100, 20)
+        Me.SettingsTextBox56.TabIndex = 28
         '
         'label25
         '
@@ -1419,12 +1419,12 @@ Partial Class Main
         Me.label25.TabIndex = 29
         Me.label25.Text = "+700"
         '
-        'GetInputBox402
+        'SettingsTextBox700
         '
-        Me.GetInputBox402.Location = New System.Drawing.Point(56, 370)
-        Me.GetInputBox402.Name = "GetInputBox402"
-        Me.GetInputBox402.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox402.TabIndex = 30
+        Me.SettingsTextBox700.Location = New System.Drawing.Point(56, 370)
+        Me.SettingsTextBox700.Name = "SettingsTextBox700"
+        Me.SettingsTextBox700.Size = New System.Drawing.Size(100, 20)
+        Me.SettingsTextBox700.TabIndex = 30
         '
         'label26
         '
@@ -1435,12 +1435,12 @@ Partial Class Main
         Me.label26.TabIndex = 31
         Me.label26.Text = "+712"
         '
-        'GetInputBox392
+        'SettingsTextBox712
         '
-        Me.GetInputBox392.Location = New System.Drawing.Point(56, 394)
-        Me.GetInputBox392.Name = "GetInputBox392"
-        Me.GetInputBox392.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox392.TabIndex = 32
+        Me.SettingsTextBox712.Location = New System.Drawing.Point(56, 394)
+        Me.SettingsTextBox712.Name = "SettingsTextBox712"
+        Me.SettingsTextBox712.Size = New System.Drawing.Size(100, 20)
+        Me.SettingsTextBox712.TabIndex = 32
         '
         'label27
         '
@@ -1451,12 +1451,12 @@ Partial Class Main
         Me.label27.TabIndex = 33
         Me.label27.Text = "+716"
         '
-        'GetInputBox382
+        'SettingsTextBox716
         '
-        Me.GetInputBox382.Location = New System.Drawing.Point(56, 418)
-        Me.GetInputBox382.Name = "GetInputBox382"
-        Me.GetInputBox382.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox382.TabIndex = 34
+        Me.SettingsTextBox716.Location = New System.Drawing.Point(56, 418)
+        Me.SettingsTextBox716.Name = "SettingsTextBox716"
+        Me.SettingsTextBox716.Size = New System.Drawing.Size(100, 20)
+        Me.SettingsTextBox716.TabIndex = 34
         '
         'label28
         '
@@ -1467,12 +1467,12 @@ Partial Class Main
         Me.label28.TabIndex = 35
         Me.label28.Text = "+752"
         '
-        'GetInputBox362
+        'SettingsTextBox752
         '
-        Me.GetInputBox362.Location = New System.Drawing.Point(56, 442)
-        Me.GetInputBox362.Name = "GetInputBox362"
-        Me.GetInputBox362.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox362.TabIndex = 36
+        Me.SettingsTextBox752.Location = New System.Drawing.Point(56, 442)
+        Me.SettingsTextBox752.Name = "SettingsTextBox752"
+        Me.SettingsTextBox752.Size = New System.Drawing.Size(100, 20)
+        Me.SettingsTextBox752.TabIndex = 36
         '
         'label29
         '
@@ -1483,12 +1483,12 @@ Partial Class Main
         Me.label29.TabIndex = 37
         Me.label29.Text = "+3168"
         '
-        'InputBox17
+        'SettingsTextBox3168
         '
-        Me.InputBox17.Location = New System.Drawing.Point(56, 466)
-        Me.InputBox17.Name = "InputBox17"
-        Me.InputBox17.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox17.TabIndex = 38
+        Me.SettingsTextBox3168.Location = New System.Drawing.Point(56, 466)
+        Me.SettingsTextBox3168.Name = "SettingsTextBox3168"
+        Me.SettingsTextBox3168.Size = New System.Drawing.Size(100, 20)
+        Me.SettingsTextBox3168.TabIndex = 38
         '
         'label30
         '
@@ -1526,15 +1526,15 @@ Partial Class Main
         Me.label31.TabIndex = 42
         Me.label31.Text = "+0"
         '
-        'GetComboBox10
+        'OptionsComboBox0
         '
-        Me.GetComboBox10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.GetComboBox10.FormattingEnabled = True
-        Me.GetComboBox10.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
-        Me.GetComboBox10.Location = New System.Drawing.Point(226, 58)
-        Me.GetComboBox10.Name = "GetComboBox10"
-        Me.GetComboBox10.Size = New System.Drawing.Size(100, 21)
-        Me.GetComboBox10.TabIndex = 43
+        Me.OptionsComboBox0.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.OptionsComboBox0.FormattingEnabled = True
+        Me.OptionsComboBox0.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
+        Me.OptionsComboBox0.Location = New System.Drawing.Point(226, 58)
+        Me.OptionsComboBox0.Name = "OptionsComboBox0"
+        Me.OptionsComboBox0.Size = New System.Drawing.Size(100, 21)
+        Me.OptionsComboBox0.TabIndex = 43
         '
         'label32
         '
@@ -1545,15 +1545,15 @@ Partial Class Main
         Me.label32.TabIndex = 44
         Me.label32.Text = "+4"
         '
-        'GetComboBox07
+        'OptionsComboBox4
         '
-        Me.GetComboBox07.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.GetComboBox07.FormattingEnabled = True
-        Me.GetComboBox07.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
-        Me.GetComboBox07.Location = New System.Drawing.Point(226, 82)
-        Me.GetComboBox07.Name = "GetComboBox07"
-        Me.GetComboBox07.Size = New System.Drawing.Size(100, 21)
-        Me.GetComboBox07.TabIndex = 45
+        Me.OptionsComboBox4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.OptionsComboBox4.FormattingEnabled = True
+        Me.OptionsComboBox4.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
+        Me.OptionsComboBox4.Location = New System.Drawing.Point(226, 82)
+        Me.OptionsComboBox4.Name = "OptionsComboBox4"
+        Me.OptionsComboBox4.Size = New System.Drawing.Size(100, 21)
+        Me.OptionsComboBox4.TabIndex = 45
         '
         'label33
         '
@@ -1564,15 +1564,15 @@ Partial Class Main
         Me.label33.TabIndex = 46
         Me.label33.Text = "+8"
         '
-        'GetComboBox08
+        'OptionsComboBox8
         '
-        Me.GetComboBox08.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.GetComboBox08.FormattingEnabled = True
-        Me.GetComboBox08.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
-        Me.GetComboBox08.Location = New System.Drawing.Point(226, 106)
-        Me.GetComboBox08.Name = "GetComboBox08"
-        Me.GetComboBox08.Size = New System.Drawing.Size(100, 21)
-        Me.GetComboBox08.TabIndex = 47
+        Me.OptionsComboBox8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.OptionsComboBox8.FormattingEnabled = True
+        Me.OptionsComboBox8.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
+        Me.OptionsComboBox8.Location = New System.Drawing.Point(226, 106)
+        Me.OptionsComboBox8.Name = "OptionsComboBox8"
+        Me.OptionsComboBox8.Size = New System.Drawing.Size(100, 21)
+        Me.OptionsComboBox8.TabIndex = 47
         '
         'label34
         '
@@ -1583,15 +1583,15 @@ Partial Class Main
         Me.label34.TabIndex = 48
         Me.label34.Text = "+16"
         '
-        'GetComboBox09
+        'OptionsComboBox16
         '
-        Me.GetComboBox09.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.GetComboBox09.FormattingEnabled = True
-        Me.GetComboBox09.Items.AddRange(New Object() {"12", "13"})
-        Me.GetComboBox09.Location = New System.Drawing.Point(226, 130)
-        Me.GetComboBox09.Name = "GetComboBox09"
-        Me.GetComboBox09.Size = New System.Drawing.Size(100, 21)
-        Me.GetComboBox09.TabIndex = 49
+        Me.OptionsComboBox16.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.OptionsComboBox16.FormattingEnabled = True
+        Me.OptionsComboBox16.Items.AddRange(New Object() {"12", "13"})
+        Me.OptionsComboBox16.Location = New System.Drawing.Point(226, 130)
+        Me.OptionsComboBox16.Name = "OptionsComboBox16"
+        Me.OptionsComboBox16.Size = New System.Drawing.Size(100, 21)
+        Me.OptionsComboBox16.TabIndex = 49
         '
         'label35
         '
@@ -1602,12 +1602,12 @@ Partial Class Main
         Me.label35.TabIndex = 50
         Me.label35.Text = "+24"
         '
-        'InputBox03
+        'OptionsTextBox24
         '
-        Me.InputBox03.Location = New System.Drawing.Point(226, 154)
-        Me.InputBox03.Name = "InputBox03"
-        Me.InputBox03.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox03.TabIndex = 51
+        Me.OptionsTextBox24.Location = New System.Drawing.Point(226, 154)
+        Me.OptionsTextBox24.Name = "OptionsTextBox24"
+        Me.OptionsTextBox24.Size = New System.Drawing.Size(100, 20)
+        Me.OptionsTextBox24.TabIndex = 51
         '
         'label36
         '
@@ -1618,15 +1618,15 @@ Partial Class Main
         Me.label36.TabIndex = 52
         Me.label36.Text = "+28"
         '
-        'ComboBox02
+        'OptionsComboBox28
         '
-        Me.ComboBox02.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox02.FormattingEnabled = True
-        Me.ComboBox02.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
-        Me.ComboBox02.Location = New System.Drawing.Point(226, 178)
-        Me.ComboBox02.Name = "ComboBox02"
-        Me.ComboBox02.Size = New System.Drawing.Size(100, 21)
-        Me.ComboBox02.TabIndex = 53
+        Me.OptionsComboBox28.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.OptionsComboBox28.FormattingEnabled = True
+        Me.OptionsComboBox28.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
+        Me.OptionsComboBox28.Location = New System.Drawing.Point(226, 178)
+        Me.OptionsComboBox28.Name = "OptionsComboBox28"
+        Me.OptionsComboBox28.Size = New System.Drawing.Size(100, 21)
+        Me.OptionsComboBox28.TabIndex = 53
         '
         'label37
         '
@@ -1637,15 +1637,15 @@ Partial Class Main
         Me.label37.TabIndex = 54
         Me.label37.Text = "+29"
         '
-        'ComboBox01
+        'OptionsComboBox29
         '
-        Me.ComboBox01.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox01.FormattingEnabled = True
-        Me.ComboBox01.Items.AddRange(New Object() {"0", "1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
-        Me.ComboBox01.Location = New System.Drawing.Point(226, 202)
-        Me.ComboBox01.Name = "ComboBox01"
-        Me.ComboBox01.Size = New System.Drawing.Size(100, 21)
-        Me.ComboBox01.TabIndex = 55
+        Me.OptionsComboBox29.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.OptionsComboBox29.FormattingEnabled = True
+        Me.OptionsComboBox29.Items.AddRange(New Object() {"0", "1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
+        Me.OptionsComboBox29.Location = New System.Drawing.Point(226, 202)
+        Me.OptionsComboBox29.Name = "OptionsComboBox29"
+        Me.OptionsComboBox29.Size = New System.Drawing.Size(100, 21)
+        Me.OptionsComboBox29.TabIndex = 55
         '
         'label38
         '
@@ -1656,12 +1656,12 @@ Partial Class Main
         Me.label38.TabIndex = 56
         Me.label38.Text = "+32"
         '
-        'GetInputBox47
+        'OptionsTextBox32
         '
-        Me.GetInputBox47.Location = New System.Drawing.Point(226, 226)
-        Me.GetInputBox47.Name = "GetInputBox47"
-        Me.GetInputBox47.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox47.TabIndex = 57
+        Me.OptionsTextBox32.Location = New System.Drawing.Point(226, 226)
+        Me.OptionsTextBox32.Name = "OptionsTextBox32"
+        Me.OptionsTextBox32.Size = New System.Drawing.Size(100, 20)
+        Me.OptionsTextBox32.TabIndex = 57
         '
         'label39
         '
@@ -1672,12 +1672,12 @@ Partial Class Main
         Me.label39.TabIndex = 58
         Me.label39.Text = "+36"
         '
-        'GetInputBox46
+        'OptionsTextBox36
         '
-        Me.GetInputBox46.Location = New System.Drawing.Point(226, 250)
-        Me.GetInputBox46.Name = "GetInputBox46"
-        Me.GetInputBox46.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox46.TabIndex = 59
+        Me.OptionsTextBox36.Location = New System.Drawing.Point(226, 250)
+        Me.OptionsTextBox36.Name = "OptionsTextBox36"
+        Me.OptionsTextBox36.Size = New System.Drawing.Size(100, 20)
+        Me.OptionsTextBox36.TabIndex = 59
         '
         'label40
         '
@@ -1688,12 +1688,12 @@ Partial Class Main
         Me.label40.TabIndex = 60
         Me.label40.Text = "+40"
         '
-        'InputBox022
+        'OptionsTextBox40
         '
-        Me.InputBox022.Location = New System.Drawing.Point(226, 274)
-        Me.InputBox022.Name = "InputBox022"
-        Me.InputBox022.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox022.TabIndex = 61
+        Me.OptionsTextBox40.Location = New System.Drawing.Point(226, 274)
+        Me.OptionsTextBox40.Name = "OptionsTextBox40"
+        Me.OptionsTextBox40.Size = New System.Drawing.Size(100, 20)
+        Me.OptionsTextBox40.TabIndex = 61
         '
         'label41
         '
@@ -1704,12 +1704,12 @@ Partial Class Main
         Me.label41.TabIndex = 62
         Me.label41.Text = "+44"
         '
-        'GetInputBox48
+        'OptionsTextBox44
         '
-        Me.GetInputBox48.Location = New System.Drawing.Point(226, 298)
-        Me.GetInputBox48.Name = "GetInputBox48"
-        Me.GetInputBox48.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox48.TabIndex = 63
+        Me.OptionsTextBox44.Location = New System.Drawing.Point(226, 298)
+        Me.OptionsTextBox44.Name = "OptionsTextBox44"
+        Me.OptionsTextBox44.Size = New System.Drawing.Size(100, 20)
+        Me.OptionsTextBox44.TabIndex = 63
         '
         'label42
         '
@@ -1720,12 +1720,12 @@ Partial Class Main
         Me.label42.TabIndex = 64
         Me.label42.Text = "+52"
         '
-        'GetInputBox45
+        'OptionsTextBox52
         '
-        Me.GetInputBox45.Location = New System.Drawing.Point(226, 322)
-        Me.GetInputBox45.Name = "GetInputBox45"
-        Me.GetInputBox45.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox45.TabIndex = 65
+        Me.OptionsTextBox52.Location = New System.Drawing.Point(226, 322)
+        Me.OptionsTextBox52.Name = "OptionsTextBox52"
+        Me.OptionsTextBox52.Size = New System.Drawing.Size(100, 20)
+        Me.OptionsTextBox52.TabIndex = 65
         '
         'label43
         '
@@ -1736,12 +1736,12 @@ Partial Class Main
         Me.label43.TabIndex = 66
         Me.label43.Text = "+56"
         '
-        'GetInputBox49
+        'OptionsTextBox56
         '
-        Me.GetInputBox49.Location = New System.Drawing.Point(226, 346)
-        Me.GetInputBox49.Name = "GetInputBox49"
-        Me.GetInputBox49.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox49.TabIndex = 67
+        Me.OptionsTextBox56.Location = New System.Drawing.Point(226, 346)
+        Me.OptionsTextBox56.Name = "OptionsTextBox56"
+        Me.OptionsTextBox56.Size = New System.Drawing.Size(100, 20)
+        Me.OptionsTextBox56.TabIndex = 67
         '
         'label44
         '
@@ -1752,12 +1752,12 @@ Partial Class Main
         Me.label44.TabIndex = 68
         Me.label44.Text = "+700"
         '
-        'GetInputBox412
+        'OptionsTextBox700
         '
-        Me.GetInputBox412.Location = New System.Drawing.Point(226, 370)
-        Me.GetInputBox412.Name = "GetInputBox412"
-        Me.GetInputBox412.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox412.TabIndex = 69
+        Me.OptionsTextBox700.Location = New System.Drawing.Point(226, 370)
+        Me.OptionsTextBox700.Name = "OptionsTextBox700"
+        Me.OptionsTextBox700.Size = New System.Drawing.Size(100, 20)
+        Me.OptionsTextBox700.TabIndex = 69
         '
         'label45
         '
@@ -1768,12 +1768,12 @@ Partial Class Main
         Me.label45.TabIndex = 70
         Me.label45.Text = "+712"
         '
-        'GetInputBox432
+        'OptionsTextBox712
         '
-        Me.GetInputBox432.Location = New System.Drawing.Point(226, 394)
-        Me.GetInputBox432.Name = "GetInputBox432"
-        Me.GetInputBox432.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox432.TabIndex = 71
+        Me.OptionsTextBox712.Location = New System.Drawing.Point(226, 394)
+        Me.OptionsTextBox712.Name = "OptionsTextBox712"
+        Me.OptionsTextBox712.Size = New System.Drawing.Size(100, 20)
+        Me.OptionsTextBox712.TabIndex = 71
         '
         'label46
         '
@@ -1784,12 +1784,12 @@ Partial Class Main
         Me.label46.TabIndex = 72
         Me.label46.Text = "+716"
         '
-        'GetInputBox422
+        'OptionsTextBox716
         '
-        Me.GetInputBox422.Location = New System.Drawing.Point(226, 418)
-        Me.GetInputBox422.Name = "GetInputBox422"
-        Me.GetInputBox422.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox422.TabIndex = 73
+        Me.OptionsTextBox716.Location = New System.Drawing.Point(226, 418)
+        Me.OptionsTextBox716.Name = "OptionsTextBox716"
+        Me.OptionsTextBox716.Size = New System.Drawing.Size(100, 20)
+        Me.OptionsTextBox716.TabIndex = 73
         '
         'label47
         '
@@ -1800,12 +1800,12 @@ Partial Class Main
         Me.label47.TabIndex = 74
         Me.label47.Text = "+752"
         '
-        'GetInputBox442
+        'OptionsTextBox752
         '
-        Me.GetInputBox442.Location = New System.Drawing.Point(226, 442)
-        Me.GetInputBox442.Name = "GetInputBox442"
-        Me.GetInputBox442.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox442.TabIndex = 75
+        Me.OptionsTextBox752.Location = New System.Drawing.Point(226, 442)
+        Me.OptionsTextBox752.Name = "OptionsTextBox752"
+        Me.OptionsTextBox752.Size = New System.Drawing.Size(100, 20)
+        Me.OptionsTextBox752.TabIndex = 75
         '
         'label48
         '
@@ -1816,12 +1816,12 @@ Partial Class Main
         Me.label48.TabIndex = 76
         Me.label48.Text = "+7696"
         '
-        'InputBox16
+        'OptionsTextBox7696
         '
-        Me.InputBox16.Location = New System.Drawing.Point(226, 466)
-        Me.InputBox16.Name = "InputBox16"
-        Me.InputBox16.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox16.TabIndex = 77
+        Me.OptionsTextBox7696.Location = New System.Drawing.Point(226, 466)
+        Me.OptionsTextBox7696.Name = "OptionsTextBox7696"
+        Me.OptionsTextBox7696.Size = New System.Drawing.Size(100, 20)
+        Me.OptionsTextBox7696.TabIndex = 77
         '
         'label49
         '
@@ -1859,15 +1859,15 @@ Partial Class Main
         Me.label50.TabIndex = 81
         Me.label50.Text = "+0"
         '
-        'ComboBox09
+        'LayoutComboBox0
         '
-        Me.ComboBox09.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox09.FormattingEnabled = True
-        Me.ComboBox09.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
-        Me.ComboBox09.Location = New System.Drawing.Point(396, 58)
-        Me.ComboBox09.Name = "ComboBox09"
-        Me.ComboBox09.Size = New System.Drawing.Size(100, 21)
-        Me.ComboBox09.TabIndex = 82
+        Me.LayoutComboBox0.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.LayoutComboBox0.FormattingEnabled = True
+        Me.LayoutComboBox0.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
+        Me.LayoutComboBox0.Location = New System.Drawing.Point(396, 58)
+        Me.LayoutComboBox0.Name = "LayoutComboBox0"
+        Me.LayoutComboBox0.Size = New System.Drawing.Size(100, 21)
+        Me.LayoutComboBox0.TabIndex = 82
         '
         'label51
         '
@@ -1878,15 +1878,15 @@ Partial Class Main
         Me.label51.TabIndex = 83
         Me.label51.Text = "+4"
         '
-        'ComboBox04
+        'LayoutComboBox4
         '
-        Me.ComboBox04.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox04.FormattingEnabled = True
-        Me.ComboBox04.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
-        Me.ComboBox04.Location = New System.Drawing.Point(396, 82)
-        Me.ComboBox04.Name = "ComboBox04"
-        Me.ComboBox04.Size = New System.Drawing.Size(100, 21)
-        Me.ComboBox04.TabIndex = 84
+        Me.LayoutComboBox4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.LayoutComboBox4.FormattingEnabled = True
+        Me.LayoutComboBox4.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
+        Me.LayoutComboBox4.Location = New System.Drawing.Point(396, 82)
+        Me.LayoutComboBox4.Name = "LayoutComboBox4"
+        Me.LayoutComboBox4.Size = New System.Drawing.Size(100, 21)
+        Me.LayoutComboBox4.TabIndex = 84
         '
         'label52
         '
@@ -1897,15 +1897,15 @@ Partial Class Main
         Me.label52.TabIndex = 85
         Me.label52.Text = "+8"
         '
-        'GetComboBox11
+        'LayoutComboBox8
         '
-        Me.GetComboBox11.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.GetComboBox11.FormattingEnabled = True
-        Me.GetComboBox11.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
-        Me.GetComboBox11.Location = New System.Drawing.Point(396, 106)
-        Me.GetComboBox11.Name = "GetComboBox11"
-        Me.GetComboBox11.Size = New System.Drawing.Size(100, 21)
-        Me.GetComboBox11.TabIndex = 86
+        Me.LayoutComboBox8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.LayoutComboBox8.FormattingEnabled = True
+        Me.LayoutComboBox8.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
+        Me.LayoutComboBox8.Location = New System.Drawing.Point(396, 106)
+        Me.LayoutComboBox8.Name = "LayoutComboBox8"
+        Me.LayoutComboBox8.Size = New System.Drawing.Size(100, 21)
+        Me.LayoutComboBox8.TabIndex = 86
         '
         'label53
         '
@@ -1916,15 +1916,15 @@ Partial Class Main
         Me.label53.TabIndex = 87
         Me.label53.Text = "+16"
         '
-        'ComboBox06
+        'LayoutComboBox16
         '
-        Me.ComboBox06.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox06.FormattingEnabled = True
-        Me.ComboBox06.Items.AddRange(New Object() {"12", "13"})
-        Me.ComboBox06.Location = New System.Drawing.Point(396, 130)
-        Me.ComboBox06.Name = "ComboBox06"
-        Me.ComboBox06.Size = New System.Drawing.Size(100, 21)
-        Me.ComboBox06.TabIndex = 88
+        Me.LayoutComboBox16.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.LayoutComboBox16.FormattingEnabled = True
+        Me.LayoutComboBox16.Items.AddRange(New Object() {"12", "13"})
+        Me.LayoutComboBox16.Location = New System.Drawing.Point(396, 130)
+        Me.LayoutComboBox16.Name = "LayoutComboBox16"
+        Me.LayoutComboBox16.Size = New System.Drawing.Size(100, 21)
+        Me.LayoutComboBox16.TabIndex = 88
         '
         'label54
         '
@@ -1935,12 +1935,12 @@ Partial Class Main
         Me.label54.TabIndex = 89
         Me.label54.Text = "+24"
         '
-        'InputBox14
+        'LayoutTextBox24
         '
-        Me.InputBox14.Location = New System.Drawing.Point(396, 154)
-        Me.InputBox14.Name = "InputBox14"
-        Me.InputBox14.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox14.TabIndex = 90
+        Me.LayoutTextBox24.Location = New System.Drawing.Point(396, 154)
+        Me.LayoutTextBox24.Name = "LayoutTextBox24"
+        Me.LayoutTextBox24.Size = New System.Drawing.Size(100, 20)
+        Me.LayoutTextBox24.TabIndex = 90
         '
         'label55
         '
@@ -1951,15 +1951,15 @@ Partial Class Main
         Me.label55.TabIndex = 91
         Me.label55.Text = "+28"
         '
-        'ComboBox08
+        'LayoutComboBox28
         '
-        Me.ComboBox08.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox08.FormattingEnabled = True
-        Me.ComboBox08.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
-        Me.ComboBox08.Location = New System.Drawing.Point(396, 178)
-        Me.ComboBox08.Name = "ComboBox08"
-        Me.ComboBox08.Size = New System.Drawing.Size(100, 21)
-        Me.ComboBox08.TabIndex = 92
+        Me.LayoutComboBox28.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.LayoutComboBox28.FormattingEnabled = True
+        Me.LayoutComboBox28.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
+        Me.LayoutComboBox28.Location = New System.Drawing.Point(396, 178)
+        Me.LayoutComboBox28.Name = "LayoutComboBox28"
+        Me.LayoutComboBox28.Size = New System.Drawing.Size(100, 21)
+        Me.LayoutComboBox28.TabIndex = 92
         '
         'label56
         '
@@ -1970,15 +1970,15 @@ Partial Class Main
         Me.label56.TabIndex = 93
         Me.label56.Text = "+29"
         '
-        'ComboBox07
+        'LayoutComboBox29
         '
-        Me.ComboBox07.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox07.FormattingEnabled = True
-        Me.ComboBox07.Items.AddRange(New Object() {"0", "1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
-        Me.ComboBox07.Location = New System.Drawing.Point(396, 202)
-        Me.ComboBox07.Name = "ComboBox07"
-        Me.ComboBox07.Size = New System.Drawing.Size(100, 21)
-        Me.ComboBox07.TabIndex = 94
+        Me.LayoutComboBox29.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.LayoutComboBox29.FormattingEnabled = True
+        Me.LayoutComboBox29.Items.AddRange(New Object() {"0", "1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60", "61", "62", "63", "64", "65", "66", "67", "68", "69", "70", "71", "72", "73", "74", "75", "76", "77", "78", "79", "80", "81", "82", "83", "84", "85", "86", "87", "88", "89", "90", "91", "92", "93", "94", "95", "96", "97", "98", "99", "100", "101", "102", "103", "104", "105", "106", "107", "108", "109", "110", "111", "112", "113", "114", "115", "116", "117", "118", "119", "120", "121", "122", "123", "124", "125", "126", "127", "128", "129", "130", "131", "132", "133", "134", "135", "136", "137", "138", "139", "140", "141", "142", "143", "144", "145", "146", "147", "148", "149", "150", "151", "152", "153", "154", "155", "156", "157", "158", "159", "160", "161", "162", "163", "164", "165", "166", "167", "168", "169", "170", "171", "172", "173", "174", "175", "176", "177", "178", "179", "180", "181", "182", "183", "184", "185", "186", "187", "188", "189", "190", "191", "192", "193", "194", "195", "196", "197", "198", "199", "200", "201", "202", "203", "204", "205", "206", "207", "208", "209", "210", "211", "212", "213", "214", "215", "216", "217", "218", "219", "220", "221", "222", "223", "224", "225", "226", "227", "228", "229", "230", "231", "232", "233", "234", "235", "236", "237", "238", "239", "240", "241", "242", "243", "244", "245", "246", "247", "248", "249", "250", "251", "252", "253", "254", "255"})
+        Me.LayoutComboBox29.Location = New System.Drawing.Point(396, 202)
+        Me.LayoutComboBox29.Name = "LayoutComboBox29"
+        Me.LayoutComboBox29.Size = New System.Drawing.Size(100, 21)
+        Me.LayoutComboBox29.TabIndex = 94
         '
         'label57
         '
@@ -1989,12 +1989,12 @@ Partial Class Main
         Me.label57.TabIndex = 95
         Me.label57.Text = "+32"
         '
-        'InputBox10
+        'LayoutTextBox32
         '
-        Me.InputBox10.Location = New System.Drawing.Point(396, 226)
-        Me.InputBox10.Name = "InputBox10"
-        Me.InputBox10.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox10.TabIndex = 96
+        Me.LayoutTextBox32.Location = New System.Drawing.Point(396, 226)
+        Me.LayoutTextBox32.Name = "LayoutTextBox32"
+        Me.LayoutTextBox32.Size = New System.Drawing.Size(100, 20)
+        Me.LayoutTextBox32.TabIndex = 96
         '
         'label58
         '
@@ -2005,12 +2005,12 @@ Partial Class Main
         Me.label58.TabIndex = 97
         Me.label58.Text = "+36"
         '
-        'InputBox09
+        'LayoutTextBox36
         '
-        Me.InputBox09.Location = New System.Drawing.Point(396, 250)
-        Me.InputBox09.Name = "InputBox09"
-        Me.InputBox09.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox09.TabIndex = 98
+        Me.LayoutTextBox36.Location = New System.Drawing.Point(396, 250)
+        Me.LayoutTextBox36.Name = "LayoutTextBox36"
+        Me.LayoutTextBox36.Size = New System.Drawing.Size(100, 20)
+        Me.LayoutTextBox36.TabIndex = 98
         '
         'label59
         '
@@ -2021,12 +2021,12 @@ Partial Class Main
         Me.label59.TabIndex = 99
         Me.label59.Text = "+40"
         '
-        'InputBox13
+        'LayoutTextBox40
         '
-        Me.InputBox13.Location = New System.Drawing.Point(396, 274)
-        Me.InputBox13.Name = "InputBox13"
-        Me.InputBox13.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox13.TabIndex = 100
+        Me.LayoutTextBox40.Location = New System.Drawing.Point(396, 274)
+        Me.LayoutTextBox40.Name = "LayoutTextBox40"
+        Me.LayoutTextBox40.Size = New System.Drawing.Size(100, 20)
+        Me.LayoutTextBox40.TabIndex = 100
         '
         'label60
         '
@@ -2037,12 +2037,12 @@ Partial Class Main
         Me.label60.TabIndex = 101
         Me.label60.Text = "+44"
         '
-        'InputBox11
+        'LayoutTextBox44
         '
-        Me.InputBox11.Location = New System.Drawing.Point(396, 298)
-        Me.InputBox11.Name = "InputBox11"
-        Me.InputBox11.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox11.TabIndex = 102
+        Me.LayoutTextBox44.Location = New System.Drawing.Point(396, 298)
+        Me.LayoutTextBox44.Name = "LayoutTextBox44"
+        Me.LayoutTextBox44.Size = New System.Drawing.Size(100, 20)
+        Me.LayoutTextBox44.TabIndex = 102
         '
         'label61
         '
@@ -2053,12 +2053,12 @@ Partial Class Main
         Me.label61.TabIndex = 103
         Me.label61.Text = "+52"
         '
-        'InputBox08
+        'LayoutTextBox52
         '
-        Me.InputBox08.Location = New System.Drawing.Point(396, 322)
-        Me.InputBox08.Name = "InputBox08"
-        Me.InputBox08.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox08.TabIndex = 104
+        Me.LayoutTextBox52.Location = New System.Drawing.Point(396, 322)
+        Me.LayoutTextBox52.Name = "LayoutTextBox52"
+        Me.LayoutTextBox52.Size = New System.Drawing.Size(100, 20)
+        Me.LayoutTextBox52.TabIndex = 104
         '
         'label62
         '
@@ -2069,12 +2069,12 @@ Partial Class Main
         Me.label62.TabIndex = 105
         Me.label62.Text = "+56"
         '
-        'InputBox12
+        'LayoutTextBox56
         '
-        Me.InputBox12.Location = New System.Drawing.Point(396, 346)
-        Me.InputBox12.Name = "InputBox12"
-        Me.InputBox12.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox12.TabIndex = 106
+        Me.LayoutTextBox56.Location = New System.Drawing.Point(396, 346)
+        Me.LayoutTextBox56.Name = "LayoutTextBox56"
+        Me.LayoutTextBox56.Size = New System.Drawing.Size(100, 20)
+        Me.LayoutTextBox56.TabIndex = 106
         '
         'label63
         '
@@ -2085,12 +2085,12 @@ Partial Class Main
         Me.label63.TabIndex = 107
         Me.label63.Text = "+524"
         '
-        'InputBox06
+        'LayoutTextBox524
         '
-        Me.InputBox06.Location = New System.Drawing.Point(396, 370)
-        Me.InputBox06.Name = "InputBox06"
-        Me.InputBox06.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox06.TabIndex = 108
+        Me.LayoutTextBox524.Location = New System.Drawing.Point(396, 370)
+        Me.LayoutTextBox524.Name = "LayoutTextBox524"
+        Me.LayoutTextBox524.Size = New System.Drawing.Size(100, 20)
+        Me.LayoutTextBox524.TabIndex = 108
         '
         'label64
         '
@@ -2101,12 +2101,12 @@ Partial Class Main
         Me.label64.TabIndex = 109
         Me.label64.Text = "+528"
         '
-        'InputBox05
+        'LayoutTextBox528
         '
-        Me.InputBox05.Location = New System.Drawing.Point(396, 394)
-        Me.InputBox05.Name = "InputBox05"
-        Me.InputBox05.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox05.TabIndex = 110
+        Me.LayoutTextBox528.Location = New System.Drawing.Point(396, 394)
+        Me.LayoutTextBox528.Name = "LayoutTextBox528"
+        Me.LayoutTextBox528.Size = New System.Drawing.Size(100, 20)
+        Me.LayoutTextBox528.TabIndex = 110
         '
         'label65
         '
@@ -2117,12 +2117,12 @@ Partial Class Main
         Me.label65.TabIndex = 111
         Me.label65.Text = "+548"
         '
-        'InputBox04
+        'LayoutTextBox548
         '
-        Me.InputBox04.Location = New System.Drawing.Point(396, 418)
-        Me.InputBox04.Name = "InputBox04"
-        Me.InputBox04.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox04.TabIndex = 112
+        Me.LayoutTextBox548.Location = New System.Drawing.Point(396, 418)
+        Me.LayoutTextBox548.Name = "LayoutTextBox548"
+        Me.LayoutTextBox548.Size = New System.Drawing.Size(100, 20)
+        Me.LayoutTextBox548.TabIndex = 112
         '
         'label66
         '
@@ -2133,12 +2133,12 @@ Partial Class Main
         Me.label66.TabIndex = 113
         Me.label66.Text = "+600"
         '
-        'InputBox07
+        'LayoutTextBox600
         '
-        Me.InputBox07.Location = New System.Drawing.Point(396, 442)
-        Me.InputBox07.Name = "InputBox07"
-        Me.InputBox07.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox07.TabIndex = 114
+        Me.LayoutTextBox600.Location = New System.Drawing.Point(396, 442)
+        Me.LayoutTextBox600.Name = "LayoutTextBox600"
+        Me.LayoutTextBox600.Size = New System.Drawing.Size(100, 20)
+        Me.LayoutTextBox600.TabIndex = 114
         '
         'label67
         '
@@ -2149,12 +2149,12 @@ Partial Class Main
         Me.label67.TabIndex = 115
         Me.label67.Text = "+4016"
         '
-        'InputBox15
+        'LayoutTextBox4016
         '
-        Me.InputBox15.Location = New System.Drawing.Point(396, 466)
-        Me.InputBox15.Name = "InputBox15"
-        Me.InputBox15.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox15.TabIndex = 116
+        Me.LayoutTextBox4016.Location = New System.Drawing.Point(396, 466)
+        Me.LayoutTextBox4016.Name = "LayoutTextBox4016"
+        Me.LayoutTextBox4016.Size = New System.Drawing.Size(100, 20)
+        Me.LayoutTextBox4016.TabIndex = 116
         '
         'label68
         '
@@ -2183,12 +2183,12 @@ Partial Class Main
         Me.label69.TabIndex = 119
         Me.label69.Text = "+0"
         '
-        'InputBox132
+        'TableOneTextBox0
         '
-        Me.InputBox132.Location = New System.Drawing.Point(566, 58)
-        Me.InputBox132.Name = "InputBox132"
-        Me.InputBox132.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox132.TabIndex = 120
+        Me.TableOneTextBox0.Location = New System.Drawing.Point(566, 58)
+        Me.TableOneTextBox0.Name = "TableOneTextBox0"
+        Me.TableOneTextBox0.Size = New System.Drawing.Size(100, 20)
+        Me.TableOneTextBox0.TabIndex = 120
         '
         'label70
         '
@@ -2199,12 +2199,12 @@ Partial Class Main
         Me.label70.TabIndex = 121
         Me.label70.Text = "+12"
         '
-        'InputBox142
+        'TableOneTextBox12
         '
-        Me.InputBox142.Location = New System.Drawing.Point(566, 82)
-        Me.InputBox142.Name = "InputBox142"
-        Me.InputBox142.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox142.TabIndex = 122
+        Me.TableOneTextBox12.Location = New System.Drawing.Point(566, 82)
+        Me.TableOneTextBox12.Name = "TableOneTextBox12"
+        Me.TableOneTextBox12.Size = New System.Drawing.Size(100, 20)
+        Me.TableOneTextBox12.TabIndex = 122
         '
         'label71
         '
@@ -2215,12 +2215,12 @@ Partial Class Main
         Me.label71.TabIndex = 123
         Me.label71.Text = "+64"
         '
-        'InputBox102
+        'TableOneTextBox64
         '
-        Me.InputBox102.Location = New System.Drawing.Point(566, 106)
-        Me.InputBox102.Name = "InputBox102"
-        Me.InputBox102.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox102.TabIndex = 124
+        Me.TableOneTextBox64.Location = New System.Drawing.Point(566, 106)
+        Me.TableOneTextBox64.Name = "TableOneTextBox64"
+        Me.TableOneTextBox64.Size = New System.Drawing.Size(100, 20)
+        Me.TableOneTextBox64.TabIndex = 124
         '
         'label72
         '
@@ -2231,12 +2231,12 @@ Partial Class Main
         Me.label72.TabIndex = 125
         Me.label72.Text = "+84"
         '
-        'KeyFilteredBox15
+        'TableOneTextBox84
         '
-        Me.KeyFilteredBox15.Location = New System.Drawing.Point(566, 130)
-        Me.KeyFilteredBox15.Name = "KeyFilteredBox15"
-        Me.KeyFilteredBox15.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox15.TabIndex = 126
+        Me.TableOneTextBox84.Location = New System.Drawing.Point(566, 130)
+        Me.TableOneTextBox84.Name = "TableOneTextBox84"
+        Me.TableOneTextBox84.Size = New System.Drawing.Size(100, 20)
+        Me.TableOneTextBox84.TabIndex = 126
         '
         'label73
         '
@@ -2247,12 +2247,12 @@ Partial Class Main
         Me.label73.TabIndex = 127
         Me.label73.Text = "+84"
         '
-        'InputBox02
+        'TableOneTextBox84Mirror
         '
-        Me.InputBox02.Location = New System.Drawing.Point(566, 154)
-        Me.InputBox02.Name = "InputBox02"
-        Me.InputBox02.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox02.TabIndex = 128
+        Me.TableOneTextBox84Mirror.Location = New System.Drawing.Point(566, 154)
+        Me.TableOneTextBox84Mirror.Name = "TableOneTextBox84Mirror"
+        Me.TableOneTextBox84Mirror.Size = New System.Drawing.Size(100, 20)
+        Me.TableOneTextBox84Mirror.TabIndex = 128
         '
         'label74
         '
@@ -2263,12 +2263,12 @@ Partial Class Main
         Me.label74.TabIndex = 129
         Me.label74.Text = "+88"
         '
-        'InputBox01
+        'TableOneTextBox88
         '
-        Me.InputBox01.Location = New System.Drawing.Point(566, 178)
-        Me.InputBox01.Name = "InputBox01"
-        Me.InputBox01.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox01.TabIndex = 130
+        Me.TableOneTextBox88.Location = New System.Drawing.Point(566, 178)
+        Me.TableOneTextBox88.Name = "TableOneTextBox88"
+        Me.TableOneTextBox88.Size = New System.Drawing.Size(100, 20)
+        Me.TableOneTextBox88.TabIndex = 130
         '
         'label75
         '
@@ -2279,12 +2279,12 @@ Partial Class Main
         Me.label75.TabIndex = 131
         Me.label75.Text = "+88"
         '
-        'InputBox042
+        'TableOneTextBox88Mirror
         '
-        Me.InputBox042.Location = New System.Drawing.Point(566, 202)
-        Me.InputBox042.Name = "InputBox042"
-        Me.InputBox042.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox042.TabIndex = 132
+        Me.TableOneTextBox88Mirror.Location = New System.Drawing.Point(566, 202)
+        Me.TableOneTextBox88Mirror.Name = "TableOneTextBox88Mirror"
+        Me.TableOneTextBox88Mirror.Size = New System.Drawing.Size(100, 20)
+        Me.TableOneTextBox88Mirror.TabIndex = 132
         '
         'label76
         '
@@ -2295,12 +2295,12 @@ Partial Class Main
         Me.label76.TabIndex = 133
         Me.label76.Text = "+92"
         '
-        'KeyFilteredBox19
+        'TableOneTextBox92
         '
-        Me.KeyFilteredBox19.Location = New System.Drawing.Point(566, 226)
-        Me.KeyFilteredBox19.Name = "KeyFilteredBox19"
-        Me.KeyFilteredBox19.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox19.TabIndex = 134
+        Me.TableOneTextBox92.Location = New System.Drawing.Point(566, 226)
+        Me.TableOneTextBox92.Name = "TableOneTextBox92"
+        Me.TableOneTextBox92.Size = New System.Drawing.Size(100, 20)
+        Me.TableOneTextBox92.TabIndex = 134
         '
         'label77
         '
@@ -2311,12 +2311,12 @@ Partial Class Main
         Me.label77.TabIndex = 135
         Me.label77.Text = "+92"
         '
-        'KeyFilteredBox25
+        'TableOneTextBox92Mirror
         '
-        Me.KeyFilteredBox25.Location = New System.Drawing.Point(566, 250)
-        Me.KeyFilteredBox25.Name = "KeyFilteredBox25"
-        Me.KeyFilteredBox25.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox25.TabIndex = 136
+        Me.TableOneTextBox92Mirror.Location = New System.Drawing.Point(566, 250)
+        Me.TableOneTextBox92Mirror.Name = "TableOneTextBox92Mirror"
+        Me.TableOneTextBox92Mirror.Size = New System.Drawing.Size(100, 20)
+        Me.TableOneTextBox92Mirror.TabIndex = 136
         '
         'label78
         '
@@ -2327,12 +2327,12 @@ Partial Class Main
         Me.label78.TabIndex = 137
         Me.label78.Text = "+96"
         '
-        'KeyFilteredBox22
+        'TableOneTextBox96
         '
-        Me.KeyFilteredBox22.Location = New System.Drawing.Point(566, 274)
-        Me.KeyFilteredBox22.Name = "KeyFilteredBox22"
-        Me.KeyFilteredBox22.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox22.TabIndex = 138
+        Me.TableOneTextBox96.Location = New System.Drawing.Point(566, 274)
+        Me.TableOneTextBox96.Name = "TableOneTextBox96"
+        Me.TableOneTextBox96.Size = New System.Drawing.Size(100, 20)
+        Me.TableOneTextBox96.TabIndex = 138
         '
         'label79
         '
@@ -2343,12 +2343,12 @@ Partial Class Main
         Me.label79.TabIndex = 139
         Me.label79.Text = "+96"
         '
-        'InputBox062
+        'TableOneTextBox96Mirror
         '
-        Me.InputBox062.Location = New System.Drawing.Point(566, 298)
-        Me.InputBox062.Name = "InputBox062"
-        Me.InputBox062.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox062.TabIndex = 140
+        Me.TableOneTextBox96Mirror.Location = New System.Drawing.Point(566, 298)
+        Me.TableOneTextBox96Mirror.Name = "TableOneTextBox96Mirror"
+        Me.TableOneTextBox96Mirror.Size = New System.Drawing.Size(100, 20)
+        Me.TableOneTextBox96Mirror.TabIndex = 140
         '
         'label80
         '
@@ -2359,12 +2359,12 @@ Partial Class Main
         Me.label80.TabIndex = 141
         Me.label80.Text = "+120"
         '
-        'KeyFilteredBox30
+        'TableOneTextBox120
         '
-        Me.KeyFilteredBox30.Location = New System.Drawing.Point(566, 322)
-        Me.KeyFilteredBox30.Name = "KeyFilteredBox30"
-        Me.KeyFilteredBox30.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox30.TabIndex = 142
+        Me.TableOneTextBox120.Location = New System.Drawing.Point(566, 322)
+        Me.TableOneTextBox120.Name = "TableOneTextBox120"
+        Me.TableOneTextBox120.Size = New System.Drawing.Size(100, 20)
+        Me.TableOneTextBox120.TabIndex = 142
         '
         'label81
         '
@@ -2375,12 +2375,12 @@ Partial Class Main
         Me.label81.TabIndex = 143
         Me.label81.Text = "+124"
         '
-        'InputBox092
+        'TableOneTextBox124
         '
-        Me.InputBox092.Location = New System.Drawing.Point(566, 346)
-        Me.InputBox092.Name = "InputBox092"
-        Me.InputBox092.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox092.TabIndex = 144
+        Me.TableOneTextBox124.Location = New System.Drawing.Point(566, 346)
+        Me.TableOneTextBox124.Name = "TableOneTextBox124"
+        Me.TableOneTextBox124.Size = New System.Drawing.Size(100, 20)
+        Me.TableOneTextBox124.TabIndex = 144
         '
         'label82
         '
@@ -2409,12 +2409,12 @@ Partial Class Main
         Me.label83.TabIndex = 147
         Me.label83.Text = "+0"
         '
-        'KeyFilteredBox12
+        'TableTwoTextBox0
         '
-        Me.KeyFilteredBox12.Location = New System.Drawing.Point(736, 58)
-        Me.KeyFilteredBox12.Name = "KeyFilteredBox12"
-        Me.KeyFilteredBox12.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox12.TabIndex = 148
+        Me.TableTwoTextBox0.Location = New System.Drawing.Point(736, 58)
+        Me.TableTwoTextBox0.Name = "TableTwoTextBox0"
+        Me.TableTwoTextBox0.Size = New System.Drawing.Size(100, 20)
+        Me.TableTwoTextBox0.TabIndex = 148
         '
         'label84
         '
@@ -2425,12 +2425,12 @@ Partial Class Main
         Me.label84.TabIndex = 149
         Me.label84.Text = "+12"
         '
-        'KeyFilteredBox11
+        'TableTwoTextBox12
         '
-        Me.KeyFilteredBox11.Location = New System.Drawing.Point(736, 82)
-        Me.KeyFilteredBox11.Name = "KeyFilteredBox11"
-        Me.KeyFilteredBox11.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox11.TabIndex = 150
+        Me.TableTwoTextBox12.Location = New System.Drawing.Point(736, 82)
+        Me.TableTwoTextBox12.Name = "TableTwoTextBox12"
+        Me.TableTwoTextBox12.Size = New System.Drawing.Size(100, 20)
+        Me.TableTwoTextBox12.TabIndex = 150
         '
         'label85
         '
@@ -2441,12 +2441,12 @@ Partial Class Main
         Me.label85.TabIndex = 151
         Me.label85.Text = "+24"
         '
-        'KeyFilteredBox9
+        'TableTwoTextBox24
         '
-        Me.KeyFilteredBox9.Location = New System.Drawing.Point(736, 106)
-        Me.KeyFilteredBox9.Name = "KeyFilteredBox9"
-        Me.KeyFilteredBox9.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox9.TabIndex = 152
+        Me.TableTwoTextBox24.Location = New System.Drawing.Point(736, 106)
+        Me.TableTwoTextBox24.Name = "TableTwoTextBox24"
+        Me.TableTwoTextBox24.Size = New System.Drawing.Size(100, 20)
+        Me.TableTwoTextBox24.TabIndex = 152
         '
         'label86
         '
@@ -2457,12 +2457,12 @@ Partial Class Main
         Me.label86.TabIndex = 153
         Me.label86.Text = "+36"
         '
-        'KeyFilteredBox7
+        'TableTwoTextBox36
         '
-        Me.KeyFilteredBox7.Location = New System.Drawing.Point(736, 130)
-        Me.KeyFilteredBox7.Name = "KeyFilteredBox7"
-        Me.KeyFilteredBox7.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox7.TabIndex = 154
+        Me.TableTwoTextBox36.Location = New System.Drawing.Point(736, 130)
+        Me.TableTwoTextBox36.Name = "TableTwoTextBox36"
+        Me.TableTwoTextBox36.Size = New System.Drawing.Size(100, 20)
+        Me.TableTwoTextBox36.TabIndex = 154
         '
         'label87
         '
@@ -2473,12 +2473,12 @@ Partial Class Main
         Me.label87.TabIndex = 155
         Me.label87.Text = "+44"
         '
-        'KeyFilteredBox6
+        'TableTwoTextBox44
         '
-        Me.KeyFilteredBox6.Location = New System.Drawing.Point(736, 154)
-        Me.KeyFilteredBox6.Name = "KeyFilteredBox6"
-        Me.KeyFilteredBox6.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox6.TabIndex = 156
+        Me.TableTwoTextBox44.Location = New System.Drawing.Point(736, 154)
+        Me.TableTwoTextBox44.Name = "TableTwoTextBox44"
+        Me.TableTwoTextBox44.Size = New System.Drawing.Size(100, 20)
+        Me.TableTwoTextBox44.TabIndex = 156
         '
         'label88
         '
@@ -2489,12 +2489,12 @@ Partial Class Main
         Me.label88.TabIndex = 157
         Me.label88.Text = "+48"
         '
-        'KeyFilteredBox8
+        'TableTwoTextBox48
         '
-        Me.KeyFilteredBox8.Location = New System.Drawing.Point(736, 178)
-        Me.KeyFilteredBox8.Name = "KeyFilteredBox8"
-        Me.KeyFilteredBox8.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox8.TabIndex = 158
+        Me.TableTwoTextBox48.Location = New System.Drawing.Point(736, 178)
+        Me.TableTwoTextBox48.Name = "TableTwoTextBox48"
+        Me.TableTwoTextBox48.Size = New System.Drawing.Size(100, 20)
+        Me.TableTwoTextBox48.TabIndex = 158
         '
         'label89
         '
@@ -2505,12 +2505,12 @@ Partial Class Main
         Me.label89.TabIndex = 159
         Me.label89.Text = "+52"
         '
-        'KeyFilteredBox26
+        'TableTwoTextBox52
         '
-        Me.KeyFilteredBox26.Location = New System.Drawing.Point(736, 202)
-        Me.KeyFilteredBox26.Name = "KeyFilteredBox26"
-        Me.KeyFilteredBox26.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox26.TabIndex = 160
+        Me.TableTwoTextBox52.Location = New System.Drawing.Point(736, 202)
+        Me.TableTwoTextBox52.Name = "TableTwoTextBox52"
+        Me.TableTwoTextBox52.Size = New System.Drawing.Size(100, 20)
+        Me.TableTwoTextBox52.TabIndex = 160
         '
         'label90
         '
@@ -2521,12 +2521,12 @@ Partial Class Main
         Me.label90.TabIndex = 161
         Me.label90.Text = "+56"
         '
-        'KeyFilteredBox10
+        'TableTwoTextBox56
         '
-        Me.KeyFilteredBox10.Location = New System.Drawing.Point(736, 226)
-        Me.KeyFilteredBox10.Name = "KeyFilteredBox10"
-        Me.KeyFilteredBox10.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox10.TabIndex = 162
+        Me.TableTwoTextBox56.Location = New System.Drawing.Point(736, 226)
+        Me.TableTwoTextBox56.Name = "TableTwoTextBox56"
+        Me.TableTwoTextBox56.Size = New System.Drawing.Size(100, 20)
+        Me.TableTwoTextBox56.TabIndex = 162
         '
         'label91
         '
@@ -2537,12 +2537,12 @@ Partial Class Main
         Me.label91.TabIndex = 163
         Me.label91.Text = "+80"
         '
-        'KeyFilteredBox28
+        'TableTwoTextBox80
         '
-        Me.KeyFilteredBox28.Location = New System.Drawing.Point(736, 250)
-        Me.KeyFilteredBox28.Name = "KeyFilteredBox28"
-        Me.KeyFilteredBox28.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox28.TabIndex = 164
+        Me.TableTwoTextBox80.Location = New System.Drawing.Point(736, 250)
+        Me.TableTwoTextBox80.Name = "TableTwoTextBox80"
+        Me.TableTwoTextBox80.Size = New System.Drawing.Size(100, 20)
+        Me.TableTwoTextBox80.TabIndex = 164
         '
         'label92
         '
@@ -2553,12 +2553,12 @@ Partial Class Main
         Me.label92.TabIndex = 165
         Me.label92.Text = "+84"
         '
-        'KeyFilteredBox14
+        'TableTwoTextBox84
         '
-        Me.KeyFilteredBox14.Location = New System.Drawing.Point(736, 274)
-        Me.KeyFilteredBox14.Name = "KeyFilteredBox14"
-        Me.KeyFilteredBox14.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox14.TabIndex = 166
+        Me.TableTwoTextBox84.Location = New System.Drawing.Point(736, 274)
+        Me.TableTwoTextBox84.Name = "TableTwoTextBox84"
+        Me.TableTwoTextBox84.Size = New System.Drawing.Size(100, 20)
+        Me.TableTwoTextBox84.TabIndex = 166
         '
         'label93
         '
@@ -2569,12 +2569,12 @@ Partial Class Main
         Me.label93.TabIndex = 167
         Me.label93.Text = "+108"
         '
-        'KeyFilteredBox16
+        'TableTwoTextBox108
         '
-        Me.KeyFilteredBox16.Location = New System.Drawing.Point(736, 298)
-        Me.KeyFilteredBox16.Name = "KeyFilteredBox16"
-        Me.KeyFilteredBox16.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox16.TabIndex = 168
+        Me.TableTwoTextBox108.Location = New System.Drawing.Point(736, 298)
+        Me.TableTwoTextBox108.Name = "TableTwoTextBox108"
+        Me.TableTwoTextBox108.Size = New System.Drawing.Size(100, 20)
+        Me.TableTwoTextBox108.TabIndex = 168
         '
         'label94
         '
@@ -2585,12 +2585,12 @@ Partial Class Main
         Me.label94.TabIndex = 169
         Me.label94.Text = "+112"
         '
-        'KeyFilteredBox4
+        'TableTwoTextBox112
         '
-        Me.KeyFilteredBox4.Location = New System.Drawing.Point(736, 322)
-        Me.KeyFilteredBox4.Name = "KeyFilteredBox4"
-        Me.KeyFilteredBox4.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox4.TabIndex = 170
+        Me.TableTwoTextBox112.Location = New System.Drawing.Point(736, 322)
+        Me.TableTwoTextBox112.Name = "TableTwoTextBox112"
+        Me.TableTwoTextBox112.Size = New System.Drawing.Size(100, 20)
+        Me.TableTwoTextBox112.TabIndex = 170
         '
         'label95
         '
@@ -2601,12 +2601,12 @@ Partial Class Main
         Me.label95.TabIndex = 171
         Me.label95.Text = "+116"
         '
-        'KeyFilteredBox20
+        'TableTwoTextBox116
         '
-        Me.KeyFilteredBox20.Location = New System.Drawing.Point(736, 346)
-        Me.KeyFilteredBox20.Name = "KeyFilteredBox20"
-        Me.KeyFilteredBox20.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox20.TabIndex = 172
+        Me.TableTwoTextBox116.Location = New System.Drawing.Point(736, 346)
+        Me.TableTwoTextBox116.Name = "TableTwoTextBox116"
+        Me.TableTwoTextBox116.Size = New System.Drawing.Size(100, 20)
+        Me.TableTwoTextBox116.TabIndex = 172
         '
         'label96
         '
@@ -2617,12 +2617,12 @@ Partial Class Main
         Me.label96.TabIndex = 173
         Me.label96.Text = "+120"
         '
-        'KeyFilteredBox23
+        'TableTwoTextBox120
         '
-        Me.KeyFilteredBox23.Location = New System.Drawing.Point(736, 370)
-        Me.KeyFilteredBox23.Name = "KeyFilteredBox23"
-        Me.KeyFilteredBox23.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox23.TabIndex = 174
+        Me.TableTwoTextBox120.Location = New System.Drawing.Point(736, 370)
+        Me.TableTwoTextBox120.Name = "TableTwoTextBox120"
+        Me.TableTwoTextBox120.Size = New System.Drawing.Size(100, 20)
+        Me.TableTwoTextBox120.TabIndex = 174
         '
         'label97
         '
@@ -2633,12 +2633,12 @@ Partial Class Main
         Me.label97.TabIndex = 175
         Me.label97.Text = "+144"
         '
-        'KeyFilteredBox31
+        'TableTwoTextBox144
         '
-        Me.KeyFilteredBox31.Location = New System.Drawing.Point(736, 394)
-        Me.KeyFilteredBox31.Name = "KeyFilteredBox31"
-        Me.KeyFilteredBox31.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox31.TabIndex = 176
+        Me.TableTwoTextBox144.Location = New System.Drawing.Point(736, 394)
+        Me.TableTwoTextBox144.Name = "TableTwoTextBox144"
+        Me.TableTwoTextBox144.Size = New System.Drawing.Size(100, 20)
+        Me.TableTwoTextBox144.TabIndex = 176
         '
         'label98
         '
@@ -2649,12 +2649,12 @@ Partial Class Main
         Me.label98.TabIndex = 177
         Me.label98.Text = "+148"
         '
-        'KeyFilteredBox13
+        'TableTwoTextBox148
         '
-        Me.KeyFilteredBox13.Location = New System.Drawing.Point(736, 418)
-        Me.KeyFilteredBox13.Name = "KeyFilteredBox13"
-        Me.KeyFilteredBox13.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox13.TabIndex = 178
+        Me.TableTwoTextBox148.Location = New System.Drawing.Point(736, 418)
+        Me.TableTwoTextBox148.Name = "TableTwoTextBox148"
+        Me.TableTwoTextBox148.Size = New System.Drawing.Size(100, 20)
+        Me.TableTwoTextBox148.TabIndex = 178
         '
         'label99
         '
@@ -2692,12 +2692,12 @@ Partial Class Main
         Me.label100.TabIndex = 182
         Me.label100.Text = "+0"
         '
-        'InputBox082
+        'TableThreeTextBox0
         '
-        Me.InputBox082.Location = New System.Drawing.Point(906, 58)
-        Me.InputBox082.Name = "InputBox082"
-        Me.InputBox082.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox082.TabIndex = 183
+        Me.TableThreeTextBox0.Location = New System.Drawing.Point(906, 58)
+        Me.TableThreeTextBox0.Name = "TableThreeTextBox0"
+        Me.TableThreeTextBox0.Size = New System.Drawing.Size(100, 20)
+        Me.TableThreeTextBox0.TabIndex = 183
         '
         'label101
         '
@@ -2708,12 +2708,12 @@ Partial Class Main
         Me.label101.TabIndex = 184
         Me.label101.Text = "+12"
         '
-        'InputBox072
+        'TableThreeTextBox12
         '
-        Me.InputBox072.Location = New System.Drawing.Point(906, 82)
-        Me.InputBox072.Name = "InputBox072"
-        Me.InputBox072.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox072.TabIndex = 185
+        Me.TableThreeTextBox12.Location = New System.Drawing.Point(906, 82)
+        Me.TableThreeTextBox12.Name = "TableThreeTextBox12"
+        Me.TableThreeTextBox12.Size = New System.Drawing.Size(100, 20)
+        Me.TableThreeTextBox12.TabIndex = 185
         '
         'label102
         '
@@ -2724,12 +2724,12 @@ Partial Class Main
         Me.label102.TabIndex = 186
         Me.label102.Text = "+24"
         '
-        'InputBox052
+        'TableThreeTextBox24
         '
-        Me.InputBox052.Location = New System.Drawing.Point(906, 106)
-        Me.InputBox052.Name = "InputBox052"
-        Me.InputBox052.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox052.TabIndex = 187
+        Me.TableThreeTextBox24.Location = New System.Drawing.Point(906, 106)
+        Me.TableThreeTextBox24.Name = "TableThreeTextBox24"
+        Me.TableThreeTextBox24.Size = New System.Drawing.Size(100, 20)
+        Me.TableThreeTextBox24.TabIndex = 187
         '
         'label103
         '
@@ -2740,12 +2740,12 @@ Partial Class Main
         Me.label103.TabIndex = 188
         Me.label103.Text = "+36"
         '
-        'InputBox032
+        'TableThreeTextBox36
         '
-        Me.InputBox032.Location = New System.Drawing.Point(906, 130)
-        Me.InputBox032.Name = "InputBox032"
-        Me.InputBox032.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox032.TabIndex = 189
+        Me.TableThreeTextBox36.Location = New System.Drawing.Point(906, 130)
+        Me.TableThreeTextBox36.Name = "TableThreeTextBox36"
+        Me.TableThreeTextBox36.Size = New System.Drawing.Size(100, 20)
+        Me.TableThreeTextBox36.TabIndex = 189
         '
         'label104
         '
@@ -2756,12 +2756,12 @@ Partial Class Main
         Me.label104.TabIndex = 190
         Me.label104.Text = "+44"
         '
-        'KeyFilteredBox3
+        'TableThreeTextBox44
         '
-        Me.KeyFilteredBox3.Location = New System.Drawing.Point(906, 154)
-        Me.KeyFilteredBox3.Name = "KeyFilteredBox3"
-        Me.KeyFilteredBox3.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox3.TabIndex = 191
+        Me.TableThreeTextBox44.Location = New System.Drawing.Point(906, 154)
+        Me.TableThreeTextBox44.Name = "TableThreeTextBox44"
+        Me.TableThreeTextBox44.Size = New System.Drawing.Size(100, 20)
+        Me.TableThreeTextBox44.TabIndex = 191
         '
         'label105
         '
@@ -2772,12 +2772,12 @@ Partial Class Main
         Me.label105.TabIndex = 192
         Me.label105.Text = "+48"
         '
-        'KeyFilteredBox2
+        'TableThreeTextBox48
         '
-        Me.KeyFilteredBox2.Location = New System.Drawing.Point(906, 178)
-        Me.KeyFilteredBox2.Name = "KeyFilteredBox2"
-        Me.KeyFilteredBox2.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox2.TabIndex = 193
+        Me.TableThreeTextBox48.Location = New System.Drawing.Point(906, 178)
+        Me.TableThreeTextBox48.Name = "TableThreeTextBox48"
+        Me.TableThreeTextBox48.Size = New System.Drawing.Size(100, 20)
+        Me.TableThreeTextBox48.TabIndex = 193
         '
         'label106
         '
@@ -2788,12 +2788,12 @@ Partial Class Main
         Me.label106.TabIndex = 194
         Me.label106.Text = "+52"
         '
-        'KeyFilteredBox24
+        'TableThreeTextBox52
         '
-        Me.KeyFilteredBox24.Location = New System.Drawing.Point(906, 202)
-        Me.KeyFilteredBox24.Name = "KeyFilteredBox24"
-        Me.KeyFilteredBox24.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox24.TabIndex = 195
+        Me.TableThreeTextBox52.Location = New System.Drawing.Point(906, 202)
+        Me.TableThreeTextBox52.Name = "TableThreeTextBox52"
+        Me.TableThreeTextBox52.Size = New System.Drawing.Size(100, 20)
+        Me.TableThreeTextBox52.TabIndex = 195
         '
         'label107
         '
@@ -2804,12 +2804,12 @@ Partial Class Main
         Me.label107.TabIndex = 196
         Me.label107.Text = "+56"
         '
-        'InputBox152
+        'TableThreeTextBox56
         '
-        Me.InputBox152.Location = New System.Drawing.Point(906, 226)
-        Me.InputBox152.Name = "InputBox152"
-        Me.InputBox152.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox152.TabIndex = 197
+        Me.TableThreeTextBox56.Location = New System.Drawing.Point(906, 226)
+        Me.TableThreeTextBox56.Name = "TableThreeTextBox56"
+        Me.TableThreeTextBox56.Size = New System.Drawing.Size(100, 20)
+        Me.TableThreeTextBox56.TabIndex = 197
         '
         'label108
         '
@@ -2820,12 +2820,12 @@ Partial Class Main
         Me.label108.TabIndex = 198
         Me.label108.Text = "+80"
         '
-        'KeyFilteredBox27
+        'TableThreeTextBox80
         '
-        Me.KeyFilteredBox27.Location = New System.Drawing.Point(906, 250)
-        Me.KeyFilteredBox27.Name = "KeyFilteredBox27"
-        Me.KeyFilteredBox27.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox27.TabIndex = 199
+        Me.TableThreeTextBox80.Location = New System.Drawing.Point(906, 250)
+        Me.TableThreeTextBox80.Name = "TableThreeTextBox80"
+        Me.TableThreeTextBox80.Size = New System.Drawing.Size(100, 20)
+        Me.TableThreeTextBox80.TabIndex = 199
         '
         'label109
         '
@@ -2836,12 +2836,12 @@ Partial Class Main
         Me.label109.TabIndex = 200
         Me.label109.Text = "+84"
         '
-        'InputBox112
+        'TableThreeTextBox84
         '
-        Me.InputBox112.Location = New System.Drawing.Point(906, 274)
-        Me.InputBox112.Name = "InputBox112"
-        Me.InputBox112.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox112.TabIndex = 201
+        Me.TableThreeTextBox84.Location = New System.Drawing.Point(906, 274)
+        Me.TableThreeTextBox84.Name = "TableThreeTextBox84"
+        Me.TableThreeTextBox84.Size = New System.Drawing.Size(100, 20)
+        Me.TableThreeTextBox84.TabIndex = 201
         '
         'label110
         '
@@ -2852,12 +2852,12 @@ Partial Class Main
         Me.label110.TabIndex = 202
         Me.label110.Text = "+108"
         '
-        'KeyFilteredBox17
+        'TableThreeTextBox108
         '
-        Me.KeyFilteredBox17.Location = New System.Drawing.Point(906, 298)
-        Me.KeyFilteredBox17.Name = "KeyFilteredBox17"
-        Me.KeyFilteredBox17.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox17.TabIndex = 203
+        Me.TableThreeTextBox108.Location = New System.Drawing.Point(906, 298)
+        Me.TableThreeTextBox108.Name = "TableThreeTextBox108"
+        Me.TableThreeTextBox108.Size = New System.Drawing.Size(100, 20)
+        Me.TableThreeTextBox108.TabIndex = 203
         '
         'label111
         '
@@ -2868,12 +2868,12 @@ Partial Class Main
         Me.label111.TabIndex = 204
         Me.label111.Text = "+112"
         '
-        'KeyFilteredBox5
+        'TableThreeTextBox112
         '
-        Me.KeyFilteredBox5.Location = New System.Drawing.Point(906, 322)
-        Me.KeyFilteredBox5.Name = "KeyFilteredBox5"
-        Me.KeyFilteredBox5.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox5.TabIndex = 205
+        Me.TableThreeTextBox112.Location = New System.Drawing.Point(906, 322)
+        Me.TableThreeTextBox112.Name = "TableThreeTextBox112"
+        Me.TableThreeTextBox112.Size = New System.Drawing.Size(100, 20)
+        Me.TableThreeTextBox112.TabIndex = 205
         '
         'label112
         '
@@ -2884,12 +2884,12 @@ Partial Class Main
         Me.label112.TabIndex = 206
         Me.label112.Text = "+116"
         '
-        'KeyFilteredBox18
+        'TableThreeTextBox116
         '
-        Me.KeyFilteredBox18.Location = New System.Drawing.Point(906, 346)
-        Me.KeyFilteredBox18.Name = "KeyFilteredBox18"
-        Me.KeyFilteredBox18.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox18.TabIndex = 207
+        Me.TableThreeTextBox116.Location = New System.Drawing.Point(906, 346)
+        Me.TableThreeTextBox116.Name = "TableThreeTextBox116"
+        Me.TableThreeTextBox116.Size = New System.Drawing.Size(100, 20)
+        Me.TableThreeTextBox116.TabIndex = 207
         '
         'label113
         '
@@ -2900,12 +2900,12 @@ Partial Class Main
         Me.label113.TabIndex = 208
         Me.label113.Text = "+120"
         '
-        'KeyFilteredBox21
+        'TableThreeTextBox120
         '
-        Me.KeyFilteredBox21.Location = New System.Drawing.Point(906, 370)
-        Me.KeyFilteredBox21.Name = "KeyFilteredBox21"
-        Me.KeyFilteredBox21.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox21.TabIndex = 209
+        Me.TableThreeTextBox120.Location = New System.Drawing.Point(906, 370)
+        Me.TableThreeTextBox120.Name = "TableThreeTextBox120"
+        Me.TableThreeTextBox120.Size = New System.Drawing.Size(100, 20)
+        Me.TableThreeTextBox120.TabIndex = 209
         '
         'label114
         '
@@ -2916,12 +2916,12 @@ Partial Class Main
         Me.label114.TabIndex = 210
         Me.label114.Text = "+144"
         '
-        'KeyFilteredBox29
+        'TableThreeTextBox144
         '
-        Me.KeyFilteredBox29.Location = New System.Drawing.Point(906, 394)
-        Me.KeyFilteredBox29.Name = "KeyFilteredBox29"
-        Me.KeyFilteredBox29.Size = New System.Drawing.Size(100, 20)
-        Me.KeyFilteredBox29.TabIndex = 211
+        Me.TableThreeTextBox144.Location = New System.Drawing.Point(906, 394)
+        Me.TableThreeTextBox144.Name = "TableThreeTextBox144"
+        Me.TableThreeTextBox144.Size = New System.Drawing.Size(100, 20)
+        Me.TableThreeTextBox144.TabIndex = 211
         '
         'label115
         '
@@ -2932,12 +2932,12 @@ Partial Class Main
         Me.label115.TabIndex = 212
         Me.label115.Text = "+148"
         '
-        'InputBox122
+        'TableThreeTextBox148
         '
-        Me.InputBox122.Location = New System.Drawing.Point(906, 418)
-        Me.InputBox122.Name = "InputBox122"
-        Me.InputBox122.Size = New System.Drawing.Size(100, 20)
-        Me.InputBox122.TabIndex = 213
+        Me.TableThreeTextBox148.Location = New System.Drawing.Point(906, 418)
+        Me.TableThreeTextBox148.Name = "TableThreeTextBox148"
+        Me.TableThreeTextBox148.Size = New System.Drawing.Size(100, 20)
+        Me.TableThreeTextBox148.TabIndex = 213
         '
         'label116
         '
@@ -2975,12 +2975,12 @@ Partial Class Main
         Me.label117.TabIndex = 217
         Me.label117.Text = "+0"
         '
-        'GetInputBox03
+        'FirstGroupTextBox0
         '
-        Me.GetInputBox03.Location = New System.Drawing.Point(56, 58)
-        Me.GetInputBox03.Name = "GetInputBox03"
-        Me.GetInputBox03.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox03.TabIndex = 218
+        Me.FirstGroupTextBox0.Location = New System.Drawing.Point(56, 58)
+        Me.FirstGroupTextBox0.Name = "FirstGroupTextBox0"
+        Me.FirstGroupTextBox0.Size = New System.Drawing.Size(100, 20)
+        Me.FirstGroupTextBox0.TabIndex = 218
         '
         'label118
         '
@@ -2991,12 +2991,12 @@ Partial Class Main
         Me.label118.TabIndex = 219
         Me.label118.Text = "+4"
         '
-        'GetInputBox02
+        'FirstGroupTextBox4
         '
-        Me.GetInputBox02.Location = New System.Drawing.Point(56, 82)
-        Me.GetInputBox02.Name = "GetInputBox02"
-        Me.GetInputBox02.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox02.TabIndex = 220
+        Me.FirstGroupTextBox4.Location = New System.Drawing.Point(56, 82)
+        Me.FirstGroupTextBox4.Name = "FirstGroupTextBox4"
+        Me.FirstGroupTextBox4.Size = New System.Drawing.Size(100, 20)
+        Me.FirstGroupTextBox4.TabIndex = 220
         '
         'label119
         '
@@ -3007,12 +3007,12 @@ Partial Class Main
         Me.label119.TabIndex = 221
         Me.label119.Text = "+10"
         '
-        'GetInputBox06
+        'FirstGroupTextBox10
         '
-        Me.GetInputBox06.Location = New System.Drawing.Point(56, 106)
-        Me.GetInputBox06.Name = "GetInputBox06"
-        Me.GetInputBox06.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox06.TabIndex = 222
+        Me.FirstGroupTextBox10.Location = New System.Drawing.Point(56, 106)
+        Me.FirstGroupTextBox10.Name = "FirstGroupTextBox10"
+        Me.FirstGroupTextBox10.Size = New System.Drawing.Size(100, 20)
+        Me.FirstGroupTextBox10.TabIndex = 222
         '
         'label120
         '
@@ -3023,12 +3023,12 @@ Partial Class Main
         Me.label120.TabIndex = 223
         Me.label120.Text = "+11"
         '
-        'GetInputBox05
+        'FirstGroupTextBox11
         '
-        Me.GetInputBox05.Location = New System.Drawing.Point(56, 130)
-        Me.GetInputBox05.Name = "GetInputBox05"
-        Me.GetInputBox05.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox05.TabIndex = 224
+        Me.FirstGroupTextBox11.Location = New System.Drawing.Point(56, 130)
+        Me.FirstGroupTextBox11.Name = "FirstGroupTextBox11"
+        Me.FirstGroupTextBox11.Size = New System.Drawing.Size(100, 20)
+        Me.FirstGroupTextBox11.TabIndex = 224
         '
         'label121
         '
@@ -3039,12 +3039,12 @@ Partial Class Main
         Me.label121.TabIndex = 225
         Me.label121.Text = "+14"
         '
-        'GetInputBox10
+        'FirstGroupTextBox14
         '
-        Me.GetInputBox10.Location = New System.Drawing.Point(56, 154)
-        Me.GetInputBox10.Name = "GetInputBox10"
-        Me.GetInputBox10.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox10.TabIndex = 226
+        Me.FirstGroupTextBox14.Location = New System.Drawing.Point(56, 154)
+        Me.FirstGroupTextBox14.Name = "FirstGroupTextBox14"
+        Me.FirstGroupTextBox14.Size = New System.Drawing.Size(100, 20)
+        Me.FirstGroupTextBox14.TabIndex = 226
         '
         'label122
         '
@@ -3055,12 +3055,12 @@ Partial Class Main
         Me.label122.TabIndex = 227
         Me.label122.Text = "+15"
         '
-        'GetInputBox09
+        'FirstGroupTextBox15
         '
-        Me.GetInputBox09.Location = New System.Drawing.Point(56, 178)
-        Me.GetInputBox09.Name = "GetInputBox09"
-        Me.GetInputBox09.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox09.TabIndex = 228
+        Me.FirstGroupTextBox15.Location = New System.Drawing.Point(56, 178)
+        Me.FirstGroupTextBox15.Name = "FirstGroupTextBox15"
+        Me.FirstGroupTextBox15.Size = New System.Drawing.Size(100, 20)
+        Me.FirstGroupTextBox15.TabIndex = 228
         '
         'label123
         '
@@ -3071,12 +3071,12 @@ Partial Class Main
         Me.label123.TabIndex = 229
         Me.label123.Text = "+16"
         '
-        'GetInputBox12
+        'FirstGroupTextBox16
         '
-        Me.GetInputBox12.Location = New System.Drawing.Point(56, 202)
-        Me.GetInputBox12.Name = "GetInputBox12"
-        Me.GetInputBox12.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox12.TabIndex = 230
+        Me.FirstGroupTextBox16.Location = New System.Drawing.Point(56, 202)
+        Me.FirstGroupTextBox16.Name = "FirstGroupTextBox16"
+        Me.FirstGroupTextBox16.Size = New System.Drawing.Size(100, 20)
+        Me.FirstGroupTextBox16.TabIndex = 230
         '
         'label124
         '
@@ -3087,12 +3087,12 @@ Partial Class Main
         Me.label124.TabIndex = 231
         Me.label124.Text = "+20"
         '
-        'GetInputBox11
+        'FirstGroupTextBox20
         '
-        Me.GetInputBox11.Location = New System.Drawing.Point(56, 226)
-        Me.GetInputBox11.Name = "GetInputBox11"
-        Me.GetInputBox11.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox11.TabIndex = 232
+        Me.FirstGroupTextBox20.Location = New System.Drawing.Point(56, 226)
+        Me.FirstGroupTextBox20.Name = "FirstGroupTextBox20"
+        Me.FirstGroupTextBox20.Size = New System.Drawing.Size(100, 20)
+        Me.FirstGroupTextBox20.TabIndex = 232
         '
         'label125
         '
@@ -3103,12 +3103,12 @@ Partial Class Main
         Me.label125.TabIndex = 233
         Me.label125.Text = "+24"
         '
-        'GetInputBox08
+        'FirstGroupTextBox24
         '
-        Me.GetInputBox08.Location = New System.Drawing.Point(56, 250)
-        Me.GetInputBox08.Name = "GetInputBox08"
-        Me.GetInputBox08.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox08.TabIndex = 234
+        Me.FirstGroupTextBox24.Location = New System.Drawing.Point(56, 250)
+        Me.FirstGroupTextBox24.Name = "FirstGroupTextBox24"
+        Me.FirstGroupTextBox24.Size = New System.Drawing.Size(100, 20)
+        Me.FirstGroupTextBox24.TabIndex = 234
         '
         'label126
         '
@@ -3119,12 +3119,12 @@ Partial Class Main
         Me.label126.TabIndex = 235
         Me.label126.Text = "+36"
         '
-        'GetInputBox07
+        'FirstGroupTextBox36
         '
-        Me.GetInputBox07.Location = New System.Drawing.Point(56, 274)
-        Me.GetInputBox07.Name = "GetInputBox07"
-        Me.GetInputBox07.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox07.TabIndex = 236
+        Me.FirstGroupTextBox36.Location = New System.Drawing.Point(56, 274)
+        Me.FirstGroupTextBox36.Name = "FirstGroupTextBox36"
+        Me.FirstGroupTextBox36.Size = New System.Drawing.Size(100, 20)
+        Me.FirstGroupTextBox36.TabIndex = 236
         '
         'label127
         '
@@ -3135,12 +3135,12 @@ Partial Class Main
         Me.label127.TabIndex = 237
         Me.label127.Text = "+40"
         '
-        'GetInputBox01
+        'FirstGroupTextBox40
         '
-        Me.GetInputBox01.Location = New System.Drawing.Point(56, 298)
-        Me.GetInputBox01.Name = "GetInputBox01"
-        Me.GetInputBox01.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox01.TabIndex = 238
+        Me.FirstGroupTextBox40.Location = New System.Drawing.Point(56, 298)
+        Me.FirstGroupTextBox40.Name = "FirstGroupTextBox40"
+        Me.FirstGroupTextBox40.Size = New System.Drawing.Size(100, 20)
+        Me.FirstGroupTextBox40.TabIndex = 238
         '
         'label128
         '
@@ -3151,12 +3151,12 @@ Partial Class Main
         Me.label128.TabIndex = 239
         Me.label128.Text = "+52"
         '
-        'GetInputBox04
+        'FirstGroupTextBox52
         '
-        Me.GetInputBox04.Location = New System.Drawing.Point(56, 322)
-        Me.GetInputBox04.Name = "GetInputBox04"
-        Me.GetInputBox04.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox04.TabIndex = 240
+        Me.FirstGroupTextBox52.Location = New System.Drawing.Point(56, 322)
+        Me.FirstGroupTextBox52.Name = "FirstGroupTextBox52"
+        Me.FirstGroupTextBox52.Size = New System.Drawing.Size(100, 20)
+        Me.FirstGroupTextBox52.TabIndex = 240
         '
         'label129
         '
@@ -3194,12 +3194,12 @@ Partial Class Main
         Me.label130.TabIndex = 244
         Me.label130.Text = "+0"
         '
-        'GetInputBox202
+        'SecondGroupTextBox0
         '
-        Me.GetInputBox202.Location = New System.Drawing.Point(226, 58)
-        Me.GetInputBox202.Name = "GetInputBox202"
-        Me.GetInputBox202.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox202.TabIndex = 245
+        Me.SecondGroupTextBox0.Location = New System.Drawing.Point(226, 58)
+        Me.SecondGroupTextBox0.Name = "SecondGroupTextBox0"
+        Me.SecondGroupTextBox0.Size = New System.Drawing.Size(100, 20)
+        Me.SecondGroupTextBox0.TabIndex = 245
         '
         'label131
         '
@@ -3210,12 +3210,12 @@ Partial Class Main
         Me.label131.TabIndex = 246
         Me.label131.Text = "+4"
         '
-        'GetInputBox192
+        'SecondGroupTextBox4
         '
-        Me.GetInputBox192.Location = New System.Drawing.Point(226, 82)
-        Me.GetInputBox192.Name = "GetInputBox192"
-        Me.GetInputBox192.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox192.TabIndex = 247
+        Me.SecondGroupTextBox4.Location = New System.Drawing.Point(226, 82)
+        Me.SecondGroupTextBox4.Name = "SecondGroupTextBox4"
+        Me.SecondGroupTextBox4.Size = New System.Drawing.Size(100, 20)
+        Me.SecondGroupTextBox4.TabIndex = 247
         '
         'label132
         '
@@ -3226,12 +3226,12 @@ Partial Class Main
         Me.label132.TabIndex = 248
         Me.label132.Text = "+10"
         '
-        'GetInputBox232
+        'SecondGroupTextBox10
         '
-        Me.GetInputBox232.Location = New System.Drawing.Point(226, 106)
-        Me.GetInputBox232.Name = "GetInputBox232"
-        Me.GetInputBox232.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox232.TabIndex = 249
+        Me.SecondGroupTextBox10.Location = New System.Drawing.Point(226, 106)
+        Me.SecondGroupTextBox10.Name = "SecondGroupTextBox10"
+        Me.SecondGroupTextBox10.Size = New System.Drawing.Size(100, 20)
+        Me.SecondGroupTextBox10.TabIndex = 249
         '
         'label133
         '
@@ -3242,12 +3242,12 @@ Partial Class Main
         Me.label133.TabIndex = 250
         Me.label133.Text = "+11"
         '
-        'GetInputBox222
+        'SecondGroupTextBox11
         '
-        Me.GetInputBox222.Location = New System.Drawing.Point(226, 130)
-        Me.GetInputBox222.Name = "GetInputBox222"
-        Me.GetInputBox222.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox222.TabIndex = 251
+        Me.SecondGroupTextBox11.Location = New System.Drawing.Point(226, 130)
+        Me.SecondGroupTextBox11.Name = "SecondGroupTextBox11"
+        Me.SecondGroupTextBox11.Size = New System.Drawing.Size(100, 20)
+        Me.SecondGroupTextBox11.TabIndex = 251
         '
         'label134
         '
@@ -3258,12 +3258,12 @@ Partial Class Main
         Me.label134.TabIndex = 252
         Me.label134.Text = "+14"
         '
-        'GetInputBox272
+        'SecondGroupTextBox14
         '
-        Me.GetInputBox272.Location = New System.Drawing.Point(226, 154)
-        Me.GetInputBox272.Name = "GetInputBox272"
-        Me.GetInputBox272.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox272.TabIndex = 253
+        Me.SecondGroupTextBox14.Location = New System.Drawing.Point(226, 154)
+        Me.SecondGroupTextBox14.Name = "SecondGroupTextBox14"
+        Me.SecondGroupTextBox14.Size = New System.Drawing.Size(100, 20)
+        Me.SecondGroupTextBox14.TabIndex = 253
         '
         'label135
         '
@@ -3274,12 +3274,12 @@ Partial Class Main
         Me.label135.TabIndex = 254
         Me.label135.Text = "+15"
         '
-        'GetInputBox262
+        'SecondGroupTextBox15
         '
-        Me.GetInputBox262.Location = New System.Drawing.Point(226, 178)
-        Me.GetInputBox262.Name = "GetInputBox262"
-        Me.GetInputBox262.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox262.TabIndex = 255
+        Me.SecondGroupTextBox15.Location = New System.Drawing.Point(226, 178)
+        Me.SecondGroupTextBox15.Name = "SecondGroupTextBox15"
+        Me.SecondGroupTextBox15.Size = New System.Drawing.Size(100, 20)
+        Me.SecondGroupTextBox15.TabIndex = 255
         '
         'label136
         '
@@ -3290,12 +3290,12 @@ Partial Class Main
         Me.label136.TabIndex = 256
         Me.label136.Text = "+16"
         '
-        'GetInputBox292
+        'SecondGroupTextBox16
         '
-        Me.GetInputBox292.Location = New System.Drawing.Point(226, 202)
-        Me.GetInputBox292.Name = "GetInputBox292"
-        Me.GetInputBox292.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox292.TabIndex = 257
+        Me.SecondGroupTextBox16.Location = New System.Drawing.Point(226, 202)
+        Me.SecondGroupTextBox16.Name = "SecondGroupTextBox16"
+        Me.SecondGroupTextBox16.Size = New System.Drawing.Size(100, 20)
+        Me.SecondGroupTextBox16.TabIndex = 257
         '
         'label137
         '
@@ -3306,12 +3306,12 @@ Partial Class Main
         Me.label137.TabIndex = 258
         Me.label137.Text = "+20"
         '
-        'GetInputBox282
+        'SecondGroupTextBox20
         '
-        Me.GetInputBox282.Location = New System.Drawing.Point(226, 226)
-        Me.GetInputBox282.Name = "GetInputBox282"
-        Me.GetInputBox282.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox282.TabIndex = 259
+        Me.SecondGroupTextBox20.Location = New System.Drawing.Point(226, 226)
+        Me.SecondGroupTextBox20.Name = "SecondGroupTextBox20"
+        Me.SecondGroupTextBox20.Size = New System.Drawing.Size(100, 20)
+        Me.SecondGroupTextBox20.TabIndex = 259
         '
         'label138
         '
@@ -3322,12 +3322,12 @@ Partial Class Main
         Me.label138.TabIndex = 260
         Me.label138.Text = "+24"
         '
-        'GetInputBox252
+        'SecondGroupTextBox24
         '
-        Me.GetInputBox252.Location = New System.Drawing.Point(226, 250)
-        Me.GetInputBox252.Name = "GetInputBox252"
-        Me.GetInputBox252.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox252.TabIndex = 261
+        Me.SecondGroupTextBox24.Location = New System.Drawing.Point(226, 250)
+        Me.SecondGroupTextBox24.Name = "SecondGroupTextBox24"
+        Me.SecondGroupTextBox24.Size = New System.Drawing.Size(100, 20)
+        Me.SecondGroupTextBox24.TabIndex = 261
         '
         'label139
         '
@@ -3338,12 +3338,12 @@ Partial Class Main
         Me.label139.TabIndex = 262
         Me.label139.Text = "+36"
         '
-        'GetInputBox24
+        'SecondGroupTextBox36
         '
-        Me.GetInputBox24.Location = New System.Drawing.Point(226, 274)
-        Me.GetInputBox24.Name = "GetInputBox24"
-        Me.GetInputBox24.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox24.TabIndex = 263
+        Me.SecondGroupTextBox36.Location = New System.Drawing.Point(226, 274)
+        Me.SecondGroupTextBox36.Name = "SecondGroupTextBox36"
+        Me.SecondGroupTextBox36.Size = New System.Drawing.Size(100, 20)
+        Me.SecondGroupTextBox36.TabIndex = 263
         '
         'label140
         '
@@ -3354,12 +3354,12 @@ Partial Class Main
         Me.label140.TabIndex = 264
         Me.label140.Text = "+40"
         '
-        'GetInputBox182
+        'SecondGroupTextBox40
         '
-        Me.GetInputBox182.Location = New System.Drawing.Point(226, 298)
-        Me.GetInputBox182.Name = "GetInputBox182"
-        Me.GetInputBox182.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox182.TabIndex = 265
+        Me.SecondGroupTextBox40.Location = New System.Drawing.Point(226, 298)
+        Me.SecondGroupTextBox40.Name = "SecondGroupTextBox40"
+        Me.SecondGroupTextBox40.Size = New System.Drawing.Size(100, 20)
+        Me.SecondGroupTextBox40.TabIndex = 265
         '
         'label141
         '
@@ -3370,12 +3370,12 @@ Partial Class Main
         Me.label141.TabIndex = 266
         Me.label141.Text = "+52"
         '
-        'GetInputBox212
+        'SecondGroupTextBox52
         '
-        Me.GetInputBox212.Location = New System.Drawing.Point(226, 322)
-        Me.GetInputBox212.Name = "GetInputBox212"
-        Me.GetInputBox212.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox212.TabIndex = 267
+        Me.SecondGroupTextBox52.Location = New System.Drawing.Point(226, 322)
+        Me.SecondGroupTextBox52.Name = "SecondGroupTextBox52"
+        Me.SecondGroupTextBox52.Size = New System.Drawing.Size(100, 20)
+        Me.SecondGroupTextBox52.TabIndex = 267
         '
         'label142
         '
@@ -3413,12 +3413,12 @@ Partial Class Main
         Me.label143.TabIndex = 271
         Me.label143.Text = "+0"
         '
-        'GetInputBox082
+        'ThirdGroupTextBox0
         '
-        Me.GetInputBox082.Location = New System.Drawing.Point(396, 58)
-        Me.GetInputBox082.Name = "GetInputBox082"
-        Me.GetInputBox082.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox082.TabIndex = 272
+        Me.ThirdGroupTextBox0.Location = New System.Drawing.Point(396, 58)
+        Me.ThirdGroupTextBox0.Name = "ThirdGroupTextBox0"
+        Me.ThirdGroupTextBox0.Size = New System.Drawing.Size(100, 20)
+        Me.ThirdGroupTextBox0.TabIndex = 272
         '
         'label144
         '
@@ -3429,12 +3429,12 @@ Partial Class Main
         Me.label144.TabIndex = 273
         Me.label144.Text = "+4"
         '
-        'GetInputBox072
+        'ThirdGroupTextBox4
         '
-        Me.GetInputBox072.Location = New System.Drawing.Point(396, 82)
-        Me.GetInputBox072.Name = "GetInputBox072"
-        Me.GetInputBox072.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox072.TabIndex = 274
+        Me.ThirdGroupTextBox4.Location = New System.Drawing.Point(396, 82)
+        Me.ThirdGroupTextBox4.Name = "ThirdGroupTextBox4"
+        Me.ThirdGroupTextBox4.Size = New System.Drawing.Size(100, 20)
+        Me.ThirdGroupTextBox4.TabIndex = 274
         '
         'label145
         '
@@ -3445,12 +3445,12 @@ Partial Class Main
         Me.label145.TabIndex = 275
         Me.label145.Text = "+10"
         '
-        'GetInputBox112
+        'ThirdGroupTextBox10
         '
-        Me.GetInputBox112.Location = New System.Drawing.Point(396, 106)
-        Me.GetInputBox112.Name = "GetInputBox112"
-        Me.GetInputBox112.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox112.TabIndex = 276
+        Me.ThirdGroupTextBox10.Location = New System.Drawing.Point(396, 106)
+        Me.ThirdGroupTextBox10.Name = "ThirdGroupTextBox10"
+        Me.ThirdGroupTextBox10.Size = New System.Drawing.Size(100, 20)
+        Me.ThirdGroupTextBox10.TabIndex = 276
         '
         'label146
         '
@@ -3461,12 +3461,12 @@ Partial Class Main
         Me.label146.TabIndex = 277
         Me.label146.Text = "+11"
         '
-        'GetInputBox102
+        'ThirdGroupTextBox11
         '
-        Me.GetInputBox102.Location = New System.Drawing.Point(396, 130)
-        Me.GetInputBox102.Name = "GetInputBox102"
-        Me.GetInputBox102.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox102.TabIndex = 278
+        Me.ThirdGroupTextBox11.Location = New System.Drawing.Point(396, 130)
+        Me.ThirdGroupTextBox11.Name = "ThirdGroupTextBox11"
+        Me.ThirdGroupTextBox11.Size = New System.Drawing.Size(100, 20)
+        Me.ThirdGroupTextBox11.TabIndex = 278
         '
         'label147
         '
@@ -3477,12 +3477,12 @@ Partial Class Main
         Me.label147.TabIndex = 279
         Me.label147.Text = "+14"
         '
-        'GetInputBox15
+        'ThirdGroupTextBox14
         '
-        Me.GetInputBox15.Location = New System.Drawing.Point(396, 154)
-        Me.GetInputBox15.Name = "GetInputBox15"
-        Me.GetInputBox15.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox15.TabIndex = 280
+        Me.ThirdGroupTextBox14.Location = New System.Drawing.Point(396, 154)
+        Me.ThirdGroupTextBox14.Name = "ThirdGroupTextBox14"
+        Me.ThirdGroupTextBox14.Size = New System.Drawing.Size(100, 20)
+        Me.ThirdGroupTextBox14.TabIndex = 280
         '
         'label148
         '
@@ -3493,12 +3493,12 @@ Partial Class Main
         Me.label148.TabIndex = 281
         Me.label148.Text = "+15"
         '
-        'GetInputBox142
+        'ThirdGroupTextBox15
         '
-        Me.GetInputBox142.Location = New System.Drawing.Point(396, 178)
-        Me.GetInputBox142.Name = "GetInputBox142"
-        Me.GetInputBox142.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox142.TabIndex = 282
+        Me.ThirdGroupTextBox15.Location = New System.Drawing.Point(396, 178)
+        Me.ThirdGroupTextBox15.Name = "ThirdGroupTextBox15"
+        Me.ThirdGroupTextBox15.Size = New System.Drawing.Size(100, 20)
+        Me.ThirdGroupTextBox15.TabIndex = 282
         '
         'label149
         '
@@ -3509,12 +3509,12 @@ Partial Class Main
         Me.label149.TabIndex = 283
         Me.label149.Text = "+16"
         '
-        'GetInputBox172
+        'ThirdGroupTextBox16
         '
-        Me.GetInputBox172.Location = New System.Drawing.Point(396, 202)
-        Me.GetInputBox172.Name = "GetInputBox172"
-        Me.GetInputBox172.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox172.TabIndex = 284
+        Me.ThirdGroupTextBox16.Location = New System.Drawing.Point(396, 202)
+        Me.ThirdGroupTextBox16.Name = "ThirdGroupTextBox16"
+        Me.ThirdGroupTextBox16.Size = New System.Drawing.Size(100, 20)
+        Me.ThirdGroupTextBox16.TabIndex = 284
         '
         'label150
         '
@@ -3525,12 +3525,12 @@ Partial Class Main
         Me.label150.TabIndex = 285
         Me.label150.Text = "+20"
         '
-        'GetInputBox16
+        'ThirdGroupTextBox20
         '
-        Me.GetInputBox16.Location = New System.Drawing.Point(396, 226)
-        Me.GetInputBox16.Name = "GetInputBox16"
-        Me.GetInputBox16.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox16.TabIndex = 286
+        Me.ThirdGroupTextBox20.Location = New System.Drawing.Point(396, 226)
+        Me.ThirdGroupTextBox20.Name = "ThirdGroupTextBox20"
+        Me.ThirdGroupTextBox20.Size = New System.Drawing.Size(100, 20)
+        Me.ThirdGroupTextBox20.TabIndex = 286
         '
         'label151
         '
@@ -3541,12 +3541,12 @@ Partial Class Main
         Me.label151.TabIndex = 287
         Me.label151.Text = "+24"
         '
-        'GetInputBox13
+        'ThirdGroupTextBox24
         '
-        Me.GetInputBox13.Location = New System.Drawing.Point(396, 250)
-        Me.GetInputBox13.Name = "GetInputBox13"
-        Me.GetInputBox13.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox13.TabIndex = 288
+        Me.ThirdGroupTextBox24.Location = New System.Drawing.Point(396, 250)
+        Me.ThirdGroupTextBox24.Name = "ThirdGroupTextBox24"
+        Me.ThirdGroupTextBox24.Size = New System.Drawing.Size(100, 20)
+        Me.ThirdGroupTextBox24.TabIndex = 288
         '
         'label152
         '
@@ -3557,12 +3557,12 @@ Partial Class Main
         Me.label152.TabIndex = 289
         Me.label152.Text = "+36"
         '
-        'GetInputBox122
+        'ThirdGroupTextBox36
         '
-        Me.GetInputBox122.Location = New System.Drawing.Point(396, 274)
-        Me.GetInputBox122.Name = "GetInputBox122"
-        Me.GetInputBox122.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox122.TabIndex = 290
+        Me.ThirdGroupTextBox36.Location = New System.Drawing.Point(396, 274)
+        Me.ThirdGroupTextBox36.Name = "ThirdGroupTextBox36"
+        Me.ThirdGroupTextBox36.Size = New System.Drawing.Size(100, 20)
+        Me.ThirdGroupTextBox36.TabIndex = 290
         '
         'label153
         '
@@ -3573,12 +3573,12 @@ Partial Class Main
         Me.label153.TabIndex = 291
         Me.label153.Text = "+40"
         '
-        'GetInputBox062
+        'ThirdGroupTextBox40
         '
-        Me.GetInputBox062.Location = New System.Drawing.Point(396, 298)
-        Me.GetInputBox062.Name = "GetInputBox062"
-        Me.GetInputBox062.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox062.TabIndex = 292
+        Me.ThirdGroupTextBox40.Location = New System.Drawing.Point(396, 298)
+        Me.ThirdGroupTextBox40.Name = "ThirdGroupTextBox40"
+        Me.ThirdGroupTextBox40.Size = New System.Drawing.Size(100, 20)
+        Me.ThirdGroupTextBox40.TabIndex = 292
         '
         'label154
         '
@@ -3589,12 +3589,12 @@ Partial Class Main
         Me.label154.TabIndex = 293
         Me.label154.Text = "+52"
         '
-        'GetInputBox092
+        'ThirdGroupTextBox52
         '
-        Me.GetInputBox092.Location = New System.Drawing.Point(396, 322)
-        Me.GetInputBox092.Name = "GetInputBox092"
-        Me.GetInputBox092.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox092.TabIndex = 294
+        Me.ThirdGroupTextBox52.Location = New System.Drawing.Point(396, 322)
+        Me.ThirdGroupTextBox52.Name = "ThirdGroupTextBox52"
+        Me.ThirdGroupTextBox52.Size = New System.Drawing.Size(100, 20)
+        Me.ThirdGroupTextBox52.TabIndex = 294
         '
         'label155
         '
@@ -3632,12 +3632,12 @@ Partial Class Main
         Me.label156.TabIndex = 298
         Me.label156.Text = "+0"
         '
-        'GetInputBox39
+        'FourthGroupTextBox0
         '
-        Me.GetInputBox39.Location = New System.Drawing.Point(566, 58)
-        Me.GetInputBox39.Name = "GetInputBox39"
-        Me.GetInputBox39.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox39.TabIndex = 299
+        Me.FourthGroupTextBox0.Location = New System.Drawing.Point(566, 58)
+        Me.FourthGroupTextBox0.Name = "FourthGroupTextBox0"
+        Me.FourthGroupTextBox0.Size = New System.Drawing.Size(100, 20)
+        Me.FourthGroupTextBox0.TabIndex = 299
         '
         'label157
         '
@@ -3648,12 +3648,12 @@ Partial Class Main
         Me.label157.TabIndex = 300
         Me.label157.Text = "+4"
         '
-        'GetInputBox38
+        'FourthGroupTextBox4
         '
-        Me.GetInputBox38.Location = New System.Drawing.Point(566, 82)
-        Me.GetInputBox38.Name = "GetInputBox38"
-        Me.GetInputBox38.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox38.TabIndex = 301
+        Me.FourthGroupTextBox4.Location = New System.Drawing.Point(566, 82)
+        Me.FourthGroupTextBox4.Name = "FourthGroupTextBox4"
+        Me.FourthGroupTextBox4.Size = New System.Drawing.Size(100, 20)
+        Me.FourthGroupTextBox4.TabIndex = 301
         '
         'label158
         '
@@ -3664,12 +3664,12 @@ Partial Class Main
         Me.label158.TabIndex = 302
         Me.label158.Text = "+10"
         '
-        'GetInputBox42
+        'FourthGroupTextBox10
         '
-        Me.GetInputBox42.Location = New System.Drawing.Point(566, 106)
-        Me.GetInputBox42.Name = "GetInputBox42"
-        Me.GetInputBox42.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox42.TabIndex = 303
+        Me.FourthGroupTextBox10.Location = New System.Drawing.Point(566, 106)
+        Me.FourthGroupTextBox10.Name = "FourthGroupTextBox10"
+        Me.FourthGroupTextBox10.Size = New System.Drawing.Size(100, 20)
+        Me.FourthGroupTextBox10.TabIndex = 303
         '
         'label159
         '
@@ -3680,12 +3680,12 @@ Partial Class Main
         Me.label159.TabIndex = 304
         Me.label159.Text = "+11"
         '
-        'GetInputBox41
+        'FourthGroupTextBox11
         '
-        Me.GetInputBox41.Location = New System.Drawing.Point(566, 130)
-        Me.GetInputBox41.Name = "GetInputBox41"
-        Me.GetInputBox41.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox41.TabIndex = 305
+        Me.FourthGroupTextBox11.Location = New System.Drawing.Point(566, 130)
+        Me.FourthGroupTextBox11.Name = "FourthGroupTextBox11"
+        Me.FourthGroupTextBox11.Size = New System.Drawing.Size(100, 20)
+        Me.FourthGroupTextBox11.TabIndex = 305
         '
         'label160
         '
@@ -3696,12 +3696,12 @@ Partial Class Main
         Me.label160.TabIndex = 306
         Me.label160.Text = "+14"
         '
-        'GetInputBox032
+        'FourthGroupTextBox14
         '
-        Me.GetInputBox032.Location = New System.Drawing.Point(566, 154)
-        Me.GetInputBox032.Name = "GetInputBox032"
-        Me.GetInputBox032.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox032.TabIndex = 307
+        Me.FourthGroupTextBox14.Location = New System.Drawing.Point(566, 154)
+        Me.FourthGroupTextBox14.Name = "FourthGroupTextBox14"
+        Me.FourthGroupTextBox14.Size = New System.Drawing.Size(100, 20)
+        Me.FourthGroupTextBox14.TabIndex = 307
         '
         'label161
         '
@@ -3712,12 +3712,12 @@ Partial Class Main
         Me.label161.TabIndex = 308
         Me.label161.Text = "+15"
         '
-        'GetInputBox022
+        'FourthGroupTextBox15
         '
-        Me.GetInputBox022.Location = New System.Drawing.Point(566, 178)
-        Me.GetInputBox022.Name = "GetInputBox022"
-        Me.GetInputBox022.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox022.TabIndex = 309
+        Me.FourthGroupTextBox15.Location = New System.Drawing.Point(566, 178)
+        Me.FourthGroupTextBox15.Name = "FourthGroupTextBox15"
+        Me.FourthGroupTextBox15.Size = New System.Drawing.Size(100, 20)
+        Me.FourthGroupTextBox15.TabIndex = 309
         '
         'label162
         '
@@ -3728,12 +3728,12 @@ Partial Class Main
         Me.label162.TabIndex = 310
         Me.label162.Text = "+16"
         '
-        'GetInputBox052
+        'FourthGroupTextBox16
         '
-        Me.GetInputBox052.Location = New System.Drawing.Point(566, 202)
-        Me.GetInputBox052.Name = "GetInputBox052"
-        Me.GetInputBox052.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox052.TabIndex = 311
+        Me.FourthGroupTextBox16.Location = New System.Drawing.Point(566, 202)
+        Me.FourthGroupTextBox16.Name = "FourthGroupTextBox16"
+        Me.FourthGroupTextBox16.Size = New System.Drawing.Size(100, 20)
+        Me.FourthGroupTextBox16.TabIndex = 311
         '
         'label163
         '
@@ -3744,12 +3744,12 @@ Partial Class Main
         Me.label163.TabIndex = 312
         Me.label163.Text = "+20"
         '
-        'GetInputBox042
+        'FourthGroupTextBox20
         '
-        Me.GetInputBox042.Location = New System.Drawing.Point(566, 226)
-        Me.GetInputBox042.Name = "GetInputBox042"
-        Me.GetInputBox042.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox042.TabIndex = 313
+        Me.FourthGroupTextBox20.Location = New System.Drawing.Point(566, 226)
+        Me.FourthGroupTextBox20.Name = "FourthGroupTextBox20"
+        Me.FourthGroupTextBox20.Size = New System.Drawing.Size(100, 20)
+        Me.FourthGroupTextBox20.TabIndex = 313
         '
         'label164
         '
@@ -3760,12 +3760,12 @@ Partial Class Main
         Me.label164.TabIndex = 314
         Me.label164.Text = "+24"
         '
-        'GetInputBox44
+        'FourthGroupTextBox24
         '
-        Me.GetInputBox44.Location = New System.Drawing.Point(566, 250)
-        Me.GetInputBox44.Name = "GetInputBox44"
-        Me.GetInputBox44.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox44.TabIndex = 315
+        Me.FourthGroupTextBox24.Location = New System.Drawing.Point(566, 250)
+        Me.FourthGroupTextBox24.Name = "FourthGroupTextBox24"
+        Me.FourthGroupTextBox24.Size = New System.Drawing.Size(100, 20)
+        Me.FourthGroupTextBox24.TabIndex = 315
         '
         'label165
         '
@@ -3776,12 +3776,12 @@ Partial Class Main
         Me.label165.TabIndex = 316
         Me.label165.Text = "+36"
         '
-        'GetInputBox43
+        'FourthGroupTextBox36
         '
-        Me.GetInputBox43.Location = New System.Drawing.Point(566, 274)
-        Me.GetInputBox43.Name = "GetInputBox43"
-        Me.GetInputBox43.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox43.TabIndex = 317
+        Me.FourthGroupTextBox36.Location = New System.Drawing.Point(566, 274)
+        Me.FourthGroupTextBox36.Name = "FourthGroupTextBox36"
+        Me.FourthGroupTextBox36.Size = New System.Drawing.Size(100, 20)
+        Me.FourthGroupTextBox36.TabIndex = 317
         '
         'label166
         '
@@ -3792,12 +3792,12 @@ Partial Class Main
         Me.label166.TabIndex = 318
         Me.label166.Text = "+48"
         '
-        'GetInputBox37
+        'FourthGroupTextBox48
         '
-        Me.GetInputBox37.Location = New System.Drawing.Point(566, 298)
-        Me.GetInputBox37.Name = "GetInputBox37"
-        Me.GetInputBox37.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox37.TabIndex = 319
+        Me.FourthGroupTextBox48.Location = New System.Drawing.Point(566, 298)
+        Me.FourthGroupTextBox48.Name = "FourthGroupTextBox48"
+        Me.FourthGroupTextBox48.Size = New System.Drawing.Size(100, 20)
+        Me.FourthGroupTextBox48.TabIndex = 319
         '
         'label167
         '
@@ -3808,12 +3808,12 @@ Partial Class Main
         Me.label167.TabIndex = 320
         Me.label167.Text = "+52"
         '
-        'GetInputBox40
+        'FourthGroupTextBox52
         '
-        Me.GetInputBox40.Location = New System.Drawing.Point(566, 322)
-        Me.GetInputBox40.Name = "GetInputBox40"
-        Me.GetInputBox40.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox40.TabIndex = 321
+        Me.FourthGroupTextBox52.Location = New System.Drawing.Point(566, 322)
+        Me.FourthGroupTextBox52.Name = "FourthGroupTextBox52"
+        Me.FourthGroupTextBox52.Size = New System.Drawing.Size(100, 20)
+        Me.FourthGroupTextBox52.TabIndex = 321
         '
         'label168
         '
@@ -3851,12 +3851,12 @@ Partial Class Main
         Me.label169.TabIndex = 325
         Me.label169.Text = "+0"
         '
-        'GetInputBox52
+        'FifthGroupTextBox0
         '
-        Me.GetInputBox52.Location = New System.Drawing.Point(736, 58)
-        Me.GetInputBox52.Name = "GetInputBox52"
-        Me.GetInputBox52.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox52.TabIndex = 326
+        Me.FifthGroupTextBox0.Location = New System.Drawing.Point(736, 58)
+        Me.FifthGroupTextBox0.Name = "FifthGroupTextBox0"
+        Me.FifthGroupTextBox0.Size = New System.Drawing.Size(100, 20)
+        Me.FifthGroupTextBox0.TabIndex = 326
         '
         'label170
         '
@@ -3867,12 +3867,12 @@ Partial Class Main
         Me.label170.TabIndex = 327
         Me.label170.Text = "+4"
         '
-        'GetInputBox14
+        'FifthGroupTextBox4
         '
-        Me.GetInputBox14.Location = New System.Drawing.Point(736, 82)
-        Me.GetInputBox14.Name = "GetInputBox14"
-        Me.GetInputBox14.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox14.TabIndex = 328
+        Me.FifthGroupTextBox4.Location = New System.Drawing.Point(736, 82)
+        Me.FifthGroupTextBox4.Name = "FifthGroupTextBox4"
+        Me.FifthGroupTextBox4.Size = New System.Drawing.Size(100, 20)
+        Me.FifthGroupTextBox4.TabIndex = 328
         '
         'label171
         '
@@ -3883,12 +3883,12 @@ Partial Class Main
         Me.label171.TabIndex = 329
         Me.label171.Text = "+10"
         '
-        'GetInputBox18
+        'FifthGroupTextBox10
         '
-        Me.GetInputBox18.Location = New System.Drawing.Point(736, 106)
-        Me.GetInputBox18.Name = "GetInputBox18"
-        Me.GetInputBox18.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox18.TabIndex = 330
+        Me.FifthGroupTextBox10.Location = New System.Drawing.Point(736, 106)
+        Me.FifthGroupTextBox10.Name = "FifthGroupTextBox10"
+        Me.FifthGroupTextBox10.Size = New System.Drawing.Size(100, 20)
+        Me.FifthGroupTextBox10.TabIndex = 330
         '
         'label172
         '
@@ -3899,12 +3899,12 @@ Partial Class Main
         Me.label172.TabIndex = 331
         Me.label172.Text = "+11"
         '
-        'GetInputBox17
+        'FifthGroupTextBox11
         '
-        Me.GetInputBox17.Location = New System.Drawing.Point(736, 130)
-        Me.GetInputBox17.Name = "GetInputBox17"
-        Me.GetInputBox17.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox17.TabIndex = 332
+        Me.FifthGroupTextBox11.Location = New System.Drawing.Point(736, 130)
+        Me.FifthGroupTextBox11.Name = "FifthGroupTextBox11"
+        Me.FifthGroupTextBox11.Size = New System.Drawing.Size(100, 20)
+        Me.FifthGroupTextBox11.TabIndex = 332
         '
         'label173
         '
@@ -3915,12 +3915,12 @@ Partial Class Main
         Me.label173.TabIndex = 333
         Me.label173.Text = "+14"
         '
-        'GetInputBox22
+        'FifthGroupTextBox14
         '
-        Me.GetInputBox22.Location = New System.Drawing.Point(736, 154)
-        Me.GetInputBox22.Name = "GetInputBox22"
-        Me.GetInputBox22.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox22.TabIndex = 334
+        Me.FifthGroupTextBox14.Location = New System.Drawing.Point(736, 154)
+        Me.FifthGroupTextBox14.Name = "FifthGroupTextBox14"
+        Me.FifthGroupTextBox14.Size = New System.Drawing.Size(100, 20)
+        Me.FifthGroupTextBox14.TabIndex = 334
         '
         'label174
         '
@@ -3931,12 +3931,12 @@ Partial Class Main
         Me.label174.TabIndex = 335
         Me.label174.Text = "+15"
         '
-        'GetInputBox21
+        'FifthGroupTextBox15
         '
-        Me.GetInputBox21.Location = New System.Drawing.Point(736, 178)
-        Me.GetInputBox21.Name = "GetInputBox21"
-        Me.GetInputBox21.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox21.TabIndex = 336
+        Me.FifthGroupTextBox15.Location = New System.Drawing.Point(736, 178)
+        Me.FifthGroupTextBox15.Name = "FifthGroupTextBox15"
+        Me.FifthGroupTextBox15.Size = New System.Drawing.Size(100, 20)
+        Me.FifthGroupTextBox15.TabIndex = 336
         '
         'label175
         '
@@ -3947,12 +3947,12 @@ Partial Class Main
         Me.label175.TabIndex = 337
         Me.label175.Text = "+16"
         '
-        'GetInputBox50
+        'FifthGroupTextBox16
         '
-        Me.GetInputBox50.Location = New System.Drawing.Point(736, 202)
-        Me.GetInputBox50.Name = "GetInputBox50"
-        Me.GetInputBox50.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox50.TabIndex = 338
+        Me.FifthGroupTextBox16.Location = New System.Drawing.Point(736, 202)
+        Me.FifthGroupTextBox16.Name = "FifthGroupTextBox16"
+        Me.FifthGroupTextBox16.Size = New System.Drawing.Size(100, 20)
+        Me.FifthGroupTextBox16.TabIndex = 338
         '
         'label176
         '
@@ -3963,12 +3963,12 @@ Partial Class Main
         Me.label176.TabIndex = 339
         Me.label176.Text = "+20"
         '
-        'GetInputBox23
+        'FifthGroupTextBox20
         '
-        Me.GetInputBox23.Location = New System.Drawing.Point(736, 226)
-        Me.GetInputBox23.Name = "GetInputBox23"
-        Me.GetInputBox23.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox23.TabIndex = 340
+        Me.FifthGroupTextBox20.Location = New System.Drawing.Point(736, 226)
+        Me.FifthGroupTextBox20.Name = "FifthGroupTextBox20"
+        Me.FifthGroupTextBox20.Size = New System.Drawing.Size(100, 20)
+        Me.FifthGroupTextBox20.TabIndex = 340
         '
         'label177
         '
@@ -3979,12 +3979,12 @@ Partial Class Main
         Me.label177.TabIndex = 341
         Me.label177.Text = "+24"
         '
-        'GetInputBox20
+        'FifthGroupTextBox24
         '
-        Me.GetInputBox20.Location = New System.Drawing.Point(736, 250)
-        Me.GetInputBox20.Name = "GetInputBox20"
-        Me.GetInputBox20.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox20.TabIndex = 342
+        Me.FifthGroupTextBox24.Location = New System.Drawing.Point(736, 250)
+        Me.FifthGroupTextBox24.Name = "FifthGroupTextBox24"
+        Me.FifthGroupTextBox24.Size = New System.Drawing.Size(100, 20)
+        Me.FifthGroupTextBox24.TabIndex = 342
         '
         'label178
         '
@@ -3995,12 +3995,12 @@ Partial Class Main
         Me.label178.TabIndex = 343
         Me.label178.Text = "+36"
         '
-        'GetInputBox19
+        'FifthGroupTextBox36
         '
-        Me.GetInputBox19.Location = New System.Drawing.Point(736, 274)
-        Me.GetInputBox19.Name = "GetInputBox19"
-        Me.GetInputBox19.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox19.TabIndex = 344
+        Me.FifthGroupTextBox36.Location = New System.Drawing.Point(736, 274)
+        Me.FifthGroupTextBox36.Name = "FifthGroupTextBox36"
+        Me.FifthGroupTextBox36.Size = New System.Drawing.Size(100, 20)
+        Me.FifthGroupTextBox36.TabIndex = 344
         '
         'label179
         '
@@ -4011,12 +4011,12 @@ Partial Class Main
         Me.label179.TabIndex = 345
         Me.label179.Text = "+40"
         '
-        'GetInputBox53
+        'FifthGroupTextBox40
         '
-        Me.GetInputBox53.Location = New System.Drawing.Point(736, 298)
-        Me.GetInputBox53.Name = "GetInputBox53"
-        Me.GetInputBox53.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox53.TabIndex = 346
+        Me.FifthGroupTextBox40.Location = New System.Drawing.Point(736, 298)
+        Me.FifthGroupTextBox40.Name = "FifthGroupTextBox40"
+        Me.FifthGroupTextBox40.Size = New System.Drawing.Size(100, 20)
+        Me.FifthGroupTextBox40.TabIndex = 346
         '
         'label180
         '
@@ -4027,12 +4027,12 @@ Partial Class Main
         Me.label180.TabIndex = 347
         Me.label180.Text = "+52"
         '
-        'GetInputBox51
+        'FifthGroupTextBox52
         '
-        Me.GetInputBox51.Location = New System.Drawing.Point(736, 322)
-        Me.GetInputBox51.Name = "GetInputBox51"
-        Me.GetInputBox51.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox51.TabIndex = 348
+        Me.FifthGroupTextBox52.Location = New System.Drawing.Point(736, 322)
+        Me.FifthGroupTextBox52.Name = "FifthGroupTextBox52"
+        Me.FifthGroupTextBox52.Size = New System.Drawing.Size(100, 20)
+        Me.FifthGroupTextBox52.TabIndex = 348
         '
         'label181
         '
@@ -4070,12 +4070,12 @@ Partial Class Main
         Me.label182.TabIndex = 352
         Me.label182.Text = "+0"
         '
-        'GetInputBox27
+        'SixthGroupTextBox0
         '
-        Me.GetInputBox27.Location = New System.Drawing.Point(906, 58)
-        Me.GetInputBox27.Name = "GetInputBox27"
-        Me.GetInputBox27.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox27.TabIndex = 353
+        Me.SixthGroupTextBox0.Location = New System.Drawing.Point(906, 58)
+        Me.SixthGroupTextBox0.Name = "SixthGroupTextBox0"
+        Me.SixthGroupTextBox0.Size = New System.Drawing.Size(100, 20)
+        Me.SixthGroupTextBox0.TabIndex = 353
         '
         'label183
         '
@@ -4086,12 +4086,12 @@ Partial Class Main
         Me.label183.TabIndex = 354
         Me.label183.Text = "+4"
         '
-        'GetInputBox26
+        'SixthGroupTextBox4
         '
-        Me.GetInputBox26.Location = New System.Drawing.Point(906, 82)
-        Me.GetInputBox26.Name = "GetInputBox26"
-        Me.GetInputBox26.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox26.TabIndex = 355
+        Me.SixthGroupTextBox4.Location = New System.Drawing.Point(906, 82)
+        Me.SixthGroupTextBox4.Name = "SixthGroupTextBox4"
+        Me.SixthGroupTextBox4.Size = New System.Drawing.Size(100, 20)
+        Me.SixthGroupTextBox4.TabIndex = 355
         '
         'label184
         '
@@ -4102,12 +4102,12 @@ Partial Class Main
         Me.label184.TabIndex = 356
         Me.label184.Text = "+10"
         '
-        'GetInputBox30
+        'SixthGroupTextBox10
         '
-        Me.GetInputBox30.Location = New System.Drawing.Point(906, 106)
-        Me.GetInputBox30.Name = "GetInputBox30"
-        Me.GetInputBox30.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox30.TabIndex = 357
+        Me.SixthGroupTextBox10.Location = New System.Drawing.Point(906, 106)
+        Me.SixthGroupTextBox10.Name = "SixthGroupTextBox10"
+        Me.SixthGroupTextBox10.Size = New System.Drawing.Size(100, 20)
+        Me.SixthGroupTextBox10.TabIndex = 357
         '
         'label185
         '
@@ -4118,12 +4118,12 @@ Partial Class Main
         Me.label185.TabIndex = 358
         Me.label185.Text = "+11"
         '
-        'GetInputBox29
+        'SixthGroupTextBox11
         '
-        Me.GetInputBox29.Location = New System.Drawing.Point(906, 130)
-        Me.GetInputBox29.Name = "GetInputBox29"
-        Me.GetInputBox29.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox29.TabIndex = 359
+        Me.SixthGroupTextBox11.Location = New System.Drawing.Point(906, 130)
+        Me.SixthGroupTextBox11.Name = "SixthGroupTextBox11"
+        Me.SixthGroupTextBox11.Size = New System.Drawing.Size(100, 20)
+        Me.SixthGroupTextBox11.TabIndex = 359
         '
         'label186
         '
@@ -4134,12 +4134,12 @@ Partial Class Main
         Me.label186.TabIndex = 360
         Me.label186.Text = "+14"
         '
-        'GetInputBox34
+        'SixthGroupTextBox14
         '
-        Me.GetInputBox34.Location = New System.Drawing.Point(906, 154)
-        Me.GetInputBox34.Name = "GetInputBox34"
-        Me.GetInputBox34.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox34.TabIndex = 361
+        Me.SixthGroupTextBox14.Location = New System.Drawing.Point(906, 154)
+        Me.SixthGroupTextBox14.Name = "SixthGroupTextBox14"
+        Me.SixthGroupTextBox14.Size = New System.Drawing.Size(100, 20)
+        Me.SixthGroupTextBox14.TabIndex = 361
         '
         'label187
         '
@@ -4150,12 +4150,12 @@ Partial Class Main
         Me.label187.TabIndex = 362
         Me.label187.Text = "+15"
         '
-        'GetInputBox33
+        'SixthGroupTextBox15
         '
-        Me.GetInputBox33.Location = New System.Drawing.Point(906, 178)
-        Me.GetInputBox33.Name = "GetInputBox33"
-        Me.GetInputBox33.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox33.TabIndex = 363
+        Me.SixthGroupTextBox15.Location = New System.Drawing.Point(906, 178)
+        Me.SixthGroupTextBox15.Name = "SixthGroupTextBox15"
+        Me.SixthGroupTextBox15.Size = New System.Drawing.Size(100, 20)
+        Me.SixthGroupTextBox15.TabIndex = 363
         '
         'label188
         '
@@ -4166,12 +4166,12 @@ Partial Class Main
         Me.label188.TabIndex = 364
         Me.label188.Text = "+16"
         '
-        'GetInputBox36
+        'SixthGroupTextBox16
         '
-        Me.GetInputBox36.Location = New System.Drawing.Point(906, 202)
-        Me.GetInputBox36.Name = "GetInputBox36"
-        Me.GetInputBox36.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox36.TabIndex = 365
+        Me.SixthGroupTextBox16.Location = New System.Drawing.Point(906, 202)
+        Me.SixthGroupTextBox16.Name = "SixthGroupTextBox16"
+        Me.SixthGroupTextBox16.Size = New System.Drawing.Size(100, 20)
+        Me.SixthGroupTextBox16.TabIndex = 365
         '
         'label189
         '
@@ -4182,12 +4182,12 @@ Partial Class Main
         Me.label189.TabIndex = 366
         Me.label189.Text = "+20"
         '
-        'GetInputBox35
+        'SixthGroupTextBox20
         '
-        Me.GetInputBox35.Location = New System.Drawing.Point(906, 226)
-        Me.GetInputBox35.Name = "GetInputBox35"
-        Me.GetInputBox35.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox35.TabIndex = 367
+        Me.SixthGroupTextBox20.Location = New System.Drawing.Point(906, 226)
+        Me.SixthGroupTextBox20.Name = "SixthGroupTextBox20"
+        Me.SixthGroupTextBox20.Size = New System.Drawing.Size(100, 20)
+        Me.SixthGroupTextBox20.TabIndex = 367
         '
         'label190
         '
@@ -4198,12 +4198,12 @@ Partial Class Main
         Me.label190.TabIndex = 368
         Me.label190.Text = "+24"
         '
-        'GetInputBox32
+        'SixthGroupTextBox24
         '
-        Me.GetInputBox32.Location = New System.Drawing.Point(906, 250)
-        Me.GetInputBox32.Name = "GetInputBox32"
-        Me.GetInputBox32.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox32.TabIndex = 369
+        Me.SixthGroupTextBox24.Location = New System.Drawing.Point(906, 250)
+        Me.SixthGroupTextBox24.Name = "SixthGroupTextBox24"
+        Me.SixthGroupTextBox24.Size = New System.Drawing.Size(100, 20)
+        Me.SixthGroupTextBox24.TabIndex = 369
         '
         'label191
         '
@@ -4214,12 +4214,12 @@ Partial Class Main
         Me.label191.TabIndex = 370
         Me.label191.Text = "+36"
         '
-        'GetInputBox31
+        'SixthGroupTextBox36
         '
-        Me.GetInputBox31.Location = New System.Drawing.Point(906, 274)
-        Me.GetInputBox31.Name = "GetInputBox31"
-        Me.GetInputBox31.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox31.TabIndex = 371
+        Me.SixthGroupTextBox36.Location = New System.Drawing.Point(906, 274)
+        Me.SixthGroupTextBox36.Name = "SixthGroupTextBox36"
+        Me.SixthGroupTextBox36.Size = New System.Drawing.Size(100, 20)
+        Me.SixthGroupTextBox36.TabIndex = 371
         '
         'label192
         '
@@ -4230,12 +4230,12 @@ Partial Class Main
         Me.label192.TabIndex = 372
         Me.label192.Text = "+40"
         '
-        'GetInputBox25
+        'SixthGroupTextBox40
         '
-        Me.GetInputBox25.Location = New System.Drawing.Point(906, 298)
-        Me.GetInputBox25.Name = "GetInputBox25"
-        Me.GetInputBox25.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox25.TabIndex = 373
+        Me.SixthGroupTextBox40.Location = New System.Drawing.Point(906, 298)
+        Me.SixthGroupTextBox40.Name = "SixthGroupTextBox40"
+        Me.SixthGroupTextBox40.Size = New System.Drawing.Size(100, 20)
+        Me.SixthGroupTextBox40.TabIndex = 373
         '
         'label193
         '
@@ -4246,12 +4246,12 @@ Partial Class Main
         Me.label193.TabIndex = 374
         Me.label193.Text = "+52"
         '
-        'GetInputBox28
+        'SixthGroupTextBox52
         '
-        Me.GetInputBox28.Location = New System.Drawing.Point(906, 322)
-        Me.GetInputBox28.Name = "GetInputBox28"
-        Me.GetInputBox28.Size = New System.Drawing.Size(100, 20)
-        Me.GetInputBox28.TabIndex = 375
+        Me.SixthGroupTextBox52.Location = New System.Drawing.Point(906, 322)
+        Me.SixthGroupTextBox52.Name = "SixthGroupTextBox52"
+        Me.SixthGroupTextBox52.Size = New System.Drawing.Size(100, 20)
+        Me.SixthGroupTextBox52.TabIndex = 375
         '
         'button23
         '
@@ -4271,33 +4271,33 @@ Partial Class Main
         Me.button24.Text = "Import"
         Me.button24.UseVisualStyleBackColor = True
         '
-        'ChangeWatchedBox1
+        'InchesTextBox
         '
-        Me.ChangeWatchedBox1.Location = New System.Drawing.Point(176, 504)
-        Me.ChangeWatchedBox1.Name = "ChangeWatchedBox1"
-        Me.ChangeWatchedBox1.Size = New System.Drawing.Size(80, 20)
-        Me.ChangeWatchedBox1.TabIndex = 378
+        Me.InchesTextBox.Location = New System.Drawing.Point(176, 504)
+        Me.InchesTextBox.Name = "InchesTextBox"
+        Me.InchesTextBox.Size = New System.Drawing.Size(80, 20)
+        Me.InchesTextBox.TabIndex = 378
         '
-        'PlainBox4
+        'MetersTextBox
         '
-        Me.PlainBox4.Location = New System.Drawing.Point(262, 504)
-        Me.PlainBox4.Name = "PlainBox4"
-        Me.PlainBox4.Size = New System.Drawing.Size(80, 20)
-        Me.PlainBox4.TabIndex = 379
+        Me.MetersTextBox.Location = New System.Drawing.Point(262, 504)
+        Me.MetersTextBox.Name = "MetersTextBox"
+        Me.MetersTextBox.Size = New System.Drawing.Size(80, 20)
+        Me.MetersTextBox.TabIndex = 379
         '
-        'ChangeWatchedBox2
+        'DiameterTextBox
         '
-        Me.ChangeWatchedBox2.Location = New System.Drawing.Point(176, 530)
-        Me.ChangeWatchedBox2.Name = "ChangeWatchedBox2"
-        Me.ChangeWatchedBox2.Size = New System.Drawing.Size(80, 20)
-        Me.ChangeWatchedBox2.TabIndex = 380
+        Me.DiameterTextBox.Location = New System.Drawing.Point(176, 530)
+        Me.DiameterTextBox.Name = "DiameterTextBox"
+        Me.DiameterTextBox.Size = New System.Drawing.Size(80, 20)
+        Me.DiameterTextBox.TabIndex = 380
         '
-        'PlainBox5
+        'RadiusTextBox
         '
-        Me.PlainBox5.Location = New System.Drawing.Point(262, 530)
-        Me.PlainBox5.Name = "PlainBox5"
-        Me.PlainBox5.Size = New System.Drawing.Size(80, 20)
-        Me.PlainBox5.TabIndex = 381
+        Me.RadiusTextBox.Location = New System.Drawing.Point(262, 530)
+        Me.RadiusTextBox.Name = "RadiusTextBox"
+        Me.RadiusTextBox.Size = New System.Drawing.Size(80, 20)
+        Me.RadiusTextBox.TabIndex = 381
         '
         'PlainBox1
         '

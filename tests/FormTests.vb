@@ -12,16 +12,16 @@ Public Class FormTests
     Public Sub ValueBoxesKeepDigitsOneLeadingMinusAndOnePointAndRefuseLetters()
         Run(Sub()
                 Using window As New Main()
-                    For Each box As TextBox In {window.GetInputBox01, window.GetInputBox15, window.InputBox01, window.GetInputBox42, window.GetInputBox202, window.KeyFilteredBox5, window.InputBox122, window.InputBox12, window.GetInputBox12}
-                        window.InputBox12.Text = "-1.5"
-                        window.GetInputBox12.Text = "-1.5"
+                    For Each box As TextBox In {window.FirstGroupTextBox40, window.ThirdGroupTextBox14, window.TableOneTextBox88, window.FourthGroupTextBox10, window.SecondGroupTextBox0, window.TableThreeTextBox112, window.TableThreeTextBox148, window.LayoutTextBox56, window.FirstGroupTextBox16}
+                        window.LayoutTextBox56.Text = "-1.5"
+                        window.FirstGroupTextBox16.Text = "-1.5"
                         box.Text = ""
                         Assert.Equal("5"c, Typed(box, "5"c))
                         Assert.Equal(ChrW(0), Typed(box, "a"c))
                         Assert.Equal("-"c, Typed(box, "-"c))
                         Assert.Equal("."c, Typed(box, "."c))
-                        window.InputBox12.Text = ""
-                        window.GetInputBox12.Text = ""
+                        window.LayoutTextBox56.Text = ""
+                        window.FirstGroupTextBox16.Text = ""
                         box.Text = "1.5"
                         box.SelectionStart = 3
                         Assert.Equal(ChrW(0), Typed(box, "-"c))
@@ -32,8 +32,8 @@ Public Class FormTests
     End Sub
 
     <Theory>
-    <InlineData("ChangeWatchedBox1", "PlainBox4", "10", "0.254")>
-    <InlineData("ChangeWatchedBox2", "PlainBox5", "18", "0.2286")>
+    <InlineData("InchesTextBox", "MetersTextBox", "10", "0.254")>
+    <InlineData("DiameterTextBox", "RadiusTextBox", "18", "0.2286")>
     Public Sub ConversionsShowTheirResultAndRefuseText(ByVal entry As String, ByVal result As String, ByVal typed As String, ByVal shown As String)
         Run(Sub()
                 Using window As New Main()

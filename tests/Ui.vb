@@ -131,7 +131,7 @@ Friend Module Ui
             For Each control As Control In page.Controls
                 If TypeOf control Is ComboBox Then
                     shown(control.Name) = CType(control, ComboBox).SelectedIndex.ToString()
-                ElseIf TypeOf control Is TextBox AndAlso (control.Name Like "*InputBox*" OrElse control.Name Like "KeyFilteredBox*") Then
+                ElseIf TypeOf control Is TextBox AndAlso control.Name Like "*TextBox#*" Then
                     shown(control.Name) = control.Text
                 End If
             Next

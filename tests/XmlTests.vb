@@ -21,14 +21,14 @@ Public Class XmlTests
     End Function
 
     <Theory>
-    <InlineData("button1", "button2", "GetInputBox302", 18)>
-    <InlineData("button3", "button4", "GetInputBox47", 18)>
-    <InlineData("button5", "button6", "InputBox14", 18)>
-    <InlineData("button11", "button12", "GetInputBox12", 12)>
-    <InlineData("saveXFGValuesToolStripMenuItem", "button7", "KeyFilteredBox15", 9)>
-    <InlineData("saveXRGValuesToolStripMenuItem", "button8", "KeyFilteredBox28", 16)>
-    <InlineData("button9", "button10", "KeyFilteredBox27", 16)>
-    <InlineData("button23", "button24", "GetInputBox53", 167)>
+    <InlineData("button1", "button2", "SettingsTextBox24", 18)>
+    <InlineData("button3", "button4", "OptionsTextBox32", 18)>
+    <InlineData("button5", "button6", "LayoutTextBox24", 18)>
+    <InlineData("button11", "button12", "FirstGroupTextBox16", 12)>
+    <InlineData("saveXFGValuesToolStripMenuItem", "button7", "TableOneTextBox84", 9)>
+    <InlineData("saveXRGValuesToolStripMenuItem", "button8", "TableTwoTextBox80", 16)>
+    <InlineData("button9", "button10", "TableThreeTextBox80", 16)>
+    <InlineData("button23", "button24", "FifthGroupTextBox40", 167)>
     Public Sub ImportPutsTheExportedValuesBack(ByVal export As String, ByVal import As String, ByVal box As String, ByVal count As Integer)
         Dim path As String = MakeFile()
         Run(Sub()
@@ -52,7 +52,7 @@ Public Class XmlTests
                         Assert.All(back, Sub(name) Assert.Same(Find(Of Control)(window, pair(1)).Parent, Find(Of Control)(window, name).Parent))
                     Next
                     ' The fifth group, last here, reads four of its boxes under other names too.
-                    Assert.Subset(New HashSet(Of String)(back), New HashSet(Of String)({"GetInputBox50", "GetInputBox51", "GetInputBox52", "GetInputBox53"}))
+                    Assert.Subset(New HashSet(Of String)(back), New HashSet(Of String)({"FifthGroupTextBox16", "FifthGroupTextBox52", "FifthGroupTextBox0", "FifthGroupTextBox40"}))
                 End Using
             End Sub)
     End Sub
@@ -74,8 +74,8 @@ Public Class XmlTests
                     Dim messages = Answering({xml}, Sub() Click(window, "button2"))
 
                     Assert.StartsWith("s1772973573", messages.Single())
-                    Assert.Equal(1, window.GetComboBox03.SelectedIndex)
-                    Assert.Equal(changed("GetInputBox312"), window.GetInputBox312.Text)
+                    Assert.Equal(1, window.SettingsComboBox29.SelectedIndex)
+                    Assert.Equal(changed("SettingsTextBox40"), window.SettingsTextBox40.Text)
                     Assert.Equal(before, File.ReadAllBytes(path))
                 End Using
             End Sub)
