@@ -29,16 +29,16 @@ Partial Public Class Main
         ' short-circuit, so the box text is read on every keystroke. Convert.ToChar throws unless
         ' the looked-up string is exactly one character, so each StringTable entry used here must
         ' be a single character.
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             ' This applies the shared-box rule (FirstGroupTextBox16) to the second symbol, and decides on the spot.
             ' An absent symbol is kept by the Exit Sub, and a present one falls through and is
             ' dropped. The outer test repeats the first half of this one, so only the Contains
             ' part decides. Contains is an ordinal, case-sensitive match.
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 ' Leaving here is what lets this symbol through. Falling to the final check would
@@ -51,7 +51,7 @@ Partial Public Class Main
         ' this handler returns.
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -70,12 +70,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -83,7 +83,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -102,12 +102,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -115,7 +115,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -134,12 +134,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -147,7 +147,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -166,12 +166,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -179,7 +179,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -198,12 +198,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -211,7 +211,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -230,12 +230,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -243,7 +243,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -262,12 +262,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -275,7 +275,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -294,12 +294,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -307,7 +307,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -326,12 +326,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -339,7 +339,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -358,12 +358,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -371,7 +371,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -390,12 +390,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -403,7 +403,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -422,12 +422,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -435,7 +435,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -454,12 +454,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -467,7 +467,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -486,12 +486,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -499,7 +499,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -518,12 +518,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -531,7 +531,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -550,12 +550,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -563,7 +563,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -582,12 +582,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -595,7 +595,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -614,12 +614,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -627,7 +627,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -646,12 +646,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -659,7 +659,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -678,12 +678,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -691,7 +691,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -710,12 +710,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -723,7 +723,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -742,12 +742,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -755,7 +755,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -774,12 +774,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -787,7 +787,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -806,12 +806,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -819,7 +819,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -838,12 +838,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -851,7 +851,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub
@@ -870,12 +870,12 @@ Partial Public Class Main
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.ag(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
             allowed = True
         End If
-        If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
-            If e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.ag(1772948888)) Then
+        If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
+            If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888)) Then
                 e.KeyChar = e.KeyChar
                 allowed = True
                 Exit Sub
@@ -883,7 +883,7 @@ Partial Public Class Main
         End If
         If Not IsNumeric(e.KeyChar) And Not allowed Then
             e.KeyChar = ""
-        ElseIf e.KeyChar = Convert.ToChar(StringTable.ag(1772948888)) Then
+        ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ""
         End If
     End Sub

@@ -10,8 +10,8 @@ Partial Public Class Main
     ''' </summary>
     Private Sub ExportPrimarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button1.Click
         Dim SFD As New SaveFileDialog()
-        SFD.Title = StringTable.ag(1772970530)
-        SFD.Filter = StringTable.ag(1772970594)
+        SFD.Title = StringTable.GetString(1772970530)
+        SFD.Filter = StringTable.GetString(1772970594)
         ' Restores the process's current directory after the dialog closes, so relative paths used
         ' elsewhere still resolve from the same place.
         SFD.RestoreDirectory = True
@@ -30,84 +30,84 @@ Partial Public Class Main
                 Using xmlWrite As XmlWriter = XmlWriter.Create(SFD.FileName, writerSettings)
 
                     xmlWrite.WriteStartDocument()
-                    xmlWrite.WriteComment(StringTable.ag(1772970979))
+                    xmlWrite.WriteComment(StringTable.GetString(1772970979))
                     ' Root element. It is never closed explicitly; WriteEndDocument closes it.
-                    xmlWrite.WriteStartElement(StringTable.ag(1772970774))
-                    xmlWrite.WriteStartElement(StringTable.ag(1772970753))
+                    xmlWrite.WriteStartElement(StringTable.GetString(1772970774))
+                    xmlWrite.WriteStartElement(StringTable.GetString(1772970753))
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970866))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772970866))
                     ' Written as an integer. An empty selection is written as -1, and assigning -1
                     ' back on import clears the selection.
                     xmlWrite.WriteValue(SettingsComboBox0.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970851))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772970851))
                     ' The writer escapes the text, so markup characters in the field are saved as
                     ' plain text and read back unchanged.
                     xmlWrite.WriteValue(SettingsTextBox24.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970835))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772970835))
                     xmlWrite.WriteValue(SettingsComboBox28.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970824))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772970824))
                     xmlWrite.WriteValue(SettingsComboBox29.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973242))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973242))
                     xmlWrite.WriteValue(SettingsTextBox40.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973210))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973210))
                     xmlWrite.WriteValue(SettingsTextBox56.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973306))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973306))
                     xmlWrite.WriteValue(SettingsTextBox44.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973274))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973274))
                     xmlWrite.WriteValue(SettingsComboBox16.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973262))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973262))
                     xmlWrite.WriteValue(SettingsTextBox32.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973114))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973114))
                     xmlWrite.WriteValue(SettingsTextBox36.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973098))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973098))
                     xmlWrite.WriteValue(SettingsComboBox8.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973061))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973061))
                     xmlWrite.WriteValue(SettingsComboBox4.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973174))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973174))
                     xmlWrite.WriteValue(SettingsTextBox52.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973156))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973156))
                     xmlWrite.WriteValue(SettingsTextBox752.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973151))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973151))
                     xmlWrite.WriteValue(SettingsTextBox712.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973493))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973493))
                     xmlWrite.WriteValue(SettingsTextBox716.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973486))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973486))
                     xmlWrite.WriteValue(SettingsTextBox700.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973440))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973440))
                     xmlWrite.WriteValue(SettingsTextBox3168.Text)
                     xmlWrite.WriteEndAttribute()
 
@@ -121,7 +121,7 @@ Partial Public Class Main
                     xmlWrite.Flush()
 
 
-                    MsgBox(StringTable.ag(1772973566), MsgBoxStyle.Information, Me.Text)
+                    MsgBox(StringTable.GetString(1772973566), MsgBoxStyle.Information, Me.Text)
 
                 End Using
 
@@ -138,8 +138,8 @@ Partial Public Class Main
     ''' </summary>
     Private Sub ImportPrimarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button2.Click
         Dim OFD As New OpenFileDialog()
-        OFD.Title = StringTable.ag(1772973528)
-        OFD.Filter = StringTable.ag(1772973341)
+        OFD.Title = StringTable.GetString(1772973528)
+        OFD.Filter = StringTable.GetString(1772973341)
         OFD.RestoreDirectory = True
 
         If OFD.ShowDialog = DialogResult.OK Then
@@ -157,51 +157,51 @@ Partial Public Class Main
                 ' The path must select the element that the export writes attributes onto. If
                 ' nothing matches, settingsNode is Nothing, the first attribute access below
                 ' throws, and the Catch reports it.
-                settingsNode = xmlDoc.SelectSingleNode(StringTable.ag(1772973786))
+                settingsNode = xmlDoc.SelectSingleNode(StringTable.GetString(1772973786))
 
                 ' Returns Nothing when the attribute is absent, so a missing key throws on the
                 ' next line instead of leaving the control unchanged.
-                attrib = settingsNode.Attributes(StringTable.ag(1772970866))
+                attrib = settingsNode.Attributes(StringTable.GetString(1772970866))
                 ' The attribute text is converted to Integer implicitly. "2" selects the third
                 ' item and "-1" clears the selection. Non-numeric or empty text throws
                 ' InvalidCastException, and an index past the last item throws
                 ' ArgumentOutOfRangeException.
                 SettingsComboBox0.SelectedIndex = attrib.InnerText
-                attrib1 = settingsNode.Attributes(StringTable.ag(1772970851))
+                attrib1 = settingsNode.Attributes(StringTable.GetString(1772970851))
                 ' Text fields take any string, including an empty one, so these assignments fail
                 ' only when the attribute is missing.
                 SettingsTextBox24.Text = attrib1.InnerText
-                attrib2 = settingsNode.Attributes(StringTable.ag(1772970835))
+                attrib2 = settingsNode.Attributes(StringTable.GetString(1772970835))
                 SettingsComboBox28.SelectedIndex = attrib2.InnerText
-                attrib3 = settingsNode.Attributes(StringTable.ag(1772970824))
+                attrib3 = settingsNode.Attributes(StringTable.GetString(1772970824))
                 SettingsComboBox29.SelectedIndex = attrib3.InnerText
-                attrib4 = settingsNode.Attributes(StringTable.ag(1772973242))
+                attrib4 = settingsNode.Attributes(StringTable.GetString(1772973242))
                 SettingsTextBox40.Text = attrib4.InnerText
-                attrib5 = settingsNode.Attributes(StringTable.ag(1772973210))
+                attrib5 = settingsNode.Attributes(StringTable.GetString(1772973210))
                 SettingsTextBox56.Text = attrib5.InnerText
-                attrib6 = settingsNode.Attributes(StringTable.ag(1772973306))
+                attrib6 = settingsNode.Attributes(StringTable.GetString(1772973306))
                 SettingsTextBox44.Text = attrib6.InnerText
-                attrib7 = settingsNode.Attributes(StringTable.ag(1772973274))
+                attrib7 = settingsNode.Attributes(StringTable.GetString(1772973274))
                 SettingsComboBox16.SelectedIndex = attrib7.InnerText
-                attrib8 = settingsNode.Attributes(StringTable.ag(1772973262))
+                attrib8 = settingsNode.Attributes(StringTable.GetString(1772973262))
                 SettingsTextBox32.Text = attrib8.InnerText
-                attrib9 = settingsNode.Attributes(StringTable.ag(1772973114))
+                attrib9 = settingsNode.Attributes(StringTable.GetString(1772973114))
                 SettingsTextBox36.Text = attrib9.InnerText
-                attrib10 = settingsNode.Attributes(StringTable.ag(1772973098))
+                attrib10 = settingsNode.Attributes(StringTable.GetString(1772973098))
                 SettingsComboBox8.SelectedIndex = attrib10.InnerText
-                attrib11 = settingsNode.Attributes(StringTable.ag(1772973061))
+                attrib11 = settingsNode.Attributes(StringTable.GetString(1772973061))
                 SettingsComboBox4.SelectedIndex = attrib11.InnerText
-                attrib12 = settingsNode.Attributes(StringTable.ag(1772973174))
+                attrib12 = settingsNode.Attributes(StringTable.GetString(1772973174))
                 SettingsTextBox52.Text = attrib12.InnerText
-                attrib13 = settingsNode.Attributes(StringTable.ag(1772973156))
+                attrib13 = settingsNode.Attributes(StringTable.GetString(1772973156))
                 SettingsTextBox752.Text = attrib13.InnerText
-                attrib14 = settingsNode.Attributes(StringTable.ag(1772973151))
+                attrib14 = settingsNode.Attributes(StringTable.GetString(1772973151))
                 SettingsTextBox712.Text = attrib14.InnerText
-                attrib15 = settingsNode.Attributes(StringTable.ag(1772973493))
+                attrib15 = settingsNode.Attributes(StringTable.GetString(1772973493))
                 SettingsTextBox716.Text = attrib15.InnerText
-                attrib16 = settingsNode.Attributes(StringTable.ag(1772973486))
+                attrib16 = settingsNode.Attributes(StringTable.GetString(1772973486))
                 SettingsTextBox700.Text = attrib16.InnerText
-                attrib17 = settingsNode.Attributes(StringTable.ag(1772973440))
+                attrib17 = settingsNode.Attributes(StringTable.GetString(1772973440))
                 SettingsTextBox3168.Text = attrib17.InnerText
 
                 ' Reached only after all eighteen attributes were applied; any exception above
@@ -209,12 +209,12 @@ Partial Public Class Main
                 SaveSettings()
                 ShowSettings()
 
-                MsgBox(StringTable.ag(1772973626), MsgBoxStyle.Information, Me.Text)
+                MsgBox(StringTable.GetString(1772973626), MsgBoxStyle.Information, Me.Text)
 
             Catch excpt As Exception
                 ' Prefixes the exception text with a failure message. All four importers share the
                 ' same message key, while the exporters show the bare exception text.
-                MsgBox(StringTable.ag(1772973573) & excpt.ToString)
+                MsgBox(StringTable.GetString(1772973573) & excpt.ToString)
             End Try
         End If
     End Sub
@@ -226,8 +226,8 @@ Partial Public Class Main
     ''' </summary>
     Private Sub ExportSecondarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button3.Click
         Dim SFD As New SaveFileDialog()
-        SFD.Title = StringTable.ag(1772973578)
-        SFD.Filter = StringTable.ag(1772973642)
+        SFD.Title = StringTable.GetString(1772973578)
+        SFD.Filter = StringTable.GetString(1772973642)
         SFD.RestoreDirectory = True
 
         If SFD.ShowDialog() = DialogResult.OK Then
@@ -240,82 +240,82 @@ Partial Public Class Main
                 Using xmlWrite As XmlWriter = XmlWriter.Create(SFD.FileName, writerSettings)
 
                     xmlWrite.WriteStartDocument()
-                    xmlWrite.WriteComment(StringTable.ag(1772970979))
-                    xmlWrite.WriteStartElement(StringTable.ag(1772970774))
+                    xmlWrite.WriteComment(StringTable.GetString(1772970979))
+                    xmlWrite.WriteStartElement(StringTable.GetString(1772970774))
                     ' This inner element key is the only name in the written file that differs
                     ' from a primary-settings file.
-                    xmlWrite.WriteStartElement(StringTable.ag(1772974027))
+                    xmlWrite.WriteStartElement(StringTable.GetString(1772974027))
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970866))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772970866))
                     ' An empty selection is written as -1, as in the primary group.
                     xmlWrite.WriteValue(OptionsComboBox0.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970851))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772970851))
                     xmlWrite.WriteValue(OptionsTextBox24.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970835))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772970835))
                     xmlWrite.WriteValue(OptionsComboBox28.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970824))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772970824))
                     xmlWrite.WriteValue(OptionsComboBox29.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973242))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973242))
                     xmlWrite.WriteValue(OptionsTextBox40.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973210))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973210))
                     xmlWrite.WriteValue(OptionsTextBox56.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973306))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973306))
                     xmlWrite.WriteValue(OptionsTextBox44.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973274))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973274))
                     xmlWrite.WriteValue(OptionsComboBox16.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973262))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973262))
                     xmlWrite.WriteValue(OptionsTextBox32.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973114))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973114))
                     xmlWrite.WriteValue(OptionsTextBox36.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973098))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973098))
                     xmlWrite.WriteValue(OptionsComboBox8.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973061))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973061))
                     xmlWrite.WriteValue(OptionsComboBox4.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973174))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973174))
                     xmlWrite.WriteValue(OptionsTextBox52.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973156))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973156))
                     xmlWrite.WriteValue(OptionsTextBox752.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973151))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973151))
                     xmlWrite.WriteValue(OptionsTextBox712.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973493))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973493))
                     xmlWrite.WriteValue(OptionsTextBox716.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973486))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973486))
                     xmlWrite.WriteValue(OptionsTextBox700.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973440))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973440))
                     xmlWrite.WriteValue(OptionsTextBox7696.Text)
                     xmlWrite.WriteEndAttribute()
 
@@ -325,7 +325,7 @@ Partial Public Class Main
                     xmlWrite.Flush()
 
 
-                    MsgBox(StringTable.ag(1772973566), MsgBoxStyle.Information, Me.Text)
+                    MsgBox(StringTable.GetString(1772973566), MsgBoxStyle.Information, Me.Text)
 
                 End Using
 
@@ -342,8 +342,8 @@ Partial Public Class Main
     ''' </summary>
     Private Sub ImportSecondarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button4.Click
         Dim OFD As New OpenFileDialog()
-        OFD.Title = StringTable.ag(1772973860)
-        OFD.Filter = StringTable.ag(1772973945)
+        OFD.Title = StringTable.GetString(1772973860)
+        OFD.Filter = StringTable.GetString(1772973945)
         OFD.RestoreDirectory = True
 
         If OFD.ShowDialog = DialogResult.OK Then
@@ -358,55 +358,55 @@ Partial Public Class Main
                 xmlDoc.Load(OFD.FileName)
                 ' Must select the element written by ExportSecondarySettings. A miss leaves
                 ' settingsNode as Nothing and the next line throws.
-                settingsNode = xmlDoc.SelectSingleNode(StringTable.ag(1772972070))
+                settingsNode = xmlDoc.SelectSingleNode(StringTable.GetString(1772972070))
 
-                attrib = settingsNode.Attributes(StringTable.ag(1772970866))
+                attrib = settingsNode.Attributes(StringTable.GetString(1772970866))
                 ' Same conversion as the primary import: digits select an item, "-1" clears it,
                 ' anything else throws.
                 OptionsComboBox0.SelectedIndex = attrib.InnerText
-                attrib1 = settingsNode.Attributes(StringTable.ag(1772970851))
+                attrib1 = settingsNode.Attributes(StringTable.GetString(1772970851))
                 OptionsTextBox24.Text = attrib1.InnerText
-                attrib2 = settingsNode.Attributes(StringTable.ag(1772970835))
+                attrib2 = settingsNode.Attributes(StringTable.GetString(1772970835))
                 OptionsComboBox28.SelectedIndex = attrib2.InnerText
-                attrib3 = settingsNode.Attributes(StringTable.ag(1772970824))
+                attrib3 = settingsNode.Attributes(StringTable.GetString(1772970824))
                 OptionsComboBox29.SelectedIndex = attrib3.InnerText
-                attrib4 = settingsNode.Attributes(StringTable.ag(1772973242))
+                attrib4 = settingsNode.Attributes(StringTable.GetString(1772973242))
                 OptionsTextBox40.Text = attrib4.InnerText
-                attrib5 = settingsNode.Attributes(StringTable.ag(1772973210))
+                attrib5 = settingsNode.Attributes(StringTable.GetString(1772973210))
                 OptionsTextBox56.Text = attrib5.InnerText
-                attrib6 = settingsNode.Attributes(StringTable.ag(1772973306))
+                attrib6 = settingsNode.Attributes(StringTable.GetString(1772973306))
                 OptionsTextBox44.Text = attrib6.InnerText
-                attrib7 = settingsNode.Attributes(StringTable.ag(1772973274))
+                attrib7 = settingsNode.Attributes(StringTable.GetString(1772973274))
                 OptionsComboBox16.SelectedIndex = attrib7.InnerText
-                attrib8 = settingsNode.Attributes(StringTable.ag(1772973262))
+                attrib8 = settingsNode.Attributes(StringTable.GetString(1772973262))
                 OptionsTextBox32.Text = attrib8.InnerText
-                attrib9 = settingsNode.Attributes(StringTable.ag(1772973114))
+                attrib9 = settingsNode.Attributes(StringTable.GetString(1772973114))
                 OptionsTextBox36.Text = attrib9.InnerText
-                attrib10 = settingsNode.Attributes(StringTable.ag(1772973098))
+                attrib10 = settingsNode.Attributes(StringTable.GetString(1772973098))
                 OptionsComboBox8.SelectedIndex = attrib10.InnerText
-                attrib11 = settingsNode.Attributes(StringTable.ag(1772973061))
+                attrib11 = settingsNode.Attributes(StringTable.GetString(1772973061))
                 OptionsComboBox4.SelectedIndex = attrib11.InnerText
-                attrib12 = settingsNode.Attributes(StringTable.ag(1772973174))
+                attrib12 = settingsNode.Attributes(StringTable.GetString(1772973174))
                 OptionsTextBox52.Text = attrib12.InnerText
-                attrib13 = settingsNode.Attributes(StringTable.ag(1772973156))
+                attrib13 = settingsNode.Attributes(StringTable.GetString(1772973156))
                 OptionsTextBox752.Text = attrib13.InnerText
-                attrib14 = settingsNode.Attributes(StringTable.ag(1772973151))
+                attrib14 = settingsNode.Attributes(StringTable.GetString(1772973151))
                 OptionsTextBox712.Text = attrib14.InnerText
-                attrib15 = settingsNode.Attributes(StringTable.ag(1772973493))
+                attrib15 = settingsNode.Attributes(StringTable.GetString(1772973493))
                 OptionsTextBox716.Text = attrib15.InnerText
-                attrib16 = settingsNode.Attributes(StringTable.ag(1772973486))
+                attrib16 = settingsNode.Attributes(StringTable.GetString(1772973486))
                 OptionsTextBox700.Text = attrib16.InnerText
-                attrib17 = settingsNode.Attributes(StringTable.ag(1772973440))
+                attrib17 = settingsNode.Attributes(StringTable.GetString(1772973440))
                 OptionsTextBox7696.Text = attrib17.InnerText
 
                 ' Reached only after all eighteen attributes were applied.
                 SaveOptions()
                 ShowOptions()
 
-                MsgBox(StringTable.ag(1772973626), MsgBoxStyle.Information, Me.Text)
+                MsgBox(StringTable.GetString(1772973626), MsgBoxStyle.Information, Me.Text)
 
             Catch excpt As Exception
-                MsgBox(StringTable.ag(1772973573) & excpt.ToString)
+                MsgBox(StringTable.GetString(1772973573) & excpt.ToString)
             End Try
         End If
     End Sub
@@ -417,8 +417,8 @@ Partial Public Class Main
     ''' </summary>
     Private Sub ExportTertiarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button5.Click
         Dim SFD As New SaveFileDialog()
-        SFD.Title = StringTable.ag(1772972038)
-        SFD.Filter = StringTable.ag(1772972102)
+        SFD.Title = StringTable.GetString(1772972038)
+        SFD.Filter = StringTable.GetString(1772972102)
         SFD.RestoreDirectory = True
 
         If SFD.ShowDialog() = DialogResult.OK Then
@@ -432,81 +432,81 @@ Partial Public Class Main
                 Using xmlWrite As XmlWriter = XmlWriter.Create(SFD.FileName, writerSettings)
 
                     xmlWrite.WriteStartDocument()
-                    xmlWrite.WriteComment(StringTable.ag(1772970979))
-                    xmlWrite.WriteStartElement(StringTable.ag(1772970774))
+                    xmlWrite.WriteComment(StringTable.GetString(1772970979))
+                    xmlWrite.WriteStartElement(StringTable.GetString(1772970774))
                     ' This inner element key is the only name in the written file that differs
                     ' from the first two groups.
-                    xmlWrite.WriteStartElement(StringTable.ag(1772972487))
+                    xmlWrite.WriteStartElement(StringTable.GetString(1772972487))
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970866))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772970866))
                     xmlWrite.WriteValue(LayoutComboBox0.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970851))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772970851))
                     xmlWrite.WriteValue(LayoutTextBox24.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970835))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772970835))
                     xmlWrite.WriteValue(LayoutComboBox28.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772970824))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772970824))
                     xmlWrite.WriteValue(LayoutComboBox29.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973242))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973242))
                     xmlWrite.WriteValue(LayoutTextBox40.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973210))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973210))
                     xmlWrite.WriteValue(LayoutTextBox56.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973306))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973306))
                     xmlWrite.WriteValue(LayoutTextBox44.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973274))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973274))
                     xmlWrite.WriteValue(LayoutComboBox16.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973262))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973262))
                     xmlWrite.WriteValue(LayoutTextBox32.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973114))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973114))
                     xmlWrite.WriteValue(LayoutTextBox36.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973098))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973098))
                     xmlWrite.WriteValue(LayoutComboBox8.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973061))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973061))
                     xmlWrite.WriteValue(LayoutComboBox4.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973174))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973174))
                     xmlWrite.WriteValue(LayoutTextBox52.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973156))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973156))
                     xmlWrite.WriteValue(LayoutTextBox600.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973151))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973151))
                     xmlWrite.WriteValue(LayoutTextBox524.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973493))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973493))
                     xmlWrite.WriteValue(LayoutTextBox528.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973486))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973486))
                     xmlWrite.WriteValue(LayoutTextBox548.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973440))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973440))
                     xmlWrite.WriteValue(LayoutTextBox4016.Text)
                     xmlWrite.WriteEndAttribute()
 
@@ -516,7 +516,7 @@ Partial Public Class Main
                     xmlWrite.Flush()
 
 
-                    MsgBox(StringTable.ag(1772973566), MsgBoxStyle.Information, Me.Text)
+                    MsgBox(StringTable.GetString(1772973566), MsgBoxStyle.Information, Me.Text)
 
                 End Using
 
@@ -532,8 +532,8 @@ Partial Public Class Main
     ''' </summary>
     Private Sub ImportTertiarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button6.Click
         Dim OFD As New OpenFileDialog()
-        OFD.Title = StringTable.ag(1772972336)
-        OFD.Filter = StringTable.ag(1772972405)
+        OFD.Title = StringTable.GetString(1772972336)
+        OFD.Filter = StringTable.GetString(1772972405)
         OFD.RestoreDirectory = True
 
         If OFD.ShowDialog = DialogResult.OK Then
@@ -548,55 +548,55 @@ Partial Public Class Main
                 xmlDoc.Load(OFD.FileName)
                 ' Must select the element written by ExportTertiarySettings. A miss leaves
                 ' settingsNode as Nothing and the next line throws.
-                settingsNode = xmlDoc.SelectSingleNode(StringTable.ag(1772972594))
+                settingsNode = xmlDoc.SelectSingleNode(StringTable.GetString(1772972594))
 
-                attrib = settingsNode.Attributes(StringTable.ag(1772970866))
+                attrib = settingsNode.Attributes(StringTable.GetString(1772970866))
                 ' Implicit string-to-integer conversion. Non-numeric text or an index past the
                 ' last item throws, and "-1" clears the selection.
                 LayoutComboBox0.SelectedIndex = attrib.InnerText
-                attrib1 = settingsNode.Attributes(StringTable.ag(1772970851))
+                attrib1 = settingsNode.Attributes(StringTable.GetString(1772970851))
                 LayoutTextBox24.Text = attrib1.InnerText
-                attrib2 = settingsNode.Attributes(StringTable.ag(1772970835))
+                attrib2 = settingsNode.Attributes(StringTable.GetString(1772970835))
                 LayoutComboBox28.SelectedIndex = attrib2.InnerText
-                attrib3 = settingsNode.Attributes(StringTable.ag(1772970824))
+                attrib3 = settingsNode.Attributes(StringTable.GetString(1772970824))
                 LayoutComboBox29.SelectedIndex = attrib3.InnerText
-                attrib4 = settingsNode.Attributes(StringTable.ag(1772973242))
+                attrib4 = settingsNode.Attributes(StringTable.GetString(1772973242))
                 LayoutTextBox40.Text = attrib4.InnerText
-                attrib5 = settingsNode.Attributes(StringTable.ag(1772973210))
+                attrib5 = settingsNode.Attributes(StringTable.GetString(1772973210))
                 LayoutTextBox56.Text = attrib5.InnerText
-                attrib6 = settingsNode.Attributes(StringTable.ag(1772973306))
+                attrib6 = settingsNode.Attributes(StringTable.GetString(1772973306))
                 LayoutTextBox44.Text = attrib6.InnerText
-                attrib7 = settingsNode.Attributes(StringTable.ag(1772973274))
+                attrib7 = settingsNode.Attributes(StringTable.GetString(1772973274))
                 LayoutComboBox16.SelectedIndex = attrib7.InnerText
-                attrib8 = settingsNode.Attributes(StringTable.ag(1772973262))
+                attrib8 = settingsNode.Attributes(StringTable.GetString(1772973262))
                 LayoutTextBox32.Text = attrib8.InnerText
-                attrib9 = settingsNode.Attributes(StringTable.ag(1772973114))
+                attrib9 = settingsNode.Attributes(StringTable.GetString(1772973114))
                 LayoutTextBox36.Text = attrib9.InnerText
-                attrib10 = settingsNode.Attributes(StringTable.ag(1772973098))
+                attrib10 = settingsNode.Attributes(StringTable.GetString(1772973098))
                 LayoutComboBox8.SelectedIndex = attrib10.InnerText
-                attrib11 = settingsNode.Attributes(StringTable.ag(1772973061))
+                attrib11 = settingsNode.Attributes(StringTable.GetString(1772973061))
                 LayoutComboBox4.SelectedIndex = attrib11.InnerText
-                attrib12 = settingsNode.Attributes(StringTable.ag(1772973174))
+                attrib12 = settingsNode.Attributes(StringTable.GetString(1772973174))
                 LayoutTextBox52.Text = attrib12.InnerText
-                attrib13 = settingsNode.Attributes(StringTable.ag(1772973156))
+                attrib13 = settingsNode.Attributes(StringTable.GetString(1772973156))
                 LayoutTextBox600.Text = attrib13.InnerText
-                attrib14 = settingsNode.Attributes(StringTable.ag(1772973151))
+                attrib14 = settingsNode.Attributes(StringTable.GetString(1772973151))
                 LayoutTextBox524.Text = attrib14.InnerText
-                attrib15 = settingsNode.Attributes(StringTable.ag(1772973493))
+                attrib15 = settingsNode.Attributes(StringTable.GetString(1772973493))
                 LayoutTextBox528.Text = attrib15.InnerText
-                attrib16 = settingsNode.Attributes(StringTable.ag(1772973486))
+                attrib16 = settingsNode.Attributes(StringTable.GetString(1772973486))
                 LayoutTextBox548.Text = attrib16.InnerText
-                attrib17 = settingsNode.Attributes(StringTable.ag(1772973440))
+                attrib17 = settingsNode.Attributes(StringTable.GetString(1772973440))
                 LayoutTextBox4016.Text = attrib17.InnerText
 
                 ' Reached only after all eighteen attributes were applied.
                 SaveSettings2()
                 ShowLayout()
 
-                MsgBox(StringTable.ag(1772973626), MsgBoxStyle.Information, Me.Text)
+                MsgBox(StringTable.GetString(1772973626), MsgBoxStyle.Information, Me.Text)
 
             Catch excpt As Exception
-                MsgBox(StringTable.ag(1772973573) & excpt.ToString)
+                MsgBox(StringTable.GetString(1772973573) & excpt.ToString)
             End Try
         End If
     End Sub
@@ -608,8 +608,8 @@ Partial Public Class Main
     ''' </summary>
     Private Sub ExportQuaternarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button11.Click
         Dim SFD As New SaveFileDialog()
-        SFD.Title = StringTable.ag(1772972562)
-        SFD.Filter = StringTable.ag(1772972632)
+        SFD.Title = StringTable.GetString(1772972562)
+        SFD.Filter = StringTable.GetString(1772972632)
         SFD.RestoreDirectory = True
 
         If SFD.ShowDialog() = DialogResult.OK Then
@@ -623,58 +623,58 @@ Partial Public Class Main
                 Using xmlWrite As XmlWriter = XmlWriter.Create(SFD.FileName, writerSettings)
 
                     xmlWrite.WriteStartDocument()
-                    xmlWrite.WriteComment(StringTable.ag(1772973003))
-                    xmlWrite.WriteStartElement(StringTable.ag(1772972927))
+                    xmlWrite.WriteComment(StringTable.GetString(1772973003))
+                    xmlWrite.WriteStartElement(StringTable.GetString(1772972927))
                     ' This inner element name uses the same key that the other groups use for
                     ' their first attribute.
-                    xmlWrite.WriteStartElement(StringTable.ag(1772970866))
+                    xmlWrite.WriteStartElement(StringTable.GetString(1772970866))
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772972887))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772972887))
                     xmlWrite.WriteValue(FirstGroupTextBox16.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772972867))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772972867))
                     xmlWrite.WriteValue(FirstGroupTextBox20.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772975295))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772975295))
                     xmlWrite.WriteValue(FirstGroupTextBox14.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772975248))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772975248))
                     xmlWrite.WriteValue(FirstGroupTextBox15.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772975349))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772975349))
                     xmlWrite.WriteValue(FirstGroupTextBox24.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772975329))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772975329))
                     xmlWrite.WriteValue(FirstGroupTextBox36.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772975314))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772975314))
                     xmlWrite.WriteValue(FirstGroupTextBox10.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772975298))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772975298))
                     xmlWrite.WriteValue(FirstGroupTextBox11.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772975154))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772975154))
                     xmlWrite.WriteValue(FirstGroupTextBox52.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772975143))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772975143))
                     xmlWrite.WriteValue(FirstGroupTextBox0.Text)
                     xmlWrite.WriteEndAttribute()
 
                     ' This attribute key is also used by the other three groups.
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772973098))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772973098))
                     xmlWrite.WriteValue(FirstGroupTextBox4.Text)
                     xmlWrite.WriteEndAttribute()
 
-                    xmlWrite.WriteStartAttribute(StringTable.ag(1772975146))
+                    xmlWrite.WriteStartAttribute(StringTable.GetString(1772975146))
                     xmlWrite.WriteValue(FirstGroupTextBox40.Text)
                     xmlWrite.WriteEndAttribute()
 
@@ -684,7 +684,7 @@ Partial Public Class Main
                     xmlWrite.Flush()
 
 
-                    MsgBox(StringTable.ag(1772973566), MsgBoxStyle.Information, Me.Text)
+                    MsgBox(StringTable.GetString(1772973566), MsgBoxStyle.Information, Me.Text)
 
                 End Using
 
@@ -702,8 +702,8 @@ Partial Public Class Main
     ''' </summary>
     Private Sub ImportQuaternarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button12.Click
         Dim OFD As New OpenFileDialog()
-        OFD.Title = StringTable.ag(1772975108)
-        OFD.Filter = StringTable.ag(1772975175)
+        OFD.Title = StringTable.GetString(1772975108)
+        OFD.Filter = StringTable.GetString(1772975175)
         OFD.RestoreDirectory = True
 
         If OFD.ShowDialog = DialogResult.OK Then
@@ -718,41 +718,41 @@ Partial Public Class Main
                 xmlDoc.Load(OFD.FileName)
                 ' Must select the element written by ExportQuaternarySettings. A miss leaves
                 ' settingsNode as Nothing and the next line throws.
-                settingsNode = xmlDoc.SelectSingleNode(StringTable.ag(1772975462))
+                settingsNode = xmlDoc.SelectSingleNode(StringTable.GetString(1772975462))
 
-                attrib = settingsNode.Attributes(StringTable.ag(1772972887))
+                attrib = settingsNode.Attributes(StringTable.GetString(1772972887))
                 FirstGroupTextBox16.Text = attrib.InnerText
-                attrib1 = settingsNode.Attributes(StringTable.ag(1772972867))
+                attrib1 = settingsNode.Attributes(StringTable.GetString(1772972867))
                 FirstGroupTextBox20.Text = attrib1.InnerText
-                attrib2 = settingsNode.Attributes(StringTable.ag(1772975295))
+                attrib2 = settingsNode.Attributes(StringTable.GetString(1772975295))
                 FirstGroupTextBox14.Text = attrib2.InnerText
-                attrib3 = settingsNode.Attributes(StringTable.ag(1772975248))
+                attrib3 = settingsNode.Attributes(StringTable.GetString(1772975248))
                 FirstGroupTextBox15.Text = attrib3.InnerText
-                attrib4 = settingsNode.Attributes(StringTable.ag(1772975349))
+                attrib4 = settingsNode.Attributes(StringTable.GetString(1772975349))
                 FirstGroupTextBox24.Text = attrib4.InnerText
-                attrib5 = settingsNode.Attributes(StringTable.ag(1772975329))
+                attrib5 = settingsNode.Attributes(StringTable.GetString(1772975329))
                 FirstGroupTextBox36.Text = attrib5.InnerText
-                attrib6 = settingsNode.Attributes(StringTable.ag(1772975314))
+                attrib6 = settingsNode.Attributes(StringTable.GetString(1772975314))
                 FirstGroupTextBox10.Text = attrib6.InnerText
-                attrib7 = settingsNode.Attributes(StringTable.ag(1772975298))
+                attrib7 = settingsNode.Attributes(StringTable.GetString(1772975298))
                 FirstGroupTextBox11.Text = attrib7.InnerText
-                attrib8 = settingsNode.Attributes(StringTable.ag(1772975154))
+                attrib8 = settingsNode.Attributes(StringTable.GetString(1772975154))
                 FirstGroupTextBox52.Text = attrib8.InnerText
-                attrib9 = settingsNode.Attributes(StringTable.ag(1772975143))
+                attrib9 = settingsNode.Attributes(StringTable.GetString(1772975143))
                 FirstGroupTextBox0.Text = attrib9.InnerText
-                attrib10 = settingsNode.Attributes(StringTable.ag(1772973098))
+                attrib10 = settingsNode.Attributes(StringTable.GetString(1772973098))
                 FirstGroupTextBox4.Text = attrib10.InnerText
-                attrib11 = settingsNode.Attributes(StringTable.ag(1772975146))
+                attrib11 = settingsNode.Attributes(StringTable.GetString(1772975146))
                 FirstGroupTextBox40.Text = attrib11.InnerText
 
                 ' Reached only after all twelve fields were filled.
                 SaveFirstGroup()
                 ShowFirstGroup()
 
-                MsgBox(StringTable.ag(1772973626), MsgBoxStyle.Information, Me.Text)
+                MsgBox(StringTable.GetString(1772973626), MsgBoxStyle.Information, Me.Text)
 
             Catch excpt As Exception
-                MsgBox(StringTable.ag(1772973573) & excpt.ToString)
+                MsgBox(StringTable.GetString(1772973573) & excpt.ToString)
             End Try
         End If
     End Sub

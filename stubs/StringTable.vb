@@ -30,8 +30,4 @@ Public Module StringTable
         Return "s" & id
     End Function
 
-    Public Function ag(ByVal id As Integer) As String
-        Return GetString(id)
-    End Function
-
 End Module
