@@ -7,7 +7,7 @@ Partial Public Class Main
     ''' Reads a full set of values from a user-chosen XML file into the form's controls, then runs
     ''' the dependent save and show steps. Cancelling the dialog leaves everything unchanged.
     ''' </summary>
-    Private Sub LoadSettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button24.Click
+    Private Sub ImportAll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button24.Click
         Dim OpenFileDialog1 As New OpenFileDialog
         OpenFileDialog1.Title = StringTable.GetString(1772976664)
         OpenFileDialog1.Filter = StringTable.GetString(1772976733)
@@ -313,7 +313,7 @@ Partial Public Class Main
                 SixthGroupTextBox40.Text = attribute12.InnerText
 
                 ' These nine boxes and the attribute names read here are the same ones
-                ' SaveFlatXmlClick writes, in the same order.
+                ' ExportTableOne writes, in the same order.
                 node = xnaxml.SelectSingleNode(StringTable.GetString(1772946442))
                 attribute19 = node.Attributes(StringTable.GetString(1772976526))
                 TableOneTextBox84.Text = attribute19.InnerText
@@ -334,7 +334,7 @@ Partial Public Class Main
                 attribute27 = node.Attributes(StringTable.GetString(1772976482))
                 TableOneTextBox12.Text = attribute27.InnerText
 
-                ' The boxes read from this node and the next two are the ones SaveNestedXmlClick
+                ' The boxes read from this node and the next two are the ones ExportTableTwo
                 ' writes into its three child elements. Each element uses the same attribute names
                 ' as the node read here.
                 node = xnaxml.SelectSingleNode(StringTable.GetString(1772946515))
@@ -428,7 +428,7 @@ Partial Public Class Main
                 SaveFourthGroup()
                 SaveFifthGroup()
                 SaveSixthGroup()
-                SaveSettings2()
+                SaveLayout
                 SaveOptions()
                 SaveSettings()
                 ShowLayout()
@@ -462,7 +462,7 @@ Partial Public Class Main
     ''' are written as they stand, with no number or range check, so an empty box becomes an empty
     ''' attribute.
     ''' </summary>
-    Private Sub SaveFlatXmlClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveXFGValuesToolStripMenuItem.Click
+    Private Sub ExportTableOne(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveXFGValuesToolStripMenuItem.Click
         Dim SaveFileDialog1 As New SaveFileDialog
         SaveFileDialog1.Title = StringTable.GetString(1772947129)
         SaveFileDialog1.Filter = StringTable.GetString(1772947174)
@@ -531,7 +531,7 @@ Partial Public Class Main
     ''' Writes three child elements under one root, one per node group, to a user-chosen file. The
     ''' first two elements carry the same attribute names and are told apart only by element name.
     ''' </summary>
-    Private Sub SaveNestedXmlClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveXRGValuesToolStripMenuItem.Click
+    Private Sub ExportTableTwo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveXRGValuesToolStripMenuItem.Click
         Dim SaveFileDialog1 As New SaveFileDialog
         SaveFileDialog1.Title = StringTable.GetString(1772947350)
         SaveFileDialog1.Filter = StringTable.GetString(1772947423)

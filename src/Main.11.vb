@@ -5,10 +5,10 @@ Partial Public Class Main
 
     ''' <summary>
     ''' Writes one root element holding three child elements. The first two carry the same four
-    ''' attribute names, and the third carries eight others. LoadFullSettings reads these names back
+    ''' attribute names, and the third carries eight others. ImportTableThree reads these names back
     ''' into exactly these boxes, so adding or renaming a value means changing both methods.
     ''' </summary>
-    Private Sub SaveSettingsToXml(sender As Object, e As EventArgs) Handles button9.Click
+    Private Sub ExportTableThree(sender As Object, e As EventArgs) Handles button9.Click
         Dim dialog As New SaveFileDialog()
         dialog.Title = StringTable.GetString(1772945553)
         ' Setting Filter throws ArgumentException unless the string is made of description|pattern
@@ -110,7 +110,7 @@ Partial Public Class Main
     ''' Copies nine attributes from a single selected element into the boxes, then runs the
     ''' table-one pair.
     ''' </summary>
-    Private Sub LoadBasicSettings(sender As Object, e As EventArgs) Handles button7.Click
+    Private Sub ImportTableOne(sender As Object, e As EventArgs) Handles button7.Click
         Dim dialog As New OpenFileDialog()
         dialog.Title = StringTable.GetString(1772945808)
         dialog.Filter = StringTable.GetString(1772945874)
@@ -160,10 +160,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Reads the same three element paths as LoadFullSettings, but into a different set of boxes.
+    ''' Reads the same three element paths as ImportTableThree, but into a different set of boxes.
     ''' It then runs SaveTableTwo followed by LoadTableTwo.
     ''' </summary>
-    Private Sub LoadExtendedSettings(sender As Object, e As EventArgs) Handles button8.Click
+    Private Sub ImportTableTwo(sender As Object, e As EventArgs) Handles button8.Click
         Dim dialog As New OpenFileDialog()
         dialog.Title = StringTable.GetString(1772946156)
         dialog.Filter = StringTable.GetString(1772945966)
@@ -223,11 +223,11 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Fills the same boxes SaveSettingsToXml writes, group by group and under the same attribute
+    ''' Fills the same boxes ExportTableThree writes, group by group and under the same attribute
     ''' names, so a saved file loads back into the boxes it came from. It then runs SaveTableThree
     ''' followed by LoadTableThree.
     ''' </summary>
-    Private Sub LoadFullSettings(sender As Object, e As EventArgs) Handles button10.Click
+    Private Sub ImportTableThree(sender As Object, e As EventArgs) Handles button10.Click
         Dim dialog As New OpenFileDialog()
         dialog.Title = StringTable.GetString(1772946286)
         dialog.Filter = StringTable.GetString(1772948648)
@@ -239,7 +239,7 @@ Partial Public Class Main
                 Dim attribute5, attribute6, attribute7, attribute8, attribute9, attribute10, attribute11, attribute12 As XmlAttribute
                 Dim node As XmlNode
                 document.Load(dialog.FileName)
-                ' As in LoadExtendedSettings, a missing element or attribute stops the load part
+                ' As in ImportTableTwo, a missing element or attribute stops the load part
                 ' way and leaves the earlier boxes filled.
                 node = document.SelectSingleNode(StringTable.GetString(1772946368))
                 attribute11 = node.Attributes(StringTable.GetString(1772976526))

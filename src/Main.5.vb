@@ -1,7 +1,7 @@
 Partial Public Class Main
     Inherits Form
 
-    Private Sub SaveSettings2()
+    Private Sub SaveLayout
         ' SelectedIndex is -1 when nothing is chosen, so the +1 stores 0 in that case and the list
         ' index otherwise.
         Dim selection1 As Integer = LayoutComboBox0.SelectedIndex + 1

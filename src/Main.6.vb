@@ -8,7 +8,7 @@ Partial Public Class Main
     ''' raised it. Any value field added to the form needs its own check in this list, placed before
     ''' the saves, or an empty value in it will reach the save methods.
     ''' </summary>
-    Private Sub ValidateRequiredFields(ByVal sender As Object, ByVal e As EventArgs) Handles toolStripButton2.Click
+    Private Sub SaveAll(ByVal sender As Object, ByVal e As EventArgs) Handles toolStripButton2.Click
         ' When one side is a String, comparing it to Nothing with the equals operator is true both
         ' for Nothing and for an empty string. This one test therefore catches a cleared box and a
         ' box that never got text. Text made only of spaces is not empty and passes. So does text
@@ -659,7 +659,7 @@ Partial Public Class Main
         ' reloaded. Stored settings can then differ from what the form shows.
         SaveSettings()
         SaveOptions()
-        SaveSettings2()
+        SaveLayout
         SaveFirstGroup()
         SaveSecondGroup()
         SaveThirdGroup()

@@ -6,9 +6,9 @@ Partial Public Class Main
     ''' <summary>
     ''' Writes the first group of controls as attributes of one element nested inside a root
     ''' element. Each attribute key must stay paired with the same control as in
-    ''' ImportPrimarySettings, or a saved file will load values into the wrong fields.
+    ''' ImportSettings, or a saved file will load values into the wrong fields.
     ''' </summary>
-    Private Sub ExportPrimarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button1.Click
+    Private Sub ExportSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button1.Click
         Dim SFD As New SaveFileDialog()
         SFD.Title = StringTable.GetString(1772970530)
         SFD.Filter = StringTable.GetString(1772970594)
@@ -132,11 +132,11 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Loads a file written by ExportPrimarySettings back into the same controls. Attributes are
+    ''' Loads a file written by ExportSettings back into the same controls. Attributes are
     ''' applied one at a time. If one fails, the controls set before it keep their new values, and
     ''' SaveSettings and ShowSettings are not called.
     ''' </summary>
-    Private Sub ImportPrimarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button2.Click
+    Private Sub ImportSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button2.Click
         Dim OFD As New OpenFileDialog()
         OFD.Title = StringTable.GetString(1772973528)
         OFD.Filter = StringTable.GetString(1772973341)
@@ -222,9 +222,9 @@ Partial Public Class Main
     ''' <summary>
     ''' Same layout as the primary export, with the same comment, root and attribute keys. Only the
     ''' inner element key and the controls differ. Each key must stay paired with the same control
-    ''' as in ImportSecondarySettings.
+    ''' as in ImportOptions.
     ''' </summary>
-    Private Sub ExportSecondarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button3.Click
+    Private Sub ExportOptions(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button3.Click
         Dim SFD As New SaveFileDialog()
         SFD.Title = StringTable.GetString(1772973578)
         SFD.Filter = StringTable.GetString(1772973642)
@@ -336,11 +336,11 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Mirror of ExportSecondarySettings, with the same rules as ImportPrimarySettings. Values are
+    ''' Mirror of ExportOptions, with the same rules as ImportSettings. Values are
     ''' applied one at a time with no rollback, and list indexes come from implicit
     ''' string-to-integer conversion.
     ''' </summary>
-    Private Sub ImportSecondarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button4.Click
+    Private Sub ImportOptions(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button4.Click
         Dim OFD As New OpenFileDialog()
         OFD.Title = StringTable.GetString(1772973860)
         OFD.Filter = StringTable.GetString(1772973945)
@@ -356,7 +356,7 @@ Partial Public Class Main
                 ' No resolver, so external DTDs and entities named in the file are not fetched.
                 xmlDoc.XmlResolver = Nothing
                 xmlDoc.Load(OFD.FileName)
-                ' Must select the element written by ExportSecondarySettings. A miss leaves
+                ' Must select the element written by ExportOptions. A miss leaves
                 ' settingsNode as Nothing and the next line throws.
                 settingsNode = xmlDoc.SelectSingleNode(StringTable.GetString(1772972070))
 
@@ -413,9 +413,9 @@ Partial Public Class Main
 
     ''' <summary>
     ''' Same layout and attribute keys as the first two groups, with its own inner element key and
-    ''' controls. Each key must stay paired with the same control as in ImportTertiarySettings.
+    ''' controls. Each key must stay paired with the same control as in ImportLayout.
     ''' </summary>
-    Private Sub ExportTertiarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button5.Click
+    Private Sub ExportLayout(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button5.Click
         Dim SFD As New SaveFileDialog()
         SFD.Title = StringTable.GetString(1772972038)
         SFD.Filter = StringTable.GetString(1772972102)
@@ -527,10 +527,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Mirror of ExportTertiarySettings. A failure partway leaves earlier controls changed and
-    ''' skips SaveSettings2 and ShowLayout.
+    ''' Mirror of ExportLayout. A failure partway leaves earlier controls changed and
+    ''' skips SaveLayout and ShowLayout.
     ''' </summary>
-    Private Sub ImportTertiarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button6.Click
+    Private Sub ImportLayout(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button6.Click
         Dim OFD As New OpenFileDialog()
         OFD.Title = StringTable.GetString(1772972336)
         OFD.Filter = StringTable.GetString(1772972405)
@@ -546,7 +546,7 @@ Partial Public Class Main
                 ' No resolver, so external DTDs and entities named in the file are not fetched.
                 xmlDoc.XmlResolver = Nothing
                 xmlDoc.Load(OFD.FileName)
-                ' Must select the element written by ExportTertiarySettings. A miss leaves
+                ' Must select the element written by ExportLayout. A miss leaves
                 ' settingsNode as Nothing and the next line throws.
                 settingsNode = xmlDoc.SelectSingleNode(StringTable.GetString(1772972594))
 
@@ -590,7 +590,7 @@ Partial Public Class Main
                 LayoutTextBox4016.Text = attrib17.InnerText
 
                 ' Reached only after all eighteen attributes were applied.
-                SaveSettings2()
+                SaveLayout
                 ShowLayout()
 
                 MsgBox(StringTable.GetString(1772973626), MsgBoxStyle.Information, Me.Text)
@@ -604,9 +604,9 @@ Partial Public Class Main
     ''' <summary>
     ''' The fourth group holds only text fields, twelve attributes in all, and uses its own comment
     ''' and root keys. Its attribute keys mostly differ from the other groups. Each must stay paired
-    ''' with the same control as in ImportQuaternarySettings.
+    ''' with the same control as in ImportFirstGroup.
     ''' </summary>
-    Private Sub ExportQuaternarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button11.Click
+    Private Sub ExportFirstGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button11.Click
         Dim SFD As New SaveFileDialog()
         SFD.Title = StringTable.GetString(1772972562)
         SFD.Filter = StringTable.GetString(1772972632)
@@ -696,11 +696,11 @@ Partial Public Class Main
 
 
     ''' <summary>
-    ''' Mirror of ExportQuaternarySettings. Every value is assigned as text, so no index conversion
+    ''' Mirror of ExportFirstGroup. Every value is assigned as text, so no index conversion
     ''' can fail. Failures come only from loading, a missing node or a missing attribute. Fields set
     ''' before the failure keep their new values.
     ''' </summary>
-    Private Sub ImportQuaternarySettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles button12.Click
+    Private Sub ImportFirstGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button12.Click
         Dim OFD As New OpenFileDialog()
         OFD.Title = StringTable.GetString(1772975108)
         OFD.Filter = StringTable.GetString(1772975175)
@@ -716,7 +716,7 @@ Partial Public Class Main
                 ' No resolver, so external DTDs and entities named in the file are not fetched.
                 xmlDoc.XmlResolver = Nothing
                 xmlDoc.Load(OFD.FileName)
-                ' Must select the element written by ExportQuaternarySettings. A miss leaves
+                ' Must select the element written by ExportFirstGroup. A miss leaves
                 ' settingsNode as Nothing and the next line throws.
                 settingsNode = xmlDoc.SelectSingleNode(StringTable.GetString(1772975462))
 

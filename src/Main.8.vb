@@ -8,11 +8,11 @@ Partial Public Class Main
     ''' <summary>
     ''' Writes one XML file holding a declaration, a comment and a str12_extt element. Inside is one
     ''' str13_Comput element whose twelve attributes carry this group's box texts. Each attribute
-    ''' name must stay paired with the same box as in ImportGroupOneXml, or a round trip puts values
+    ''' name must stay paired with the same box as in ImportSecondGroup, or a round trip puts values
     ''' in the wrong boxes. For example, SecondGroupTextBox36 is written under str63 and read back from
     ''' str63.
     ''' </summary>
-    Private Sub ExportGroupOneXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button13.Click
+    Private Sub ExportSecondGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button13.Click
         Dim saveFileDialog1 As New SaveFileDialog()
 
         saveFileDialog1.Title = My.Resources.str3000_btnExp
@@ -97,11 +97,11 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Loads a file written by ExportGroupOneXml into the same twelve boxes, then saves and
+    ''' Loads a file written by ExportSecondGroup into the same twelve boxes, then saves and
     ''' redisplays the group. A file that is not well-formed, lacks the element or lacks any
     ''' attribute ends in the Catch below.
     ''' </summary>
-    Private Sub ImportGroupOneXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button14.Click
+    Private Sub ImportSecondGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button14.Click
         Dim openFileDialog1 As New OpenFileDialog()
         openFileDialog1.Title = My.Resources.str3001_btnImp
         openFileDialog1.Filter = My.Resources.str52_open_filer
@@ -181,10 +181,10 @@ Partial Public Class Main
 #Region ".xmlImpExp copy cfg rnk"
 
     ''' <summary>
-    ''' Same layout as ExportGroupOneXml, using this group's boxes in the same attribute order. Any
-    ''' change here must be mirrored in ImportGroupTwoXml.
+    ''' Same layout as ExportSecondGroup, using this group's boxes in the same attribute order. Any
+    ''' change here must be mirrored in ImportThirdGroup.
     ''' </summary>
-    Private Sub ExportGroupTwoXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button15.Click
+    Private Sub ExportThirdGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button15.Click
         Dim saveFileDialog1 As New SaveFileDialog()
 
         saveFileDialog1.Title = My.Resources.str3000_btnExp
@@ -253,10 +253,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same steps and failure behaviour as ImportGroupOneXml. It reads into the boxes that
-    ''' ExportGroupTwoXml writes, then calls SaveThirdGroup and ShowThirdGroup.
+    ''' Same steps and failure behaviour as ImportSecondGroup. It reads into the boxes that
+    ''' ExportThirdGroup writes, then calls SaveThirdGroup and ShowThirdGroup.
     ''' </summary>
-    Private Sub ImportGroupTwoXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button16.Click
+    Private Sub ImportThirdGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button16.Click
         Dim openFileDialog1 As New OpenFileDialog()
         openFileDialog1.Title = My.Resources.str3001_btnImp
         openFileDialog1.Filter = My.Resources.str54_open_filer
@@ -320,10 +320,10 @@ Partial Public Class Main
 #Region ".xmlImpExp copy cfg rnk"
 
     ''' <summary>
-    ''' Same layout as ExportGroupOneXml. The box for each attribute must match ImportGroupThreeXml,
+    ''' Same layout as ExportSecondGroup. The box for each attribute must match ImportFourthGroup,
     ''' for example FourthGroupTextBox24 under str62.
     ''' </summary>
-    Private Sub ExportGroupThreeXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button17.Click
+    Private Sub ExportFourthGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button17.Click
         Dim saveFileDialog1 As New SaveFileDialog()
 
         saveFileDialog1.Title = My.Resources.str3000_btnExp
@@ -392,10 +392,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same steps as ImportGroupOneXml, reading into the boxes ExportGroupThreeXml writes, then
+    ''' Same steps as ImportSecondGroup, reading into the boxes ExportFourthGroup writes, then
     ''' calling SaveFourthGroup and ShowFourthGroup.
     ''' </summary>
-    Private Sub ImportGroupThreeXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button18.Click
+    Private Sub ImportFourthGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button18.Click
         Dim openFileDialog1 As New OpenFileDialog()
         openFileDialog1.Title = My.Resources.str3001_btnImp
         openFileDialog1.Filter = My.Resources.str56_open_filer
@@ -461,9 +461,9 @@ Partial Public Class Main
     ''' <summary>
     ''' This group mixes FifthGroupTextBox16 to FifthGroupTextBox40 with the other
     ''' InputBox getters. The pairing of each with its attribute must still match
-    ''' ImportGroupFourXml.
+    ''' ImportFifthGroup.
     ''' </summary>
-    Private Sub ExportGroupFourXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button19.Click
+    Private Sub ExportFifthGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button19.Click
         Dim saveFileDialog1 As New SaveFileDialog()
 
         saveFileDialog1.Title = My.Resources.str3000_btnExp
@@ -532,10 +532,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same steps as ImportGroupOneXml, reading into the boxes ExportGroupFourXml writes, then
+    ''' Same steps as ImportSecondGroup, reading into the boxes ExportFifthGroup writes, then
     ''' calling SaveFifthGroup and ShowFifthGroup.
     ''' </summary>
-    Private Sub ImportGroupFourXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button20.Click
+    Private Sub ImportFifthGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button20.Click
         Dim openFileDialog1 As New OpenFileDialog()
         openFileDialog1.Title = My.Resources.str3001_btnImp
         openFileDialog1.Filter = My.Resources.str58_open_filer
@@ -599,10 +599,10 @@ Partial Public Class Main
 #Region ".xmlImpExp copy cfg rnk"
 
     ''' <summary>
-    ''' Same layout as ExportGroupOneXml. SixthGroupTextBox16 down to SixthGroupTextBox40 go to str14_avail
-    ''' through str69 in that order, and ImportGroupFiveXml must read them back in the same order.
+    ''' Same layout as ExportSecondGroup. SixthGroupTextBox16 down to SixthGroupTextBox40 go to str14_avail
+    ''' through str69 in that order, and ImportSixthGroup must read them back in the same order.
     ''' </summary>
-    Private Sub ExportGroupFiveXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button21.Click
+    Private Sub ExportSixthGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button21.Click
         Dim saveFileDialog1 As New SaveFileDialog()
 
         saveFileDialog1.Title = My.Resources.str3000_btnExp
@@ -671,10 +671,10 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same steps as ImportGroupOneXml, reading into the boxes ExportGroupFiveXml writes, then
+    ''' Same steps as ImportSecondGroup, reading into the boxes ExportSixthGroup writes, then
     ''' calling SaveSixthGroup and ShowSixthGroup.
     ''' </summary>
-    Private Sub ImportGroupFiveXml(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button22.Click
+    Private Sub ImportSixthGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button22.Click
         Dim openFileDialog1 As New OpenFileDialog()
         openFileDialog1.Title = My.Resources.str3001_btnImp
         openFileDialog1.Filter = My.Resources.str60_open_filer
@@ -744,7 +744,7 @@ Partial Public Class Main
     ''' 100 + (400.5 - 150) gives 350.5, which becomes 350. A help form wider than this form lands
     ''' left of its edge: a 600-wide help form over a 400-wide form gets X = Location.X - 100.
     ''' </summary>
-    Private Sub CenterChildForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles toolStripButton5.Click
+    Private Sub ShowHelp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles toolStripButton5.Click
         My.Forms.LoadHelpAtStartup.Close()
         ' The position is set after Close and before Show, so the help form appears at the new
         ' place. Each reference calls My.Forms.LoadHelpAtStartup again, so the width

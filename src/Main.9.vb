@@ -7,7 +7,7 @@ Partial Public Class Main
     ''' element of nine attributes, then two parent elements. Each parent holds three children with
     ''' four, four and eight attributes. Nothing on the form is changed. sender and e are not read.
     ''' </summary>
-    Private Sub SaveSettingsToFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button23.Click
+    Private Sub ExportAll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button23.Click
 
         ' Everything before the Try, including setting the filter and showing the dialog, sits
         ' outside the error handler. A failure here is not reported by the message box below.
