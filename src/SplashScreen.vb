@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports System.Drawing
 Imports System
 Partial Public Class SplashScreen
-    Public Shared imaSplashScreen As Image = StringResources.SplashScreen
+    Public Shared imaSplashScreen As Image = DialogueResources.SplashScreen
 
     Private Sub InitializePainting()
 

@@ -8,7 +8,7 @@ Option Explicit On
 <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"), _
  Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
  Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
-Friend Module StringResources
+Friend Module DialogueResources
 
     Private resourceMan As Global.System.Resources.ResourceManager
 
@@ -21,7 +21,7 @@ Friend Module StringResources
     Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
         Get
             If Object.ReferenceEquals(resourceMan, Nothing) Then
-                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("JalbeZa.com_06B_Pro_Tweaker.DialogueResources", GetType(StringResources).Assembly)
+                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("JalbeZa.com_06B_Pro_Tweaker.DialogueResources", GetType(DialogueResources).Assembly)
                 resourceMan = temp
             End If
             Return resourceMan
