@@ -344,17 +344,17 @@ Partial Public Class Main
     ''' characters from the string table, and discards every other key before it reaches the box.
     ''' </summary>
     Private Sub FirstGroupTextBox40_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox40.KeyPress
-        Dim handled As Boolean = False
+        Dim isAllowed As Boolean = False
         ' A period passes only while the box's text holds none.
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         ' Character 8 is backspace. Letting it through keeps deleting possible, since the final
         ' check would otherwise discard it as non-numeric.
         If e.KeyChar = Convert.ToChar(8) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         ' Convert.ToChar(String) throws unless the string is exactly one character long. The table
         ' entries 1772948905 and 1772948888 must therefore stay single characters, or every
@@ -362,11 +362,11 @@ Partial Public Class Main
         ' only at the start of this box's text and only while it does not already hold it.
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
             ' Exit Sub is what keeps this character. Without it, the ElseIf at the end would turn
             ' it back into ChrW(0). The branch is taken only while FirstGroupTextBox16's text still
             ' lacks the character.
@@ -374,8 +374,8 @@ Partial Public Class Main
         End If
         ' Setting KeyChar to ChrW(0) makes the text box discard the keystroke. Digits survive
         ' because IsNumeric accepts them. Any other key survives only if one of the checks above
-        ' set handled.
-        If Not IsNumeric(e.KeyChar) And handled = False Then
+        ' set isAllowed.
+        If Not IsNumeric(e.KeyChar) And isAllowed = False Then
             e.KeyChar = ChrW(0)
         ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ChrW(0)
@@ -387,25 +387,25 @@ Partial Public Class Main
     ''' FirstGroupTextBox16's text. A change to one copy has to be made in every copy.
     ''' </summary>
     Private Sub FirstGroupTextBox4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox4.KeyPress
-        Dim handled As Boolean = False
+        Dim isAllowed As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(8) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
             Exit Sub
         End If
-        If Not IsNumeric(e.KeyChar) And handled = False Then
+        If Not IsNumeric(e.KeyChar) And isAllowed = False Then
             e.KeyChar = ChrW(0)
         ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ChrW(0)
@@ -416,25 +416,25 @@ Partial Public Class Main
     ''' A copy of FirstGroupTextBox40_KeyPress, and it must be kept identical to it.
     ''' </summary>
     Private Sub FirstGroupTextBox0_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox0.KeyPress
-        Dim handled As Boolean = False
+        Dim isAllowed As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(8) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
             Exit Sub
         End If
-        If Not IsNumeric(e.KeyChar) And handled = False Then
+        If Not IsNumeric(e.KeyChar) And isAllowed = False Then
             e.KeyChar = ChrW(0)
         ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ChrW(0)
@@ -445,25 +445,25 @@ Partial Public Class Main
     ''' Follows the same key rules as FirstGroupTextBox40_KeyPress, so edit both together.
     ''' </summary>
     Private Sub FirstGroupTextBox52_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox52.KeyPress
-        Dim handled As Boolean = False
+        Dim isAllowed As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(8) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
             Exit Sub
         End If
-        If Not IsNumeric(e.KeyChar) And handled = False Then
+        If Not IsNumeric(e.KeyChar) And isAllowed = False Then
             e.KeyChar = ChrW(0)
         ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ChrW(0)
@@ -474,25 +474,25 @@ Partial Public Class Main
     ''' A copy of FirstGroupTextBox40_KeyPress. Its Exit Sub matters here for the same reason.
     ''' </summary>
     Private Sub FirstGroupTextBox11_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox11.KeyPress
-        Dim handled As Boolean = False
+        Dim isAllowed As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(8) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
             Exit Sub
         End If
-        If Not IsNumeric(e.KeyChar) And handled = False Then
+        If Not IsNumeric(e.KeyChar) And isAllowed = False Then
             e.KeyChar = ChrW(0)
         ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ChrW(0)
@@ -503,25 +503,25 @@ Partial Public Class Main
     ''' Follows the same key rules as FirstGroupTextBox40_KeyPress.
     ''' </summary>
     Private Sub FirstGroupTextBox10_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox10.KeyPress
-        Dim handled As Boolean = False
+        Dim isAllowed As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(8) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
             Exit Sub
         End If
-        If Not IsNumeric(e.KeyChar) And handled = False Then
+        If Not IsNumeric(e.KeyChar) And isAllowed = False Then
             e.KeyChar = ChrW(0)
         ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ChrW(0)
@@ -532,25 +532,25 @@ Partial Public Class Main
     ''' A copy of FirstGroupTextBox40_KeyPress, and it must be kept in step with it.
     ''' </summary>
     Private Sub FirstGroupTextBox36_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox36.KeyPress
-        Dim handled As Boolean = False
+        Dim isAllowed As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(8) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
             Exit Sub
         End If
-        If Not IsNumeric(e.KeyChar) And handled = False Then
+        If Not IsNumeric(e.KeyChar) And isAllowed = False Then
             e.KeyChar = ChrW(0)
         ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ChrW(0)
@@ -561,25 +561,25 @@ Partial Public Class Main
     ''' Follows the same key rules as FirstGroupTextBox40_KeyPress.
     ''' </summary>
     Private Sub FirstGroupTextBox24_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox24.KeyPress
-        Dim handled As Boolean = False
+        Dim isAllowed As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(8) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
             Exit Sub
         End If
-        If Not IsNumeric(e.KeyChar) And handled = False Then
+        If Not IsNumeric(e.KeyChar) And isAllowed = False Then
             e.KeyChar = ChrW(0)
         ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ChrW(0)
@@ -590,25 +590,25 @@ Partial Public Class Main
     ''' A copy of FirstGroupTextBox40_KeyPress, and it must be kept in step with it.
     ''' </summary>
     Private Sub FirstGroupTextBox15_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox15.KeyPress
-        Dim handled As Boolean = False
+        Dim isAllowed As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(8) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
             Exit Sub
         End If
-        If Not IsNumeric(e.KeyChar) And handled = False Then
+        If Not IsNumeric(e.KeyChar) And isAllowed = False Then
             e.KeyChar = ChrW(0)
         ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ChrW(0)
@@ -619,25 +619,25 @@ Partial Public Class Main
     ''' Follows the same key rules as FirstGroupTextBox40_KeyPress.
     ''' </summary>
     Private Sub FirstGroupTextBox14_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox14.KeyPress
-        Dim handled As Boolean = False
+        Dim isAllowed As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(8) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
             Exit Sub
         End If
-        If Not IsNumeric(e.KeyChar) And handled = False Then
+        If Not IsNumeric(e.KeyChar) And isAllowed = False Then
             e.KeyChar = ChrW(0)
         ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ChrW(0)
@@ -648,25 +648,25 @@ Partial Public Class Main
     ''' A copy of FirstGroupTextBox40_KeyPress, and it must be kept in step with it.
     ''' </summary>
     Private Sub FirstGroupTextBox20_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox20.KeyPress
-        Dim handled As Boolean = False
+        Dim isAllowed As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(8) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
             Exit Sub
         End If
-        If Not IsNumeric(e.KeyChar) And handled = False Then
+        If Not IsNumeric(e.KeyChar) And isAllowed = False Then
             e.KeyChar = ChrW(0)
         ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ChrW(0)
@@ -677,25 +677,25 @@ Partial Public Class Main
     ''' Follows the same key rules as FirstGroupTextBox40_KeyPress.
     ''' </summary>
     Private Sub FirstGroupTextBox16_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstGroupTextBox16.KeyPress
-        Dim handled As Boolean = False
+        Dim isAllowed As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(8) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
             Exit Sub
         End If
-        If Not IsNumeric(e.KeyChar) And handled = False Then
+        If Not IsNumeric(e.KeyChar) And isAllowed = False Then
             e.KeyChar = ChrW(0)
         ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ChrW(0)
@@ -706,25 +706,25 @@ Partial Public Class Main
     ''' A copy of FirstGroupTextBox40_KeyPress, and it must be kept in step with it.
     ''' </summary>
     Private Sub ThirdGroupTextBox24_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ThirdGroupTextBox24.KeyPress
-        Dim handled As Boolean = False
+        Dim isAllowed As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(8) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
             Exit Sub
         End If
-        If Not IsNumeric(e.KeyChar) And handled = False Then
+        If Not IsNumeric(e.KeyChar) And isAllowed = False Then
             e.KeyChar = ChrW(0)
         ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ChrW(0)
@@ -735,25 +735,25 @@ Partial Public Class Main
     ''' Follows the same key rules as FirstGroupTextBox40_KeyPress.
     ''' </summary>
     Private Sub FifthGroupTextBox4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FifthGroupTextBox4.KeyPress
-        Dim handled As Boolean = False
+        Dim isAllowed As Boolean = False
         If e.KeyChar = "."c And Not CType(sender, TextBox).Text.Contains(".") Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(8) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948905)) And Not CType(sender, TextBox).Text.Contains(StringTable.GetString(1772948905)) And CType(sender, TextBox).SelectionStart = 0 Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
         End If
         If e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) AndAlso (e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) And Not FirstGroupTextBox16.Text.Contains(StringTable.GetString(1772948888))) Then
             e.KeyChar = e.KeyChar
-            handled = True
+            isAllowed = True
             Exit Sub
         End If
-        If Not IsNumeric(e.KeyChar) And handled = False Then
+        If Not IsNumeric(e.KeyChar) And isAllowed = False Then
             e.KeyChar = ChrW(0)
         ElseIf e.KeyChar = Convert.ToChar(StringTable.GetString(1772948888)) Then
             e.KeyChar = ChrW(0)
