@@ -459,8 +459,7 @@ Partial Public Class Main
 #Region ".xmlImpExp copy cfg rnk"
 
     ''' <summary>
-    ''' This group mixes FifthGroupTextBox16 to FifthGroupTextBox40 with the other
-    ''' InputBox getters. The pairing of each with its attribute must still match
+    ''' Same layout as ExportSecondGroup. The pairing of each box with its attribute must match
     ''' ImportFifthGroup.
     ''' </summary>
     Private Sub ExportFifthGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button19.Click

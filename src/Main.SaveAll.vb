@@ -389,8 +389,8 @@ Partial Public Class Main
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        ' From here on, the InputBox, KeyFilteredBox and PlainBox controls are checked. Names like
-        ' OptionsTextBox24 and TableThreeTextBox36 belong to different controls, and both need a check.
+        ' From here on, the remaining Options, Layout and table boxes and PlainBox1 to PlainBox3
+        ' are checked, each on its own.
         If OptionsTextBox40.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
@@ -535,7 +535,7 @@ Partial Public Class Main
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        ' PlainBox and KeyFilteredBox fields go through the same emptiness test as the others.
+        ' PlainBox fields and table boxes go through the same emptiness test as the others.
         ' Their text is not trimmed or parsed here before it reaches the saves.
         If PlainBox1.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)

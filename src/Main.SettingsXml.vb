@@ -220,7 +220,7 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Same layout as the primary export, with the same comment, root and attribute keys. Only the
+    ''' Same layout as ExportSettings, with the same comment, root and attribute keys. Only the
     ''' inner element key and the controls differ. Each key must stay paired with the same control
     ''' as in ImportOptions.
     ''' </summary>
@@ -243,11 +243,11 @@ Partial Public Class Main
                     xmlWrite.WriteComment(StringTable.GetString(1772970979))
                     xmlWrite.WriteStartElement(StringTable.GetString(1772970774))
                     ' This inner element key is the only name in the written file that differs
-                    ' from a primary-settings file.
+                    ' from a Settings file.
                     xmlWrite.WriteStartElement(StringTable.GetString(1772974027))
 
                     xmlWrite.WriteStartAttribute(StringTable.GetString(1772970866))
-                    ' An empty selection is written as -1, as in the primary group.
+                    ' An empty selection is written as -1, as in ExportSettings.
                     xmlWrite.WriteValue(OptionsComboBox0.SelectedIndex)
                     xmlWrite.WriteEndAttribute()
 
@@ -361,7 +361,7 @@ Partial Public Class Main
                 settingsNode = xmlDoc.SelectSingleNode(StringTable.GetString(1772972070))
 
                 attrib = settingsNode.Attributes(StringTable.GetString(1772970866))
-                ' Same conversion as the primary import: digits select an item, "-1" clears it,
+                ' Same conversion as ImportSettings: digits select an item, "-1" clears it,
                 ' anything else throws.
                 OptionsComboBox0.SelectedIndex = attrib.InnerText
                 attrib1 = settingsNode.Attributes(StringTable.GetString(1772970851))
