@@ -15,8 +15,8 @@ Partial Class Main
     Friend WithEvents FirstGroupTextBox10 As TextBox
     Friend WithEvents FirstGroupTextBox4 As TextBox
     Friend WithEvents FirstGroupTextBox0 As TextBox
-    Friend WithEvents _label12 As Label
-    Friend WithEvents _label11 As Label
+    Friend WithEvents label12 As Label
+    Friend WithEvents label11 As Label
     Friend WithEvents Label10 As Label
     Friend WithEvents Label9 As Label
     Friend WithEvents Label8 As Label
@@ -26,18 +26,18 @@ Partial Class Main
     Friend WithEvents Label4 As Label
     Friend WithEvents Label3 As Label
     Friend WithEvents Label2 As Label
-    Friend WithEvents _label13 As Label
-    Friend WithEvents _label14 As Label
-    Friend WithEvents _label15 As Label
-    Friend WithEvents _label16 As Label
-    Friend WithEvents _label17 As Label
-    Friend WithEvents _label18 As Label
-    Friend WithEvents _label19 As Label
-    Friend WithEvents _label20 As Label
-    Friend WithEvents _label21 As Label
-    Friend WithEvents _label22 As Label
-    Friend WithEvents _label23 As Label
-    Friend WithEvents _label24 As Label
+    Friend WithEvents label13 As Label
+    Friend WithEvents label14 As Label
+    Friend WithEvents label15 As Label
+    Friend WithEvents label16 As Label
+    Friend WithEvents label17 As Label
+    Friend WithEvents label18 As Label
+    Friend WithEvents label19 As Label
+    Friend WithEvents label20 As Label
+    Friend WithEvents label21 As Label
+    Friend WithEvents label22 As Label
+    Friend WithEvents label23 As Label
+    Friend WithEvents label24 As Label
     Friend WithEvents SixthGroupTextBox0 As TextBox
     Friend WithEvents SixthGroupTextBox4 As TextBox
     Friend WithEvents SixthGroupTextBox10 As TextBox
@@ -278,34 +278,34 @@ Partial Class Main
         Me.tabControl1 = New System.Windows.Forms.TabControl()
         Me.tabPage1 = New System.Windows.Forms.TabPage()
         Me.tabPage2 = New System.Windows.Forms.TabPage()
-        Me._label11 = New System.Windows.Forms.Label()
+        Me.label11 = New System.Windows.Forms.Label()
         Me.button1 = New System.Windows.Forms.Button()
         Me.button2 = New System.Windows.Forms.Button()
-        Me._label12 = New System.Windows.Forms.Label()
+        Me.label12 = New System.Windows.Forms.Label()
         Me.SettingsComboBox0 = New System.Windows.Forms.ComboBox()
-        Me._label13 = New System.Windows.Forms.Label()
+        Me.label13 = New System.Windows.Forms.Label()
         Me.SettingsComboBox4 = New System.Windows.Forms.ComboBox()
-        Me._label14 = New System.Windows.Forms.Label()
+        Me.label14 = New System.Windows.Forms.Label()
         Me.SettingsComboBox8 = New System.Windows.Forms.ComboBox()
-        Me._label15 = New System.Windows.Forms.Label()
+        Me.label15 = New System.Windows.Forms.Label()
         Me.SettingsComboBox16 = New System.Windows.Forms.ComboBox()
-        Me._label16 = New System.Windows.Forms.Label()
+        Me.label16 = New System.Windows.Forms.Label()
         Me.SettingsTextBox24 = New System.Windows.Forms.TextBox()
-        Me._label17 = New System.Windows.Forms.Label()
+        Me.label17 = New System.Windows.Forms.Label()
         Me.SettingsComboBox28 = New System.Windows.Forms.ComboBox()
-        Me._label18 = New System.Windows.Forms.Label()
+        Me.label18 = New System.Windows.Forms.Label()
         Me.SettingsComboBox29 = New System.Windows.Forms.ComboBox()
-        Me._label19 = New System.Windows.Forms.Label()
+        Me.label19 = New System.Windows.Forms.Label()
         Me.SettingsTextBox32 = New System.Windows.Forms.TextBox()
-        Me._label20 = New System.Windows.Forms.Label()
+        Me.label20 = New System.Windows.Forms.Label()
         Me.SettingsTextBox36 = New System.Windows.Forms.TextBox()
-        Me._label21 = New System.Windows.Forms.Label()
+        Me.label21 = New System.Windows.Forms.Label()
         Me.SettingsTextBox40 = New System.Windows.Forms.TextBox()
-        Me._label22 = New System.Windows.Forms.Label()
+        Me.label22 = New System.Windows.Forms.Label()
         Me.SettingsTextBox44 = New System.Windows.Forms.TextBox()
-        Me._label23 = New System.Windows.Forms.Label()
+        Me.label23 = New System.Windows.Forms.Label()
         Me.SettingsTextBox52 = New System.Windows.Forms.TextBox()
-        Me._label24 = New System.Windows.Forms.Label()
+        Me.label24 = New System.Windows.Forms.Label()
         Me.SettingsTextBox56 = New System.Windows.Forms.TextBox()
         Me.label25 = New System.Windows.Forms.Label()
         Me.SettingsTextBox700 = New System.Windows.Forms.TextBox()
@@ -743,34 +743,34 @@ Partial Class Main
         'tabPage1
         '
         Me.tabPage1.AutoScroll = True
-        Me.tabPage1.Controls.Add(Me._label11)
+        Me.tabPage1.Controls.Add(Me.label11)
         Me.tabPage1.Controls.Add(Me.button1)
         Me.tabPage1.Controls.Add(Me.button2)
-        Me.tabPage1.Controls.Add(Me._label12)
+        Me.tabPage1.Controls.Add(Me.label12)
         Me.tabPage1.Controls.Add(Me.SettingsComboBox0)
-        Me.tabPage1.Controls.Add(Me._label13)
+        Me.tabPage1.Controls.Add(Me.label13)
         Me.tabPage1.Controls.Add(Me.SettingsComboBox4)
-        Me.tabPage1.Controls.Add(Me._label14)
+        Me.tabPage1.Controls.Add(Me.label14)
         Me.tabPage1.Controls.Add(Me.SettingsComboBox8)
-        Me.tabPage1.Controls.Add(Me._label15)
+        Me.tabPage1.Controls.Add(Me.label15)
         Me.tabPage1.Controls.Add(Me.SettingsComboBox16)
-        Me.tabPage1.Controls.Add(Me._label16)
+        Me.tabPage1.Controls.Add(Me.label16)
         Me.tabPage1.Controls.Add(Me.SettingsTextBox24)
-        Me.tabPage1.Controls.Add(Me._label17)
+        Me.tabPage1.Controls.Add(Me.label17)
         Me.tabPage1.Controls.Add(Me.SettingsComboBox28)
-        Me.tabPage1.Controls.Add(Me._label18)
+        Me.tabPage1.Controls.Add(Me.label18)
         Me.tabPage1.Controls.Add(Me.SettingsComboBox29)
-        Me.tabPage1.Controls.Add(Me._label19)
+        Me.tabPage1.Controls.Add(Me.label19)
         Me.tabPage1.Controls.Add(Me.SettingsTextBox32)
-        Me.tabPage1.Controls.Add(Me._label20)
+        Me.tabPage1.Controls.Add(Me.label20)
         Me.tabPage1.Controls.Add(Me.SettingsTextBox36)
-        Me.tabPage1.Controls.Add(Me._label21)
+        Me.tabPage1.Controls.Add(Me.label21)
         Me.tabPage1.Controls.Add(Me.SettingsTextBox40)
-        Me.tabPage1.Controls.Add(Me._label22)
+        Me.tabPage1.Controls.Add(Me.label22)
         Me.tabPage1.Controls.Add(Me.SettingsTextBox44)
-        Me.tabPage1.Controls.Add(Me._label23)
+        Me.tabPage1.Controls.Add(Me.label23)
         Me.tabPage1.Controls.Add(Me.SettingsTextBox52)
-        Me.tabPage1.Controls.Add(Me._label24)
+        Me.tabPage1.Controls.Add(Me.label24)
         Me.tabPage1.Controls.Add(Me.SettingsTextBox56)
         Me.tabPage1.Controls.Add(Me.label25)
         Me.tabPage1.Controls.Add(Me.SettingsTextBox700)
@@ -1157,14 +1157,14 @@ Partial Class Main
         Me.tabPage2.Text = "tabPage2"
         Me.tabPage2.UseVisualStyleBackColor = True
         '
-        '_label11
+        'label11
         '
-        Me._label11.AutoSize = True
-        Me._label11.Location = New System.Drawing.Point(6, 8)
-        Me._label11.Name = "_label11"
-        Me._label11.Size = New System.Drawing.Size(52, 13)
-        Me._label11.TabIndex = 0
-        Me._label11.Text = "Settings"
+        Me.label11.AutoSize = True
+        Me.label11.Location = New System.Drawing.Point(6, 8)
+        Me.label11.Name = "label11"
+        Me.label11.Size = New System.Drawing.Size(52, 13)
+        Me.label11.TabIndex = 0
+        Me.label11.Text = "Settings"
         '
         'button1
         '
@@ -1184,14 +1184,14 @@ Partial Class Main
         Me.button2.Text = "Import"
         Me.button2.UseVisualStyleBackColor = True
         '
-        '_label12
+        'label12
         '
-        Me._label12.AutoSize = True
-        Me._label12.Location = New System.Drawing.Point(6, 61)
-        Me._label12.Name = "_label12"
-        Me._label12.Size = New System.Drawing.Size(45, 13)
-        Me._label12.TabIndex = 3
-        Me._label12.Text = "+0"
+        Me.label12.AutoSize = True
+        Me.label12.Location = New System.Drawing.Point(6, 61)
+        Me.label12.Name = "label12"
+        Me.label12.Size = New System.Drawing.Size(45, 13)
+        Me.label12.TabIndex = 3
+        Me.label12.Text = "+0"
         '
         'SettingsComboBox0
         '
@@ -1203,14 +1203,14 @@ Partial Class Main
         Me.SettingsComboBox0.Size = New System.Drawing.Size(100, 21)
         Me.SettingsComboBox0.TabIndex = 4
         '
-        '_label13
+        'label13
         '
-        Me._label13.AutoSize = True
-        Me._label13.Location = New System.Drawing.Point(6, 85)
-        Me._label13.Name = "_label13"
-        Me._label13.Size = New System.Drawing.Size(45, 13)
-        Me._label13.TabIndex = 5
-        Me._label13.Text = "+4"
+        Me.label13.AutoSize = True
+        Me.label13.Location = New System.Drawing.Point(6, 85)
+        Me.label13.Name = "label13"
+        Me.label13.Size = New System.Drawing.Size(45, 13)
+        Me.label13.TabIndex = 5
+        Me.label13.Text = "+4"
         '
         'SettingsComboBox4
         '
@@ -1222,14 +1222,14 @@ Partial Class Main
         Me.SettingsComboBox4.Size = New System.Drawing.Size(100, 21)
         Me.SettingsComboBox4.TabIndex = 6
         '
-        '_label14
+        'label14
         '
-        Me._label14.AutoSize = True
-        Me._label14.Location = New System.Drawing.Point(6, 109)
-        Me._label14.Name = "_label14"
-        Me._label14.Size = New System.Drawing.Size(45, 13)
-        Me._label14.TabIndex = 7
-        Me._label14.Text = "+8"
+        Me.label14.AutoSize = True
+        Me.label14.Location = New System.Drawing.Point(6, 109)
+        Me.label14.Name = "label14"
+        Me.label14.Size = New System.Drawing.Size(45, 13)
+        Me.label14.TabIndex = 7
+        Me.label14.Text = "+8"
         '
         'SettingsComboBox8
         '
@@ -1241,14 +1241,14 @@ Partial Class Main
         Me.SettingsComboBox8.Size = New System.Drawing.Size(100, 21)
         Me.SettingsComboBox8.TabIndex = 8
         '
-        '_label15
+        'label15
         '
-        Me._label15.AutoSize = True
-        Me._label15.Location = New System.Drawing.Point(6, 133)
-        Me._label15.Name = "_label15"
-        Me._label15.Size = New System.Drawing.Size(45, 13)
-        Me._label15.TabIndex = 9
-        Me._label15.Text = "+16"
+        Me.label15.AutoSize = True
+        Me.label15.Location = New System.Drawing.Point(6, 133)
+        Me.label15.Name = "label15"
+        Me.label15.Size = New System.Drawing.Size(45, 13)
+        Me.label15.TabIndex = 9
+        Me.label15.Text = "+16"
         '
         'SettingsComboBox16
         '
@@ -1260,14 +1260,14 @@ Partial Class Main
         Me.SettingsComboBox16.Size = New System.Drawing.Size(100, 21)
         Me.SettingsComboBox16.TabIndex = 10
         '
-        '_label16
+        'label16
         '
-        Me._label16.AutoSize = True
-        Me._label16.Location = New System.Drawing.Point(6, 157)
-        Me._label16.Name = "_label16"
-        Me._label16.Size = New System.Drawing.Size(45, 13)
-        Me._label16.TabIndex = 11
-        Me._label16.Text = "+24"
+        Me.label16.AutoSize = True
+        Me.label16.Location = New System.Drawing.Point(6, 157)
+        Me.label16.Name = "label16"
+        Me.label16.Size = New System.Drawing.Size(45, 13)
+        Me.label16.TabIndex = 11
+        Me.label16.Text = "+24"
         '
         'SettingsTextBox24
         '
@@ -1276,14 +1276,14 @@ Partial Class Main
         Me.SettingsTextBox24.Size = New System.Drawing.Size(100, 20)
         Me.SettingsTextBox24.TabIndex = 12
         '
-        '_label17
+        'label17
         '
-        Me._label17.AutoSize = True
-        Me._label17.Location = New System.Drawing.Point(6, 181)
-        Me._label17.Name = "_label17"
-        Me._label17.Size = New System.Drawing.Size(45, 13)
-        Me._label17.TabIndex = 13
-        Me._label17.Text = "+28"
+        Me.label17.AutoSize = True
+        Me.label17.Location = New System.Drawing.Point(6, 181)
+        Me.label17.Name = "label17"
+        Me.label17.Size = New System.Drawing.Size(45, 13)
+        Me.label17.TabIndex = 13
+        Me.label17.Text = "+28"
         '
         'SettingsComboBox28
         '
@@ -1295,14 +1295,14 @@ Partial Class Main
         Me.SettingsComboBox28.Size = New System.Drawing.Size(100, 21)
         Me.SettingsComboBox28.TabIndex = 14
         '
-        '_label18
+        'label18
         '
-        Me._label18.AutoSize = True
-        Me._label18.Location = New System.Drawing.Point(6, 205)
-        Me._label18.Name = "_label18"
-        Me._label18.Size = New System.Drawing.Size(45, 13)
-        Me._label18.TabIndex = 15
-        Me._label18.Text = "+29"
+        Me.label18.AutoSize = True
+        Me.label18.Location = New System.Drawing.Point(6, 205)
+        Me.label18.Name = "label18"
+        Me.label18.Size = New System.Drawing.Size(45, 13)
+        Me.label18.TabIndex = 15
+        Me.label18.Text = "+29"
         '
         'SettingsComboBox29
         '
@@ -1314,14 +1314,14 @@ Partial Class Main
         Me.SettingsComboBox29.Size = New System.Drawing.Size(100, 21)
         Me.SettingsComboBox29.TabIndex = 16
         '
-        '_label19
+        'label19
         '
-        Me._label19.AutoSize = True
-        Me._label19.Location = New System.Drawing.Point(6, 229)
-        Me._label19.Name = "_label19"
-        Me._label19.Size = New System.Drawing.Size(45, 13)
-        Me._label19.TabIndex = 17
-        Me._label19.Text = "+32"
+        Me.label19.AutoSize = True
+        Me.label19.Location = New System.Drawing.Point(6, 229)
+        Me.label19.Name = "label19"
+        Me.label19.Size = New System.Drawing.Size(45, 13)
+        Me.label19.TabIndex = 17
+        Me.label19.Text = "+32"
         '
         'SettingsTextBox32
         '
@@ -1330,14 +1330,14 @@ Partial Class Main
         Me.SettingsTextBox32.Size = New System.Drawing.Size(100, 20)
         Me.SettingsTextBox32.TabIndex = 18
         '
-        '_label20
+        'label20
         '
-        Me._label20.AutoSize = True
-        Me._label20.Location = New System.Drawing.Point(6, 253)
-        Me._label20.Name = "_label20"
-        Me._label20.Size = New System.Drawing.Size(45, 13)
-        Me._label20.TabIndex = 19
-        Me._label20.Text = "+36"
+        Me.label20.AutoSize = True
+        Me.label20.Location = New System.Drawing.Point(6, 253)
+        Me.label20.Name = "label20"
+        Me.label20.Size = New System.Drawing.Size(45, 13)
+        Me.label20.TabIndex = 19
+        Me.label20.Text = "+36"
         '
         'SettingsTextBox36
         '
@@ -1346,14 +1346,14 @@ Partial Class Main
         Me.SettingsTextBox36.Size = New System.Drawing.Size(100, 20)
         Me.SettingsTextBox36.TabIndex = 20
         '
-        '_label21
+        'label21
         '
-        Me._label21.AutoSize = True
-        Me._label21.Location = New System.Drawing.Point(6, 277)
-        Me._label21.Name = "_label21"
-        Me._label21.Size = New System.Drawing.Size(45, 13)
-        Me._label21.TabIndex = 21
-        Me._label21.Text = "+40"
+        Me.label21.AutoSize = True
+        Me.label21.Location = New System.Drawing.Point(6, 277)
+        Me.label21.Name = "label21"
+        Me.label21.Size = New System.Drawing.Size(45, 13)
+        Me.label21.TabIndex = 21
+        Me.label21.Text = "+40"
         '
         'SettingsTextBox40
         '
@@ -1362,14 +1362,14 @@ Partial Class Main
         Me.SettingsTextBox40.Size = New System.Drawing.Size(100, 20)
         Me.SettingsTextBox40.TabIndex = 22
         '
-        '_label22
+        'label22
         '
-        Me._label22.AutoSize = True
-        Me._label22.Location = New System.Drawing.Point(6, 301)
-        Me._label22.Name = "_label22"
-        Me._label22.Size = New System.Drawing.Size(45, 13)
-        Me._label22.TabIndex = 23
-        Me._label22.Text = "+44"
+        Me.label22.AutoSize = True
+        Me.label22.Location = New System.Drawing.Point(6, 301)
+        Me.label22.Name = "label22"
+        Me.label22.Size = New System.Drawing.Size(45, 13)
+        Me.label22.TabIndex = 23
+        Me.label22.Text = "+44"
         '
         'SettingsTextBox44
         '
@@ -1378,14 +1378,14 @@ Partial Class Main
         Me.SettingsTextBox44.Size = New System.Drawing.Size(100, 20)
         Me.SettingsTextBox44.TabIndex = 24
         '
-        '_label23
+        'label23
         '
-        Me._label23.AutoSize = True
-        Me._label23.Location = New System.Drawing.Point(6, 325)
-        Me._label23.Name = "_label23"
-        Me._label23.Size = New System.Drawing.Size(45, 13)
-        Me._label23.TabIndex = 25
-        Me._label23.Text = "+52"
+        Me.label23.AutoSize = True
+        Me.label23.Location = New System.Drawing.Point(6, 325)
+        Me.label23.Name = "label23"
+        Me.label23.Size = New System.Drawing.Size(45, 13)
+        Me.label23.TabIndex = 25
+        Me.label23.Text = "+52"
         '
         'SettingsTextBox52
         '
@@ -1394,14 +1394,14 @@ Partial Class Main
         Me.SettingsTextBox52.Size = New System.Drawing.Size(100, 20)
         Me.SettingsTextBox52.TabIndex = 26
         '
-        '_label24
+        'label24
         '
-        Me._label24.AutoSize = True
-        Me._label24.Location = New System.Drawing.Point(6, 349)
-        Me._label24.Name = "_label24"
-        Me._label24.Size = New System.Drawing.Size(45, 13)
-        Me._label24.TabIndex = 27
-        Me._label24.Text = "+56"
+        Me.label24.AutoSize = True
+        Me.label24.Location = New System.Drawing.Point(6, 349)
+        Me.label24.Name = "label24"
+        Me.label24.Size = New System.Drawing.Size(45, 13)
+        Me.label24.TabIndex = 27
+        Me.label24.Text = "+56"
         '
         'SettingsTextBox56
         '
