@@ -428,7 +428,7 @@ Partial Public Class Main
                 SaveFourthGroup()
                 SaveFifthGroup()
                 SaveSixthGroup()
-                SaveLayout
+                SaveLayout()
                 SaveOptions()
                 SaveSettings()
                 ShowLayout()

@@ -659,7 +659,7 @@ Partial Public Class Main
         ' reloaded. Stored settings can then differ from what the form shows.
         SaveSettings()
         SaveOptions()
-        SaveLayout
+        SaveLayout()
         SaveFirstGroup()
         SaveSecondGroup()
         SaveThirdGroup()

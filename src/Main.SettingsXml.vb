@@ -590,7 +590,7 @@ Partial Public Class Main
                 LayoutTextBox4016.Text = attrib17.InnerText
 
                 ' Reached only after all eighteen attributes were applied.
-                SaveLayout
+                SaveLayout()
                 ShowLayout()
 
                 MsgBox(StringTable.GetString(1772973626), MsgBoxStyle.Information, Me.Text)
