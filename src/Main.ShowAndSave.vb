@@ -297,11 +297,11 @@ Partial Public Class Main
         ' With no selection, or an index above 1, nothing is written and the stored byte keeps its
         ' old value.
         If SettingsComboBox16.SelectedIndex = 0 Then
-            writeInt8(6035048, CStr(12))
+            writeInt8(6035048, "12")
         End If
 
         If SettingsComboBox16.SelectedIndex = 1 Then
-            writeInt8(6035048, CStr(13))
+            writeInt8(6035048, "13")
         End If
 
         WriteSingle(6035064, CStr(CSng(SettingsTextBox32.Text)))
@@ -373,11 +373,11 @@ Partial Public Class Main
         writeInt8(6040821, CStr(OptionsComboBox29.SelectedIndex))
 
         If OptionsComboBox16.SelectedIndex = 0 Then
-            writeInt8(6040808, CStr(12))
+            writeInt8(6040808, "12")
         End If
 
         If OptionsComboBox16.SelectedIndex = 1 Then
-            writeInt8(6040808, CStr(13))
+            writeInt8(6040808, "13")
         End If
 
         WriteSingle(6040824, CStr(CSng(OptionsTextBox32.Text)))

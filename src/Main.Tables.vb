@@ -1,25 +1,23 @@
 Partial Public Class Main
     Inherits Form
 
-    Private Sub SaveLayout
+    Private Sub SaveLayout()
         ' SelectedIndex is -1 when nothing is chosen, so the +1 stores 0 in that case and the list
         ' index otherwise.
-        Dim selection1 As Integer = LayoutComboBox0.SelectedIndex + 1
-        writeInt8(5925308, CStr(selection1))
+        writeInt8(5925308, CStr(LayoutComboBox0.SelectedIndex + 1))
         ' CSng throws on empty or non-numeric text, which ends the sub early. Writes above the
         ' failing box have already landed and those below it are skipped.
         WriteSingle(5925332, CStr(CSng(LayoutTextBox24.Text)))
-        Dim selection2 As Integer = LayoutComboBox28.SelectedIndex + 1
-        writeInt8(5925336, CStr(selection2))
+        writeInt8(5925336, CStr(LayoutComboBox28.SelectedIndex + 1))
         ' This is written as the raw index with no +1, so an empty selection writes -1.
         writeInt8(5925337, CStr(LayoutComboBox29.SelectedIndex))
         ' Only the first two entries map to a stored value: index 0 writes 12 and index 1 writes
         ' 13. Any other index, including no selection, leaves that address unchanged.
         If LayoutComboBox16.SelectedIndex = 0 Then
-            writeInt8(5925324, CStr(12))
+            writeInt8(5925324, "12")
         End If
         If LayoutComboBox16.SelectedIndex = 1 Then
-            writeInt8(5925324, CStr(13))
+            writeInt8(5925324, "13")
         End If
         ' The text is parsed with the current culture and narrowed to Single precision before
         ' being passed on as a string.

@@ -19,25 +19,20 @@ Partial Public Class Main
             Dim responseText As String
             Dim generator As New Random()
             Dim randomNumber As Integer = generator.Next()
-            Dim versiona As String = "0.6B Pro Tweaker"
+            Dim versionName As String = "0.6B Pro Tweaker"
             Dim version As String = My.Application.Info.Version.ToString
             Dim arr() As String
-            Dim xV As StreamReader
+            Dim reader As StreamReader
             Dim MustDownload As Boolean = False
             My.Computer.Network.DownloadFile("http://JalbeZa.com/latestversion", My.Computer.FileSystem.SpecialDirectories.Temp & "\" & randomNumber.ToString & ".tmp")
 
 
-            xV = New StreamReader(My.Computer.FileSystem.SpecialDirectories.Temp & "\" + randomNumber.ToString & ".tmp")
+            reader = New StreamReader(My.Computer.FileSystem.SpecialDirectories.Temp & "\" + randomNumber.ToString & ".tmp")
 
-            responseText = xV.ReadToEnd()
-            xV.Close()
+            responseText = reader.ReadToEnd()
+            reader.Close()
             arr = responseText.Split(";"c)
-            If arr(0) = versiona Then
-                MustDownload = False
-            Else
-                MustDownload = True
-            End If
-            If arr(1) = version AndAlso arr(0) = versiona Then
+            If arr(1) = version AndAlso arr(0) = versionName Then
                 MustDownload = False
             Else
                 MustDownload = True
