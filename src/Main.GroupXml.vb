@@ -164,7 +164,7 @@ Partial Public Class Main
 
                 ' This is reached only when all twelve attributes were found and assigned. This
                 ' handler feeds SaveSecondGroup and ShowSecondGroup, and each later import handler
-                ' likewise calls the Save/Show pair named one step past its own group.
+                ' likewise calls the Save/Show pair of its own group.
                 Call SaveSecondGroup()
                 Call ShowSecondGroup()
 
