@@ -167,8 +167,7 @@ Partial Public Class Main
                     writer.WriteValue(OptionsTextBox7696.Text)
                     writer.WriteEndAttribute()
                     writer.WriteEndElement()
-                    ' Third element with the same eighteen keys. It also mixes LayoutComboBox8 in
-                    ' among the unprefixed controls.
+                    ' Third element with the same eighteen keys, for the Layout controls.
                     writer.WriteStartElement(StringTable.GetString(1772972487))
                     writer.WriteStartAttribute(StringTable.GetString(1772970866))
                     writer.WriteValue(LayoutComboBox0.SelectedIndex)
