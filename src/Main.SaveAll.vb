@@ -195,8 +195,6 @@ Partial Public Class Main
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        ' FourthGroupTextBox15 is a separate control from OptionsTextBox40 and TableOneTextBox84Mirror further down. Each
-        ' of these is checked on its own, so removing one check does not cover the others.
         If FourthGroupTextBox15.Text = Nothing Then
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
@@ -443,8 +441,8 @@ Partial Public Class Main
             MsgBox(StringTable.GetString(1772970703), MsgBoxStyle.Critical, Me.Text)
             Exit Sub
         End If
-        ' SettingsTextBox3168 is checked before OptionsTextBox7696 and LayoutTextBox4016, and the rest of the list is not
-        ' in numeric order either. Every failed check ends with the same message and the same
+        ' The checks follow no order of sections or offsets.
+        ' Every failed check ends with the same message and the same
         ' exit. The order therefore only decides which empty box stops the run first, and the user
         ' cannot see that. Reordering these checks changes no outcome.
         If SettingsTextBox3168.Text = Nothing Then
