@@ -16,10 +16,10 @@ Partial Public Class Main
         OpenFileDialog1.RestoreDirectory = True
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Try
-                Dim xnaxml As New XmlDocument
+                Dim document As New XmlDocument
                 ' Malformed XML or an unreadable file throws here, before any control has been
                 ' changed, so the form keeps its previous values in that case.
-                xnaxml.Load(OpenFileDialog1.FileName)
+                document.Load(OpenFileDialog1.FileName)
                 Dim node As XmlNode
                 Dim attribute01, attribute02, attribute03, attribute04, attribute05, attribute06, attribute07, attribute08, attribute09, attribute10, attribute11, attribute12, attribute13, attribute14, attribute15, attribute16, attribute17, attribute18 As XmlAttribute
                 Dim attribute19, attribute20, attribute21, attribute22, attribute23, attribute24, attribute25, attribute26, attribute27, attribute28, attribute29, attribute30, attribute31, attribute32, attribute33, attribute34, attribute35, attribute36, attribute37, attribute38, attribute39 As XmlAttribute
@@ -29,7 +29,7 @@ Partial Public Class Main
                 ' takes over. Fields filled from earlier nodes keep the values from this file,
                 ' while later ones keep their previous values, so a failed load can leave a mix of
                 ' old and new values.
-                node = xnaxml.SelectSingleNode(StringTable.GetString(1772976924))
+                node = document.SelectSingleNode(StringTable.GetString(1772976924))
                 ' Lookup by attribute name is case-sensitive and yields Nothing when the attribute
                 ' is absent. Reading InnerText on Nothing then throws and ends the load at this
                 ' point.
@@ -77,7 +77,7 @@ Partial Public Class Main
                 ' Same eighteen attribute names as the first node, read in the same order. The
                 ' combo boxes sit at the same positions: first, third, fourth, eighth, eleventh
                 ' and twelfth. Only the target controls differ.
-                node = xnaxml.SelectSingleNode(StringTable.GetString(1772977020))
+                node = document.SelectSingleNode(StringTable.GetString(1772977020))
                 attribute01 = node.Attributes(StringTable.GetString(1772970866))
                 OptionsComboBox0.SelectedIndex = CInt(attribute01.InnerText)
                 attribute02 = node.Attributes(StringTable.GetString(1772970851))
@@ -115,7 +115,7 @@ Partial Public Class Main
                 attribute18 = node.Attributes(StringTable.GetString(1772973440))
                 OptionsTextBox7696.Text = attribute18.InnerText
 
-                node = xnaxml.SelectSingleNode(StringTable.GetString(1772976988))
+                node = document.SelectSingleNode(StringTable.GetString(1772976988))
                 attribute01 = node.Attributes(StringTable.GetString(1772970866))
                 LayoutComboBox0.SelectedIndex = CInt(attribute01.InnerText)
                 attribute02 = node.Attributes(StringTable.GetString(1772970851))
@@ -156,7 +156,7 @@ Partial Public Class Main
                 ' This starts a run of six nodes that share one list of twelve attribute names.
                 ' These nodes fill text boxes only, so no numeric parsing happens for them. The
                 ' eleventh name is the same one used in the eighteen-name blocks.
-                node = xnaxml.SelectSingleNode(StringTable.GetString(1772946620))
+                node = document.SelectSingleNode(StringTable.GetString(1772946620))
                 attribute01 = node.Attributes(StringTable.GetString(1772972887))
                 FirstGroupTextBox16.Text = attribute01.InnerText
                 attribute02 = node.Attributes(StringTable.GetString(1772972867))
@@ -182,7 +182,7 @@ Partial Public Class Main
                 attribute12 = node.Attributes(StringTable.GetString(1772975146))
                 FirstGroupTextBox40.Text = attribute12.InnerText
 
-                node = xnaxml.SelectSingleNode(StringTable.GetString(1772946578))
+                node = document.SelectSingleNode(StringTable.GetString(1772946578))
                 attribute01 = node.Attributes(StringTable.GetString(1772972887))
                 SecondGroupTextBox16.Text = attribute01.InnerText
                 attribute02 = node.Attributes(StringTable.GetString(1772972867))
@@ -208,7 +208,7 @@ Partial Public Class Main
                 attribute12 = node.Attributes(StringTable.GetString(1772975146))
                 SecondGroupTextBox40.Text = attribute12.InnerText
 
-                node = xnaxml.SelectSingleNode(StringTable.GetString(1772946672))
+                node = document.SelectSingleNode(StringTable.GetString(1772946672))
                 attribute01 = node.Attributes(StringTable.GetString(1772972887))
                 ThirdGroupTextBox16.Text = attribute01.InnerText
                 attribute02 = node.Attributes(StringTable.GetString(1772972867))
@@ -234,7 +234,7 @@ Partial Public Class Main
                 attribute12 = node.Attributes(StringTable.GetString(1772975146))
                 ThirdGroupTextBox40.Text = attribute12.InnerText
 
-                node = xnaxml.SelectSingleNode(StringTable.GetString(1772946646))
+                node = document.SelectSingleNode(StringTable.GetString(1772946646))
                 attribute01 = node.Attributes(StringTable.GetString(1772972887))
                 FourthGroupTextBox16.Text = attribute01.InnerText
                 attribute02 = node.Attributes(StringTable.GetString(1772972867))
@@ -260,7 +260,7 @@ Partial Public Class Main
                 attribute12 = node.Attributes(StringTable.GetString(1772975146))
                 FourthGroupTextBox48.Text = attribute12.InnerText
 
-                node = xnaxml.SelectSingleNode(StringTable.GetString(1772946484))
+                node = document.SelectSingleNode(StringTable.GetString(1772946484))
                 attribute01 = node.Attributes(StringTable.GetString(1772972887))
                 FifthGroupTextBox16.Text = attribute01.InnerText
                 attribute02 = node.Attributes(StringTable.GetString(1772972867))
@@ -286,7 +286,7 @@ Partial Public Class Main
                 attribute12 = node.Attributes(StringTable.GetString(1772975146))
                 FifthGroupTextBox40.Text = attribute12.InnerText
 
-                node = xnaxml.SelectSingleNode(StringTable.GetString(1772946453))
+                node = document.SelectSingleNode(StringTable.GetString(1772946453))
                 attribute01 = node.Attributes(StringTable.GetString(1772972887))
                 SixthGroupTextBox16.Text = attribute01.InnerText
                 attribute02 = node.Attributes(StringTable.GetString(1772972867))
@@ -314,7 +314,7 @@ Partial Public Class Main
 
                 ' These nine boxes and the attribute names read here are the same ones
                 ' ExportTableOne writes, in the same order.
-                node = xnaxml.SelectSingleNode(StringTable.GetString(1772946442))
+                node = document.SelectSingleNode(StringTable.GetString(1772946442))
                 attribute19 = node.Attributes(StringTable.GetString(1772976526))
                 TableOneTextBox84.Text = attribute19.InnerText
                 attribute20 = node.Attributes(StringTable.GetString(1772976632))
@@ -337,7 +337,7 @@ Partial Public Class Main
                 ' The boxes read from this node and the next two are the ones ExportTableTwo
                 ' writes into its three child elements. Each element uses the same attribute names
                 ' as the node read here.
-                node = xnaxml.SelectSingleNode(StringTable.GetString(1772946515))
+                node = document.SelectSingleNode(StringTable.GetString(1772946515))
                 attribute28 = node.Attributes(StringTable.GetString(1772976526))
                 TableTwoTextBox108.Text = attribute28.InnerText
                 attribute29 = node.Attributes(StringTable.GetString(1772976632))
@@ -347,7 +347,7 @@ Partial Public Class Main
                 attribute31 = node.Attributes(StringTable.GetString(1772976581))
                 TableTwoTextBox116.Text = attribute31.InnerText
 
-                node = xnaxml.SelectSingleNode(StringTable.GetString(1772946863))
+                node = document.SelectSingleNode(StringTable.GetString(1772946863))
                 attribute32 = node.Attributes(StringTable.GetString(1772976526))
                 TableTwoTextBox44.Text = attribute32.InnerText
                 attribute33 = node.Attributes(StringTable.GetString(1772976632))
@@ -357,7 +357,7 @@ Partial Public Class Main
                 attribute35 = node.Attributes(StringTable.GetString(1772976581))
                 TableTwoTextBox52.Text = attribute35.InnerText
 
-                node = xnaxml.SelectSingleNode(StringTable.GetString(1772946936))
+                node = document.SelectSingleNode(StringTable.GetString(1772946936))
                 attribute36 = node.Attributes(StringTable.GetString(1772976436))
                 TableTwoTextBox148.Text = attribute36.InnerText
                 attribute37 = node.Attributes(StringTable.GetString(1772976422))
@@ -378,7 +378,7 @@ Partial Public Class Main
                 ' Neither save handler in this class writes the boxes filled from this node or the
                 ' two after it. This node reuses the four attribute names of the node at the start
                 ' of the nested group.
-                node = xnaxml.SelectSingleNode(StringTable.GetString(1772946892))
+                node = document.SelectSingleNode(StringTable.GetString(1772946892))
                 attribute44 = node.Attributes(StringTable.GetString(1772976526))
                 TableThreeTextBox108.Text = attribute44.InnerText
                 attribute45 = node.Attributes(StringTable.GetString(1772976632))
@@ -388,7 +388,7 @@ Partial Public Class Main
                 attribute47 = node.Attributes(StringTable.GetString(1772976581))
                 TableThreeTextBox116.Text = attribute47.InnerText
 
-                node = xnaxml.SelectSingleNode(StringTable.GetString(1772946712))
+                node = document.SelectSingleNode(StringTable.GetString(1772946712))
                 attribute48 = node.Attributes(StringTable.GetString(1772976526))
                 TableThreeTextBox44.Text = attribute48.InnerText
                 attribute49 = node.Attributes(StringTable.GetString(1772976632))
@@ -400,7 +400,7 @@ Partial Public Class Main
 
                 ' Same eight attribute names as the third nested node, mapped to a different set
                 ' of boxes.
-                node = xnaxml.SelectSingleNode(StringTable.GetString(1772946773))
+                node = document.SelectSingleNode(StringTable.GetString(1772946773))
                 attribute52 = node.Attributes(StringTable.GetString(1772976436))
                 TableThreeTextBox148.Text = attribute52.InnerText
                 attribute53 = node.Attributes(StringTable.GetString(1772976422))

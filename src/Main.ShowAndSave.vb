@@ -10,7 +10,7 @@ Partial Public Class Main
     ''' non-numeric text throws FormatException; neither is caught here. Empty text writes nothing,
     ''' and Nothing throws at the Length check.
     ''' </summary>
-    Public Sub writeInt8(ByVal offset As Integer, ByVal strInt8 As String)
+    Public Sub WriteByte(ByVal offset As Integer, ByVal strInt8 As String)
         If strInt8.Length > 0 Then
             ' Only the low byte of the Int16 is written, so the byte at offset+1 keeps its value.
             _dataFile.WriteBytes(offset, New Byte() {System.BitConverter.GetBytes(Convert.ToInt16(strInt8))(0)})
@@ -148,90 +148,90 @@ Partial Public Class Main
     Private Sub SaveFirstGroup()
         WriteSingle(6155776, CStr(CSng(FirstGroupTextBox16.Text)))
         WriteSingle(6155780, CStr(CSng(FirstGroupTextBox20.Text)))
-        writeInt8(6155774, CStr(CInt(FirstGroupTextBox14.Text)))
-        writeInt8(6155775, CStr(CInt(FirstGroupTextBox15.Text)))
+        WriteByte(6155774, CStr(CInt(FirstGroupTextBox14.Text)))
+        WriteByte(6155775, CStr(CInt(FirstGroupTextBox15.Text)))
         WriteSingle(6155784, CStr(CSng(FirstGroupTextBox24.Text)))
         WriteSingle(6155796, CStr(CSng(FirstGroupTextBox36.Text)))
-        writeInt8(6155770, CStr(CInt(FirstGroupTextBox10.Text)))
-        writeInt8(6155771, CStr(CInt(FirstGroupTextBox11.Text)))
+        WriteByte(6155770, CStr(CInt(FirstGroupTextBox10.Text)))
+        WriteByte(6155771, CStr(CInt(FirstGroupTextBox11.Text)))
         WriteSingle(6155812, CStr(CSng(FirstGroupTextBox52.Text)))
         WriteSingle(6155760, CStr(CSng(FirstGroupTextBox0.Text)))
-        writeInt8(6155764, CStr(CInt(FirstGroupTextBox4.Text)))
+        WriteByte(6155764, CStr(CInt(FirstGroupTextBox4.Text)))
         WriteSingle(6155800, CStr(CSng(FirstGroupTextBox40.Text)))
     End Sub
 
     Private Sub SaveSecondGroup()
         WriteSingle(6155836, CStr(CSng(SecondGroupTextBox16.Text)))
         WriteSingle(6155840, CStr(CSng(SecondGroupTextBox20.Text)))
-        writeInt8(6155834, CStr(CInt(SecondGroupTextBox14.Text)))
-        writeInt8(6155835, CStr(CInt(SecondGroupTextBox15.Text)))
+        WriteByte(6155834, CStr(CInt(SecondGroupTextBox14.Text)))
+        WriteByte(6155835, CStr(CInt(SecondGroupTextBox15.Text)))
         WriteSingle(6155844, CStr(CSng(SecondGroupTextBox24.Text)))
         WriteSingle(6155856, CStr(CSng(SecondGroupTextBox36.Text)))
-        writeInt8(6155830, CStr(CInt(SecondGroupTextBox10.Text)))
-        writeInt8(6155831, CStr(CInt(SecondGroupTextBox11.Text)))
+        WriteByte(6155830, CStr(CInt(SecondGroupTextBox10.Text)))
+        WriteByte(6155831, CStr(CInt(SecondGroupTextBox11.Text)))
         WriteSingle(6155872, CStr(CSng(SecondGroupTextBox52.Text)))
         WriteSingle(6155820, CStr(CSng(SecondGroupTextBox0.Text)))
-        writeInt8(6155824, CStr(CInt(SecondGroupTextBox4.Text)))
+        WriteByte(6155824, CStr(CInt(SecondGroupTextBox4.Text)))
         WriteSingle(6155860, CStr(CSng(SecondGroupTextBox40.Text)))
     End Sub
 
     Private Sub SaveThirdGroup()
         WriteSingle(6155956, CStr(CSng(ThirdGroupTextBox16.Text)))
         WriteSingle(6155960, CStr(CSng(ThirdGroupTextBox20.Text)))
-        writeInt8(6155954, CStr(CInt(ThirdGroupTextBox14.Text)))
-        writeInt8(6155955, CStr(CInt(ThirdGroupTextBox15.Text)))
+        WriteByte(6155954, CStr(CInt(ThirdGroupTextBox14.Text)))
+        WriteByte(6155955, CStr(CInt(ThirdGroupTextBox15.Text)))
         WriteSingle(6155964, CStr(CSng(ThirdGroupTextBox24.Text)))
         WriteSingle(6155976, CStr(CSng(ThirdGroupTextBox36.Text)))
-        writeInt8(6155950, CStr(CInt(ThirdGroupTextBox10.Text)))
-        writeInt8(6155951, CStr(CInt(ThirdGroupTextBox11.Text)))
+        WriteByte(6155950, CStr(CInt(ThirdGroupTextBox10.Text)))
+        WriteByte(6155951, CStr(CInt(ThirdGroupTextBox11.Text)))
         WriteSingle(6155992, CStr(CSng(ThirdGroupTextBox52.Text)))
         WriteSingle(6155940, CStr(CSng(ThirdGroupTextBox0.Text)))
-        writeInt8(6155944, CStr(CInt(ThirdGroupTextBox4.Text)))
+        WriteByte(6155944, CStr(CInt(ThirdGroupTextBox4.Text)))
         WriteSingle(6155980, CStr(CSng(ThirdGroupTextBox40.Text)))
     End Sub
 
     Private Sub SaveFourthGroup()
         WriteSingle(6156016, CStr(CSng(FourthGroupTextBox16.Text)))
         WriteSingle(6156020, CStr(CSng(FourthGroupTextBox20.Text)))
-        writeInt8(6156014, CStr(CInt(FourthGroupTextBox14.Text)))
-        writeInt8(6156015, CStr(CInt(FourthGroupTextBox15.Text)))
+        WriteByte(6156014, CStr(CInt(FourthGroupTextBox14.Text)))
+        WriteByte(6156015, CStr(CInt(FourthGroupTextBox15.Text)))
         WriteSingle(6156024, CStr(CSng(FourthGroupTextBox24.Text)))
         WriteSingle(6156036, CStr(CSng(FourthGroupTextBox36.Text)))
-        writeInt8(6156010, CStr(CInt(FourthGroupTextBox10.Text)))
-        writeInt8(6156011, CStr(CInt(FourthGroupTextBox11.Text)))
+        WriteByte(6156010, CStr(CInt(FourthGroupTextBox10.Text)))
+        WriteByte(6156011, CStr(CInt(FourthGroupTextBox11.Text)))
         WriteSingle(6156052, CStr(CSng(FourthGroupTextBox52.Text)))
         WriteSingle(6156000, CStr(CSng(FourthGroupTextBox0.Text)))
-        writeInt8(6156004, CStr(CInt(FourthGroupTextBox4.Text)))
+        WriteByte(6156004, CStr(CInt(FourthGroupTextBox4.Text)))
         WriteSingle(6156048, CStr(CSng(FourthGroupTextBox48.Text)))
     End Sub
 
     Private Sub SaveFifthGroup()
         WriteSingle(6156316, CStr(CSng(FifthGroupTextBox16.Text)))
         WriteSingle(6156320, CStr(CSng(FifthGroupTextBox20.Text)))
-        writeInt8(6156314, CStr(CInt(FifthGroupTextBox14.Text)))
-        writeInt8(6156315, CStr(CInt(FifthGroupTextBox15.Text)))
+        WriteByte(6156314, CStr(CInt(FifthGroupTextBox14.Text)))
+        WriteByte(6156315, CStr(CInt(FifthGroupTextBox15.Text)))
         WriteSingle(6156324, CStr(CSng(FifthGroupTextBox24.Text)))
         WriteSingle(6156336, CStr(CSng(FifthGroupTextBox36.Text)))
-        writeInt8(6156310, CStr(CInt(FifthGroupTextBox10.Text)))
-        writeInt8(6156311, CStr(CInt(FifthGroupTextBox11.Text)))
+        WriteByte(6156310, CStr(CInt(FifthGroupTextBox10.Text)))
+        WriteByte(6156311, CStr(CInt(FifthGroupTextBox11.Text)))
         WriteSingle(6156352, CStr(CSng(FifthGroupTextBox52.Text)))
         WriteSingle(6156300, CStr(CSng(FifthGroupTextBox0.Text)))
-        writeInt8(6156304, CStr(CInt(FifthGroupTextBox4.Text)))
+        WriteByte(6156304, CStr(CInt(FifthGroupTextBox4.Text)))
         WriteSingle(6156340, CStr(CSng(FifthGroupTextBox40.Text)))
     End Sub
 
     Private Sub SaveSixthGroup()
         WriteSingle(6156376, CStr(CSng(SixthGroupTextBox16.Text)))
         WriteSingle(6156380, CStr(CSng(SixthGroupTextBox20.Text)))
-        writeInt8(6156374, CStr(CInt(SixthGroupTextBox14.Text)))
-        writeInt8(6156375, CStr(CInt(SixthGroupTextBox15.Text)))
+        WriteByte(6156374, CStr(CInt(SixthGroupTextBox14.Text)))
+        WriteByte(6156375, CStr(CInt(SixthGroupTextBox15.Text)))
         WriteSingle(6156384, CStr(CSng(SixthGroupTextBox24.Text)))
         WriteSingle(6156396, CStr(CSng(SixthGroupTextBox36.Text)))
-        writeInt8(6156370, CStr(CInt(SixthGroupTextBox10.Text)))
-        writeInt8(6156371, CStr(CInt(SixthGroupTextBox11.Text)))
+        WriteByte(6156370, CStr(CInt(SixthGroupTextBox10.Text)))
+        WriteByte(6156371, CStr(CInt(SixthGroupTextBox11.Text)))
         WriteSingle(6156412, CStr(CSng(SixthGroupTextBox52.Text)))
         WriteSingle(6156360, CStr(CSng(SixthGroupTextBox0.Text)))
-        writeInt8(6156364, CStr(CInt(SixthGroupTextBox4.Text)))
+        WriteByte(6156364, CStr(CInt(SixthGroupTextBox4.Text)))
         WriteSingle(6156400, CStr(CSng(SixthGroupTextBox40.Text)))
     End Sub
 
@@ -286,30 +286,30 @@ Partial Public Class Main
     Private Sub SaveSettings()
 
         ' A SelectedIndex of -1 writes 0, so an empty selection loads back as empty.
-        writeInt8(6035032, CStr(SettingsComboBox0.SelectedIndex + 1))
+        WriteByte(6035032, CStr(SettingsComboBox0.SelectedIndex + 1))
 
         WriteSingle(6035056, CStr(CSng(SettingsTextBox24.Text)))
 
-        writeInt8(6035060, CStr(SettingsComboBox28.SelectedIndex + 1))
+        WriteByte(6035060, CStr(SettingsComboBox28.SelectedIndex + 1))
 
-        writeInt8(6035061, CStr(SettingsComboBox29.SelectedIndex))
+        WriteByte(6035061, CStr(SettingsComboBox29.SelectedIndex))
 
         ' With no selection, or an index above 1, nothing is written and the stored byte keeps its
         ' old value.
         If SettingsComboBox16.SelectedIndex = 0 Then
-            writeInt8(6035048, "12")
+            WriteByte(6035048, "12")
         End If
 
         If SettingsComboBox16.SelectedIndex = 1 Then
-            writeInt8(6035048, "13")
+            WriteByte(6035048, "13")
         End If
 
         WriteSingle(6035064, CStr(CSng(SettingsTextBox32.Text)))
         WriteSingle(6035068, CStr(CSng(SettingsTextBox36.Text)))
 
-        writeInt8(6035040, CStr(SettingsComboBox8.SelectedIndex + 1))
+        WriteByte(6035040, CStr(SettingsComboBox8.SelectedIndex + 1))
 
-        writeInt8(6035036, CStr(SettingsComboBox4.SelectedIndex + 1))
+        WriteByte(6035036, CStr(SettingsComboBox4.SelectedIndex + 1))
 
         WriteSingle(6035084, CStr(CSng(SettingsTextBox52.Text)))
         WriteSingle(6035784, CStr(CSng(SettingsTextBox752.Text)))
@@ -364,29 +364,29 @@ Partial Public Class Main
 
     Private Sub SaveOptions()
 
-        writeInt8(6040792, CStr(OptionsComboBox0.SelectedIndex + 1))
+        WriteByte(6040792, CStr(OptionsComboBox0.SelectedIndex + 1))
 
         WriteSingle(6040816, CStr(CSng(OptionsTextBox24.Text)))
 
-        writeInt8(6040820, CStr(OptionsComboBox28.SelectedIndex + 1))
+        WriteByte(6040820, CStr(OptionsComboBox28.SelectedIndex + 1))
 
-        writeInt8(6040821, CStr(OptionsComboBox29.SelectedIndex))
+        WriteByte(6040821, CStr(OptionsComboBox29.SelectedIndex))
 
         If OptionsComboBox16.SelectedIndex = 0 Then
-            writeInt8(6040808, "12")
+            WriteByte(6040808, "12")
         End If
 
         If OptionsComboBox16.SelectedIndex = 1 Then
-            writeInt8(6040808, "13")
+            WriteByte(6040808, "13")
         End If
 
         WriteSingle(6040824, CStr(CSng(OptionsTextBox32.Text)))
 
         WriteSingle(6040828, CStr(CSng(OptionsTextBox36.Text)))
 
-        writeInt8(6040800, CStr(OptionsComboBox8.SelectedIndex + 1))
+        WriteByte(6040800, CStr(OptionsComboBox8.SelectedIndex + 1))
 
-        writeInt8(6040796, CStr(OptionsComboBox4.SelectedIndex + 1))
+        WriteByte(6040796, CStr(OptionsComboBox4.SelectedIndex + 1))
 
         WriteSingle(6040844, CStr(CSng(OptionsTextBox52.Text)))
         WriteSingle(6041544, CStr(CSng(OptionsTextBox752.Text)))

@@ -4,27 +4,27 @@ Partial Public Class Main
     Private Sub SaveLayout()
         ' SelectedIndex is -1 when nothing is chosen, so the +1 stores 0 in that case and the list
         ' index otherwise.
-        writeInt8(5925308, CStr(LayoutComboBox0.SelectedIndex + 1))
+        WriteByte(5925308, CStr(LayoutComboBox0.SelectedIndex + 1))
         ' CSng throws on empty or non-numeric text, which ends the sub early. Writes above the
         ' failing box have already landed and those below it are skipped.
         WriteSingle(5925332, CStr(CSng(LayoutTextBox24.Text)))
-        writeInt8(5925336, CStr(LayoutComboBox28.SelectedIndex + 1))
+        WriteByte(5925336, CStr(LayoutComboBox28.SelectedIndex + 1))
         ' This is written as the raw index with no +1, so an empty selection writes -1.
-        writeInt8(5925337, CStr(LayoutComboBox29.SelectedIndex))
+        WriteByte(5925337, CStr(LayoutComboBox29.SelectedIndex))
         ' Only the first two entries map to a stored value: index 0 writes 12 and index 1 writes
         ' 13. Any other index, including no selection, leaves that address unchanged.
         If LayoutComboBox16.SelectedIndex = 0 Then
-            writeInt8(5925324, "12")
+            WriteByte(5925324, "12")
         End If
         If LayoutComboBox16.SelectedIndex = 1 Then
-            writeInt8(5925324, "13")
+            WriteByte(5925324, "13")
         End If
         ' The text is parsed with the current culture and narrowed to Single precision before
         ' being passed on as a string.
         WriteSingle(5925340, CStr(CSng(LayoutTextBox32.Text)))
         WriteSingle(5925344, CStr(CSng(LayoutTextBox36.Text)))
-        writeInt8(5925316, CStr(LayoutComboBox8.SelectedIndex + 1))
-        writeInt8(5925312, CStr(LayoutComboBox4.SelectedIndex + 1))
+        WriteByte(5925316, CStr(LayoutComboBox8.SelectedIndex + 1))
+        WriteByte(5925312, CStr(LayoutComboBox4.SelectedIndex + 1))
         WriteSingle(5925360, CStr(CSng(LayoutTextBox52.Text)))
         WriteSingle(5925908, CStr(CSng(LayoutTextBox600.Text)))
         WriteSingle(5925832, CStr(CSng(LayoutTextBox524.Text)))

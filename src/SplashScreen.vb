@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports System.Drawing
 Imports System
 Partial Public Class SplashScreen
-    Public Shared imaSplashScreen As Image = DialogueResources.SplashScreen
+    Public Shared SplashImage As Image = DialogueResources.SplashScreen
 
     Private Sub InitializePainting()
 
@@ -13,7 +13,7 @@ Partial Public Class SplashScreen
 
     Protected Overrides Sub OnPaintBackground(ByVal pevent As PaintEventArgs)
         Dim g As Graphics = pevent.Graphics
-        g.DrawImage(imaSplashScreen, New Rectangle(0, 0, Me.Width, Me.Height))
+        g.DrawImage(SplashImage, New Rectangle(0, 0, Me.Width, Me.Height))
 
     End Sub
 

@@ -12,7 +12,7 @@ Public Class StartTests
 
                 Dim splash As SplashScreen = Assert.IsType(Of SplashScreen)(application.SplashScreen)
                 Assert.Equal(16, splash.Icon.Width)
-                Assert.NotNull(SplashScreen.imaSplashScreen)
+                Assert.NotNull(SplashScreen.SplashImage)
                 Assert.IsType(Of Main)(application.GetType().GetProperty("MainForm", flags).GetValue(application))
             End Sub)
     End Sub
